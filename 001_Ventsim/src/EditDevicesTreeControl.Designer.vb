@@ -1,0 +1,24 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class EditDevicesTreeControl
+    Inherits System.Windows.Forms.UserControl
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+    End Sub
+    Friend WithEvents btnSetup As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents DropDownTreeView1 As Ventsim.DropDownTreeView.DropDownTreeView
+    Friend WithEvents TreeConnect As Ventsim.DropDownTreeView.DropDownTreeView
+    Friend WithEvents btnSetupLiveLiew As Button
+    Friend WithEvents btnOpenDeviceMonitor As Button
+End Class

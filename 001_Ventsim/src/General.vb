@@ -1,0 +1,184 @@
+Imports Ventsim.PublicEnums.licenseTypes
+Imports System.runtime.InteropServices
+Imports SlimDX
+
+Public Class SortByLineSegment
+    Implements IComparer(Of Ventsim.linesegment3d_Sorted)
+
+    ''' <summary>
+    ''' Orders segments by p0.Z, then p1.Z, then p0.X, p0.Y, p1.X, p1.Y. For example, p0.Z of 2
+    ''' against 5 returns -1 whatever the other coordinates are.
+    ''' </summary>
+    Public Function Compare(ByVal x As Ventsim.linesegment3d_Sorted, ByVal y As Ventsim.linesegment3d_Sorted) As Integer Implements System.Collections.Generic.IComparer(Of Ventsim.linesegment3d_Sorted).Compare
+        ' Testing <> first keeps equal coordinates away from Math.Sign. A NaN coordinate never
+        ' tests equal, and Math.Sign throws ArithmeticException on NaN.
+        If x.p0.Z <> y.p0.Z Then
+            Return Math.Sign(x.p0.Z - y.p0.Z)
+        ElseIf x.p1.Z <> y.p1.Z Then
+            Return Math.Sign(x.p1.Z - y.p1.Z)
+        ElseIf x.p0.X <> y.p0.X Then
+            Return Math.Sign(x.p0.X - y.p0.X)
+        ElseIf x.p0.Y <> y.p0.Y Then
+            Return Math.Sign(x.p0.Y - y.p0.Y)
+        ElseIf x.p1.X <> y.p1.X Then
+            Return Math.Sign(x.p1.X - y.p1.X)
+        ElseIf x.p1.Y <> y.p1.Y Then
+            Return Math.Sign(x.p1.Y - y.p1.Y)
+        End If
+        ' All six coordinates match. A segment and its reverse, with p0 and p1 swapped, compare
+        ' unequal unless the endpoints coincide.
+        Return 0
+    End Function
+End Class
+
+Partial Public Structure TypeDXFPoint
+ 
+End Structure
+
+
+Partial Public Structure TypeVentsimFileHeader
+
+    ''' <summary>
+    ''' Vector3 is a value type, so callers receive a copy. Changing that copy does not move the
+    ''' model offset.
+    ''' </summary>
+    Friend ReadOnly Property modelOffset() As Vector3
+        Get
+            Return model.offset
+        End Get
+    End Property
+
+End Structure
+
+Partial Public Structure modelSpaceType
+
+End Structure
+
+Partial Public Structure WindowBox3D
+ 
+End Structure
+
+Partial Public Structure pointInfoType
+
+End Structure
+
+Partial Public Structure VentModel
+End Structure
+
+Partial Public Structure TypeNode
+
+
+#Region "Connected To"
+    Public Function ConnectedNode(ByVal queryNode As Integer) As Boolean
+        Return True
+    End Function
+
+    Public Function ConnectedToAirway(ByVal queryAirway As Integer) As Boolean
+        Return True
+    End Function
+
+    Public Property pressureDrop() As Double
+        Get
+
+            Return 0
+        End Get
+        Set(ByVal value As Double)
+
+        End Set
+    End Property
+#End Region
+End Structure
+
+Partial Public Structure v_position
+
+End Structure
+
+Partial Public Structure v_LineAttributes
+
+End Structure
+
+Partial Public Structure mouseMove
+
+End Structure
+
+Partial Public Structure angle_type
+
+End Structure
+
+Partial Public Structure lineSegment2d
+    Public Sub New(ByVal p0 As Vector2, ByVal p1 As Vector2)
+    End Sub
+
+    Public Sub New(ByVal p0 As Vector3, ByVal p1 As Vector3)
+    End Sub
+
+End Structure
+
+
+Partial Public Structure linesegment3d_Sorted
+    Public Function equal(ByVal compare As linesegment3d_Sorted) As Boolean
+        Return True
+    End Function
+
+    Public Function Length() As Single
+        Return 0
+    End Function
+
+
+End Structure
+
+Partial Public Structure linesegment3d
+
+    Public Function vector() As Vector3
+    End Function
+    ''' <summary>
+    ''' Returns the point a distance from p0 to p1
+    ''' </summary>
+    Public Function partialPointbyDistance(ByVal distance As Single) As Vector3
+    End Function
+    ''' <summary>
+    ''' Returns the point a fraction of the way from p0 to p1
+    ''' </summary>
+    Public Function partialPointbyFraction(ByVal fraction As Single) As Vector3
+    End Function
+    Public Function length() As Single
+
+    End Function
+
+    Public Function rotate(ByVal angle As Single, ByVal centre As Vector3) As Vector3
+    End Function
+
+    Public Function structureSize() As Integer
+
+    End Function
+
+
+    Public Function equal(ByVal compare As linesegment3d) As Boolean
+
+    End Function
+
+
+    Public Sub New(ByVal x1 As Single, ByVal y1 As Single, ByVal z1 As Single, ByVal x2 As Single, ByVal y2 As Single, ByVal z2 As Single)
+    End Sub
+
+    Public Sub New(ByVal p0 As Vector3, ByVal p1 As Vector3)
+    End Sub
+
+    ''' <summary>
+    ''' Gives the full type name, not the endpoints. tostringA is a separate method.
+    ''' </summary>
+    Public Overrides Function ToString() As String
+        Return Me.GetType().ToString
+    End Function
+
+    Public Function tostringA() As String
+
+    End Function
+
+    Public Function fromstring(ByVal stringarray() As String) As linesegment3d
+    End Function
+End Structure
+
+Partial Public Structure VectorTriangle
+
+End Structure

@@ -1,0 +1,237 @@
+Namespace My
+
+    Partial Public NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property CavingBlastVoidSpaceMethodIndex() As Integer
+            Get
+                Return CType(Me("CavingBlastVoidSpaceMethodIndex"),Integer)
+            End Get
+            Set
+                Me("CavingBlastVoidSpaceMethodIndex") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("20")>  _
+        Public Property ClipElevationDistance() As Single
+            Get
+                Return CType(Me("ClipElevationDistance"),Single)
+            End Get
+            Set
+                Me("ClipElevationDistance") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property UseMultiGoalSeek() As Boolean
+            Get
+                Return CType(Me("UseMultiGoalSeek"),Boolean)
+            End Get
+            Set
+                Me("UseMultiGoalSeek") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("20")>  _
+        Public Property BordPillarPillarWidth() As Single
+            Get
+                Return CType(Me("BordPillarPillarWidth"),Single)
+            End Get
+            Set
+                Me("BordPillarPillarWidth") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("100")>  _
+        Public Property BordPillarLength() As Single
+            Get
+                Return CType(Me("BordPillarLength"),Single)
+            End Get
+            Set
+                Me("BordPillarLength") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("25")>  _
+        Public Property BordPillarWidthLeft() As Single
+            Get
+                Return CType(Me("BordPillarWidthLeft"),Single)
+            End Get
+            Set
+                Me("BordPillarWidthLeft") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("25")>  _
+        Public Property BordPillarWidthRight() As Single
+            Get
+                Return CType(Me("BordPillarWidthRight"),Single)
+            End Get
+            Set
+                Me("BordPillarWidthRight") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("5")>  _
+        Public Property BordPillarAirwayWidth() As Single
+            Get
+                Return CType(Me("BordPillarAirwayWidth"),Single)
+            End Get
+            Set
+                Me("BordPillarAirwayWidth") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("5")>  _
+        Public Property BordPillarAirwayHeight() As Single
+            Get
+                Return CType(Me("BordPillarAirwayHeight"),Single)
+            End Get
+            Set
+                Me("BordPillarAirwayHeight") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("20")>  _
+        Public Property BordPillarPillarLength() As Single
+            Get
+                Return CType(Me("BordPillarPillarLength"),Single)
+            End Get
+            Set
+                Me("BordPillarPillarLength") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property BordPillarPillarDefinition() As Integer
+            Get
+                Return CType(Me("BordPillarPillarDefinition"),Integer)
+            End Get
+            Set
+                Me("BordPillarPillarDefinition") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property AirwayShapeQuality() As Integer
+            Get
+                Return CType(Me("AirwayShapeQuality"),Integer)
+            End Get
+            Set
+                Me("AirwayShapeQuality") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
+        Public Property EnableTexturedAirways() As Boolean
+            Get
+                Return CType(Me("EnableTexturedAirways"),Boolean)
+            End Get
+            Set
+                Me("EnableTexturedAirways") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property ExportSelected() As Boolean
+            Get
+                Return CType(Me("ExportSelected"),Boolean)
+            End Get
+            Set
+                Me("ExportSelected") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property ReferenceImport_KeepExistingAirways() As Boolean
+            Get
+                Return CType(Me("ReferenceImport_KeepExistingAirways"),Boolean)
+            End Get
+            Set
+                Me("ReferenceImport_KeepExistingAirways") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
+        Public Property BordPillarLayers() As Integer
+            Get
+                Return CType(Me("BordPillarLayers"),Integer)
+            End Get
+            Set
+                Me("BordPillarLayers") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("5")>  _
+        Public Property BordPillarLayerSpacing() As Single
+            Get
+                Return CType(Me("BordPillarLayerSpacing"),Single)
+            End Get
+            Set
+                Me("BordPillarLayerSpacing") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
+        Public Property BordPillarSwitchToVertical() As Boolean
+            Get
+                Return CType(Me("BordPillarSwitchToVertical"),Boolean)
+            End Get
+            Set
+                Me("BordPillarSwitchToVertical") = value
+            End Set
+        End Property
+    End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.Ventsim.My.MySettings
+            Get
+                Return Global.Ventsim.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace

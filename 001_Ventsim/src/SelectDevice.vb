@@ -1,0 +1,131 @@
+Public Class SelectDevice
+
+    Public currentAirway As Integer
+    Private FilterInProgress As Boolean
+    Private orgState As Dictionary(Of String, Boolean)
+
+    'okay button: add selected device into model
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+        ' Set before closing so the caller's ShowDialog returns OK rather than Cancel.
+        DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+
+    End Sub
+
+    'popolate all device into listview
+    Private Sub PopDevice()
+
+        'clear listview
+        ListView1.Items.Clear()
+
+        'add all device in listview
+        For Each x As Item In mIsMain.mObjectManager.ObjectList("smartdevice")
+            ' Every entry in the smartdevice list must be a SmartDevice, or this conversion
+            ' throws.
+            Dim sd As SmartDevice = x
+            Dim li As New ListViewItem()
+            ' This is the filter key, not the shown text: the name plus the comment, or the index
+            ' when the comment is blank. For example, "Fan" with index 3 gives "Fan_3".
+            Dim _nme As String = sd.Name.Trim
+
+            If Not String.IsNullOrWhiteSpace(sd.comment) Then
+                _nme &= "_" & sd.comment.Trim()
+            Else
+                _nme &= "_" & sd.Index
+            End If
+
+            li.Text = sd.GetFormattedName()
+            li.Tag = sd
+
+            If sd.used = False Then
+                li.ForeColor = Color.DarkGreen
+            Else
+                li.ForeColor = Color.DarkRed
+            End If
+
+            ' Devices that fail the filter stay listed but are greyed out.
+            If Not CheckFilter(_nme) Then
+                li.ForeColor = Color.LightGray
+
+            End If
+
+            ' The shared option decides whether used devices are listed too.
+            If mIsMain.mOptionsManager.mDeviceBrowser.ShowAllDevices Then
+                ListView1.Items.Add(li)
+            Else
+                If sd.used = False Then
+                    ListView1.Items.Add(li)
+                End If
+            End If
+
+        Next
+
+    End Sub
+
+    Private Sub SelectDevice_Deactivate()
+    End Sub
+
+    Private Sub SelectDevice_LostFocus()
+    End Sub
+
+    'search filter
+    Private Sub txtFilter_TextChanged(sender As Object, e As EventArgs)
+        If FilterInProgress Then
+            Exit Sub
+        End If
+        FilterInProgress = True
+        For Each li As ListViewItem In ListView1.Items
+            If CheckFilter(li.Text) Then
+                ' orgState must hold an entry for every listed item's text, or this lookup throws.
+                li.Checked = orgState(li.Text)
+            Else
+                li.ForeColor = Color.LightGray
+            End If
+        Next
+
+        FilterInProgress = False
+
+    End Sub
+
+    Private Sub SetItemState(ByVal s As String, ByVal state As Boolean)
+    End Sub
+
+    Private Function CheckFilter(ByVal a As String) As Boolean
+        ' The match ignores case and finds the text anywhere in the key. An empty filter matches
+        ' every name.
+        If InStr(1, a, txtFilter.Text, vbTextCompare) <> 0 Then
+            Return True
+        End If
+        Return False
+    End Function
+
+    Private Sub rbUnUsed_AutoSizeChanged(sender As Object, e As EventArgs)
+
+        mIsMain.mOptionsManager.mDeviceBrowser.ShowAllDevices = False
+        PopDevice()
+
+    End Sub
+
+    Private Sub rbAll_AutoSizeChanged(sender As Object, e As EventArgs)
+
+        mIsMain.mOptionsManager.mDeviceBrowser.ShowAllDevices = True
+        PopDevice()
+
+    End Sub
+
+    Private Sub chkConnect_AutoSizeChanged(sender As Object, e As EventArgs)
+
+        mIsMain.mOptionsManager.mDeviceBrowser.autoConnect = chkConnect.Checked
+
+    End Sub
+
+
+    Private Sub chkLiveview_AutoSizeChanged(sender As Object, e As EventArgs)
+
+        mIsMain.mOptionsManager.mDeviceBrowser.Liveview = chkLiveview.Checked
+
+    End Sub
+
+
+End Class

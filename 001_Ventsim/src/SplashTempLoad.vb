@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls and layout are set in the designer partial; no behaviour here.
+''' </summary>
+Public Class SplashTempLoad
+
+End Class

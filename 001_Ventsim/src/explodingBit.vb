@@ -1,0 +1,17 @@
+Imports SlimDX
+
+''' <summary>
+''' This holds a position only. It is a value type, so copies are independent.
+''' </summary>
+Public Structure explodingBit
+
+
+#Region "Trivial Properties"
+
+    ' The position.
+    Public Position As Vector3
+
+#End Region
+
+
+End Structure

@@ -1,0 +1,3 @@
+Partial Class frmConfiguration
+
+End Class

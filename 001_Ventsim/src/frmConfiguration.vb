@@ -1,0 +1,4 @@
+Partial Class frmConfiguration
+
+
+End Class

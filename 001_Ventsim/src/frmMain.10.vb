@@ -1,0 +1,6 @@
+Imports Ventsim.PublicEnums
+Imports SharpDX
+
+Partial Public Class frmMain
+
+End Class

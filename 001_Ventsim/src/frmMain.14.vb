@@ -1,0 +1,2 @@
+Partial Public Class frmMain
+End Class

@@ -1,0 +1,6 @@
+Imports System.Net.Sockets
+
+Partial Public Class frmMain
+
+
+End Class

@@ -1,0 +1,4 @@
+Imports SharpDX
+
+Partial Public Class frmMain
+End Class

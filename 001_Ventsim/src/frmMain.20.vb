@@ -1,0 +1,7 @@
+Imports ceometric
+Imports SharpDX
+
+Partial Public Class frmMain
+
+
+End Class

@@ -1,0 +1,3 @@
+Imports Ventsim.PublicEnums
+Partial Public Class frmMain
+End Class

@@ -1,0 +1,5 @@
+Imports Ventsim.PublicEnums
+
+Partial Public Class frmMain
+
+End Class

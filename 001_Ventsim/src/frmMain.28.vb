@@ -1,0 +1,5 @@
+Imports Ventsim.PublicEnums
+
+Partial Class frmMain
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class frmMain
+
+End Class

@@ -1,0 +1,6 @@
+Imports Ventsim.PublicEnums
+
+Partial Public Class frmMain
+
+
+End Class

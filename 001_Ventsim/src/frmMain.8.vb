@@ -1,0 +1,6 @@
+Imports ceometric
+Imports SharpDX
+
+Partial Public Class frmMain
+
+End Class

@@ -1,0 +1,366 @@
+Imports System.ComponentModel
+Imports CyreVan
+Imports Zalnorex.Data
+Imports ZalnorexLicensing
+Imports ZalnorexNoteForms
+Imports WeifenLuo.WinFormsUI.Docking
+Imports QualaTro
+
+
+Partial Public Class frmMainForm
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents EditFormToolWindow As EditToolWindow
+    ''' <summary>
+    ''' WithEvents fields rebind their Handles clauses on assignment, so replacing the instance
+    ''' moves the event handlers to the new window.
+    ''' </summary>
+    Private WithEvents ModelExplorerFormToolWindow As EditToolWindow
+
+    Public Sub New()
+    End Sub
+
+    ''' <summary>
+    ''' Every message must still reach MyBase.WndProc; without that call the form stops painting,
+    ''' resizing and closing.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        ' Listen for operating system messages.
+        MyBase.WndProc(m)
+
+    End Sub
+
+    Private Sub OnMainFormActivated(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Public Sub mainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+
+            ' Created before the licence check, so this window exists even when a later step
+            ' throws and the Catch skips the rest.
+            EditFormToolWindow = New EditToolWindow
+
+            CheckLicenseKey()
+
+            ' The initializer sets MainForm before the field is assigned, so
+            ' SetOptionsForAdvancedSelector sees a window that already refers back to this form.
+            AdvancedToolWindow = New SelectionHierarchalAdvancedToolWindow() With {.MainForm = Me}
+            SetOptionsForAdvancedSelector()
+
+            ModelExplorerFrame = New ProbeExplorer
+
+
+            ModelStatisticsFrame = New ModelStatistics
+
+            CustomLegendFrame = New CustomLegendForm
+
+
+            ' An empty module list is the only licence case handled here, and loading carries on
+            ' after it.
+            If licencedModulesList.Count < 1 Then
+                HandleNoLicencedModules()
+            End If
+
+            ' The size is set before maximizing, so it becomes the size the window returns to when
+            ' the user restores it.
+            Me.Size = New System.Drawing.Size(ventsimWidth, ventsimHeight)
+            Me.WindowState = FormWindowState.Maximized
+
+            ' Settings are stored as text with a default of "0". CBool turns "0" into False and
+            ' any other number, "True" or "False" into that value. Any other text throws, and the
+            ' Catch then skips the remaining settings.
+            SideBySidezOrderSimulationMenuItem.Checked = CBool(GetSettingString("sideBySide", "0"))
+
+            fourPanelTileMenuItem.Checked = CBool(GetSettingString("FourPanel", "0"))
+            sideBySideZOrderSimMenuItem.Checked = CBool(GetSettingString("sideBySideZOrder", "0"))
+            ' The stored choice only counts while nextgenEnabled is set. Otherwise the item is
+            ' unchecked whatever was saved.
+            nextGenModelingMenuItem.Checked = If(nextgenEnabled, CBool(GetSettingString("nextgenModel", "0")), False)
+
+        Catch ex As Exception
+            ' Any failure ends the load at that step. The error is logged, later steps never run,
+            ' and the form still opens.
+            logException(ex, True)
+        End Try
+
+    End Sub
+
+    Private Sub InitializeDockingLayout()
+
+    End Sub
+
+    Private Function GetDockContentFromPersistString(ByVal e As String) As IDockContent
+        Return Nothing
+    End Function
+
+    Public Function GetEditForm() As EditToolWindow
+        Return Nothing
+    End Function
+
+    Public Sub UpdateModelExplorer()
+
+    End Sub
+
+    Public Function IsModelExplorerFormShown() As Boolean
+        Return True
+    End Function
+
+    Public Sub ShowModelExplorerForm()
+
+    End Sub
+
+    Public Function GetModelExplorerForm() As EditToolWindow
+        Return Nothing
+    End Function
+
+    Private Sub OnToolWindowShown(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnPanelResized(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnMainFormClosing(ByVal e As Object, ByVal m As FormClosingEventArgs)
+
+    End Sub
+
+    Private Sub OnFormClosingSaveState(ByVal e As Object, ByVal m As FormClosingEventArgs)
+
+    End Sub
+
+    Private Sub OnMainFormClosed(ByVal e As Object, ByVal m As System.Windows.Forms.FormClosedEventArgs)
+
+    End Sub
+
+    Private Sub SaveDockingLayout()
+
+    End Sub
+
+    Private Sub OnSettingsFormClosed(ByVal e As Object, ByVal m As System.Windows.Forms.FormClosedEventArgs)
+
+    End Sub
+
+    Private Sub OnTimerTick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnToolbarItemClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnStageChanged(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub HandleNoLicencedModules()
+
+    End Sub
+
+    Private Sub OnDesignSurfacePaint(ByVal e As Object, ByVal m As PaintEventArgs)
+
+    End Sub
+
+    Private Sub OnMainFormKeyDown(ByVal e As Object, ByVal m As KeyEventArgs)
+
+    End Sub
+
+    Private Sub OnMainFormKeyUp(ByVal e As Object, ByVal m As KeyEventArgs)
+
+    End Sub
+
+    Private Function ShouldHandleKey(ByVal e As Keys) As Boolean
+        Return True
+    End Function
+
+    Private Sub OnMainFormClosingConfirm(ByVal e As Object, ByVal m As CancelEventArgs)
+
+    End Sub
+
+    Private Sub ApplyUserSettings()
+
+    End Sub
+
+    Private Sub OnEditMenuOpening(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnPreviousStageClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnNextStageClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnCloneStageClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnExportClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnImportClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnPrintClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Public Sub menuOpenItem(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnUndoClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnRedoClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Public Sub menuNewItem(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Public Sub menuSaveItem(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' Iterates all view forms and creates a menu for them to be opened
+    ''' </summary>
+    ''' <returns></returns>
+    ''' <remarks></remarks>
+    Public Function CreateViewMenu() As ToolStripMenuItem
+        Dim menu As ToolStripMenuItem = New ToolStripMenuItem With {.Text = "Load View"}
+
+
+        Return menu
+    End Function
+
+    ''' <summary>
+    ''' Loads a view based on the name of the view
+    ''' </summary>
+    ''' <remarks></remarks>
+    Public Sub LoadViewClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+
+    Public Sub menuCloneFunction(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Public Sub menuPasteFunction(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnZoomInClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnZoomOutClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Public Sub menuMergeItem(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnRunSimulationClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnStopSimulationClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnOptionsClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnHelpClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnAboutClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnExitClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnZoomToFitClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnGridToggleClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnRulerToggleClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnStatusBarClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnToolBarClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnResetViewClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnSelectAllClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnDeleteSelectionClick(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Public Sub pressPlayButton(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnTimeStepChanged(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Private Sub OnLayoutChanged(ByVal e As Object, ByVal m As System.EventArgs)
+
+    End Sub
+
+    Public Sub SetupDockingWIndows()
+        ' Closing first detaches both windows so they can be docked into pnlDock again.
+        EditFormToolWindow.Close()
+        ModelExplorerFormToolWindow.Close()
+
+        ' The edit window is shown before the explorer, so it is added to pnlDock first.
+        EditFormToolWindow.Show(pnlDock)
+        ModelExplorerFormToolWindow.Show(pnlDock)
+
+    End Sub
+
+    Public Sub ErrorRestoringDockingPanelReInitialise()
+        ' This path rebuilds only the explorer. The edit window is closed and is not shown again
+        ' here.
+        EditFormToolWindow.CloseDynamic()
+        ModelExplorerFormToolWindow = Nothing
+        ' A fresh explorer replaces the old instance, and the WithEvents field carries its
+        ' handlers over to the new window.
+        ModelExplorerFormToolWindow = New ModelExplorerForm
+
+        ModelExplorerFormToolWindow.Show(pnlDock)
+
+    End Sub
+
+End Class

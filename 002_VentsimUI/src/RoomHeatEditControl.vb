@@ -1,0 +1,22 @@
+Imports DevExpress.XtraVerticalGrid.Rows
+Imports VentsimObjects
+
+Public Class RoomHeatEditControl
+    Public Sub New()
+
+        ' The Room view model type is fixed in the base before the designer components are
+        ' created.
+        MyBase.New(VentsimObjects.ViewModelType.Room)
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+    Protected Overrides Sub SetDefaultEditors()
+        ' Keep the base call so editors set up by the base class are still applied.
+        MyBase.SetDefaultEditors()
+    End Sub
+
+End Class

@@ -1,0 +1,263 @@
+Imports System.ComponentModel
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraGrid.Views.Grid
+
+Partial Public Class ShowGoalSeekMatrix
+
+    Private _totalDistance As Double
+    Private _totalWithoutFixed As Double
+    Private _upDown As List(Of Integer)
+    Private _bestMix As Object
+    Private _fixedFull As Object
+    Private _bestMixRemainLast As Object
+
+    ''' <summary>
+    ''' _upDown must be set before the grid first paints, because both draw handlers read it and
+    ''' would fail on Nothing.
+    ''' </summary>
+    Public Sub New(ByVal matrix As List(Of List(Of Double)), ByVal upDown As List(Of Integer), ByVal adjusterIndices As List(Of Integer), ByVal targetIndices As List(Of Integer), targetNames As List(Of String))
+        InitializeComponent()
+        GridViewMatrix.Columns.Clear()
+        gridMatrix.DataSource = Nothing
+
+        _upDown = upDown
+        PopulateMatrix(matrix, adjusterIndices, targetIndices, targetNames)
+    End Sub
+
+    ''' <summary>
+    ''' Builds columns Adjusters, Grade, then three columns per target named Column2 upward.
+    ''' With 2 targets these are Column2 to Column7.
+    ''' </summary>
+    Private Sub PopulateMatrix(matrix As List(Of List(Of Double)), adjusterIndices As List(Of Integer), targetIndices As List(Of Integer), targetNames As List(Of String))
+        Dim rowEditor = New RepositoryItemLookUpEdit() With {.ShowDropDown = ShowDropDown.Never}
+        GridViewMatrix.Columns.Add(Application.CreateColumn("Adjusters", "Adjuster", 200))
+        GridViewMatrix.Columns.Add(Application.CreateColumn("Grade", "Grade", 50))
+        GridViewMatrix.Columns("Grade").AppearanceCell.BackColor = Color.Black
+        GridViewMatrix.Columns("Adjusters").ColumnEdit = rowEditor
+        GridViewMatrix.Columns("Adjusters").OptionsColumn.AllowEdit = True
+        GridViewMatrix.Columns("Adjusters").OptionsColumn.ReadOnly = False
+        GridViewMatrix.Columns("Adjusters").OptionsColumn.AllowFocus = True
+        GridViewMatrix.Columns("Grade").OptionsColumn.ReadOnly = True
+        GridViewMatrix.Columns("Grade").OptionsColumn.AllowEdit = False
+        GridViewMatrix.Columns("Grade").OptionsColumn.AllowFocus = False
+
+        ' Step 1: Determine max length of adjusterIndices and targetIndices
+        Dim maxAdjusters As Integer = matrix.Count
+        Dim maxTargets As Integer = targetIndices.Count
+
+        '4 to 2 if removing comparison columns
+        For j As Integer = 2 To maxTargets * 3 + 1 ' Now rowValues include adjusters, grade, targets, and comparisons
+            ' Three consecutive columns share one header. For example j = 2, 3 and 4 all give
+            ' i = 0, and j = 5 gives i = 1. targetNames needs at least targetIndices.Count
+            ' entries.
+            Dim i = (j - 2) \ 3 ' Get the index of the targetCategory/targetProperty list for column validation
+            ' Combine category and property names into a single string for the column header
+            Dim header As String = targetNames(i)
+            Dim col = Application.CreateColumn(header, $"Column{j}", 200)
+            GridViewMatrix.Columns.Add(col)
+
+            ' Make all target columns read-only
+            GridViewMatrix.Columns($"Column{j}").OptionsColumn.ReadOnly = True
+        Next
+
+        ' Step 2: Loop through each adjuster and target to populate the matrix
+        Dim resultsMatrix As List(Of List(Of Double)) = New List(Of List(Of Double))
+        ' A row replaces the best only when its grade is strictly greater, so on a tie the
+        ' earlier row is kept. With no rows, bestSolution stays Nothing.
+        Dim bestGrade As Double = -Double.MaxValue
+        Dim bestSolution As List(Of Double) = Nothing
+
+        ' Loop through each row (i) representing adjuster combinations, with index-based manipulation
+        For i As Integer = 0 To matrix.Count - 1
+            Dim rowValues As List(Of Double) = New List(Of Double)
+            Dim row = matrix(i)
+
+            ' Only the grade and the entries from index 2 onward are copied; row(1) is left
+            ' out here.
+            rowValues.Add(row(0)) ' grade
+            For j As Integer = 2 To row.Count - 1
+                rowValues.Add(row(j))
+            Next
+
+            ' The full row, including index 1, is what gets written to the grid.
+            resultsMatrix.Add(row)
+
+            ' Check if this is the best grade so far
+            If row(0) > bestGrade Then
+                bestGrade = row(0)
+                bestSolution = row
+            End If
+        Next
+
+        ' Step 5: Add rows to GridControl
+        For i As Integer = 0 To resultsMatrix.Count - 1
+            Dim rowData As List(Of Double) = resultsMatrix.Item(i)
+            GridViewMatrix.AddNewRow()
+            ' The loop runs to Count inclusive because j = 0 is the Adjusters cell. Values
+            ' then map as rowData(k) to the column at collection index k + 2, where index 0 is
+            ' Adjusters and 1 is Grade. A row longer than 3 × target count has no column for
+            ' its last values.
+            For j As Integer = 0 To rowData.Count
+                If j = 0 Then
+                    ' & binds looser than +, so row 0 gives "Adjuster1". The caption is reset
+                    ' on every row, so the last row's number remains.
+                    GridViewMatrix.Columns("Adjusters").Caption = "Adjuster" & i + 1
+                    GridViewMatrix.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "Adjusters", If(adjusterIndices.Any, i + 1, 0))
+                Else
+                    GridViewMatrix.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, GridViewMatrix.Columns(j + 1), rowData.Item(j - 1))
+                End If
+            Next
+            ' Values written to the new-item row become a data row only at this commit.
+            GridViewMatrix.UpdateCurrentRow()
+            GridViewMatrix.SetFocusedRowCellValue("Adjusters", 0)
+        Next
+
+    End Sub
+
+    Private Sub GridViewMatrix_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GridViewMatrix.CustomDrawCell
+        Dim view As GridView = sender
+        Dim columnName As String = e.Column.FieldName
+        Dim rowHandle As Integer = e.RowHandle ' Store rowHandle for clarity
+        Dim columnIndex As Integer = e.Column.VisibleIndex
+
+        ' This counts the zero entries of _upDown, which sets how many value columns get
+        ' colour-scaled.
+        Dim normalCount As Integer = 0
+        For Each value As Integer In _upDown
+            If value = 0 Then normalCount += 1
+        Next
+
+        If columnName = "Adjusters" Then
+            If rowHandle <> DevExpress.XtraGrid.GridControl.AutoFilterRowHandle AndAlso
+                rowHandle <> DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
+                Dim fixedStart = 2
+                Dim normalEnd = fixedStart + _upDown.Count - 1
+                ' Rows 2 through 1 + _upDown.Count are marked. With 3 entries those are rows
+                ' 2, 3 and 4.
+                If rowHandle >= fixedStart AndAlso rowHandle <= normalEnd Then
+                    e.Appearance.BackColor = Color.IndianRed
+                End If
+            End If
+        End If
+
+        ' This return comes after the Adjusters colouring so that the first column still gets
+        ' its row marking.
+        If columnIndex = 0 Then
+            Exit Sub
+        End If
+
+        ' Apply custom conditional formatting based on column index
+        If (columnIndex > 1) AndAlso (columnIndex < (normalCount + 2)) Then
+            Dim cellValue = view.GetRowCellValue(rowHandle, e.Column)
+
+            If cellValue IsNot Nothing AndAlso Double.TryParse(cellValue.ToString(), Nothing) Then
+                Dim doubleValue = CDbl(cellValue)
+                Dim cellColor = GetColorForValue(doubleValue)
+                e.Appearance.BackColor = cellColor
+            End If
+        End If
+    End Sub
+
+    Private Sub GridViewMatrix_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles GridViewMatrix.CustomDrawRowIndicator
+        If e.Info.IsRowIndicator Then
+            Dim rowHandle As Integer = e.RowHandle
+            ' Rows beyond _upDown.Count keep the default indicator colour.
+            If rowHandle >= 0 AndAlso rowHandle < _upDown.Count Then ' Ensure rowHandle is valid for accessing data
+                ' Set colors based on 'upDown' values (defined in GoalSeekForm.vb)
+                If _upDown(rowHandle) <> 0 Then
+                    e.Appearance.ForeColor = Color.Black
+                ElseIf _upDown(rowHandle) = 0 Then
+                    e.Appearance.ForeColor = Color.IndianRed
+                End If
+            End If
+        End If
+    End Sub
+End Class
+
+Public Class NinetyDegreeRotatedLabel
+    Inherits Label
+
+    Private _rotationAngle As Integer
+    Public Property RotationAngle() As Integer
+        Get
+            Return _rotationAngle
+        End Get
+        Set(ByVal value As Integer)
+            ' VB Mod keeps the sign, so 450 becomes 90 but -90 stays -90.
+            _rotationAngle = value Mod 360
+            Invalidate() ' Redraw the label with the new rotation angle
+        End Set
+    End Property
+
+    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+        Const packageOrLine As Integer = 0
+        e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+
+        Using stringFormat As New StringFormat()
+            ' Set the string format to wrap text for long labels
+            stringFormat.FormatFlags = StringFormatFlags.LineLimit Or StringFormatFlags.NoClip
+            stringFormat.Alignment = StringAlignment.Center
+            stringFormat.LineAlignment = StringAlignment.Center
+
+            ' Set padding to give a margin between the text box and text
+            Dim padding As Single = 5.0F
+
+            ' Adjust bounds to create space for padding
+            Dim paddedBounds As New RectangleF(ClientRectangle.Left + padding, ClientRectangle.Top + padding, ClientRectangle.Width - (2 * padding), ClientRectangle.Height - (2 * padding))
+
+            ' Create temporary Bitmap and Graphics objects
+            Using wordBitmap As New Bitmap(ClientRectangle.Width, ClientRectangle.Height),
+               graphics As Drawing.Graphics = Drawing.Graphics.FromImage(wordBitmap)
+
+                graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+
+                ' Draw the text on the temporary graphics
+                ' Set rotation
+                graphics.TranslateTransform(ClientSize.Width / 2, ClientSize.Height / 2)
+                graphics.RotateTransform(RotationAngle) ' Adjust the angle as needed
+
+                ' Returning here still disposes the bitmap and graphics, and nothing is copied
+                ' to the screen.
+                If String.IsNullOrEmpty(Text) Then Return
+                ' Draw text at (0, 0) since the origin is translated to the center
+                Dim stringToDraw = Me.Text
+
+                ' Draw the bounding box (rectangle) with a dark green color
+                Dim rectX As Single = -ClientSize.Width / 2  ' Adjust starting X position for rectangle
+                Dim rectY As Single = -ClientSize.Height / 2 ' Adjust starting Y position for rectangle
+                Dim rectWidth As Single = ClientSize.Width
+                Dim rectHeight As Single = ClientSize.Height - 10  ' Account for top and bottom margins
+                Using pen As Pen = New Pen(Color.FromArgb(0, 64, 0), 1) ' Dark green border
+                    ' With the designer height of 16, the box starts at y = 0 relative to the
+                    ' centre and is 6 high.
+                    graphics.DrawRectangle(pen, rectX + packageOrLine, rectY + 8, rectWidth - packageOrLine, rectHeight) ' Use 1px width for the border
+                End Using
+
+                ' Draw the text
+                Using drawFont As New Font(MyBase.Font.FontFamily, MyBase.Font.Size, FontStyle.Regular)
+                    ' paddedBounds is in client coordinates but is drawn under the centre
+                    ' transform, so it sits shifted by half the client size.
+                    graphics.DrawString(stringToDraw, drawFont, Brushes.IndianRed, paddedBounds, stringFormat)
+
+                    ' With the designer size 73×16 this gives xOffset = -36.5 and yOffset = 2.
+                    Dim xOffset As Single = -(Me.Width) / 2 + packageOrLine
+                    Dim yOffset As Single = (Me.Height - 12) / 2
+                    ' Every paint overwrites the stored angle with 270. A value set through
+                    ' RotationAngle therefore affects only the first rotation of the next
+                    ' paint.
+                    _rotationAngle = 270 Mod 360
+                    graphics.TranslateTransform(xOffset, yOffset)
+                    graphics.RotateTransform(_rotationAngle)
+                    graphics.DrawString(stringToDraw, drawFont, Brushes.IndianRed, 0, 0, stringFormat)
+                    ' Transforms are undone in reverse order so the graphics return to the
+                    ' centred, rotated state.
+                    graphics.RotateTransform(-_rotationAngle)
+                    graphics.TranslateTransform(-xOffset, -yOffset)
+                End Using
+                ' Draw the image on the main graphics
+                e.Graphics.DrawImage(wordBitmap, 0, 0)
+            End Using
+        End Using
+    End Sub
+End Class

@@ -1,0 +1,32 @@
+Imports System.Windows.Forms
+
+Public Class ToolStripEx
+    Inherits ToolStrip
+
+    Private m_ClickThrough As Boolean
+    Private M_DeactivateCauseActivate As Boolean
+
+    Public Property ClickThrough() As Boolean
+        Get
+
+            Return M_DeactivateCauseActivate
+        End Get
+        Set(ByVal Value As Boolean)
+
+        End Set
+    End Property
+
+    Public Property SupressHighLighting() As Boolean
+        Get
+            Return False
+        End Get
+        Set(ByVal value As Boolean)
+
+        End Set
+    End Property
+
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        ' Keep this call first so the base ToolStrip still handles every message.
+        MyBase.WndProc(m)
+    End Sub
+End Class

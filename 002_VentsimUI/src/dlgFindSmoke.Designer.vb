@@ -1,0 +1,27 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class dlgFindSmoke
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+    End Sub
+    Friend WithEvents picNil As PictureBox
+    Friend WithEvents picFresh As PictureBox
+    Friend WithEvents picPotential As PictureBox
+    Friend WithEvents picSmoke As PictureBox
+    Friend WithEvents lblSource As Label
+    Friend WithEvents lblFresh As Label
+    Friend WithEvents lblSmoke As Label
+    Friend WithEvents LblExclude As Label
+End Class

@@ -1,0 +1,24 @@
+Imports System.Windows.Forms
+
+<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frmDefaults
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+    End Sub
+
+    Friend WithEvents ColorDialog As ColorDialog
+    Friend WithEvents PropertyGrid As PropertyGrid
+End Class

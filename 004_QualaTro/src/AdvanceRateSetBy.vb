@@ -1,0 +1,9 @@
+''' <summary>
+''' DistanceHeading is zero, so it is the default value.
+''' </summary>
+Public Enum AdvanceRateSetBy
+    DistanceHeading
+    DistanceSideWall
+    DistanceVertical
+    Tonnage
+End Enum

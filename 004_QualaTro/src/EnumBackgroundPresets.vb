@@ -1,0 +1,10 @@
+''' <summary>
+''' ChooseColourPreset is zero, so it is the default value.
+''' </summary>
+Public Enum EnumBackgroundPresets
+    ChooseColourPreset
+    DefaultColour
+    ClassicVentsim
+    LighterBlue
+    DarkerBlue
+End Enum

@@ -1,0 +1,10 @@
+''' <summary>
+''' AllOK is zero, so an unassigned value reads as AllOK.
+''' </summary>
+Public Enum HeatSimResult
+    AllOK
+    TooHot
+    TooCold
+    TooWet
+    TooDry
+End Enum

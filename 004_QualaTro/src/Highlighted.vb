@@ -1,0 +1,9 @@
+''' <summary>
+''' none is zero, so an unassigned value reads as none.
+''' </summary>
+Public Enum Highlighted
+    none
+    fixed
+    heating
+    cooling
+End Enum

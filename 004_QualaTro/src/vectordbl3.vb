@@ -1,0 +1,95 @@
+Imports SharpDX
+
+''' <summary>
+''' Vector of doubles.
+''' </summary>
+<Serializable>
+Public Structure vectordbl3
+    Public Property x As Double
+    Public Property y As Double
+    Public Property z As Double
+    Public tag As Integer
+    ''' <summary>
+    ''' skewZ scales only the z difference: from (0,0,0) to (3,0,2) with skewZ 2 gives sqrt(9 + 16)
+    ''' = 5.
+    ''' </summary>
+    Public Shared Function Distance(a As vectordbl3, b As vectordbl3, Optional ByVal skewZ As Single = 1) As Double
+        Return Math.Sqrt((b.x - a.x) * (b.x - a.x) + (b.y - a.y) * (b.y - a.y) + (b.z - a.z) * (b.z - a.z) * skewZ * skewZ)
+    End Function
+
+    Sub New(x As Double, y As Double, z As Double)
+        Me.x = x
+        Me.y = y
+        Me.z = z
+    End Sub
+    ''' <summary>
+    ''' Turns the point about centre in the XY plane by angle in radians and keeps z. The offsets
+    ''' pass through Single, so large coordinates lose precision. (1,0) turned about the origin by
+    ''' pi/2 becomes (0,1).
+    ''' </summary>
+    Public Sub Rotate(ByVal angle As Single, ByVal centre As vectordbl3)
+        Dim offset As vectordbl3 = Me - centre
+
+        Dim n As New SharpDX.Vector2(CType(offset.x, Single) * Math.Cos(angle) - CType(offset.y, Single) * Math.Sin(angle), CType(offset.y, Single) * Math.Cos(angle) + CType(offset.x, Single) * Math.Sin(angle))
+        Me.x = n.X + centre.x
+        Me.y = n.Y + centre.y
+        Me.z = offset.z + centre.z
+    End Sub
+
+    Function Length() As Double
+        Return Math.Sqrt(x * x + y * y + z * z)
+
+    End Function
+
+    Public Shared Operator +(ByVal c As vectordbl3, d As vectordbl3) As vectordbl3
+        Return New vectordbl3(c.x + d.x, c.y + d.y, c.z + d.z)
+    End Operator
+
+    Public Shared Operator +(ByVal c As vectordbl3, d As SharpDX.Vector3) As vectordbl3
+        Return New vectordbl3(c.x + d.X, c.y + d.Y, c.z + d.Z)
+    End Operator
+    Public Shared Operator *(ByVal c As vectordbl3, d As Single) As vectordbl3
+        Return New vectordbl3(c.x * d, c.y * d, c.z * d)
+    End Operator
+    Public Shared Operator -(ByVal c As vectordbl3, d As vectordbl3) As vectordbl3
+        Return New vectordbl3(c.x - d.x, c.y - d.y, c.z - d.z)
+    End Operator
+
+    Public Shared Operator -(ByVal c As vectordbl3, d As SharpDX.Vector3) As vectordbl3
+        Return New vectordbl3(c.x - d.X, c.y - d.Y, c.z - d.Z)
+    End Operator
+
+    ''' <summary>
+    ''' Requires an exact match with no tolerance; tag is not compared.
+    ''' </summary>
+    Public Shared Operator =(c As vectordbl3, d As vectordbl3) As Boolean
+        'checks if x, y and z are equal
+        Return Distance(c, d) = 0
+    End Operator
+    Public Shared Operator <>(c As vectordbl3, d As vectordbl3) As Boolean
+        'checks if x, y and z are equal
+        Return Distance(c, d) <> 0
+    End Operator
+    ''' <summary>
+    ''' Each Double is narrowed to Single, and tag is dropped.
+    ''' </summary>
+    Public Shared Narrowing Operator CType(ByVal c As vectordbl3) As SharpDX.Vector3
+        Return New SharpDX.Vector3(c.x, c.y, c.z)
+    End Operator
+    Public Overrides Function ToString() As String
+        Return "[" & CType(Me.x, Single).ToString.Trim & "|" & CType(Me.y, Single).ToString.Trim & "|" & CType(Me.z, Single).ToString.Trim & "]"
+    End Function
+
+    Public Function toStringAll() As String
+        Return "{" & CDbl(Me.x) & "|" & CDbl(Me.y) & "|" & CDbl(Me.z) & "}"
+    End Function
+
+    ''' <summary>
+    ''' Compares each component's magnitude within toleranceFactor and ignores signs. (2,-3,0) and
+    ''' (-2,3,1) pass with tolerance 1, while (1,0,0) and (3,0,0) do not.
+    ''' </summary>
+    Public Shared Function areVectorsParallel(ByVal a As vectordbl3, ByVal b As vectordbl3, Optional ByVal toleranceFactor As Integer = 1) As Boolean
+        Return Math.Abs(Math.Abs(a.x) - Math.Abs(b.x)) <= toleranceFactor AndAlso Math.Abs(Math.Abs(a.y) - Math.Abs(b.y)) <= toleranceFactor AndAlso Math.Abs(Math.Abs(a.z) - Math.Abs(b.z)) <= toleranceFactor
+    End Function
+
+End Structure
