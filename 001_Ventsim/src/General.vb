@@ -58,10 +58,6 @@ Partial Public Structure WindowBox3D
  
 End Structure
 
-Partial Public Structure pointInfoType
-
-End Structure
-
 Partial Public Structure VentModel
 End Structure
 

@@ -15,6 +15,18 @@ Public Class GraphicSetting
         End Set
     End Property
 
+    ''' <summary>
+    ''' "on" while Display is set, else "off"; writing "on" sets Display.
+    ''' </summary>
+    Public Property status As String
+        Get
+            Return If(_display, "on", "off")
+        End Get
+        Set(value As String)
+            _display = (value = "on")
+        End Set
+    End Property
+
     Public Property Setting As Boolean
         Get
             Return _setting

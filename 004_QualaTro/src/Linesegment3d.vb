@@ -91,13 +91,21 @@ End Structure
 
 Public Structure PointThreeD
     Public Sub New(p As Vector3)
-
+        TruePos = New vectordbl3(p.X, p.Y, p.Z)
     End Sub
 
     Public Sub New(p As vectordbl3)
-
-
+        TruePos = p
     End Sub
+
+    ''' <summary>
+    ''' The true (model) elevation of the point.
+    ''' </summary>
+    Public ReadOnly Property Y As Double
+        Get
+            Return TruePos.y
+        End Get
+    End Property
 
     Public Sub RecalculatePLocal()
 
@@ -156,13 +164,13 @@ Public Structure linesegment3d
 
 
     Public Sub New(p0 As Vector3, p1 As Vector3)
-
-
+        start = New PointThreeD(p0)
+        endp = New PointThreeD(p1)
     End Sub
 
     Public Sub New(p0 As vectordbl3, p1 As vectordbl3)
-
-
+        start = New PointThreeD(p0)
+        endp = New PointThreeD(p1)
     End Sub
 
     Public Function ToLocal() As linesegmentLocal

@@ -266,8 +266,8 @@ Public Class Maths
 		wetBulbGuess = dryBulb
 
 		While (Math.Abs(atmHumidityRatio - xmoist) > accuracy)
-			PsycroGetTemps(wetBulbGuess, dryBulb, bPressure, 0, 0)
-			wetBulbGuess = wetBulbGuess + 0.05
+			wetBulbGuess = wetBulbGuess - 0.05
+			atmHumidityRatio = PsycroGetTemps(wetBulbGuess, dryBulb, bPressure, 0, 0).Xmoist
 			cnt += 1
 			' The iteration cap means the loop always ends after about 1000 passes.
 			If cnt > 1000 Then
@@ -351,11 +351,17 @@ Public Class Maths
 	'''   The Erf function calculates the error function at "z", where z is a Double.
 	''' </summary>
 	Public Function Erf(ByVal z As Double) As Double
-
+		' Abramowitz and Stegun 7.1.28, odd in z, absolute error below 3E-7.
+		Dim a As Double = Math.Abs(z)
+		Dim t As Double = 1 + a * (0.0705230784 + a * (0.0422820123 + a * (0.0092705272 + a * (0.0001520143 + a * (0.0002765672 + a * 0.0000430638)))))
+		Return Math.Sign(z) * (1 - Math.Pow(t, -16))
 	End Function
 
+	''' <summary>
+	''' Probability that a normal variable of standard deviation y lies within ±z of its mean.
+	''' </summary>
 	Public Function Erf(ByVal y As Double, ByVal z As Double) As Double
-
+		Return Erf(z / (y * Math.Sqrt(2)))
 	End Function
 
 	''' <summary>
@@ -375,14 +381,29 @@ Public Class Maths
 	''' Returns shortest distance of point to line
 	''' </summary>
 	Public Function DistancePointLine3D(pointCoord As SharpDX.Vector3, lineSeg As linesegment3d) As pointInfoType
-
+		' The nearest point of the segment: the foot of the perpendicular, or the nearer end when
+		' the foot falls outside it.
+		Dim p1 As SharpDX.Vector3 = CType(lineSeg.start.TruePos, SharpDX.Vector3)
+		Dim p2 As SharpDX.Vector3 = CType(lineSeg.endp.TruePos, SharpDX.Vector3)
+		Dim d As SharpDX.Vector3 = p2 - p1
+		Dim t As Single = If(d.LengthSquared = 0, 0, SharpDX.Vector3.Dot(pointCoord - p1, d) / d.LengthSquared)
+		Dim retPointInfo As New pointInfoType
+		retPointInfo.location = p1 + Math.Max(0, Math.Min(1, t)) * d
+		retPointInfo.distance = distance3dPoints(pointCoord, retPointInfo.location)
+		Return retPointInfo
 	End Function
 
 	Public Function distanceSegmentToSegment(S1 As linesegment3d, S2 As linesegment3d) As pointInfoType
 
 	End Function
 	Public Shared Function TimeString(seconds As Single, showExt As Boolean) As String
-
+		' Whole hours, minutes and seconds, larger units only when not zero: 3725 gives
+		' "1 h 2 m 5 s", or "1 hour 2 minutes 5 seconds" with showExt.
+		Dim total As Integer = CInt(Math.Truncate(seconds))
+		Dim hr As Integer = total \ 3600, min As Integer = total Mod 3600 \ 60, sec As Integer = total Mod 60
+		TimeString = sec & If(showExt, If(sec = 1, " second", " seconds"), " s")
+		If min > 0 OrElse hr > 0 Then TimeString = min & If(showExt, If(min = 1, " minute", " minutes"), " m") & " " & TimeString
+		If hr > 0 Then TimeString = hr & If(showExt, If(hr = 1, " hour", " hours"), " h") & " " & TimeString
 	End Function
 
 

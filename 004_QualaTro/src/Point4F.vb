@@ -10,6 +10,13 @@
 	Public Property W As Single
 
 	''' <summary>
+	''' The value a point carries, and the dimension (series) it belongs to: the keys the
+	''' SortPoint4F comparers order by.
+	''' </summary>
+	Public Property Value As Single
+	Public Property Dimension As Integer
+
+	''' <summary>
 	''' This and the properties below always read 0 and discard any value written to them.
 	''' </summary>
 	Public Property dX As Single

@@ -1,10 +1,3 @@
-Public Enum ReferenceElementType
-    Junction
-    Airway
-    ControlLogic
-    Text
-    Face
-End Enum
 ''' <summary>
 ''' Locates one element by layer, element type and index within that type.
 ''' </summary>

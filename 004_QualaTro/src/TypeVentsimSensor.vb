@@ -176,6 +176,11 @@ Public Class TypeVentsimSensor
     Public oldY As Double
     Public oldZ As Double
 
+    ''' <summary>
+    ''' The label shown with the sensor; SortSensorsByName orders by its text.
+    ''' </summary>
+    Public Label As Label
+
     Private _mapped As Boolean
     Function Mobile() As Boolean
         Return True

@@ -103,7 +103,7 @@ Public Class clsIcons
     Optional animated As Boolean = True, Optional reversed As Boolean = False, Optional speed As Single = 1, Optional size As Integer = 256)
         ' Store these before the textures are rebuilt, because CreateTexture reads animated to
         ' choose the frame count.
-        icons(index).speed = speed
+        icons(index).AnimationSpeed = speed
         icons(index).animated = animated
         icons(index).reversed = reversed
         Dim fileArray() As Image = GraphicsRoutines.ProcessPictureFile(imageObject)

@@ -76,6 +76,35 @@ Public Structure vectordbl3
     Public Shared Narrowing Operator CType(ByVal c As vectordbl3) As SharpDX.Vector3
         Return New SharpDX.Vector3(c.x, c.y, c.z)
     End Operator
+    Public Shared Operator /(ByVal c As vectordbl3, d As Double) As vectordbl3
+        Return New vectordbl3(c.x / d, c.y / d, c.z / d)
+    End Operator
+
+    ''' <summary>
+    ''' Orders by x, then y, then z.
+    ''' </summary>
+    Public Shared Operator >(c As vectordbl3, d As vectordbl3) As Boolean
+        If c.x <> d.x Then Return c.x > d.x
+        If c.y <> d.y Then Return c.y > d.y
+        Return c.z > d.z
+    End Operator
+    Public Shared Operator <(c As vectordbl3, d As vectordbl3) As Boolean
+        Return d > c
+    End Operator
+
+    ''' <summary>
+    ''' The three coordinates with a point as decimal separator, joined by commas, as the String
+    ''' conversion below reads them: "1.5,2,-3".
+    ''' </summary>
+    Public Function print() As String
+        Return x.toDecPoint & "," & y.toDecPoint & "," & z.toDecPoint
+    End Function
+
+    Public Shared Widening Operator CType(ByVal value As String) As vectordbl3
+        Dim parts As String() = value.Split(","c)
+        Return New vectordbl3(parts(0).ToDouble, parts(1).ToDouble, parts(2).ToDouble)
+    End Operator
+
     Public Overrides Function ToString() As String
         Return "[" & CType(Me.x, Single).ToString.Trim & "|" & CType(Me.y, Single).ToString.Trim & "|" & CType(Me.z, Single).ToString.Trim & "]"
     End Function

@@ -5,22 +5,6 @@ Namespace My.Resources
      Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
     Partial Public Module Resources
 
-        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
-            Get
-                Return Nothing
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return Nothing
-            End Get
-            Set
-            End Set
-        End Property
-
         Public ReadOnly Property _Exit() As String
             Get
                 Return Nothing

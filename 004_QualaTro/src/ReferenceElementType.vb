@@ -1,0 +1,7 @@
+Public Enum ReferenceElementType
+    Junction
+    Airway
+    ControlLogic
+    Text
+    Face
+End Enum

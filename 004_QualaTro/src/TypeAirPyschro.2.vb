@@ -1,0 +1,39 @@
+''' <summary>
+''' The rest of TypeAirPyschro: the state built from Maths.PsycroGetTemps, and the members that
+''' read the state's own temperatures.
+''' </summary>
+Partial Public Structure TypeAirPyschro
+
+    ''' <summary>
+    ''' The state PsycroGetTemps returns: temperatures, enthalpy, latent part, relative humidity
+    ''' (percent), liquid water carried, density, specific humidity, pressure and vapour moisture.
+    ''' The moisture content comes from rh, as in the three-argument constructor.
+    ''' </summary>
+    Public Sub New(airDB As Double, airWB As Double, enthalpy As Double, latent As Double, relativeHumidity As Double,
+                   liquidWater As Double, density As Double, specificHumidity As Double, airP As Double, vapour As Double)
+        _Tdb = airDB
+        _Twb = airWB
+        _H = enthalpy
+        _L = latent
+        _K = density
+        _S = specificHumidity
+        _P = airP
+        _E = vapour
+        _X = MoistureFromRH(relativeHumidity, airP) + liquidWater
+    End Sub
+
+    ''' <summary>Moisture content of air at this dry bulb with relative humidity rhPercent.</summary>
+    Private Function MoistureFromRH(rhPercent As Double, airP As Double) As Double
+        Return MoistureFromVapourPressure(rhPercent / 100 * SaturationPressure(_Tdb), airP)
+    End Function
+
+    Private Function RelativeHumidity_get() As Double
+        Return CalcRH(_Twb, _Tdb, _P)
+    End Function
+
+    ''' <summary>Specific humidity, kg water per kg moist air.</summary>
+    Private Function Specificmageity_get() As Double
+        Return _X / (1 + _X)
+    End Function
+
+End Structure
