@@ -135,9 +135,9 @@ Public Class FavouriteType
         _name = output(1)
         _sort = output(2)
         Dim boolVal As Integer = output(3)
-        isText = boolVal >= 1 : If isText Then boolVal -= favoriteDataType
-        isColor = boolVal >= 2 : If isColor Then boolVal -= favoriteColorType
-        isSpecificallyVisible = boolVal = 4
+        isText = (boolVal And favoriteDataType) <> 0
+        isColor = (boolVal And favoriteColorType) <> 0
+        isSpecificallyVisible = (boolVal And favoriteAssociationType) <> 0
         Dim items As String() = output(4).Split(Chr(8))
         _itemList = New List(Of Integer)
         For Each item In items
