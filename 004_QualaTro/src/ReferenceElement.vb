@@ -19,6 +19,10 @@ Public Class ReferenceElement
     Private _stage As Long
     Private _layer As Integer
     Public FlaggedForDeletion As Boolean
+    ''' <summary>
+    ''' The element's number within its type on the layer.
+    ''' </summary>
+    Public Index As Integer
     Public Sub ClearStage()
         _stage = 0
     End Sub

@@ -144,6 +144,21 @@ Public Class ReferenceLayer
     ''' Linear search of the list for _type. Returns the first element with a matching Index, or
     ''' Nothing when none matches.
     ''' </summary>
+    ''' <summary>
+    ''' The layer's list that holds elements of this type: lines in Elements2D, triangles in
+    ''' Elements3D, texts in ElementsText.
+    ''' </summary>
+    Public Function GetReferenceElementList(_type As ReferenceElementType) As List(Of ReferenceElement)
+        Select Case _type
+            Case ReferenceElementType.LINE
+                Return Elements2D
+            Case ReferenceElementType.TRIANGLE
+                Return Elements3D
+            Case Else
+                Return ElementsText
+        End Select
+    End Function
+
     Public Function GetReferenceElement(_type As ReferenceElementType, _index As Integer) As ReferenceElement
         Dim list = GetReferenceElementList(_type)
         For Each element As ReferenceElement In list
@@ -155,7 +170,7 @@ Public Class ReferenceLayer
     End Function
 
     Public Function GetReferenceElement(_refIndex As ReferenceIndex) As ReferenceElement
-        Return GetReferenceElement(_refIndex.Type, _refIndex.Index)
+        Return GetReferenceElement(_refIndex.ElementType, _refIndex.ElementIndex)
     End Function
 
     Public Function GetBaseColor() As Integer
@@ -180,7 +195,7 @@ Public Class ReferenceLayer
     ''' </summary>
     Public Sub SetSurfaceColor(color As Drawing.Color)
         For Each e In ElementsText
-            CType(e, ReferenceText).Color = color
+            CType(e, ReferenceText).Color = color.ToArgb
         Next
     End Sub
 

@@ -1,6 +1,6 @@
 Imports System.Data.Common
 
-Public Class ReferenceText
+Partial Public Class ReferenceText
     ''' <summary>
     ''' The numeric values matter, because saved strings and VLCText values are cast straight to
     ''' these enums.
@@ -58,18 +58,18 @@ Public Class ReferenceText
         If textObject Is Nothing Then Exit Sub
         Me.Layer = textObject.Layer
         ' The cast does no range check, so a value outside 0 to 2 is kept as is.
-        Me.HorizontalMode = CType(textObject.Horizontal, ReferenceText.HORIZONTAL_MODE)
-        Me.VerticalMode = CType(textObject.Vertical, ReferenceText.VERTICAL_MODE)
+        Me.HorizontalMode = CType(textObject.HorizontalMode, ReferenceText.HORIZONTAL_MODE)
+        Me.VerticalMode = CType(textObject.VerticalMode, ReferenceText.VERTICAL_MODE)
         Me.Width = textObject.Width
         Me.Height = textObject.Height
         Me.Rotation = textObject.Rotation
 
         If convertText Then
-            Me.TextString = StringFormat.ConvertExDataTextFieldsToCurrentValuePrintable(textObject.Text)
+            Me.TextString = StringFormat.ConvertExDataTextFieldsToCurrentValuePrintable(textObject.MSG)
         Else
-            Me.TextString = textObject.Text
+            Me.TextString = textObject.MSG
         End If
-        Me.Color = textObject.Color
+        Me.Color = textObject.Color.ToArgb
     End Sub
     ''' <summary>
     ''' Fields are split on Chr(2) in a fixed order: layer, horizontal, vertical, width, height,

@@ -73,6 +73,12 @@ Public Structure TypeStringFileSafe
     Public Function Length() As Integer
         Return CType(Me, String).Length
     End Function
+    ''' <summary>
+    ''' A copy of the value.
+    ''' </summary>
+    Public Function Clone() As TypeStringFileSafe
+        Return Me
+    End Function
     Public Overrides Function ToString() As String
         Return CStr(Me)
     End Function
