@@ -245,7 +245,7 @@ Public Class ReferenceLayer
         OriginFileName = _fileName
         ' Copying into a new Bitmap lets the loaded image be disposed at once. This releases the
         ' lock GDI+ holds on the file.
-        Using tmp = Drawing.Image.FromFile(OriginFileName.ToString)
+        Using tmp = Drawing.Image.FromFile(_fileName)
             OriginalImage = New Bitmap(tmp)
         End Using
         AspectRatio = OriginalImage.Width / OriginalImage.Height

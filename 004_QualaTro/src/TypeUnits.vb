@@ -49,9 +49,9 @@ Public Structure TypeUnits
 
     ''' <summary>
     ''' Fills three slots. Slot 0 is SI with multiplier 1 and adder 0. Slot 1 is BI with Convert and
-    ''' addition. Slot 2 holds only 2 decimals, and currency units read it. No slot gets a
-    ''' unitSymbol, and _decimals, _multiplier and _adder stay 0 until ConversionSetting is
-    ''' assigned.
+    ''' addition. Slot 2 holds only 2 decimals, and currency units read it. Slots 0 and 1 take SI
+    ''' and BI as their symbols, and _decimals, _multiplier and _adder stay 0 until
+    ''' ConversionSetting is assigned.
     ''' </summary>
     Public Sub New(ByVal unitName As String, ByVal SI As String, ByVal BI As String, ByVal Convert As Single, ByVal addition As Single, ByVal decimalSI As Integer, ByVal decimalBI As Integer, Optional ByVal currency As Boolean = False, Optional isSensorFriendly As Boolean = False)
         'Basic sensor unit ==== NO need to do any work here as the value will be the same   
@@ -62,12 +62,14 @@ Public Structure TypeUnits
         ReDim Me.Conversions(0 To 2)
         With Me.Conversions(0)
             .Name = SI
+            .unitSymbol = SI
             ._multiplier = 1
             ._adder = 0
             .decimals = decimalSI
         End With
         With Me.Conversions(1)
             .Name = BI
+            .unitSymbol = BI
             ._multiplier = Convert
             ._adder = addition
             .decimals = decimalBI
@@ -89,7 +91,7 @@ Public Structure TypeUnits
         End Get
         Set(ByVal value As Integer)
             _conversionSetting = value
-            If Me._conversionSetting < 0 Or Me._conversionSetting > 2 Then
+            If Me._conversionSetting < 0 Or Me._conversionSetting > Me.Conversions.GetUpperBound(0) Then
                 Me._currency = False
                 Conversions = New UnitConversions() {New UnitConversions()}
 
@@ -176,10 +178,10 @@ Public Structure TypeUnits
         End Get
     End Property
     Public Function extractB(ByVal base As Single, Optional extension As Boolean = False) As dataValue
-        Return New dataValue(Me.extract(base), Me.extractS(base, extension, Me.DecimalNumber + 1))
+        Return New dataValue(Me.extractS(base, extension, Me.DecimalNumber + 1), Me.extract(base))
     End Function
     Public Function extractB(ByVal base As Double, Optional extension As Boolean = False) As dataValue
-        Return New dataValue(Me.extract(CType(base, Single)), Me.extractS(CType(base, Single), extension, Me.DecimalNumber + 1))
+        Return New dataValue(Me.extractS(CType(base, Single), extension, Me.DecimalNumber + 1), Me.extract(CType(base, Single)))
     End Function
     ''' <summary>
     ''' extract and enter are inverses on the selected slot. extract gives base * _multiplier +

@@ -8,6 +8,8 @@ Public Structure dataValue
     Public vStr As String
 
     Public Sub New(vS As String, vN As Double)
+        vStr = vS
+        vNum = vN
     End Sub
 
 End Structure
