@@ -584,6 +584,9 @@ Imports hsenomogram
 
         End Select
 
+        ' Every gas of gasNames; without the saturation gas (H2O, the last) one fewer.
+        Return [Enum].GetValues(GetType(gasNames)).Length - If(includeSaturationGases, 0, 1)
+
     End Function
 
     Public Function GetNumberOfSimulableGasesWithVolumeAndMassProperties() As Integer

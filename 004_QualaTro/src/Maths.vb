@@ -400,7 +400,7 @@ Public Class Maths
 		' Whole hours, minutes and seconds, larger units only when not zero: 3725 gives
 		' "1 h 2 m 5 s", or "1 hour 2 minutes 5 seconds" with showExt.
 		Dim total As Integer = CInt(Math.Truncate(seconds))
-		Dim hr As Integer = total \ 3600, min As Integer = total Mod 3600 \ 60, sec As Integer = total Mod 60
+		Dim hr As Integer = total \ 3600, min As Integer = (total Mod 3600) \ 60, sec As Integer = total Mod 60
 		TimeString = sec & If(showExt, If(sec = 1, " second", " seconds"), " s")
 		If min > 0 OrElse hr > 0 Then TimeString = min & If(showExt, If(min = 1, " minute", " minutes"), " m") & " " & TimeString
 		If hr > 0 Then TimeString = hr & If(showExt, If(hr = 1, " hour", " hours"), " h") & " " & TimeString

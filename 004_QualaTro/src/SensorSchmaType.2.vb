@@ -8,7 +8,7 @@ Partial Public Structure SensorSchemaMapped
     ''' other lines, and fields not named, are left out (False).
     ''' </summary>
     Public Shared Function FromString(fileString() As String) As SensorSchemaMapped
-        Dim mapped As Object = New SensorSchemaMapped
+        Dim mapped As ValueType = New SensorSchemaMapped
         For Each line In fileString
             Dim eq As Integer = line.IndexOf("="c)
             If eq < 0 OrElse Not line.ToLower.StartsWith("sensorschema") Then Continue For
@@ -22,7 +22,7 @@ Partial Public Structure SensorSchemaMapped
     ''' The column names of standard for the fields this mapping marks; the others are Nothing.
     ''' </summary>
     Public Function ReverseMapTo(standard As SensorSchemaType) As SensorSchemaType
-        Dim names As Object = New SensorSchemaType
+        Dim names As ValueType = New SensorSchemaType
         For Each field In GetType(SensorSchemaMapped).GetFields
             Dim nameField = GetType(SensorSchemaType).GetField(field.Name)
             If nameField IsNot Nothing AndAlso CBool(field.GetValue(Me)) Then nameField.SetValue(names, nameField.GetValue(standard))
