@@ -68,6 +68,14 @@ Namespace SharpDX.Direct3D9
         Inherits DeviceObject
     End Class
 
+    Public Class SwapChain
+        Inherits DeviceObject
+    End Class
+
+    Public Class StateBlock
+        Inherits DeviceObject
+    End Class
+
     Public Class VertexBuffer
         Inherits DeviceObject
     End Class
@@ -83,6 +91,13 @@ Namespace SharpDX.Direct3D9
     Public Class Font
         Inherits DeviceObject
     End Class
+
+    Public Structure Viewport
+        Public Property X As Integer
+        Public Property Y As Integer
+        Public Property Width As Integer
+        Public Property Height As Integer
+    End Structure
 
     Public Structure Material
         Public Property Diffuse As System.Drawing.Color
