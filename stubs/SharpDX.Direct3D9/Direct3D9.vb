@@ -15,35 +15,22 @@ Namespace SharpDX.Direct3D9
 
     Public Enum DeviceType As Integer
         Hardware = 1
-        Reference = 2
-        Software = 3
-        NullReference = 4
     End Enum
 
     <Flags()>
     Public Enum CreateFlags As Integer
         None = 0
-        Multithreaded = &H4
-        SoftwareVertexProcessing = &H20
-        HardwareVertexProcessing = &H40
-        MixedVertexProcessing = &H80
     End Enum
 
     Public Enum TextureFilter As Integer
         None = 0
-        Point = 1
-        Linear = 2
-        Anisotropic = 3
     End Enum
 
-    ''' <summary>Base of the stand-in's device objects: holds nothing but its disposed state.</summary>
+    ''' <summary>Base of the stand-in's device objects: they hold no device resource, so disposing frees nothing.</summary>
     Public MustInherit Class DeviceObject
         Implements IDisposable
 
-        Public ReadOnly Property IsDisposed As Boolean
-
         Public Sub Dispose() Implements IDisposable.Dispose
-            _IsDisposed = True
         End Sub
     End Class
 
@@ -93,8 +80,6 @@ Namespace SharpDX.Direct3D9
     End Class
 
     Public Structure Viewport
-        Public Property X As Integer
-        Public Property Y As Integer
         Public Property Width As Integer
         Public Property Height As Integer
     End Structure
