@@ -74,11 +74,11 @@ Public Module Utilities
     End Function
 
     ''' <summary>
-    ''' Copies every field of source into target, which must be of the same class; length is the
-    ''' caller's size of the object and is not needed here.
+    ''' Copies into target every field its class shares with source (source may be a subclass);
+    ''' length is the caller's size of the object and is not needed here.
     ''' </summary>
     Public Sub MemCpy(source As Object, target As Object, length As Integer)
-        Dim t As Type = source.GetType
+        Dim t As Type = target.GetType
         Do While t IsNot Nothing
             For Each f In t.GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly)
                 f.SetValue(target, f.GetValue(source))

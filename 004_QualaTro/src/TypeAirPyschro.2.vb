@@ -5,21 +5,16 @@
 Partial Public Structure TypeAirPyschro
 
     ''' <summary>
-    ''' The state PsycroGetTemps returns: temperatures, enthalpy, latent part, relative humidity
-    ''' (percent), liquid water carried, density, specific humidity, pressure and vapour moisture.
-    ''' The moisture content comes from rh, as in the three-argument constructor.
+    ''' The state PsycroGetTemps returns. It is built from the temperatures and pressure as the
+    ''' three-argument constructor builds it, so every property agrees with them; the latent part
+    ''' is kept and the liquid water carried is added to the moisture. The solver's own figures
+    ''' (vapour enthalpy, relative humidity, mass fractions) are recomputed there, not stored.
     ''' </summary>
     Public Sub New(airDB As Double, airWB As Double, enthalpy As Double, latent As Double, relativeHumidity As Double,
                    liquidWater As Double, density As Double, specificHumidity As Double, airP As Double, vapour As Double)
-        _Tdb = airDB
-        _Twb = airWB
-        _H = enthalpy
+        Me.New(airWB, airDB, airP)
         _L = latent
-        _K = density
-        _S = specificHumidity
-        _P = airP
-        _E = vapour
-        _X = MoistureFromRH(relativeHumidity, airP) + liquidWater
+        _X += liquidWater
     End Sub
 
     ''' <summary>Moisture content of air at this dry bulb with relative humidity rhPercent.</summary>

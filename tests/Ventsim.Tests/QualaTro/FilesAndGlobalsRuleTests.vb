@@ -36,6 +36,18 @@ Namespace QualaTro
         End Sub
 
         <Fact>
+        Public Sub ElementStageBitsAndStageZero()
+            Dim e As New ReferenceLine
+            Assert.Equal({1, 1, 1}, e.GetAllStages().Take(3).ToArray())
+            e.SetStage(2, True)
+            Assert.True(e.IsInStage(2) And e.IsInStage(0))
+            Assert.False(e.IsInStage(1))
+            Assert.Equal({0, 1, 0}, e.GetAllStages().Take(3).ToArray())
+            e.SetStage(2, False)
+            Assert.Equal(0L, e.Stage)
+        End Sub
+
+        <Fact>
         Public Sub LiveViewReadKeepsAbsentKeysAndIgnoresOthers()
             Dim c As New LiveViewDataConnector With {.connectTableName = "readings", .connectSQLType = 2}
             c.FileFromString({"Unrelated=1", "ConnectSQLType=7"})
