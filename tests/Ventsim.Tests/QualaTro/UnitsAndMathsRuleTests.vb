@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports QualaTro
 Imports Xunit
 
@@ -54,6 +55,15 @@ Namespace QualaTro
             Dim p = m.GetCirclePoints(4)
             Assert.Equal(0.0F, p(1).X, 5)
             Assert.Equal(-1.0F, p(2).X, 5)
+        End Sub
+
+        <Fact>
+        Public Sub DistancesInPlaneAndPlan()
+            Dim m As New Maths
+            Assert.Equal(5.0F, m.distance2dPoints(New vectordbl2(0, 0), New vectordbl2(3, 4)), 5)
+            Assert.Equal(5.0F, m.distance2dPoints(New PointF(0, 0), New PointF(3, 4)), 5)
+            Assert.Equal(5.0F, m.distanceHoriz3dPoints(New vectordbl3(0, 5, 0), New vectordbl3(3, 9, 4)), 5)
+            Assert.Equal(9.0F, m.VolumeRectangularDam(2, 3, 1, 1, 1, 1, 0.5), 5)
         End Sub
 
         <Fact>
