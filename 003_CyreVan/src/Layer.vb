@@ -21,6 +21,7 @@ Public Class Layer
     Public Elements3D As List(Of ReferenceElement)
     Public Elements2D As List(Of ReferenceElement)
     Public ElementsText As List(Of ReferenceElement)
+    Public MeshData As New MeshData
     Private _texture As Direct3D9.Texture
 
     Public Sub New()

@@ -216,7 +216,7 @@ Public Class RenderWindow
     ''' <param name="isVisible">Represents a function which determines the visibility of each spatial reference</param>
     ''' <returns>Returns a tuple, the first of which indicates whether the data was successfully written to the buffer, the second is the buffer index where textured vertices begin to be stored, and the third is the starting buffer index where non-textured vertices begin to be stored.  These indices may be the same if no textured meshes are used or the data was not successfully written to the buffer.</returns>
     ''' <remarks>Adding textures requires a secondary vertex buffer to store textured meshes.</remarks>
-    Public Function WriteReference3DToBuffer(_selColor As Integer, _refIndices As List(Of ReferenceIndex), _refIndicesTextured As List(Of ReferenceIndex), _refTextureChangeIndices As List(Of Integer), isVisible As SharpDX.Func(Of Integer, Integer, Boolean), layerVisibility As List(Of Boolean)) As Tuple(Of Boolean, Integer, Integer)
+    Public Function WriteReference3DToBuffer(_selColor As Integer, _refIndices As List(Of ReferenceIndex), _refIndicesTextured As List(Of ReferenceIndex), _refTextureChangeIndices As List(Of Integer), isVisible As Func(Of Integer, Integer, Boolean), layerVisibility As List(Of Boolean)) As Tuple(Of Boolean, Integer, Integer)
         Return Nothing
     End Function
 
@@ -227,7 +227,7 @@ Public Class RenderWindow
     ''' <param name="_refIndices">Represents the reference mesh data.</param>
     ''' <param name="isVisible">Represents a function which determines the visibility of each reference</param>
     ''' <returns>Returns a tuple, the first of which indicates whether the data was successfully written to the buffer, and the second of which is the buffer index where vertices begin to be stored.  In this version, the second index will default to 0.</returns>
-    Public Function WriteReference2DToBuffer(_selColor As Integer, _refIndices As List(Of ReferenceIndex), isVisible As SharpDX.Func(Of Integer, Integer, Boolean)) As Tuple(Of Boolean, Integer)
+    Public Function WriteReference2DToBuffer(_selColor As Integer, _refIndices As List(Of ReferenceIndex), isVisible As Func(Of Integer, Integer, Boolean)) As Tuple(Of Boolean, Integer)
         Return Nothing
     End Function
 
