@@ -70,7 +70,7 @@ Namespace QualaTro
             layer.LoadNewPicture(Nothing, file, Nothing, "", Nothing, Function(i, o) New Bitmap(i), Function(i, d) Nothing)
             Assert.Equal(2.0F, layer.AspectRatio)
             Assert.Equal(80.0F, layer.TextureScale)
-            Assert.Equal("qt_layerpng", layer.Clone().LayerName.ToString.Substring(layer.LayerName.ToString.Length - 11))
+            Assert.EndsWith("qt_layerpng", layer.Clone().LayerName.ToString)
         End Sub
 
         <Fact>
