@@ -34,6 +34,7 @@ Public Class ComboBoxSeperator
         ' Assigning a new list rather than clearing the old one lets Clear run even when index was
         ' never created.
         index = New List(Of Integer)
+        SeprateorIndex = New List(Of Point)
         NumOfSeperators = 0
     End Sub
 
@@ -46,7 +47,12 @@ Public Class ComboBoxSeperator
         End If
     End Sub
     Private Sub AddSeperator(ByVal a As Integer)
-
+        If SeprateorIndex Is Nothing Then SeprateorIndex = New List(Of Point)
+        If a < 0 OrElse SeprateorIndex.Exists(Function(p) p.X = a) Then Return
+        ' X is the item the line is drawn under; Y is 1 for a bold line.
+        SeprateorIndex.Add(New Point(a, 0))
+        NumOfSeperators += 1
+        Me.Invalidate()
     End Sub
     Sub AddRange(ByVal s() As Object, Optional ByVal addSeperator As Boolean = False)
         For Each o As Object In s
@@ -59,6 +65,13 @@ Public Class ComboBoxSeperator
         End If
     End Sub
     Sub SetSeparator(ByVal pos As Integer, ByVal value As Boolean, ByVal bold As Boolean)
+        If SeprateorIndex Is Nothing Then SeprateorIndex = New List(Of Point)
+        NumOfSeperators -= SeprateorIndex.RemoveAll(Function(p) p.X = pos)
+        If value Then
+            SeprateorIndex.Add(New Point(pos, If(bold, 1, 0)))
+            NumOfSeperators += 1
+        End If
+        Me.Invalidate()
     End Sub
 
     Property SelectedPointer() As Integer
@@ -164,8 +177,51 @@ Public Class ComboBoxSeperator
         End Set
     End Property
 
+    ''' <summary>
+    ''' Paints one item: the background (odd items in BackColorAlternate when it is set), the text
+    ''' unless CustomText is set, and a line under each item marked as a separator. The DrawItem
+    ''' event is raised last, for owners that draw their own text.
+    ''' </summary>
     Protected Overrides Sub OnDrawItem(ByVal e As System.Windows.Forms.DrawItemEventArgs)
+        If e.Index < 0 OrElse e.Index >= Me.Items.Count Then
+            e.DrawBackground()
+            MyBase.OnDrawItem(e)
+            Return
+        End If
+        Dim selected As Boolean = (e.State And DrawItemState.Selected) = DrawItemState.Selected
+        If Not selected AndAlso Not _backColorAlternate.IsEmpty AndAlso e.Index Mod 2 = 1 Then
+            Using b As New SolidBrush(_backColorAlternate)
+                e.Graphics.FillRectangle(b, e.Bounds)
+            End Using
+        Else
+            e.DrawBackground()
+        End If
 
+        Dim separator As Point = Point.Empty
+        Dim hasSeparator As Boolean = False
+        If SeprateorIndex IsNot Nothing Then
+            For Each p In SeprateorIndex
+                If p.X = e.Index Then separator = p : hasSeparator = True : Exit For
+            Next
+        End If
 
+        If Not _customText Then
+            Using f As New Font(e.Font, If(hasSeparator AndAlso separator.Y = 1, FontStyle.Bold, e.Font.Style))
+                TextRenderer.DrawText(e.Graphics, Me.GetItemText(Me.Items(e.Index)), f, e.Bounds,
+                                      If(selected, SystemColors.HighlightText, e.ForeColor),
+                                      TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
+            End Using
+        End If
+
+        If hasSeparator AndAlso e.Index < Me.Items.Count - 1 Then
+            Using pen As New Pen(If(_seperatorColor.IsEmpty, e.ForeColor, _seperatorColor), Math.Max(1, _seperatorWidth))
+                pen.DashStyle = _seperatorStyles
+                Dim y As Integer = e.Bounds.Bottom - 1
+                e.Graphics.DrawLine(pen, e.Bounds.Left + _seperatorMargin, y, e.Bounds.Right - _seperatorMargin, y)
+            End Using
+        End If
+
+        e.DrawFocusRectangle()
+        MyBase.OnDrawItem(e)
     End Sub
 End Class

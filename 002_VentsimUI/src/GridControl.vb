@@ -25,6 +25,8 @@ Public Class MenuStripEx
     End Property
 
     Protected Overrides Sub WndProc(ByRef m As Message)
+        ' The base MenuStrip must handle every message, or the menu neither paints nor opens.
+        MyBase.WndProc(m)
     End Sub
 
 

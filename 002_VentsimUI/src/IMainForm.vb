@@ -39,4 +39,9 @@ Public Interface IMainForm
     Sub ClearBlockToolImages()
     Sub NextStage()
     Sub PreviousStage()
+    ''' <summary>
+    ''' Recalculates what follows from the surface environment (gSimEnvironment) after a settings
+    ''' page changed it.
+    ''' </summary>
+    Sub CalculateEnvironmentValues()
 End Interface

@@ -6,6 +6,10 @@ Public Class ToolStripEx
     Private m_ClickThrough As Boolean
     Private M_DeactivateCauseActivate As Boolean
 
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
     Public Property ClickThrough() As Boolean
         Get
 

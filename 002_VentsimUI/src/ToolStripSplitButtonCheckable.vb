@@ -12,12 +12,20 @@ Public Class ToolStripSplitButtonCheckable
             Return menu_open
         End Get
         Set(ByVal Value As Boolean)
-
+            menu_open = Value
+            Me.Invalidate()
         End Set
     End Property
 
+    ''' <summary>
+    ''' Draws the button's image again over the checked fill, so it stays clear.
+    ''' </summary>
     Private Sub DrawMenu(ByVal g As Graphics, ByVal r As Rectangle)
-
+        If Me.Image Is Nothing Then Return
+        Dim b As Rectangle = Me.ButtonBounds
+        Dim x As Integer = b.Left + (b.Width - Me.Image.Width) \ 2
+        Dim y As Integer = b.Top + (b.Height - Me.Image.Height) \ 2
+        g.DrawImage(Me.Image, x, y, Me.Image.Width, Me.Image.Height)
     End Sub
 
     Private ReadOnly Property MenuOpen() As Boolean

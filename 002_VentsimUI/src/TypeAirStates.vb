@@ -111,7 +111,7 @@ Public Structure TypeAirStates
 		Else
 			' "#.000" drops a zero integer part, so 0.5 is written as ".500" and 12.3456 as
 			' "12.346". The line ends with a comma so that more columns can follow.
-			Return String.Format("{0:#.000},{1:#.000},", M, S)
+			Return String.Format("{0:#.000},{1:#.000},", S, M)
 		End If
 	End Function
 	Public WriteOnly Property allWetbulb As Double

@@ -113,9 +113,9 @@ Public Class clsStaticDynamicDataConnector
     Dim stringSplit() As String
     stringSplit = loadString.Split(","c)
 
-    ' Element 0 is not read. Reading starts at index 1 and follows the write order one field at a
-    ' time.
-    Dim index As Integer = 1
+    ' Element 0 (the count) and element 1 (the parent placeholder) are not read. Reading starts at
+    ' index 2 and follows the write order one field at a time.
+    Dim index As Integer = 2
 
     Me.outputType = CInt(stringSplit(index)) : index += 1
 

@@ -17,51 +17,55 @@ Namespace GlobalizedPropertyGrid
 
         ' ICustomTypeDescriptor
         Public Function GetClassName() As String Implements ICustomTypeDescriptor.GetClassName
-            Return Nothing
+            Return TypeDescriptor.GetClassName(Me, True)
         End Function
 
         Public Function GetAttributes() As AttributeCollection Implements ICustomTypeDescriptor.GetAttributes
-            Return Nothing
+            Return TypeDescriptor.GetAttributes(Me, True)
         End Function
 
         Public Function GetComponentName() As String Implements ICustomTypeDescriptor.GetComponentName
-            Return Nothing
+            Return TypeDescriptor.GetComponentName(Me, True)
         End Function
 
         Public Function GetConverter() As TypeConverter Implements ICustomTypeDescriptor.GetConverter
-            Return Nothing
+            Return TypeDescriptor.GetConverter(Me, True)
         End Function
 
         Public Function GetDefaultEvent() As EventDescriptor Implements ICustomTypeDescriptor.GetDefaultEvent
-            Return Nothing
+            Return TypeDescriptor.GetDefaultEvent(Me, True)
         End Function
 
         Public Function GetDefaultProperty() As PropertyDescriptor Implements ICustomTypeDescriptor.GetDefaultProperty
-            Return Nothing
+            Return TypeDescriptor.GetDefaultProperty(Me, True)
         End Function
 
         Public Function GetEditor(ByVal editorBaseType As Type) As Object Implements ICustomTypeDescriptor.GetEditor
-            Return Nothing
+            Return TypeDescriptor.GetEditor(Me, editorBaseType, True)
         End Function
 
         Public Function GetEvents(ByVal attributes() As Attribute) As EventDescriptorCollection Implements ICustomTypeDescriptor.GetEvents
-            Return Nothing
+            Return TypeDescriptor.GetEvents(Me, attributes, True)
         End Function
 
         Public Function GetEvents() As EventDescriptorCollection Implements ICustomTypeDescriptor.GetEvents
-            Return Nothing
+            Return TypeDescriptor.GetEvents(Me, True)
         End Function
 
+        ''' <summary>
+        ''' The class's own properties, filtered by the attributes the grid passes (Browsable).
+        ''' </summary>
         Public Function GetProperties(ByVal attributes() As Attribute) As PropertyDescriptorCollection Implements ICustomTypeDescriptor.GetProperties
-            Return Nothing
+            mGlobalizedProperties = TypeDescriptor.GetProperties(Me, attributes, True)
+            Return mGlobalizedProperties
         End Function
 
         Public Function GetProperties() As PropertyDescriptorCollection Implements ICustomTypeDescriptor.GetProperties
-            Return Nothing
+            Return GetProperties(Nothing)
         End Function
 
         Public Function GetPropertyOwner(ByVal pd As PropertyDescriptor) As Object Implements ICustomTypeDescriptor.GetPropertyOwner
-            Return Nothing
+            Return Me
         End Function
     End Class
 
@@ -108,12 +112,18 @@ Namespace GlobalizedPropertyGrid
         End Function
 
         Public Overrides Function ConvertFrom(ByVal context As ITypeDescriptorContext, ByVal culture As CultureInfo, ByVal value As Object) As Object
-            Return Nothing
+            If TypeOf value Is String Then
+                Return String.Equals(CStr(value), "Yes", StringComparison.OrdinalIgnoreCase)
+            End If
+            Return CBool(value)
         End Function
 
 
         Public Overrides Function ConvertTo(ByVal context As ITypeDescriptorContext, ByVal culture As CultureInfo, ByVal value As Object, ByVal destinationType As System.Type) As Object
-            Return Nothing
+            If destinationType Is GetType(String) Then
+                Return If(CBool(value), "Yes", "No")
+            End If
+            Return CBool(value)
         End Function
 
         ''' <summary>
@@ -125,7 +135,7 @@ Namespace GlobalizedPropertyGrid
         End Function
 
         Public Overrides Function GetStandardValues(ByVal context As ITypeDescriptorContext) As TypeConverter.StandardValuesCollection
-            Return Nothing
+            Return New StandardValuesCollection(New Boolean() {True, False})
         End Function
 
     End Class
@@ -174,7 +184,7 @@ Namespace GlobalizedPropertyGrid
         ''' whatever this returns.
         ''' </summary>
         Public Overrides Function GetStandardValues(ByVal context As ITypeDescriptorContext) As TypeConverter.StandardValuesCollection
-            Return Nothing
+            Return New StandardValuesCollection(FontFamily.Families.Select(Function(f) f.Name).ToArray())
         End Function
 
         ''' <summary>
