@@ -1,3 +1,5 @@
+Imports QualaTro
+
 ''' <summary>
 ''' The stores that the settings pages read and write.
 ''' </summary>
@@ -33,10 +35,40 @@ Public Module SettingsStores
     End Property
 
     ''' <summary>
+    ''' The program's display settings (modSystemSettings.SystemSet).
+    ''' </summary>
+    Public ReadOnly Property SysSet As TypeSystemSettings
+        Get
+            Return modSystemSettings.SystemSet
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The language the program starts in.
+    ''' </summary>
+    Public LanguageDefault As languages = languages.English
+
+    ''' <summary>
     ''' The application setting called name (tApp.vSetting).
     ''' </summary>
     Public Function CStg(name As String) As Object
         Return tApp.vSetting(name)
     End Function
+
+End Module
+
+''' <summary>
+''' Access to the application settings as a whole.
+''' </summary>
+Public Module CommonModule
+
+    ''' <summary>
+    ''' The application display and cost settings (tApp).
+    ''' </summary>
+    Public ReadOnly Property ApplicationSettings As TypeAppSettings
+        Get
+            Return tApp
+        End Get
+    End Property
 
 End Module

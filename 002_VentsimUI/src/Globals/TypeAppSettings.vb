@@ -72,6 +72,13 @@ Public Class TypeAppSettings
     End Property
 
     ''' <summary>
+    ''' Forgets every stored value, so each setting reads its default again.
+    ''' </summary>
+    Public Sub ResetCommonVariables()
+        values.Clear()
+    End Sub
+
+    ''' <summary>
     ''' The standard value of the setting called name, or Nothing for a name with no default.
     ''' </summary>
     Public Function GetTypeDefaultValue(name As String) As Object

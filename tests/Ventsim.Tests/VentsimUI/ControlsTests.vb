@@ -1,0 +1,74 @@
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports Xunit
+Imports VentsimUI
+
+Namespace UI
+    ''' <summary>J33: the program's own controls.</summary>
+    Public Class ControlsTests
+
+        Private Class DrawableCombo
+            Inherits ComboBoxSeperator
+            Public Sub Draw(g As Graphics, index As Integer, bounds As Rectangle)
+                OnDrawItem(New DrawItemEventArgs(g, Me.Font, bounds, index, DrawItemState.None, Color.Black, Color.White))
+            End Sub
+        End Class
+
+        <Fact>
+        Public Sub SeparatorComboDrawsItemTextAndSeparatorLine()
+            Using combo As New DrawableCombo With {.SeparatorColor = Color.Red}, bmp As New Bitmap(120, 20), g = Graphics.FromImage(bmp)
+                combo.AddRange(New Object() {"First", "Second"})
+                combo.Add("Third", addSeperator:=True)
+                combo.Add("Fourth")
+                g.Clear(Color.White)
+                combo.Draw(g, 2, New Rectangle(0, 0, 120, 20))
+                Dim dark = Enumerable.Range(0, 60).Any(Function(x) Enumerable.Range(2, 14).Any(Function(y) bmp.GetPixel(x, y).R < 128))
+                Assert.True(dark)
+                Assert.Equal(Color.Red.ToArgb, bmp.GetPixel(60, 19).ToArgb)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub HyperLinkLabelUnderlinesWhenShownAsLink()
+            Using label As New HyperLinkStyleLabel
+                label.ShowAsLink = True
+                Assert.True(label.Font.Underline)
+                label.ShowAsLink = False
+                Assert.False(label.Font.Underline)
+            End Using
+        End Sub
+
+        Private Class PaintableSplitButton
+            Inherits ToolStripSplitButtonCheckable
+            Public Function CentrePixel() As Integer
+                Using bmp As New Bitmap(Width, Height), g = Graphics.FromImage(bmp)
+                    g.Clear(Color.White)
+                    OnPaint(New PaintEventArgs(g, New Rectangle(0, 0, Width, Height)))
+                    Return bmp.GetPixel(Width \ 2, Height \ 2).ToArgb
+                End Using
+            End Function
+        End Class
+
+        <Fact>
+        Public Sub CheckedSplitButtonPaintsHighlight()
+            Using strip As New ToolStripEx, button As New PaintableSplitButton With {.AutoSize = False, .Size = New Size(40, 24)}
+                strip.Items.Add(button)
+                strip.PerformLayout()
+                Dim plain = button.CentrePixel()
+                button.Checked = True
+                Assert.NotEqual(plain, button.CentrePixel())
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub TextAndImageColumnCloneKeepsImage()
+            Using img As New Bitmap(4, 4), col As New TextAndImageColumn
+                col.Image = img
+                Dim copy = CType(col.Clone(), TextAndImageColumn)
+                Assert.Same(img, copy.Image)
+                Assert.IsType(Of TextAndImageCell)(copy.CellTemplate)
+            End Using
+        End Sub
+
+    End Class
+End Namespace

@@ -1,0 +1,59 @@
+Imports System.ComponentModel
+Imports Xunit
+Imports VentsimUI
+Imports VentsimUI.GlobalizedPropertyGrid
+
+Namespace UI
+    ''' <summary>J13: settings classes over their stores, shown through GlobalizedObject.</summary>
+    Public Class SettingsGridTests
+
+        <Fact>
+        Public Sub EnvironmentPageShowsStoreValuesInPropertyGrid()
+            gSimEnvironment.WetFraction = 0.25
+            Dim page As New clsSimEnvironment
+            Using grid As New PropertyGrid
+                grid.SelectedObject = page
+                Dim props = TypeDescriptor.GetProperties(page, New Attribute() {BrowsableAttribute.Yes})
+                Assert.Equal(0.25!, props("WetnessFractionDefault").GetValue(page))
+                Assert.Null(props("elevationAboveSealevel"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub NegativeElevationIsRefused()
+            gSimEnvironment.elevationAboveSealevel = 120
+            Dim page As New clsSimEnvironment
+            page.elevationAboveSealevel = -5
+            Assert.Equal(120.0, page.elevationAboveSealevel)
+            Assert.Contains(cmnDB.Messages, Function(m) m.Text.Contains(">= 0"))
+        End Sub
+
+        <Fact>
+        Public Sub SizePageStoresAndResetsThroughApplicationSettings()
+            Dim page As New clsSizeSettings
+            page.SizeNodes = 15
+            page.MaximumSizeIcons = 30
+            Assert.Equal(15!, CSng(CStg("SizeNodes")))
+            page.RESETME = True
+            Assert.Equal(10!, page.SizeNodes)
+            Assert.Equal(20!, page.MaximumSizeIcons)
+        End Sub
+
+        <Theory>
+        <InlineData(True, "Yes")>
+        <InlineData(False, "No")>
+        Public Sub YesNoConverterRoundTrips(value As Boolean, text As String)
+            Dim c As New YesNoTypeConverter
+            Assert.Equal(text, c.ConvertTo(Nothing, Nothing, value, GetType(String)))
+            Assert.Equal(value, c.ConvertFrom(Nothing, Nothing, text))
+        End Sub
+
+        <Fact>
+        Public Sub ColourResetPutsBackDefaults()
+            SysSet.Controls.SnapTolerance = 3
+            SysSet.Controls.ResetCommonVariables()
+            Assert.Equal(10!, SysSet.Controls.SnapTolerance)
+        End Sub
+
+    End Class
+End Namespace
