@@ -31,15 +31,6 @@ Public Enum enumMeshTypes
     blocked
 End Enum
 
-Public Enum enumSQLActions
-    UPDATE
-    UPLOAD
-    DOWNLOAD
-    SCHEMA
-    ALTER
-    GETCOLUMNS
-End Enum
-
 ''' <summary>
 ''' This is a structure, so a new value holds three default TypeMouseStatus fields, one each for
 ''' down, move and up.
@@ -120,32 +111,6 @@ Public Enum MoveTypes
     multinode = 2
     singlebranch = 3
     multibranch = 4
-End Enum
-
-''' <summary>
-''' The two members have opposite signs, and the default of 0 matches neither.
-''' </summary>
-Public Enum axisDirection
-
-    normal = -1
-    reversed = 1
-
-End Enum
-
-Public Enum TypeFuseEnd
-    completed
-    inlet
-    outlet
-End Enum
-
-Public Enum fanConfig
-    parallel
-    series
-End Enum
-
-Public Enum fanPressureCurve
-    staticCurve
-    totalCurve
 End Enum
 
 ''' <summary>
