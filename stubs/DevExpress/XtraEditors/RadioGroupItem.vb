@@ -1,0 +1,93 @@
+' Stands in for DevExpress.XtraEditors.Controls.RadioGroupItem and its collection: one choice of a
+' RadioGroup, a value with the caption shown beside its radio button.
+Imports System.Collections.ObjectModel
+
+Namespace DevExpress.XtraEditors.Controls
+
+    Public Class RadioGroupItem
+        Public Sub New()
+        End Sub
+
+        ''' <summary>An item whose caption is its value's text.</summary>
+        Public Sub New(value As Object)
+            Me.New(value, If(value Is Nothing, "", value.ToString()))
+        End Sub
+
+        Public Sub New(value As Object, description As String)
+            Me.Value = value
+            Me.Description = description
+        End Sub
+
+        Public Property Value As Object
+        Public Property Description As String
+    End Class
+
+    Public Class RadioGroupItemCollection
+        Inherits Collection(Of RadioGroupItem)
+
+        ''' <summary>Raised after any change to the items.</summary>
+        Public Event CollectionChanged As EventHandler
+
+        Public Sub AddRange(newItems As RadioGroupItem())
+            For Each entry In newItems
+                Items.Add(entry)
+            Next
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As RadioGroupItem)
+            MyBase.InsertItem(index, item)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub SetItem(index As Integer, item As RadioGroupItem)
+            MyBase.SetItem(index, item)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+    End Class
+
+    ''' <summary>The items of a combo box editor; changes are passed on to the combo box.</summary>
+    Public Class ComboBoxItemCollection
+        Inherits Collection(Of Object)
+
+        Public Event CollectionChanged As EventHandler
+
+        Public Sub AddRange(newItems As Object())
+            For Each entry In newItems
+                Items.Add(entry)
+            Next
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As Object)
+            MyBase.InsertItem(index, item)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub SetItem(index As Integer, item As Object)
+            MyBase.SetItem(index, item)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+    End Class
+
+End Namespace
