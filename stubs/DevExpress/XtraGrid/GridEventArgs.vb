@@ -1,0 +1,147 @@
+' Stands in for the event arguments of the DevExpress grid views that the parts handle: cell
+' drawing and styling, row indicator drawing, cell clicks, value changes and custom sorting.
+Imports DevExpress.Utils
+Imports DevExpress.XtraGrid.Columns
+
+Namespace DevExpress.XtraGrid.Views.Base
+
+    Public Class RowCellCustomDrawEventArgs
+        Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer, column As GridColumn, cellValue As Object, appearance As AppearanceObject)
+            Me.RowHandle = rowHandle
+            Me.Column = column
+            Me.CellValue = cellValue
+            Me.Appearance = appearance
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property CellValue As Object
+        ''' <summary>The look of the cell; changes made by a handler are painted.</summary>
+        Public ReadOnly Property Appearance As AppearanceObject
+        ''' <summary>Text shown in the cell; a handler may replace it.</summary>
+        Public Property DisplayText As String
+    End Class
+
+    Public Class CellValueChangedEventArgs
+        Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer, column As GridColumn, value As Object)
+            Me.RowHandle = rowHandle
+            Me.Column = column
+            Me.Value = value
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property Value As Object
+    End Class
+
+    Public Class CustomColumnSortEventArgs
+        Inherits EventArgs
+
+        Public Sub New(column As GridColumn, value1 As Object, value2 As Object, listSourceRowIndex1 As Integer, listSourceRowIndex2 As Integer)
+            Me.Column = column
+            Me.Value1 = value1
+            Me.Value2 = value2
+            Me.ListSourceRowIndex1 = listSourceRowIndex1
+            Me.ListSourceRowIndex2 = listSourceRowIndex2
+        End Sub
+
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property Value1 As Object
+        Public ReadOnly Property Value2 As Object
+        Public ReadOnly Property ListSourceRowIndex1 As Integer
+        Public ReadOnly Property ListSourceRowIndex2 As Integer
+        ''' <summary>Order of the two rows a handler decides: negative, zero or positive.</summary>
+        Public Property Result As Integer
+        ''' <summary>Set by a handler that decided the order; otherwise the values are compared.</summary>
+        Public Property Handled As Boolean
+    End Class
+
+    Public Class CustomColumnDataEventArgs
+        Inherits EventArgs
+
+        Public Sub New(column As GridColumn, listSourceRowIndex As Integer, value As Object, isGetData As Boolean)
+            Me.Column = column
+            Me.ListSourceRowIndex = listSourceRowIndex
+            Me.Value = value
+            Me.IsGetData = isGetData
+        End Sub
+
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property ListSourceRowIndex As Integer
+        Public Property Value As Object
+        Public ReadOnly Property IsGetData As Boolean
+
+        Public ReadOnly Property IsSetData As Boolean
+            Get
+                Return Not IsGetData
+            End Get
+        End Property
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Drawing
+
+    Public Class IndicatorObjectInfoArgs
+        Public Sub New(isRowIndicator As Boolean)
+            Me.IsRowIndicator = isRowIndicator
+        End Sub
+
+        ''' <summary>True for the indicator cell of a data row (not the header's corner cell).</summary>
+        Public ReadOnly Property IsRowIndicator As Boolean
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Public Class RowIndicatorCustomDrawEventArgs
+        Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer, info As DevExpress.XtraGrid.Drawing.IndicatorObjectInfoArgs, appearance As AppearanceObject)
+            Me.RowHandle = rowHandle
+            Me.Info = info
+            Me.Appearance = appearance
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Info As DevExpress.XtraGrid.Drawing.IndicatorObjectInfoArgs
+        Public ReadOnly Property Appearance As AppearanceObject
+    End Class
+
+    Public Class RowCellStyleEventArgs
+        Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer, column As GridColumn, cellValue As Object, appearance As AppearanceObject)
+            Me.RowHandle = rowHandle
+            Me.Column = column
+            Me.CellValue = cellValue
+            Me.Appearance = appearance
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property CellValue As Object
+        Public ReadOnly Property Appearance As AppearanceObject
+    End Class
+
+    Public Class RowCellClickEventArgs
+        Inherits MouseEventArgs
+
+        Public Sub New(mouse As MouseEventArgs, rowHandle As Integer, column As GridColumn, cellValue As Object)
+            MyBase.New(mouse.Button, mouse.Clicks, mouse.X, mouse.Y, mouse.Delta)
+            Me.RowHandle = rowHandle
+            Me.Column = column
+            Me.CellValue = cellValue
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property CellValue As Object
+    End Class
+
+End Namespace
