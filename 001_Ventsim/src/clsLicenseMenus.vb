@@ -1,7 +1,7 @@
 Public Class clsLicenseMenus
 
   Sub EnableAll()
-    With frmMain
+    With frmMainForm
       .mnuEditCopy.Enabled = True
       .mnuEditPaste.Enabled = True
       .mnuEditPasteSpecial.Enabled = True
@@ -37,7 +37,7 @@ Public Class clsLicenseMenus
   ''' </summary>
   Sub ChangeConnect(connection As Integer)
 
-    With frmMain
+    With frmMainForm
       .mnuViewCloud.Enabled = True
       .mnuViewCloud.Checked = True
       .asToolbar.Image(.idxConnect) = .ilsToolbar.Images(connection)
@@ -52,7 +52,7 @@ Public Class clsLicenseMenus
 
   Sub HideAllMenus()
 
-    With frmMain
+    With frmMainForm
       .mnuFileNewFromADBD.Visible = False
       .mnuFileNewLongWall.Visible = False
       .mnuFileImportWizard.Visible = False
@@ -82,7 +82,7 @@ Public Class clsLicenseMenus
   End Sub
 
   Sub MenuDisableCopyPaste()
-    With frmMain
+    With frmMainForm
       .mnuEditCopy.Enabled = False
       .mnuEditPaste.Enabled = False
       .mnuEditPasteSpecial.Enabled = False
@@ -96,7 +96,7 @@ Public Class clsLicenseMenus
 
   Sub MenuEvaluationDisable()
 
-    With frmMain
+    With frmMainForm
       .mnuToolBar_Connect.Enabled = False
       .mnuViewCloud.Enabled = False
       .mnuViewCloud.Checked = False
@@ -136,11 +136,11 @@ Public Class clsLicenseMenus
 
     ' Panels are only closed here, never reopened; startup flags decide which ones stay.
     If clsStartup.ShowDesignPanel = False Then
-      frmMain.CloseDesignPanel()
+      frmMainForm.CloseDesignPanel()
     End If
 
     If clsStartup.ShowEnvironmentPanel = False Then
-      frmMain.CloseEnvironmentPanel()
+      frmMainForm.CloseEnvironmentPanel()
     End If
 
   End Sub
@@ -160,12 +160,12 @@ Public Class clsLicenseMenus
       Case LicenseStatuss.EvaluationNOVENTGRID
         clsLicenceMenus.MenuDisableCopyPaste()
       Case LicenseStatuss.EvaluationNOVENTVIEWFAN
-        frmMain.mnuViewFan.Visible = False
+        frmMainForm.mnuViewFan.Visible = False
       Case LicenseStatuss.EvaluationNOSensorData
         ' Afterwards the list holds only the Connected_0 icon, so 0 is the only valid image index
         ' for ChangeConnect.
-        frmMain.ilsToolbar.Images.Clear()
-        frmMain.ilsToolbar.Images.Add(My.Resources.Connected_0)
+        frmMainForm.ilsToolbar.Images.Clear()
+        frmMainForm.ilsToolbar.Images.Add(My.Resources.Connected_0)
     End Select
 
     ' Runs for every status, after the licence case, so these menus stay hidden unless a later
@@ -184,12 +184,12 @@ Public Class clsLicenseMenus
 
     ' Half the width: 401 gives 200.5, which the implicit Integer conversion rounds to even,
     ' giving 200.
-    frmMain.acmCompressToolBar.SplitterDistance = frmMain.acmCompressToolBar.Width * 0.5
+    frmMainForm.acmCompressToolBar.SplitterDistance = frmMainForm.acmCompressToolBar.Width * 0.5
 
   End Sub
 
   Public Sub MenuEnableHVAC(visible As Boolean)
-    With frmMain
+    With frmMainForm
       .mnuPrimaryFans.Visible = visible
       .mnuSecondaryFans.Visible = visible
       .mnuHeaterSplitters.Visible = visible
@@ -201,7 +201,7 @@ Public Class clsLicenseMenus
       ' Hiding also hides the fan view and closes the fan panel; showing leaves both as they are.
       If Not visible Then
         .mnuViewFan.Visible = visible
-        CloseFanPanel()
+        .CloseFanPanel()
       End If
     End With
   End Sub
@@ -210,10 +210,10 @@ Public Class clsLicenseMenus
   Sub SetupControlRoomOptions()
 
 
-    frmMain.mnuLongwallStartEditor.Visible = clsStartup.bLongWallStartEditor
+    frmMainForm.mnuLongwallStartEditor.Visible = clsStartup.bLongWallStartEditor
 
-    frmMain.CartsAndChains.Visible = clsStartup.bCartsAndChains
-    frmMain.MnuEditCAC.Visible = clsStartup.bCartsAndChains
+    frmMainForm.CartsAndChains.Visible = clsStartup.bCartsAndChains
+    frmMainForm.MnuEditCAC.Visible = clsStartup.bCartsAndChains
 
   End Sub
 
@@ -222,22 +222,22 @@ Public Class clsLicenseMenus
     Dim i As Integer
     Dim vbobj As New VentsimBaseObject
 
-    For i = 0 To frmMain.mnuAccident.Count - 1
-      vbobj = frmMain.mnuAccident(i).Tag
+    For i = 0 To frmMainForm.mnuAccident.Count - 1
+      vbobj = frmMainForm.mnuAccident(i).Tag
 
       ' Items without a tag are left alone. Tagged items are shown unless they are the fire event,
       ' so fire entries are hidden and all others become visible.
       If vbobj Is Nothing = False Then
-        frmMain.mnuAccident(i).Visible = Not vbobj.sName = Constants.FireEvent
+        frmMainForm.mnuAccident(i).Visible = Not vbobj.sName = Constants.FireEvent
       End If
     Next
 
 
-    For i = 0 To frmMain.acmnuInsertAccident.Count - 1
-      vbobj = frmMain.acmnuInsertAccident(i).Tag
+    For i = 0 To frmMainForm.acmnuInsertAccident.Count - 1
+      vbobj = frmMainForm.acmnuInsertAccident(i).Tag
 
       If vbobj Is Nothing = False Then
-        frmMain.acmnuInsertAccident(i).Visible = Not vbobj.sName = Constants.FireEvent
+        frmMainForm.acmnuInsertAccident(i).Visible = Not vbobj.sName = Constants.FireEvent
       End If
     Next
   End Sub
@@ -246,9 +246,9 @@ Public Class clsLicenseMenus
 
     ' Outside cloud-only mode, the cloud view keeps whatever state it already had.
     If clsStartup.bCloudOnly Then
-      frmMain.mnuViewCloud.Enabled = True
+      frmMainForm.mnuViewCloud.Enabled = True
 
-      frmMain.mnuViewCloud.Checked = True
+      frmMainForm.mnuViewCloud.Checked = True
 
       clsInterface.bView3DCloud = True
     End If
@@ -257,8 +257,8 @@ Public Class clsLicenseMenus
 
   Sub MenuAdvancedDisable()
 
-    frmMain.acmnuLongwallHeadDropEdit.Visible = clsStartup.bLongwall
-    frmMain.mnuEditFindFire.Visible = clsStartup.bVentilationFireModule
+    frmMainForm.acmnuLongwallHeadDropEdit.Visible = clsStartup.bLongwall
+    frmMainForm.mnuEditFindFire.Visible = clsStartup.bVentilationFireModule
 
   End Sub
 

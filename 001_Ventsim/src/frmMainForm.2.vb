@@ -17,7 +17,14 @@ Partial Public Class frmMainForm
     ''' </summary>
     Private WithEvents ModelExplorerFormToolWindow As EditToolWindow
 
+    Private AdvancedToolWindow As SelectionHierarchalAdvancedToolWindow
+    Private ModelExplorerFrame As ProbeExplorer
+    Private ModelStatisticsFrame As ModelStatistics
+    Private CustomLegendFrame As CustomLegendForm
+
     Public Sub New()
+        InitializeComponent()
+        InitializeLicenceMenus()
     End Sub
 
     ''' <summary>
@@ -34,7 +41,7 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Public Sub mainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub mainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Created before the licence check, so this window exists even when a later step
@@ -98,7 +105,7 @@ Partial Public Class frmMainForm
         Return Nothing
     End Function
 
-    Public Sub UpdateModelExplorer()
+    Public Sub UpdateModelExplorer() Implements IMainForm.UpdateModelExplorer
 
     End Sub
 
@@ -154,8 +161,13 @@ Partial Public Class frmMainForm
 
     End Sub
 
+    ''' <summary>
+    ''' With no licensed module the licence counts as expired, and the licence menus are set for
+    ''' that state.
+    ''' </summary>
     Private Sub HandleNoLicencedModules()
-
+        clsStartup.sLicenseStatus = LicenseStatuss.EvaluationExpired
+        licenseMenusApply()
     End Sub
 
     Private Sub OnDesignSurfacePaint(ByVal e As Object, ByVal m As PaintEventArgs)
@@ -362,5 +374,153 @@ Partial Public Class frmMainForm
         ModelExplorerFormToolWindow.Show(pnlDock)
 
     End Sub
+
+#Region " IMainForm "
+
+    Public Function TitleBarString() As String Implements IMainForm.TitleBarString
+        Return Me.Text
+    End Function
+
+    Public ReadOnly Property Form As Form Implements IMainForm.Form
+        Get
+            Return Me
+        End Get
+    End Property
+
+    Public Sub SetCursor(Optional orientationVertical As Integer = 0) Implements IMainForm.SetCursor
+
+    End Sub
+
+    Public Sub SetShortMenuDefault(Optional keyShortcutPressed As Boolean = False) Implements IMainForm.SetShortMenuDefault
+        SetShortMenu(DefaultScreenModeType, keyShortcutPressed)
+    End Sub
+
+    Public ReadOnly Property DefaultScreenModeType As ScreenModeType Implements IMainForm.DefaultScreenModeType
+        Get
+            Return ScreenModeType.zoom
+        End Get
+    End Property
+
+    Public Sub SetShortMenu(sMode As ScreenModeType, Optional keyShortcutPressed As Boolean = False) Implements IMainForm.SetShortMenu
+
+    End Sub
+
+    Public Sub HideEditWindow() Implements IMainForm.HideEditWindow
+        If EditFormToolWindow IsNot Nothing Then EditFormToolWindow.Hide()
+    End Sub
+
+    Public Function IsEditFormShown() As Boolean Implements IMainForm.IsEditFormShown
+        Return EditFormToolWindow IsNot Nothing AndAlso EditFormToolWindow.Visible
+    End Function
+
+    ''' <summary>
+    ''' Hides and disables the menus the licence status does not allow.
+    ''' </summary>
+    Public Sub licenseMenusApply() Implements IMainForm.licenseMenusApply
+        clsLicenceMenus.Apply()
+    End Sub
+
+    Public Sub SetRecentFiles() Implements IMainForm.SetRecentFiles
+
+    End Sub
+
+    Public Sub cmbStageFocus() Implements IMainForm.cmbStageFocus
+        cmbStage.Focus()
+    End Sub
+
+    Public Sub UpdateUIOptions() Implements IMainForm.UpdateUIOptions
+
+    End Sub
+
+    Public Sub UpdateUIOnIdle() Implements IMainForm.UpdateUIOnIdle
+
+    End Sub
+
+    Public Sub PostShown() Implements IMainForm.PostShown
+
+    End Sub
+
+    Public Sub ShowEditForm() Implements IMainForm.ShowEditForm
+
+    End Sub
+
+    Public Sub SetCheckedBoxes() Implements IMainForm.SetCheckedBoxes
+
+    End Sub
+
+    Public Sub UpdateWindows() Implements IMainForm.UpdateWindows
+
+    End Sub
+
+    Public Sub ResetEditForm() Implements IMainForm.ResetEditForm
+
+    End Sub
+
+    Public Sub UpdateStatusBar() Implements IMainForm.UpdateStatusBar
+
+    End Sub
+
+    Public Sub SetMenuViews() Implements IMainForm.SetMenuViews
+
+    End Sub
+
+    Public Sub PopulateStages(retainPosition As Boolean) Implements IMainForm.PopulateStages
+
+    End Sub
+
+    Public Sub PopulateToolBlockMenu() Implements IMainForm.PopulateToolBlockMenu
+
+    End Sub
+
+    Public Function HideFloatingEditForm() As Boolean Implements IMainForm.HideFloatingEditForm
+        Return False
+    End Function
+
+    Public Sub EnableAnnualThermalFlywheelResults() Implements IMainForm.EnableAnnualThermalFlywheelResults
+
+    End Sub
+
+    Public Sub EnableDustProfileResults() Implements IMainForm.EnableDustProfileResults
+
+    End Sub
+
+    ''' <summary>
+    ''' A change of licence status sets the licence menus again.
+    ''' </summary>
+    Public Sub StatusChangeEvent(sender As Object, e As ChasmLicensing.CustomEventArgs) Implements IMainForm.StatusChangeEvent
+        clsLicenceMenus.StatusChangeEvent(sender, e)
+    End Sub
+
+    Public Sub ReSetSelectionAndDrawCheck() Implements IMainForm.ReSetSelectionAndDrawCheck
+
+    End Sub
+
+    Public Sub ClearBlockToolImages() Implements IMainForm.ClearBlockToolImages
+
+    End Sub
+
+    ''' <summary>
+    ''' Moves the stage combo to the next stage; at the last stage it stays.
+    ''' </summary>
+    Public Sub NextStage() Implements IMainForm.NextStage
+        If cmbStage.SelectedIndex < cmbStage.Items.Count - 1 Then cmbStage.SelectedIndex += 1
+    End Sub
+
+    ''' <summary>
+    ''' Moves the stage combo to the previous stage; at the first stage it stays.
+    ''' </summary>
+    Public Sub PreviousStage() Implements IMainForm.PreviousStage
+        If cmbStage.SelectedIndex > 0 Then cmbStage.SelectedIndex -= 1
+    End Sub
+
+    ''' <summary>
+    ''' Docking options for the advanced selection window: it hides rather than closes, so the
+    ''' same instance can be shown again.
+    ''' </summary>
+    Private Sub SetOptionsForAdvancedSelector()
+        AdvancedToolWindow.HideOnClose = True
+    End Sub
+
+#End Region
 
 End Class

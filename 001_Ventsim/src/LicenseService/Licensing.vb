@@ -24,6 +24,7 @@ Namespace LicenseService
         '''<remarks/>
         Public Sub New()
             MyBase.New
+            Me.Url = GetSettingString("LicenseServiceUrl", "http://localhost:8731/Licensing.asmx")
             ' A local endpoint gets default Windows credentials, marked as not explicit so a later
             ' move to a remote Url can turn them off again.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then

@@ -1,0 +1,81 @@
+Imports System.IO
+
+''' <summary>
+''' The globals the main window reads while it loads: the licence check and the modules it found,
+''' the window's restore size, the stored settings and the error log.
+''' </summary>
+Public Module modStartup
+
+    Private Const SettingsAppName As String = "Ventsim"
+    Private Const SettingsSection As String = "Settings"
+
+    ''' <summary>
+    ''' The products of the licences the licence service returned. Empty until CheckLicenseKey
+    ''' finds one, and empty whenever the service refuses.
+    ''' </summary>
+    Public licencedModulesList As New List(Of String)
+
+    ''' <summary>
+    ''' The size the main window returns to when the user restores it from maximised.
+    ''' </summary>
+    Public ventsimWidth As Integer = 1024
+    Public ventsimHeight As Integer = 768
+
+    ''' <summary>
+    ''' While False, the stored next generation modelling choice is ignored.
+    ''' </summary>
+    Public nextgenEnabled As Boolean = False
+
+    ''' <summary>
+    ''' Sets the main window's menus by licence status.
+    ''' </summary>
+    Public clsLicenceMenus As New clsLicenseMenus
+
+    ''' <summary>
+    ''' Reads a setting stored as text for the current user, or defaultValue when none is stored.
+    ''' </summary>
+    Public Function GetSettingString(ByVal key As String, ByVal defaultValue As String) As String
+        Return Interaction.GetSetting(SettingsAppName, SettingsSection, key, defaultValue)
+    End Function
+
+    ''' <summary>
+    ''' The file logException appends to, in the user's application data folder.
+    ''' </summary>
+    Public Function ErrorLogFile() As String
+        Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), SettingsAppName, "errors.log")
+    End Function
+
+    ''' <summary>
+    ''' Appends the exception's time, type and message to the error log, with its stack trace when
+    ''' withStackTrace is True. A log that cannot be written is passed over.
+    ''' </summary>
+    Public Sub logException(ByVal ex As Exception, Optional ByVal withStackTrace As Boolean = False)
+        Dim text As String = Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & ex.GetType().FullName & ": " & ex.Message
+        If withStackTrace Then text &= Environment.NewLine & ex.StackTrace
+        Trace.WriteLine(text)
+        Try
+            Directory.CreateDirectory(Path.GetDirectoryName(ErrorLogFile()))
+            File.AppendAllText(ErrorLogFile(), text & Environment.NewLine)
+        Catch ioEx As IOException
+        Catch accessEx As UnauthorizedAccessException
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Asks the licence service for the licences of the stored licence code and lists the products
+    ''' of those it returns. A refusal, or a service that cannot be reached, is logged and leaves the
+    ''' list empty.
+    ''' </summary>
+    Public Sub CheckLicenseKey()
+        licencedModulesList.Clear()
+        Try
+            Dim licences As List(Of LicenseService.License) = LicenseProxy.GetLicenseInformation(GetSettingString("LicenseCode", ""))
+            For Each licence As LicenseService.License In licences
+                licencedModulesList.Add(licence.Product)
+            Next
+        Catch ex As Exception
+            logException(ex, False)
+        End Try
+    End Sub
+
+End Module
