@@ -299,8 +299,8 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub OnAboutClick(ByVal e As Object, ByVal m As System.EventArgs)
-
+    Private Sub OnAboutClick(ByVal e As Object, ByVal m As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        frmAboutBox.ShowDialog(Me)
     End Sub
 
     Private Sub OnExitClick(ByVal e As Object, ByVal m As System.EventArgs)

@@ -10,8 +10,8 @@ Public Module modStartup
     Private Const SettingsSection As String = "Settings"
 
     ''' <summary>
-    ''' The products of the licences the licence service returned. Empty until CheckLicenseKey
-    ''' finds one, and empty whenever the service refuses.
+    ''' The modules the licence server licenses. Empty until CheckLicenseKey finds one, and empty
+    ''' whenever the server refuses.
     ''' </summary>
     Public licencedModulesList As New List(Of String)
 
@@ -62,20 +62,22 @@ Public Module modStartup
     End Sub
 
     ''' <summary>
-    ''' Asks the licence service for the licences of the stored licence code and lists the products
-    ''' of those it returns. A refusal, or a service that cannot be reached, is logged and leaves the
-    ''' list empty.
+    ''' Asks the licence server about the stored licence key and lists the modules it licenses.
+    ''' A refused key leaves the list empty.
     ''' </summary>
     Public Sub CheckLicenseKey()
+        Dim result As ZalnorexLicensing.LicenseCheckResult = ZalnorexLicensing.LicenseServer.CheckLicenseKey(GetSettingString("LicenseKey", ""))
         licencedModulesList.Clear()
-        Try
-            Dim licences As List(Of LicenseService.License) = LicenseProxy.GetLicenseInformation(GetSettingString("LicenseCode", ""))
-            For Each licence As LicenseService.License In licences
-                licencedModulesList.Add(licence.Product)
-            Next
-        Catch ex As Exception
-            logException(ex, False)
-        End Try
+        If result.IsLicensed Then
+            licencedModulesList.AddRange(result.LicencedModules)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens the maker's website, at the address the WebsiteUrl setting names, in the browser.
+    ''' </summary>
+    Public Sub OpenWebsite()
+        Process.Start(GetSettingString("WebsiteUrl", "http://vendor.example/"))
     End Sub
 
 End Module
