@@ -25,6 +25,7 @@ Partial Public Class frmMainForm
     Public Sub New()
         InitializeComponent()
         InitializeLicenceMenus()
+        gFrmMain = Me
     End Sub
 
     ''' <summary>
@@ -511,6 +512,10 @@ Partial Public Class frmMainForm
     ''' </summary>
     Public Sub PreviousStage() Implements IMainForm.PreviousStage
         If cmbStage.SelectedIndex > 0 Then cmbStage.SelectedIndex -= 1
+    End Sub
+
+    Public Sub CalculateEnvironmentValues() Implements IMainForm.CalculateEnvironmentValues
+
     End Sub
 
     ''' <summary>

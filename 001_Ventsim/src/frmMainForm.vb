@@ -1243,34 +1243,34 @@ Partial Public Class frmMainForm
         Me.ToolDeleteRefOutside.Text = "Delete Ref Outside"
         Me.StatusStrip.Items.Add(Me.statusElevation)
         Me.statusElevation.Name = "statusElevation"
-        Me.statusElevation.Text = "status Elevation"
+        Me.statusElevation.Text = ""
         Me.StatusStrip.Items.Add(Me.statusLevel)
         Me.statusLevel.Name = "statusLevel"
-        Me.statusLevel.Text = "status Level"
+        Me.statusLevel.Text = ""
         Me.StatusStrip.Items.Add(Me.PL1)
         Me.PL1.Name = "PL1"
-        Me.PL1.Text = "PL1"
+        Me.PL1.Text = ""
         Me.StatusStrip.Items.Add(Me.PL2)
         Me.PL2.Name = "PL2"
-        Me.PL2.Text = "PL2"
+        Me.PL2.Text = ""
         Me.StatusStrip.Items.Add(Me.PL0)
         Me.PL0.Name = "PL0"
-        Me.PL0.Text = "PL0"
+        Me.PL0.Text = ""
         Me.StatusStrip.Items.Add(Me.PL3)
         Me.PL3.Name = "PL3"
-        Me.PL3.Text = "PL3"
+        Me.PL3.Text = ""
         Me.StatusStrip.Items.Add(Me.PL4)
         Me.PL4.Name = "PL4"
-        Me.PL4.Text = "PL4"
+        Me.PL4.Text = ""
         Me.StatusStrip.Items.Add(Me.statusBarLabel)
         Me.statusBarLabel.Name = "statusBarLabel"
-        Me.statusBarLabel.Text = "status Bar Label"
+        Me.statusBarLabel.Text = ""
         Me.StatusStrip.Items.Add(Me.LblStatOther)
         Me.LblStatOther.Name = "LblStatOther"
-        Me.LblStatOther.Text = "Lbl Stat Other"
+        Me.LblStatOther.Text = ""
         Me.StatusStrip.Items.Add(Me.LblStatusSimType)
         Me.LblStatusSimType.Name = "LblStatusSimType"
-        Me.LblStatusSimType.Text = "Lbl Status Sim Type"
+        Me.LblStatusSimType.Text = ""
         Me.ToolContamOptionMenu.Items.Add(Me.mnuContamSpread)
         Me.mnuContamSpread.Name = "mnuContamSpread"
         Me.mnuContamSpread.Text = "Contam Spread"
@@ -1345,7 +1345,7 @@ Partial Public Class frmMainForm
         Me.mnuDynaHeatRun.Text = "Dyna Heat Run"
         Me.StatusStrip.Items.Add(Me.SimStatus2)
         Me.SimStatus2.Name = "SimStatus2"
-        Me.SimStatus2.Text = "Sim Status2"
+        Me.SimStatus2.Text = ""
         Me.mnuDynaOptions.Items.Add(Me.ArrangeTiledToolStripMenuItem)
         Me.ArrangeTiledToolStripMenuItem.Name = "ArrangeTiledToolStripMenuItem"
         Me.ArrangeTiledToolStripMenuItem.Text = "Arrange Tiled"
@@ -1365,7 +1365,7 @@ Partial Public Class frmMainForm
         Me.mnuDynaOptions.Items.Add(Me.ToolStripMenuItem26)
         Me.StatusStrip.Items.Add(Me.statusAirwayCount)
         Me.statusAirwayCount.Name = "statusAirwayCount"
-        Me.statusAirwayCount.Text = "status Airway Count"
+        Me.statusAirwayCount.Text = ""
         Me.mnuDynaOptions.Items.Add(Me.ToolStripMenuItem28)
         Me.mnuFireOptions.Items.Add(Me.mnuVentFireRun)
         Me.mnuVentFireRun.Name = "mnuVentFireRun"
@@ -2267,10 +2267,10 @@ Partial Public Class frmMainForm
         Me.MoveReferencesToolStripMenuItem.Text = "Move References"
         Me.StatusStrip.Items.Add(Me.statusRoomCount)
         Me.statusRoomCount.Name = "statusRoomCount"
-        Me.statusRoomCount.Text = "status Room Count"
+        Me.statusRoomCount.Text = ""
         Me.StatusStrip.Items.Add(Me.statusDoorCount)
         Me.statusDoorCount.Name = "statusDoorCount"
-        Me.statusDoorCount.Text = "status Door Count"
+        Me.statusDoorCount.Text = ""
         Me.MainMenu.Items.Add(Me.menuHelp)
         Me.menuHelp.Name = "menuHelp"
         Me.menuHelp.Text = "Help"
@@ -3555,11 +3555,6 @@ Partial Public Class frmMainForm
 
 #Region " Declarations "
 
-    ''' <summary>
-    ''' Nothing until an instance is assigned.
-    ''' </summary>
-    Private _propertyGridEditControl As PropertyGridEditControl
-
     Private _mainTab As MainTab
 
     ''' <summary>
@@ -3580,12 +3575,6 @@ Partial Public Class frmMainForm
     ''' before a location is stored would place the window at the top-left corner of the screen.
     ''' </summary>
     Private _lastLocation As Point
-
-    ''' <summary>
-    ''' Nothing until an instance is assigned. It is a separate field from
-    ''' ModelExplorerFormToolWindow, which has the EditToolWindow type.
-    ''' </summary>
-    Private _modelExplorer As ModelExplorer
 
     ''' <summary>
     ''' Nothing until an array is assigned. A For Each or a Length read before then throws

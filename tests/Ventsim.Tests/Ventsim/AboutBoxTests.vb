@@ -1,0 +1,19 @@
+Imports Xunit
+
+Namespace Ventsim
+
+    <Collection("MainWindow")>
+    Public Class AboutBoxTests
+
+        <Fact>
+        Public Sub AboutBoxShowsTheRefusedDemonstrationLicence()
+            Using about As New frmAboutBox()
+                about.Show()
+                Assert.Equal("This is a demonstration version, Please Register", about.VersionType.Text)
+                Assert.Equal("License Type: Unlicensed: No: 0", about.LicenseType.Text)
+            End Using
+        End Sub
+
+    End Class
+
+End Namespace
