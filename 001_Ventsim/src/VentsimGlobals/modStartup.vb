@@ -7,7 +7,6 @@ Imports System.IO
 Public Module modStartup
 
     Private Const SettingsAppName As String = "Ventsim"
-    Private Const SettingsSection As String = "Settings"
 
     ''' <summary>
     ''' The modules the licence server licenses. Empty until CheckLicenseKey finds one, and empty
@@ -32,10 +31,11 @@ Public Module modStartup
     Public clsLicenceMenus As New clsLicenseMenus
 
     ''' <summary>
-    ''' Reads a setting stored as text for the current user, or defaultValue when none is stored.
+    ''' Reads a setting from the application's settings store as text, or defaultValue when none
+    ''' is stored.
     ''' </summary>
     Public Function GetSettingString(ByVal key As String, ByVal defaultValue As String) As String
-        Return Interaction.GetSetting(SettingsAppName, SettingsSection, key, defaultValue)
+        Return CStr(App_Globals.AppGlobal.GetSetting(key, defaultValue))
     End Function
 
     ''' <summary>

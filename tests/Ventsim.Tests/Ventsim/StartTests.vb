@@ -15,8 +15,8 @@ Namespace Ventsim
         <InlineData("True", True)>
         <InlineData("yes please", False)>
         Public Sub LoadCarriesOnAfterTheLicenceIsRefused(sideBySide As String, fourPanelChecked As Boolean)
-            Interaction.SaveSetting("Ventsim", "Settings", "sideBySide", sideBySide)
-            Interaction.SaveSetting("Ventsim", "Settings", "FourPanel", "True")
+            Global.VentsimUI.App_Globals.AppGlobal.SaveSetting("sideBySide", sideBySide)
+            Global.VentsimUI.App_Globals.AppGlobal.SaveSetting("FourPanel", "True")
             Dim logLength As Long = If(File.Exists(ErrorLogFile()), New FileInfo(ErrorLogFile()).Length, 0)
             Try
                 Using form As frmMainForm = Global.Ventsim.My.MyProject.Forms.frmMainForm
@@ -29,7 +29,8 @@ Namespace Ventsim
                     Assert.Equal(Not fourPanelChecked, logged.Contains("InvalidCastException"))
                 End Using
             Finally
-                Interaction.DeleteSetting("Ventsim", "Settings")
+                Global.VentsimUI.App_Globals.AppGlobal.SaveSetting("sideBySide", "0")
+                Global.VentsimUI.App_Globals.AppGlobal.SaveSetting("FourPanel", "0")
             End Try
         End Sub
 
