@@ -127,6 +127,7 @@ Public Class LZWEncoder
 
       If (clear_flg) Then
 
+        n_bits = g_init_bits
         maxcode = GetMaxCode(n_bits)
         clear_flg = False
       Else

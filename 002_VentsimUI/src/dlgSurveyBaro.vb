@@ -32,7 +32,7 @@ Public Class dlgSurveyBaro
     ''' optFixK and OptPQ sit in different group boxes, so checking one does not uncheck the other.
     ''' The fixed or linear fields follow whichever was checked last.
     ''' </summary>
-    Private Sub optFixK_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub optFixK_CheckedChanged(sender As Object, e As EventArgs) Handles optFixK.CheckedChanged
         ' CheckedChanged also fires on uncheck. Select Case True acts only for the newly checked
         ' button, so the other option's handler has to restore visibility.
         Select Case True
@@ -46,7 +46,7 @@ Public Class dlgSurveyBaro
         End Select
     End Sub
 
-    Private Sub OptPQ_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OptPQ_CheckedChanged(sender As Object, e As EventArgs) Handles OptPQ.CheckedChanged
         Select Case True
             Case OptPQ.Checked
                 lblFixed.Visible = False
@@ -79,7 +79,7 @@ Public Class dlgSurveyBaro
     ''' This must show exactly the controls that optFixedR_CheckedChanged hides, or a field stays
     ''' hidden after switching back.
     ''' </summary>
-    Private Sub optLinearR_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub optLinearR_CheckedChanged(sender As Object, e As EventArgs) Handles optLinearR.CheckedChanged
         Select Case True
 
 

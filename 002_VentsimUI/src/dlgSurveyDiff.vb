@@ -36,7 +36,7 @@ Public Class dlgSurveyDiff
 
     End Sub
 
-    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
 
         Me.Close()
 
@@ -64,7 +64,7 @@ Public Class dlgSurveyDiff
 
     End Sub
 
-    Private Sub dlgSurveyDiff_Load()
+    Private Sub dlgSurveyDiff_Load() Handles Me.Load
 
         Me.areaFlag = True
         Me.perimeterFlag = True

@@ -29,7 +29,7 @@ Public Class frm_AreaCalculator
         ConnString = ConnStringVal
     End Sub
 
-    Private Sub UnitsSetting_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub UnitsSetting_SelectedIndexChanged(sender As Object, e As EventArgs) Handles UnitsSetting.SelectedIndexChanged
 
         ' Stops the unit switch from converting values when the unit is set while the dialog
         ' loads.
@@ -113,7 +113,7 @@ Public Class frm_AreaCalculator
         End If
     End Sub
 
-    Private Sub Width1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Width1_TextChanged(sender As Object, e As EventArgs) Handles Width1.TextChanged, Width2.TextChanged, Width3.TextChanged
         UpdateCalculatedValues()
     End Sub
 
@@ -205,7 +205,7 @@ Public Class frm_AreaCalculator
     End Sub
 
     Public Function ValidateNumber(ByVal NumberEntry As String) As Boolean
-        Return True
+        Return IsNumeric(NumberEntry)
     End Function
 
     Private Sub Width1_KeyPress(sender As Object, e As System.ComponentModel.CancelEventArgs)
@@ -213,11 +213,11 @@ Public Class frm_AreaCalculator
 
     End Sub
 
-    Private Sub Height1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Height1_TextChanged(sender As Object, e As EventArgs) Handles Height1.TextChanged, Height2.TextChanged, Height3.TextChanged
         UpdateCalculatedValues()
     End Sub
 
-    Private Sub TotalSubtractions_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TotalSubtractions_TextChanged(sender As Object, e As EventArgs) Handles TotalSubtractions.TextChanged, Subtractions1.TextChanged, Subtractions2.TextChanged, Subtractions3.TextChanged
         UpdateCalculatedValues()
     End Sub
 

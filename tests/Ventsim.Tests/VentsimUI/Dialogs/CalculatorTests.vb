@@ -1,0 +1,82 @@
+Imports Xunit
+Imports VentsimUI
+
+Namespace Dialogs
+    ''' <summary>J29: the area calculator, the caving blast volumes and the survey dialogs.</summary>
+    Public Class CalculatorTests
+
+        Private Shared Function Fill(values As String()) As frm_AreaCalculator
+            Dim f As New frm_AreaCalculator("")
+            f.SetUnitsFromLoad = True
+            f.UnitsSetting.SelectedItem = "Metric"
+            f.IsMetric = True
+            f.SetUnitsFromLoad = False
+            Dim boxes = {f.Width1, f.Height1, f.Subtractions1, f.Width2, f.Height2, f.Subtractions2, f.Width3, f.Height3, f.Subtractions3}
+            For i = 0 To boxes.Length - 1
+                boxes(i).Text = values(i)
+            Next
+            Return f
+        End Function
+
+        ' Two width/height pairs (3 x 2 and 5 x 4 m) average to 4 x 3 = 12 sq m, less 1 sq m of
+        ' subtractions; switching to English gives the same area in square feet.
+        <Fact>
+        Public Sub AreaCalculatorAveragesTwoPairsAndConvertsToFeet()
+            Using f = Fill({"3", "2", "1", "5", "4", "0", "0", "0", "0"})
+                Assert.Equal(11.0F, f.TotalAreaVal, 3)
+                f.UnitsSetting.SelectedItem = "English"
+                Assert.False(f.IsMetric)
+                Assert.Equal(11 / 0.3048 / 0.3048, f.TotalAreaVal, 1)
+                Assert.Equal("Width (ft):", f.WidthHeading.Text)
+            End Using
+        End Sub
+
+        ' A box that is empty or not a number is skipped: the row keeps its last good value, and
+        ' nothing is calculated until the first row has both.
+        <Fact>
+        Public Sub AreaCalculatorSkipsBoxesThatAreNotNumbers()
+            Using f = Fill({"3", "", "", "", "", "", "", "", ""})
+                Assert.False(f.ValidateNumber("abc"))
+                Assert.Equal("", f.TotalArea.Text)
+                f.Height1.Text = "2"
+                f.Width2.Text = "x"
+                Assert.Equal("6", f.TotalArea.Text)
+            End Using
+        End Sub
+
+        ' Fixed resistance reads only the fixed box; switching to linear zeroes it.
+        <Fact>
+        Public Sub SurveyDiffReadsTheChosenResistance()
+            Using d As New dlgSurveyDiff()
+                d.Show()
+                d.optFixedR.Checked = True
+                d.txtFixed.Text = "0.25"
+                d.OK_Button.PerformClick()
+                Assert.Equal(0.25F, d.resistanceFixed)
+                d.optLinearR.Checked = True
+                Assert.Equal("0", d.txtFixed.Text)
+                d.txtAirflow.Text = "12.5" : d.txtPressure.Text = "40"
+                d.OK_Button.PerformClick()
+                Assert.Equal({12.5F, 40.0F}, {d.airflow, d.pressure})
+            End Using
+        End Sub
+
+        ' The fixed-K option shows the fixed box; P/Q shows the linear one; linear R shows length.
+        <Fact>
+        Public Sub SurveyBaroShowsTheInputsOfTheChosenMethod()
+            Using d As New dlgSurveyBaro()
+                d.Show()
+                d.optFixK.Checked = True
+                Assert.True(d.txtFixed.Visible)
+                Assert.False(d.txtResistanceLinear.Visible)
+                d.OptPQ.Checked = True
+                Assert.False(d.txtFixed.Visible)
+                Assert.True(d.txtResistanceLinear.Visible)
+                d.optFixedR.Checked = True
+                Assert.False(d.txtLength.Visible)
+                d.optLinearR.Checked = True
+                Assert.True(d.txtLength.Visible)
+            End Using
+        End Sub
+    End Class
+End Namespace
