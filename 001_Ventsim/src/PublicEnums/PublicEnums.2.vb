@@ -26,6 +26,7 @@ Public Enum HeatSimResult As Integer
     TooCold = 2
     TooWet = 3
     TooDry = 4
+    AO_ENTHALPYFORMOISTURE = 5
 End Enum
 
 ''' <summary>
@@ -38,6 +39,18 @@ Public Enum TypeDriveShape As Integer
     round = 1
     shanty = 3
     irregular = 4
+    AS_CIRCLE = 5
+    AS_WIDEBASE = 6
+End Enum
+
+''' <summary>
+''' How the obstruction of a wide-base airway takes from its width times height area.
+''' </summary>
+Public Enum TypeObstruction As Integer
+    AO_AREAWIDTH = 0
+    AO_AREA = 1
+    AO_MAXDEPTH_WIDTH = 2
+    AO_MAXDEPTH_AREA = 3
 End Enum
 
 Public Enum TypeShockLoss As Integer

@@ -1,0 +1,54 @@
+Imports Xunit
+
+Namespace Core
+    ''' <summary>J36: airway sizes and areas, heat sources, and the psychrometric state of its air.</summary>
+    Public Class AirwayTests
+
+        <Fact>
+        Public Sub AirFromDryAndWetBulbAtAPressure()
+            ' 30 °C dry, 20 °C wet at 101325 Pa: chart values 39.7 % RH, 57.1 kJ/kg, 1.157 kg/m3.
+            Dim air As New TypeAirPyschro(20, 30, 101325)
+            Assert.Equal(39.7, air.rh, 1)
+            Assert.Equal(57.1, air.kH, 1)
+            Assert.InRange(air.e, 1680.0, 1690.0)
+            Assert.Equal(1.157, air.Lh, 3)
+            Assert.Equal(air.kH * 1000, air.H, 6)
+        End Sub
+
+        <Fact>
+        Public Sub WetBulbSetterRecomputesButPressureDoesNot()
+            Dim air As New TypeAirPyschro(20, 30, 101325)
+            air.bPressure = 90000
+            Assert.Equal(57.1, air.kH, 1)
+            air.wetBulb = 30
+            Assert.Equal(100.0, air.rh, 1)
+            Assert.True(air.kH > 99)
+        End Sub
+
+        <Theory>
+        <InlineData(PublicEnums.TypeDriveShape.square, PublicEnums.TypeObstruction.AO_AREA, 20.0F)>
+        <InlineData(PublicEnums.TypeDriveShape.AS_CIRCLE, PublicEnums.TypeObstruction.AO_AREA, 19.634954F)>
+        <InlineData(PublicEnums.TypeDriveShape.AS_WIDEBASE, PublicEnums.TypeObstruction.AO_AREA, 19.5F)>
+        <InlineData(PublicEnums.TypeDriveShape.AS_WIDEBASE, PublicEnums.TypeObstruction.AO_MAXDEPTH_WIDTH, 17.5F)>
+        <InlineData(PublicEnums.TypeDriveShape.AS_WIDEBASE, PublicEnums.TypeObstruction.AO_MAXDEPTH_AREA, 19.375F)>
+        Public Sub AreaByShapeAndObstruction(shape As PublicEnums.TypeDriveShape, method As PublicEnums.TypeObstruction, area As Single)
+            Dim saved = AppSettings.pubObstructionMethod
+            Try
+                AppSettings.pubObstructionMethod = method
+                Dim size As New TypeSize With {.width = 5, .height = 4, .obstruction = 0.5F, .type = shape}
+                Assert.Equal(area, size.areaCalc, 4)
+            Finally
+                AppSettings.pubObstructionMethod = saved
+            End Try
+        End Sub
+
+        <Fact>
+        Public Sub HeatSourceClearKeepsFuelAndActivates()
+            Dim heat As New TypeHeatSource With {.sensibleHeatkW = 50, .FireFuelBurn = 3, .dieselKw = 2}
+            Assert.Equal(55.0, heat.sum(), 3)
+            heat.clear()
+            Assert.True(heat.active)
+            Assert.Equal(3.0, heat.sum(), 3)
+        End Sub
+    End Class
+End Namespace
