@@ -1,10 +1,3 @@
-Public Enum ReferenceElementType
-    Junction
-    Airway
-    ControlLogic
-    Text
-    Face
-End Enum
 ''' <summary>
 ''' Locates one element by layer, element type and index within that type.
 ''' </summary>
@@ -26,6 +19,10 @@ Public Class ReferenceElement
     Private _stage As Long
     Private _layer As Integer
     Public FlaggedForDeletion As Boolean
+    ''' <summary>
+    ''' The element's number within its type on the layer.
+    ''' </summary>
+    Public Index As Integer
     Public Sub ClearStage()
         _stage = 0
     End Sub
