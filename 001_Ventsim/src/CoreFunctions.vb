@@ -1,3 +1,5 @@
+Imports System.Runtime.CompilerServices
+
 ''' <summary>
 ''' Helpers the core types call: new GUIDs for the airway records, and the psychrometric pieces
 ''' that QualaTro.Psychrometrics does not hold.
@@ -19,6 +21,22 @@ Public Module CoreFunctions
     ''' </summary>
     Public Function CreateNewGUID() As TypeGUID
         Return New TypeGUID(Guid.NewGuid())
+    End Function
+
+    ''' <summary>
+    ''' Compares two strings in ordinal order: below zero when a comes first, zero when they are
+    ''' equal, optionally ignoring case.
+    ''' </summary>
+    Public Function CompareStrings(ByVal a As String, ByVal b As String, ByVal ignoreCase As Boolean) As Integer
+        Return String.Compare(a, b, If(ignoreCase, StringComparison.OrdinalIgnoreCase, StringComparison.Ordinal))
+    End Function
+
+    ''' <summary>
+    ''' The pressure curve a fan is read from, as its record line writes it: the curve's name.
+    ''' </summary>
+    <Extension()>
+    Public Function ToStringFile(ByVal curve As fanPressureCurve, ByVal compareOnly As Boolean) As String
+        Return curve.ToString
     End Function
 
 End Module

@@ -1,3 +1,4 @@
+Imports QualaTro
 Imports System.IO
 Imports Xunit
 
@@ -22,6 +23,28 @@ Namespace Core
                 Assert.Equal("3", row(Array.IndexOf(head, "VL Number")))
                 Assert.Equal(If(compareOnly, -1, 2), Array.IndexOf(head, "Iterations"))
                 Assert.Equal(rec.guidID, New TypeGUID(row(Array.IndexOf(head, "GUID"))))
+            Finally
+                File.Delete(path)
+            End Try
+        End Sub
+
+        <Fact>
+        Public Sub FanAndNameRecordsLineUpWithTheirHeaders()
+            Dim fan As New v_fanAirway With {.type = 2, .numbers = 3, .turnedOff = True, .rpm = 980}
+            Dim name As New v_name With {.from = "A1", .too = "B2",
+                                         .logName = "", .logData = "", .logComment = "note"}
+            Dim path = IO.Path.GetTempFileName()
+            Try
+                File.WriteAllLines(path, {fan.ToStringFile(True, False), fan.ToStringFile(False, False),
+                                          name.ToStringFile(True, False), name.ToStringFile(False, False)})
+                Dim cells = File.ReadAllLines(path).Select(Function(l) l.Split(v_file.delimiter)).ToArray()
+                Assert.Equal(cells(0).Length, cells(1).Length)
+                Assert.Equal("{staticCurve}", cells(1)(Array.IndexOf(cells(0), "Curve")))
+                Assert.Equal("-1", cells(1)(Array.IndexOf(cells(0), "Off")))
+                Assert.Equal(3, fan.ParallelFans())
+                Assert.Equal(cells(2).Length, cells(3).Length)
+                Assert.Equal("B2", cells(3)(Array.IndexOf(cells(2), "Too")))
+                Assert.Equal("note", cells(3)(Array.IndexOf(cells(2), "logComment")))
             Finally
                 File.Delete(path)
             End Try
