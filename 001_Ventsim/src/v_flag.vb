@@ -178,26 +178,26 @@ Imports QualaTro
         Simplified = (1 << 28) And a
         allowOpen = (1 << 29) And a
         exclude = (1 << 30) And a
-        noEntry = (1 << 31) And a
-        noExit = (1 << 32) And a
-        duct = (1 << 33) And a
-        ductLeakage = (1 << 34) And a
-        selectionComputer = (1 << 35) And a
+        noEntry = (1L << 31) And a
+        noExit = (1L << 32) And a
+        duct = (1L << 33) And a
+        ductLeakage = (1L << 34) And a
+        selectionComputer = (1L << 35) And a
 
-        flashing = (1 << 36) And a
-        reverseAttempt = (1 << 37) And a
+        flashing = (1L << 36) And a
+        reverseAttempt = (1L << 37) And a
 
-        DensityAdjustedR = (1 << 38) And a
-        DensityAdjustK = (1 << 39) And a
+        DensityAdjustedR = (1L << 38) And a
+        DensityAdjustK = (1L << 39) And a
 
-        enableOrifice = (1 << 40) And a
-        ignoreBBHforPressureCalc = (1 << 41) And a
-        ventFireActive = (1 << 42) And a
-        ventFireMonitor = (1 << 43) And a
-        PQLength = (1 << 44) And a
-        PQActive = (1 << 45) And a
-        rollback = (1 << 46) And a
-        fixPower = (1 << 47) And a
+        enableOrifice = (1L << 40) And a
+        ignoreBBHforPressureCalc = (1L << 41) And a
+        ventFireActive = (1L << 42) And a
+        ventFireMonitor = (1L << 43) And a
+        PQLength = (1L << 44) And a
+        PQActive = (1L << 45) And a
+        rollback = (1L << 46) And a
+        fixPower = (1L << 47) And a
 
     End Sub
     ''' <summary>
@@ -238,31 +238,31 @@ Imports QualaTro
         AreaBranch = (1 << 23) And Bit
         selectionUser = (1 << 24) And Bit
         tempFlag = (1 << 25) And Bit
-        FlagSet = (1 << 63) And Bit
+        FlagSet = (1L << 63) And Bit
         Deleted = (1 << 27) And Bit
         Simplified = (1 << 28) And Bit
         allowOpen = (1 << 29) And Bit
         exclude = (1 << 30) And Bit
-        noEntry = (1 << 31) And Bit
-        noExit = (1 << 32) And Bit
-        duct = (1 << 33) And Bit
-        ductLeakage = (1 << 34) And Bit
-        selectionComputer = (1 << 35) And Bit
+        noEntry = (1L << 31) And Bit
+        noExit = (1L << 32) And Bit
+        duct = (1L << 33) And Bit
+        ductLeakage = (1L << 34) And Bit
+        selectionComputer = (1L << 35) And Bit
 
-        flashing = (1 << 36) And Bit
-        reverseAttempt = (1 << 37) And Bit
+        flashing = (1L << 36) And Bit
+        reverseAttempt = (1L << 37) And Bit
 
-        DensityAdjustedR = (1 << 38) And Bit
-        DensityAdjustK = (1 << 39) And Bit
+        DensityAdjustedR = (1L << 38) And Bit
+        DensityAdjustK = (1L << 39) And Bit
 
-        enableOrifice = (1 << 40) And Bit
-        ignoreBBHforPressureCalc = (1 << 41) And Bit
-        ventFireActive = (1 << 42) And Bit
-        ventFireMonitor = (1 << 43) And Bit
-        PQLength = (1 << 44) And Bit
-        PQActive = (1 << 45) And Bit
-        rollback = (1 << 46) And Bit
-        fixPower = (1 << 47) And Bit
+        enableOrifice = (1L << 40) And Bit
+        ignoreBBHforPressureCalc = (1L << 41) And Bit
+        ventFireActive = (1L << 42) And Bit
+        ventFireMonitor = (1L << 43) And Bit
+        PQLength = (1L << 44) And Bit
+        PQActive = (1L << 45) And Bit
+        rollback = (1L << 46) And Bit
+        fixPower = (1L << 47) And Bit
 
     End Sub
 
@@ -349,7 +349,7 @@ Imports QualaTro
         End If
         ' FlagSet uses shift count 62, not the 26 noted beside its field.
         If FlagSet Then
-            r = r Or (1 << 62)
+            r = r Or (1L << 62)
         End If
         If Deleted Then
             r = r Or (1 << 27)
@@ -367,71 +367,71 @@ Imports QualaTro
         End If
 
         If noEntry Then
-            r = r Or (1 << 31)
+            r = r Or (1L << 31)
         End If
 
         If noExit Then
-            r = r Or (1 << 32)
+            r = r Or (1L << 32)
         End If
 
         If duct Then
-            r = r Or (1 << 33)
+            r = r Or (1L << 33)
         End If
 
         If ductLeakage Then
-            r = r Or (1 << 34)
+            r = r Or (1L << 34)
         End If
 
         If selectionComputer Then
-            r = r Or (1 << 35)
+            r = r Or (1L << 35)
         End If
 
         If flashing Then
-            r = r Or (1 << 36)
+            r = r Or (1L << 36)
         End If
 
         If reverseAttempt Then
-            r = r Or (1 << 37)
+            r = r Or (1L << 37)
         End If
 
         If DensityAdjustedR Then
-            r = r Or (1 << 38)
+            r = r Or (1L << 38)
         End If
 
         If DensityAdjustK Then
-            r = r Or (1 << 39)
+            r = r Or (1L << 39)
         End If
 
         If enableOrifice Then
-            r = r Or (1 << 40)
+            r = r Or (1L << 40)
         End If
 
         If ignoreBBHforPressureCalc Then
-            r = r Or (1 << 41)
+            r = r Or (1L << 41)
         End If
 
         If ventFireActive Then
-            r = r Or (1 << 42)
+            r = r Or (1L << 42)
         End If
 
         If ventFireMonitor Then
-            r = r Or (1 << 43)
+            r = r Or (1L << 43)
         End If
 
         If PQLength Then
-            r = r Or (1 << 44)
+            r = r Or (1L << 44)
         End If
 
         If PQActive Then
-            r = r Or (1 << 45)
+            r = r Or (1L << 45)
         End If
 
         If rollback Then
-            r = r Or (1 << 46)
+            r = r Or (1L << 46)
         End If
 
         If fixPower Then
-            r = r Or (1 << 47)
+            r = r Or (1L << 47)
         End If
 
         Return r
@@ -517,7 +517,7 @@ Imports QualaTro
             r = r Or (1 << 25)
         End If
         If FlagSet Then
-            r = r Or (1 << 62)
+            r = r Or (1L << 62)
         End If
         If Deleted Then
             r = r Or (1 << 27)
@@ -535,81 +535,81 @@ Imports QualaTro
         End If
 
         If noEntry Then
-            r = r Or (1 << 31)
+            r = r Or (1L << 31)
         End If
 
         If noExit Then
-            r = r Or (1 << 32)
+            r = r Or (1L << 32)
         End If
 
         If duct Then
-            r = r Or (1 << 33)
+            r = r Or (1L << 33)
         End If
 
         If ductLeakage Then
-            r = r Or (1 << 34)
+            r = r Or (1L << 34)
         End If
 
         If selectionComputer Then
-            r = r Or (1 << 35)
+            r = r Or (1L << 35)
         End If
 
         If flashing Then
-            r = r Or (1 << 36)
+            r = r Or (1L << 36)
         End If
 
         If reverseAttempt Then
-            r = r Or (1 << 37)
+            r = r Or (1L << 37)
         End If
 
         If DensityAdjustedR Then
-            r = r Or (1 << 38)
+            r = r Or (1L << 38)
         End If
 
         If DensityAdjustK Then
-            r = r Or (1 << 39)
+            r = r Or (1L << 39)
         End If
 
         If enableOrifice Then
-            r = r Or (1 << 40)
+            r = r Or (1L << 40)
         End If
 
         If ignoreBBHforPressureCalc Then
-            r = r Or (1 << 41)
+            r = r Or (1L << 41)
         End If
 
         If ventFireActive Then
-            r = r Or (1 << 42)
+            r = r Or (1L << 42)
         End If
 
         If ventFireMonitor Then
-            r = r Or (1 << 43)
+            r = r Or (1L << 43)
         End If
 
         If PQLength Then
-            r = r Or (1 << 44)
+            r = r Or (1L << 44)
         End If
 
         If PQActive Then
-            r = r Or (1 << 45)
+            r = r Or (1L << 45)
         End If
 
         If rollback Then
-            r = r Or (1 << 46)
+            r = r Or (1L << 46)
         End If
 
         If fixPower Then
-            r = r Or (1 << 47)
+            r = r Or (1L << 47)
         End If
 
         ' exclude is written twice, under shift counts 30 and 48.
         If exclude Then
-            r = r Or (1 << 48)
+            r = r Or (1L << 48)
         End If
 
         ' freepoint is packed only by this routine.
         If freepoint Then
-            r = r Or (1 << 49)
+            r = r Or (1L << 49)
         End If
 
 
@@ -693,7 +693,7 @@ Imports QualaTro
             r = r Or (1 << 26)
         End If
         If FlagSet Then
-            r = r Or (1 << 62)
+            r = r Or (1L << 62)
         End If
         If Deleted Then
             r = r Or (1 << 27)
