@@ -1,3 +1,4 @@
+Imports QualaTro
 Imports System.Runtime.CompilerServices
 
 ''' <summary>
