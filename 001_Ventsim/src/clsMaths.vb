@@ -934,13 +934,13 @@ Public Class clsMaths
 
         ' boundary's slope and intercept
         Dim T1 As Double
-        If line.p2.X - line.p1.X = 0 Then
+        If line.P1.X - line.P0.X = 0 Then
             T1 = 4.94065645841247E-324
         Else
-            T1 = line.p2.X - line.p1.X
+            T1 = line.P1.X - line.P0.X
         End If
-        grad2 = (line.p2.Y - line.p1.Y) / T1
-        intercept2 = line.p2.Y - (grad2 * line.p2.X)
+        grad2 = (line.P1.Y - line.P0.Y) / T1
+        intercept2 = line.P1.Y - (grad2 * line.P1.X)
 
         ' Get the intersection point.
         If grad1 = grad2 Then Return 0 ' check for parralel?
@@ -958,12 +958,12 @@ Public Class clsMaths
     Public Function distanceSegmentToSegment(ByVal S1 As linesegment3d, ByVal S2 As linesegment3d) As pointInfoType
         ' Get the segments' parameters.
         Dim retPointInfo As New pointInfoType
-        Dim dx As Single = S1.p2.X - S1.p1.X
-        Dim dy As Single = S1.p2.Y - S1.p1.Y
-        Dim dz As Single = S1.p2.Z - S1.p1.Z
-        Dim dx34 As Single = S2.p2.X - S2.p1.X
-        Dim dy34 As Single = S2.p2.Y - S2.p1.Y
-        Dim dz34 As Single = S2.p2.Z - S2.p1.Z
+        Dim dx As Single = S1.P1.X - S1.P0.X
+        Dim dy As Single = S1.P1.Y - S1.P0.Y
+        Dim dz As Single = S1.P1.Z - S1.P0.Z
+        Dim dx34 As Single = S2.P1.X - S2.P0.X
+        Dim dy34 As Single = S2.P1.Y - S2.P0.Y
+        Dim dz34 As Single = S2.P1.Z - S2.P0.Z
 
         ' Solve for t1 and t2
         Dim denominator As Single = (dy * dx34 - dx * dy34)
@@ -976,15 +976,15 @@ Public Class clsMaths
         End If
 
 
-        Dim t2 As Double = ((S1.p1.X - S2.p1.X) * dy - (S1.p1.Y - S2.p1.Y) * dx) / denominator
+        Dim t2 As Double = ((S1.P0.X - S2.P0.X) * dy - (S1.P0.Y - S2.P0.Y) * dx) / denominator
         If (t2 < 0) OrElse (t2 > 1) Then
             Return retPointInfo ' The point of intersection is outside of the window
         Else
             ' Find the intersection point.
-            retPointInfo.location.X = CSng(S2.p1.X + t2 * dx34)
-            retPointInfo.location.Y = CSng(S2.p1.Y + t2 * dy34)
-            retPointInfo.location.Z = CSng(S2.p1.Z + t2 * dz34)
-            retPointInfo.distance = distance2dPoints(S1.p1, retPointInfo.location)
+            retPointInfo.location.X = CSng(S2.P0.X + t2 * dx34)
+            retPointInfo.location.Y = CSng(S2.P0.Y + t2 * dy34)
+            retPointInfo.location.Z = CSng(S2.P0.Z + t2 * dz34)
+            retPointInfo.distance = distance2dPoints(S1.P0, retPointInfo.location)
 
             Return retPointInfo
         End If
@@ -993,7 +993,7 @@ Public Class clsMaths
     End Function
 
     Function distancePointLine2D(ByVal p As PointF, ByVal s As linesegment3d) As pointInfoType
-        Return distanceSegmentToSegment(New linesegment3d(p, p), New linesegment3d(s.p1, s.p2))
+        Return distanceSegmentToSegment(New linesegment3d(p, p), New linesegment3d(s.P0, s.P1))
 
     End Function
 
@@ -1014,7 +1014,7 @@ Public Class clsMaths
 
     Public Function DistancePointLine3DQuick(ByVal pointCoord As Vector3, lineSeg As linesegment3d) As Single
         With lineSeg
-            Return CSng(((pointCoord - .p1).Cross(pointCoord - .p2).Length / (.p2 - .p1).Length))
+            Return CSng(((pointCoord - .P0).Cross(pointCoord - .P1).Length / (.P1 - .P0).Length))
         End With
     End Function
     Public Function DistancePointLine3D(ByVal pointCoord As Vector3, ByVal lineSeg As linesegment3d) As pointInfoType
@@ -1025,17 +1025,17 @@ Public Class clsMaths
 
         With lineSeg
             'first find the intersection point of the line segment an intersecting diameter line
-            Dim retpoint As pointInfoType = (GetCrossingPoint(.p1, .p2, pointCoord, (CType(.p2, Vector3) - .p1) + .p2))
+            Dim retpoint As pointInfoType = (GetCrossingPoint(.P0, .P1, pointCoord, (CType(.P1, Vector3) - .P0) + .P1))
 
-            If Math.Min(.p1.X, .p2.X) <= retpoint.location.X _
-                AndAlso retpoint.location.X <= Math.Max(.p1.X, .p2.X) _
-                AndAlso Math.Min(.p1.Y, .p2.Y) <= retpoint.location.Y _
-                AndAlso retpoint.location.Y <= Math.Max(.p1.Y, .p2.Y) _
-                AndAlso Math.Min(.p1.Z, .p2.Z) <= retpoint.location.Z _
-                AndAlso retpoint.location.Z <= Math.Max(.p1.Z, .p2.Z) Then ' if the points not inside the 
+            If Math.Min(.P0.X, .P1.X) <= retpoint.location.X _
+                AndAlso retpoint.location.X <= Math.Max(.P0.X, .P1.X) _
+                AndAlso Math.Min(.P0.Y, .P1.Y) <= retpoint.location.Y _
+                AndAlso retpoint.location.Y <= Math.Max(.P0.Y, .P1.Y) _
+                AndAlso Math.Min(.P0.Z, .P1.Z) <= retpoint.location.Z _
+                AndAlso retpoint.location.Z <= Math.Max(.P0.Z, .P1.Z) Then ' if the points not inside the 
                 Return retpoint ' find the closest point on the line from a point
             Else
-                Return GetLineClosestPointToPoint(.p1, .p2 - .p1, New Vector3(0))
+                Return GetLineClosestPointToPoint(.P0, .P1 - .P0, New Vector3(0))
             End If
 
         End With
@@ -1043,23 +1043,23 @@ Public Class clsMaths
     Function DistancePointLine3D(ByVal pointCoord As vectorDbl3, ByVal lineSeg As lineSegmentDbl3) As pointInfoType
         ' works like DistancePointLine3D but with double point values
         With lineSeg
-            Dim retpoint As pointInfoType = (GetCrossingPoint(New Vector3(CSng(.p1.X), CSng(.p1.Y), CSng(.p1.Z)), New Vector3(CSng(.p2.X), CSng(.p2.Y), CSng(.p2.Z)),
-                                                             ToV3(pointCoord), ToV3(.p2 + (.p2 - .p1))))
-            If Math.Min(.p1.X, .p2.X) <= retpoint.location.X _
-                AndAlso retpoint.location.X <= Math.Max(.p1.X, .p2.X) _
-                AndAlso Math.Min(.p1.Y, .p2.Y) <= retpoint.location.Y _
-                AndAlso retpoint.location.Y <= Math.Max(.p1.Y, .p2.Y) _
-                AndAlso Math.Min(.p1.Z, .p2.Z) <= retpoint.location.Z _
-                AndAlso retpoint.location.Z <= Math.Max(.p1.Z, .p2.Z) Then  ' if the points not inside the line
+            Dim retpoint As pointInfoType = (GetCrossingPoint(New Vector3(CSng(.P0.X), CSng(.P0.Y), CSng(.P0.Z)), New Vector3(CSng(.P1.X), CSng(.P1.Y), CSng(.P1.Z)),
+                                                             ToV3(pointCoord), ToV3(.P1 + (.P1 - .P0))))
+            If Math.Min(.P0.X, .P1.X) <= retpoint.location.X _
+                AndAlso retpoint.location.X <= Math.Max(.P0.X, .P1.X) _
+                AndAlso Math.Min(.P0.Y, .P1.Y) <= retpoint.location.Y _
+                AndAlso retpoint.location.Y <= Math.Max(.P0.Y, .P1.Y) _
+                AndAlso Math.Min(.P0.Z, .P1.Z) <= retpoint.location.Z _
+                AndAlso retpoint.location.Z <= Math.Max(.P0.Z, .P1.Z) Then  ' if the points not inside the line
                 Return retpoint ' find the closest point on the line from a point
             Else
-                Return GetLineClosestPointToPoint(New Vector3(CSng(.p1.X), CSng(.p1.Y), CSng(.p1.Z)), New Vector3(CSng(.p2.X), CSng(.p2.Y), CSng(.p2.Z)) - New Vector3(CSng(.p1.X), CSng(.p1.Y), CSng(.p1.Z)), New Vector3(0)) '  close p1
+                Return GetLineClosestPointToPoint(New Vector3(CSng(.P0.X), CSng(.P0.Y), CSng(.P0.Z)), New Vector3(CSng(.P1.X), CSng(.P1.Y), CSng(.P1.Z)) - New Vector3(CSng(.P0.X), CSng(.P0.Y), CSng(.P0.Z)), New Vector3(0)) '  close p1
             End If
 
         End With
     End Function
     Public Function distanceRay2Triangle(ByVal P1 As Vector3, ByVal P2 As Vector3, ByVal P3 As Vector3, ByVal Ray As linesegment3d) As pointInfoType
-        Dim retPointInfo = GetRayTriangleIntersect(Ray.p2, Ray.p1, P1, P3, P2)
+        Dim retPointInfo = GetRayTriangleIntersect(Ray.P1, Ray.P0, P1, P3, P2)
         Return retPointInfo
 
     End Function
@@ -1247,21 +1247,21 @@ Public Class clsMaths
     Public Function is2SegmentIntersection(ByVal p1 As lineSegment2d, ByVal p2 As lineSegment2d) As Vector3
         Dim u, b As Double
 
-        Dim p3 As PointF = p2.p1
-        Dim p4 As PointF = p2.p2
+        Dim p3 As PointF = p2.P0
+        Dim p4 As PointF = p2.P1
         Dim ua As Double
 
         Dim s1 As Double
         Dim s2 As Double
-        u = (p4.X - p3.X) * (p1.p1.Y - p3.Y) - (p4.Y - p3.Y) * (p1.p1.X - p3.X)
-        b = (p4.Y - p3.Y) * (p1.p2.X - p1.p1.X) - (p4.X - p3.X) * (p1.p2.Y - p1.p1.Y)
+        u = (p4.X - p3.X) * (p1.P0.Y - p3.Y) - (p4.Y - p3.Y) * (p1.P0.X - p3.X)
+        b = (p4.Y - p3.Y) * (p1.P1.X - p1.P0.X) - (p4.X - p3.X) * (p1.P1.Y - p1.P0.Y)
 
 
         If b <> 0 Then
             If True OrElse (u <= b AndAlso 0 <= u) Then
 
                 s1 = u / b
-                Return New Vector3((1 - s1) * p1.p1.X + s1 * p1.p2.X, (1 - s1) * p1.p1.Y + s1 * p1.p2.Y, 0)   '((1-s1)*p1(1).x)+(s1*p1(2).x),(1-s1)*p1(1).y+s1*p1(2).y
+                Return New Vector3((1 - s1) * p1.P0.X + s1 * p1.P1.X, (1 - s1) * p1.P0.Y + s1 * p1.P1.Y, 0)   '((1-s1)*p1(1).x)+(s1*p1(2).x),(1-s1)*p1(1).y+s1*p1(2).y
 
             End If
         End If
@@ -1279,9 +1279,9 @@ Public Class clsMaths
     Public Function Intersection3Dline(ByVal vector1 As linesegment3d, ByVal vector2 As linesegment3d) As Vector3
         '   returns values of intersection(X, Y) at 0 if they're none
 
-        Dim denom As Single = ((vector2.p2.Y - vector2.p1.Y) * (vector1.p2.X - vector1.p1.X) - (vector2.p2.X - vector2.p1.X) * (vector1.p2.Y - vector1.p1.Y))
-        Dim numer1 As Single = ((vector2.p2.X - vector2.p1.X) * (vector1.p1.Y - vector2.p1.Y) - (vector2.p2.Y - vector2.p1.Y) * (vector1.p1.X - vector2.p1.X))
-        Dim numer2 As Single = ((vector1.p2.X - vector1.p1.X) * (vector1.p1.Y - vector2.p1.Y) - (vector1.p2.Y - vector1.p1.Y) * (vector1.p1.X - vector2.p1.X))
+        Dim denom As Single = ((vector2.P1.Y - vector2.P0.Y) * (vector1.P1.X - vector1.P0.X) - (vector2.P1.X - vector2.P0.X) * (vector1.P1.Y - vector1.P0.Y))
+        Dim numer1 As Single = ((vector2.P1.X - vector2.P0.X) * (vector1.P0.Y - vector2.P0.Y) - (vector2.P1.Y - vector2.P0.Y) * (vector1.P0.X - vector2.P0.X))
+        Dim numer2 As Single = ((vector1.P1.X - vector1.P0.X) * (vector1.P0.Y - vector2.P0.Y) - (vector1.P1.Y - vector1.P0.Y) * (vector1.P0.X - vector2.P0.X))
 
         If denom = 0 Then Return New Vector3(0) ' the point is the same or the lines are parrallel.
 
@@ -1289,7 +1289,7 @@ Public Class clsMaths
         Dim ub As Single = numer2 / denom
 
         If True OrElse (ua >= 0 AndAlso ub >= 0 AndAlso ua <= 1 AndAlso ub <= 1) Then
-            Return vector1.p1 + ua * Normalize(vector1.p2 - vector1.p1)
+            Return vector1.P0 + ua * Normalize(vector1.P1 - vector1.P0)
         End If
         Return New Vector3(0)
     End Function
