@@ -29,7 +29,7 @@ Namespace UI
 
         <Fact>
         Public Sub AirStatesRowFollowsHeaderOrder()
-            Dim s As New TypeAirStates With {.sensible = 1.5, .latent = 2.25}
+            Dim s As New Global.VentsimUI.TypeAirStates With {.sensible = 1.5, .latent = 2.25}
             Assert.StartsWith("S,M,", s.ToStringFile(True, True))
             Assert.Equal("1.500,2.250,", s.ToStringFile(False, False))
         End Sub
