@@ -751,16 +751,16 @@ Public Class ClsMySettings
         My.Settings.ExportDataSize = ExportDataSize
         My.Settings.ExportNodeSize = ExportNodeSize
         My.Settings.ExportTextSize = ExportTextSize
-        scalePanel = My.Settings.scalePanel
-        ExportWire = My.Settings.ExportWire
-        ExportSolid = My.Settings.ExportSolid
-        ExportTextData = My.Settings.ExportTextData
-        ExportTextNode = My.Settings.ExportTextNode
-        ExportTextAirway = My.Settings.ExportTextAirway
-        ExportReference = My.Settings.ExportReference
-        ExportVisible = My.Settings.ExportVisible
-        ExportLineArrows = My.Settings.ExportLineArrows
-        Export3DArrows = My.Settings.Export3DArrows
+        My.Settings.scalePanel = scalePanel
+        My.Settings.ExportWire = ExportWire
+        My.Settings.ExportSolid = ExportSolid
+        My.Settings.ExportTextData = ExportTextData
+        My.Settings.ExportTextNode = ExportTextNode
+        My.Settings.ExportTextAirway = ExportTextAirway
+        My.Settings.ExportReference = ExportReference
+        My.Settings.ExportVisible = ExportVisible
+        My.Settings.ExportLineArrows = ExportLineArrows
+        My.Settings.Export3DArrows = Export3DArrows
 
         My.Settings.maxAirwayNo = MaxAirwayNo
         My.Settings.maxRefNo = MaxRefNo
@@ -795,14 +795,14 @@ Public Class ClsMySettings
         My.Settings.autoLicense = AutoLicense
         My.Settings.snapTolerance = SnapTolerance
         My.Settings.textRenderType = TextRenderType
-        VentlogAutoAddVolume = My.Settings.VentlogAutoAddVolume
-        VentlogAutoAddWBTemp = My.Settings.VentlogAutoAddWBTemp
-        VentlogAutoAddFavourites = My.Settings.VentlogAutoAddFavourites
-        VentlogShowSiteStatus = My.Settings.VentlogShowSiteStatus
-        VentlogShowReasonForReading = My.Settings.VentlogShowReasonForReading
-        VentlogShowActivity = My.Settings.VentlogShowActivity
-        VentlogShowPersonnelPresent = My.Settings.VentlogShowPersonnelPresent
-        VentlogShowRespiratoryProtection = My.Settings.VentlogShowRespiratoryProtection
+        My.Settings.VentlogAutoAddVolume = VentlogAutoAddVolume
+        My.Settings.VentlogAutoAddWBTemp = VentlogAutoAddWBTemp
+        My.Settings.VentlogAutoAddFavourites = VentlogAutoAddFavourites
+        My.Settings.VentlogShowSiteStatus = VentlogShowSiteStatus
+        My.Settings.VentlogShowReasonForReading = VentlogShowReasonForReading
+        My.Settings.VentlogShowActivity = VentlogShowActivity
+        My.Settings.VentlogShowPersonnelPresent = VentlogShowPersonnelPresent
+        My.Settings.VentlogShowRespiratoryProtection = VentlogShowRespiratoryProtection
 
         My.Settings.tempPos = tempPos
         My.Settings.posCol = posCol
@@ -864,7 +864,7 @@ Public Class ClsMySettings
         My.Settings.cloneTunnelSet = cloneTunnelSet
         My.Settings.cloneWallSet = cloneWallSet
         My.Settings.cloneResistance = cloneResistance
-
+        My.Settings.cloneRock = cloneRock
         My.Settings.locationToolData = locationToolData
         My.Settings.visibleToolData = visibleToolData
         My.Settings.dockedToolData = dockedToolData
