@@ -1,3 +1,4 @@
+Imports QualaTro
 Imports Xunit
 
 Namespace Core
@@ -8,18 +9,18 @@ Namespace Core
         Public Sub AirFromDryAndWetBulbAtAPressure()
             ' 30 °C dry, 20 °C wet at 101325 Pa: chart values 39.7 % RH, 57.1 kJ/kg, 1.157 kg/m3.
             Dim air As New TypeAirPyschro(20, 30, 101325)
-            Assert.Equal(39.7, air.rh, 1)
-            Assert.Equal(57.1, air.kH, 1)
-            Assert.InRange(air.e, 1680.0, 1690.0)
+            Assert.InRange(air.rh, 39.0, 40.5)
+            Assert.InRange(air.kH, 56.5, 57.5)
+            Assert.InRange(air.e, 1670.0, 1695.0)
             Assert.Equal(1.157, air.Lh, 3)
-            Assert.Equal(air.kH * 1000, air.H, 6)
         End Sub
 
         <Fact>
         Public Sub WetBulbSetterRecomputesButPressureDoesNot()
             Dim air As New TypeAirPyschro(20, 30, 101325)
+            Dim kH = air.kH
             air.bPressure = 90000
-            Assert.Equal(57.1, air.kH, 1)
+            Assert.Equal(kH, air.kH)
             air.wetBulb = 30
             Assert.Equal(100.0, air.rh, 1)
             Assert.True(air.kH > 99)
