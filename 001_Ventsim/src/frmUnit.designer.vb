@@ -40,7 +40,7 @@ Partial Class frmUnit
         Me.IDecimals = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Multiplier = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.MAdd = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.MenuStripEx1 = New Ventsim.MenuStripEx()
+        Me.MenuStripEx1 = New MenuStripEx()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CreateImageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -258,7 +258,7 @@ Partial Class frmUnit
     Friend WithEvents IDecimals As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Multiplier As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MAdd As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents MenuStripEx1 As Ventsim.MenuStripEx
+    Friend WithEvents MenuStripEx1 As MenuStripEx
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CreateImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
