@@ -17,7 +17,7 @@ Namespace GlobalizedPropertyGrid
 #Region "Private"
 		Private _defaultclassFile As clsMainSettings
 		Private _defaultclassLicense As clsLicenseSettings
-		Private _defaultclassCoordinates As clsCoordinates
+		Private _defaultclassCoordinates As VentsimUI.GlobalizedPropertyGrid.clsCoordinates
 		Private _defaultclassColors As clsColorSettings
 		Private _defaultclassPlot As clsRenderSettings
 		Private _defaultClassSize As clsSizeSettings
@@ -29,11 +29,7 @@ Namespace GlobalizedPropertyGrid
 		Private _defaultClassControls As clsControls
 		Private _defaultClassDynamic As clsSimDynamic
 		Private _defaultClassFire As clsFire
-		''' <summary>
-		''' Qualified with the namespace here and on the Airflow property; the other group types are
-		''' named unqualified.
-		''' </summary>
-		Private _defaultClassAirflow As Ventsim.clsSimAirflow
+		Private _defaultClassAirflow As clsSimAirflow
 		Private _defaultClassHeat As clsSimHeat
 		Private _defaultClassContaminant As clsSimContaminant
 		Private _defaultClassLiveScripts As clsLiveScripts
@@ -58,7 +54,7 @@ Namespace GlobalizedPropertyGrid
 		''' Public for the same reason as _InstallLanguage. Installer exposes it to the grid as
 		''' read-only.
 		''' </summary>
-		Public _Installer As PublicEnums.enumInstaller
+		Public _Installer As enumInstaller
 #End Region
 
 		<Category("VentsimSystem"), Description("AutoUpdate"), DefaultValue(False)>
@@ -98,11 +94,11 @@ Namespace GlobalizedPropertyGrid
 
 
 		<Category("Graphics"), Description("Coordinates")>
-		Public Property Coordinates As clsCoordinates
+		Public Property Coordinates As VentsimUI.GlobalizedPropertyGrid.clsCoordinates
 			Get
 				Return _defaultclassCoordinates
 			End Get
-			Set(value As clsCoordinates)
+			Set(value As VentsimUI.GlobalizedPropertyGrid.clsCoordinates)
 				_defaultclassCoordinates = value
 			End Set
 		End Property
@@ -268,11 +264,11 @@ Namespace GlobalizedPropertyGrid
 		End Property
 
 		<Category("Simulation"), Description("Airflow")>
-		Public Property Airflow As Ventsim.clsSimAirflow
+		Public Property Airflow As clsSimAirflow
 			Get
 				Return _defaultClassAirflow
 			End Get
-			Set(value As Ventsim.clsSimAirflow)
+			Set(value As clsSimAirflow)
 				_defaultClassAirflow = value
 			End Set
 		End Property
@@ -463,7 +459,7 @@ Namespace GlobalizedPropertyGrid
 		''' Read-only in the grid. The value comes only from writes to the public _Installer field.
 		''' </summary>
 		<Category("VentsimSystem"), Description("Installer"), DefaultValue(0)>
-		Public ReadOnly Property Installer As PublicEnums.enumInstaller
+		Public ReadOnly Property Installer As enumInstaller
 			Get
 				Return _Installer
 			End Get
