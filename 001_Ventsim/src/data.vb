@@ -272,14 +272,6 @@ Public Structure TypeAirwayParameters
     Dim tunnel As TypeTunnels
     Dim profiles As TypeProfiles
 End Structure
-Public Structure airAttribute
-    Dim name As String
-    Dim value As Single
-    Dim value2 As Single
-    Dim sortOrder As Single
-    Dim icon As Byte
-    Dim linear As Boolean
-End Structure
 Public Structure layersType
     Private privateprimaryName As String
     Dim primarySet As Boolean

@@ -131,3 +131,16 @@ Public Structure vectordbl2
     End Sub
 
 End Structure
+
+Public Structure TypeFuseIndex
+
+    Public distance As Double
+    Public index As Int32
+    Public nodePosition As TypeFuseEnd
+
+    Sub New(dist As Double, ind As Int32, enter As TypeFuseEnd)
+        distance = dist
+        index = ind
+        nodePosition = enter
+    End Sub
+End Structure

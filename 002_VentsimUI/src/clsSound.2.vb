@@ -1,6 +1,6 @@
 Imports System.IO
 
-Public Class clsSound
+Partial Public Class clsSound
 	Public Structure SoundType
 		Dim buffer As SharpDX.DirectSound.SecondarySoundBuffer
 		Dim device As SharpDX.DirectSound.DirectSound

@@ -3,7 +3,7 @@ Imports SharpDX.Multimedia
 
 Imports NLog
 
-Public Class clsSound
+Partial Public Class clsSound
 #Region "Variable Declaration"
     Private Shared ReadOnly _Logger As Logger = LogManager.GetCurrentClassLogger()
 #End Region
