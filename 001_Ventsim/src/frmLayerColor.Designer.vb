@@ -26,7 +26,7 @@ Partial Class frmLayerColor
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmLayerColor))
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog
         Me.DataGridLayer = New System.Windows.Forms.DataGridView
-        Me.MenuStripEx1 = New Ventsim.MenuStripEx
+        Me.MenuStripEx1 = New VentsimUI.MenuStripEx
         Me.ShowAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.HeadName = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -114,7 +114,7 @@ Partial Class frmLayerColor
     End Sub
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents DataGridLayer As System.Windows.Forms.DataGridView
-    Friend WithEvents MenuStripEx1 As Ventsim.MenuStripEx
+    Friend WithEvents MenuStripEx1 As VentsimUI.MenuStripEx
     Friend WithEvents ShowAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HeadName As System.Windows.Forms.DataGridViewTextBoxColumn
