@@ -82,7 +82,7 @@ Public Class UserTimeControl
         End Get
     End Property
 
-    Private Sub TextBoxS1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxS1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxS1.TextChanged
         PassTextQuery()
     End Sub
 

@@ -8,7 +8,7 @@ Public Class ViewEULA
 
     Private Sub ViewEULA_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' license.txt must sit beside the executable, or ReadAllText throws while the form loads.
-        Dim pathandfile As String = My.Application.Info.DirectoryPath + "\license.txt"
+        Dim pathandfile As String = Path.Combine(My.Application.Info.DirectoryPath, "license.txt")
         'read first into a string
         Dim licensedata As String = File.ReadAllText(pathandfile)
         ' Every question mark becomes a comma, including any real ones.

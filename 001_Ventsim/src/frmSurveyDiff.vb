@@ -36,7 +36,7 @@ Public Class frmSurveyDiff
         Me.DialogResult = DialogResult.Cancel
     End Sub
 
-    Private Sub optLinearR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub optLinearR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optLinearR.CheckedChanged
         If optLinearR.Checked Then
             txtResistanceLinear.Enabled = True
             txtFixed.Enabled = False
