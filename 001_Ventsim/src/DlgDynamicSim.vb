@@ -88,12 +88,12 @@ Public Class dlgDynamicSim
 
     End Sub
 
-    Private Sub ChkDynaConstrain_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkDynaConstrain_CheckedChanged(sender As Object, e As EventArgs) Handles ChkDynaConstrain.CheckedChanged
         LightsOut.Constrained = ChkDynaConstrain.Checked
 
     End Sub
 
-    Private Sub ChkDiffusion_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkDiffusion_CheckedChanged(sender As Object, e As EventArgs) Handles chkDiffusion.CheckedChanged
 
         Globals.Ventsim.Options.Modes = chkDiffusion.Checked
 

@@ -323,7 +323,7 @@ Public Class frmDuctBuild
         VisualOptions.Offset.Z = CSng(TxtDOffsetZ.Text)
     End Sub
 
-    Private Sub btnModify_click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnModify_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnModify.Click
 
         modDuct()
         Me.Close()
