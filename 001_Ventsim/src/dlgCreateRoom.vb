@@ -64,9 +64,13 @@ Public Class dlgCreateRoom
             ' PointF is a structure and the list indexer returns a copy, so the edited copy must
             ' be written back with the indexer below or the change is lost.
             Dim SelectedPoint As PointF = RoomPoints(selectedIndex)
+            ' Selecting a point writes its values into the inputs; an unchanged value is no edit.
+            If SelectedPoint.X = SelectedXInput.Value Then Return
             SelectedPoint.X = SelectedXInput.Value
             RoomPoints(selectedIndex) = SelectedPoint
             UpdatePointsList()
+            ' The list is rebuilt, so the edited point is selected again for the next edit.
+            PointsList.Items(selectedIndex).Selected = True
         End If
     End Sub
 
@@ -74,9 +78,13 @@ Public Class dlgCreateRoom
         If (PointsList.SelectedIndices.Count > 0) Then
             Dim selectedIndex As Integer = PointsList.SelectedIndices(0)
             Dim SelectedPoint As PointF = RoomPoints(selectedIndex)
+            ' Selecting a point writes its values into the inputs; an unchanged value is no edit.
+            If SelectedPoint.Y = SelectedYInput.Value Then Return
             SelectedPoint.Y = SelectedYInput.Value
             RoomPoints(selectedIndex) = SelectedPoint
             UpdatePointsList()
+            ' The list is rebuilt, so the edited point is selected again for the next edit.
+            PointsList.Items(selectedIndex).Selected = True
         End If
     End Sub
 
