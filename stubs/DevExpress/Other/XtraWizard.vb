@@ -8,10 +8,6 @@ Namespace DevExpress.XtraWizard
 
     Public Class WizardPage
         Inherits Panel
-
-        Public Sub New()
-            Dock = DockStyle.Fill
-        End Sub
     End Class
 
     Public Class WelcomeWizardPage
@@ -129,6 +125,7 @@ Namespace DevExpress.XtraWizard
 
         Friend Sub OnPageAdded(page As WizardPage)
             page.Visible = False
+            page.Dock = DockStyle.Fill
             Controls.Add(page)
             page.BringToFront()
             If _selectedPage Is Nothing Then SelectedPage = page Else UpdateButtons()

@@ -84,7 +84,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
 End Namespace
 
-Namespace DevExpress.XtraGrid.Drawing
+Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Class IndicatorObjectInfoArgs
         Public Sub New(isRowIndicator As Boolean)
@@ -95,21 +95,17 @@ Namespace DevExpress.XtraGrid.Drawing
         Public ReadOnly Property IsRowIndicator As Boolean
     End Class
 
-End Namespace
-
-Namespace DevExpress.XtraGrid.Views.Grid
-
     Public Class RowIndicatorCustomDrawEventArgs
         Inherits EventArgs
 
-        Public Sub New(rowHandle As Integer, info As DevExpress.XtraGrid.Drawing.IndicatorObjectInfoArgs, appearance As AppearanceObject)
+        Public Sub New(rowHandle As Integer, info As IndicatorObjectInfoArgs, appearance As AppearanceObject)
             Me.RowHandle = rowHandle
             Me.Info = info
             Me.Appearance = appearance
         End Sub
 
         Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Info As DevExpress.XtraGrid.Drawing.IndicatorObjectInfoArgs
+        Public ReadOnly Property Info As IndicatorObjectInfoArgs
         Public ReadOnly Property Appearance As AppearanceObject
     End Class
 

@@ -5,7 +5,6 @@
 Imports System.ComponentModel
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
-Imports DevExpress.XtraGrid.Drawing
 Imports DevExpress.XtraGrid.Views.Base
 
 Namespace DevExpress.XtraGrid.Views.Grid
@@ -208,8 +207,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub PopulateColumns()
             _columns.Clear()
             If _grid Is Nothing OrElse _grid.DataSource Is Nothing Then Return
-            Dim fields = ListBindingHelper.GetListItemProperties(_grid.DataSource, _grid.DataMember, Nothing)
-            For Each field As PropertyDescriptor In fields
+            For Each field As PropertyDescriptor In ItemFields(DataList())
                 Dim column As New GridColumn() With {.FieldName = field.Name, .Caption = field.DisplayName, .Name = "col" & field.Name}
                 column.Visible = True
                 _columns.Add(column)
@@ -383,8 +381,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If _newRow Is Nothing Then Return
             Dim values = _newRow
             _newRow = Nothing
-            Dim source = _grid.DataSource
-            If source Is Nothing Then
+            If _grid.DataSource Is Nothing Then
                 Dim index = _grid.Rows.Add()
                 For Each column In _columns
                     If column.GridViewColumn IsNot Nothing AndAlso values.ContainsKey(column.FieldName) Then
@@ -393,7 +390,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Next
                 Return
             End If
-            Dim list = ListBindingHelper.GetList(source, _grid.DataMember)
+            Dim list = DataList()
             If TypeOf list Is DataView Then
                 Dim table = DirectCast(list, DataView).Table
                 Dim row = table.NewRow()
@@ -402,18 +399,47 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Next
                 table.Rows.Add(row)
             ElseIf TypeOf list Is IList Then
-                Dim itemType = ListBindingHelper.GetListItemType(list)
-                Dim item = Activator.CreateInstance(itemType)
+                Dim item = Activator.CreateInstance(ItemType(DirectCast(list, IList)))
                 For Each pair In values
                     WriteField(item, pair.Key, pair.Value)
                 Next
                 DirectCast(list, IList).Add(item)
-                Dim manager = TryCast(_grid.BindingContext?(source, _grid.DataMember), CurrencyManager)
+                Dim manager = TryCast(_grid.BindingContext?(_grid.DataSource, _grid.DataMember), CurrencyManager)
                 manager?.Refresh()
             Else
                 Throw New NotSupportedException("The grid's data source takes no new rows.")
             End If
         End Sub
+
+        ''' <summary>The list the grid shows: its data source, or the list or table the source holds.</summary>
+        Private Function DataList() As Object
+            Dim source = _grid.DataSource
+            If TypeOf source Is BindingSource Then source = DirectCast(source, BindingSource).List
+            Dim dataSet = TryCast(source, DataSet)
+            If dataSet IsNot Nothing Then
+                If dataSet.Tables.Count = 0 Then Return Nothing
+                source = If(_grid.DataMember <> "" AndAlso dataSet.Tables.Contains(_grid.DataMember), dataSet.Tables(_grid.DataMember), dataSet.Tables(0))
+            End If
+            If TypeOf source Is DataTable Then Return DirectCast(source, DataTable).DefaultView
+            If TypeOf source Is IListSource Then Return DirectCast(source, IListSource).GetList()
+            Return source
+        End Function
+
+        ''' <summary>The type of the list's items, from its generic item type or its first item.</summary>
+        Private Shared Function ItemType(list As IList) As Type
+            For Each face In list.GetType().GetInterfaces()
+                If face.IsGenericType AndAlso face.GetGenericTypeDefinition() Is GetType(IList(Of )) Then Return face.GetGenericArguments()(0)
+            Next
+            If list.Count > 0 AndAlso list(0) IsNot Nothing Then Return list(0).GetType()
+            Return GetType(Object)
+        End Function
+
+        ''' <summary>The fields of the list's items.</summary>
+        Private Shared Function ItemFields(list As Object) As PropertyDescriptorCollection
+            If TypeOf list Is ITypedList Then Return DirectCast(list, ITypedList).GetItemProperties(Nothing)
+            If TypeOf list Is IList Then Return TypeDescriptor.GetProperties(ItemType(DirectCast(list, IList)))
+            Return New PropertyDescriptorCollection(Nothing)
+        End Function
 
         Private Function NewRowValue(fieldName As String) As Object
             If _newRow Is Nothing OrElse Not _newRow.ContainsKey(fieldName) Then Return Nothing

@@ -210,7 +210,9 @@ Namespace DevExpress.XtraVerticalGrid
                 Return Filter(TypeDescriptor.GetProperties(_source, attributes))
             End Function
 
+            ''' <summary>The source owns the properties; asked with no property, this view answers for itself.</summary>
             Public Function GetPropertyOwner(pd As PropertyDescriptor) As Object Implements ICustomTypeDescriptor.GetPropertyOwner
+                If pd Is Nothing Then Return Me
                 Return _source
             End Function
 
