@@ -1,5 +1,6 @@
 ' Stands in for DevExpress.XtraEditors.ToggleSwitch: an on/off switch, here a Windows Forms CheckBox
 ' drawn as a button whose text is Properties.OnText or OffText. IsOn is its checked state.
+Imports System.ComponentModel
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Repository
 
@@ -7,6 +8,7 @@ Namespace DevExpress.XtraEditors
 
     Public Class ToggleSwitch
         Inherits CheckBox
+        Implements ISupportInitialize
 
         Private ReadOnly _properties As New RepositoryItemToggleSwitch()
 
@@ -54,6 +56,12 @@ Namespace DevExpress.XtraEditors
             Text = If(Checked, _properties.OnText, _properties.OffText)
             RaiseEvent Toggled(Me, EventArgs.Empty)
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
         Private Sub ApplyProperties()

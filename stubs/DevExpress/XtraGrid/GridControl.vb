@@ -76,6 +76,18 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
+        ''' <summary>
+        ''' A grid without columns shows only its background. (Mono's DataGridView fails to place
+        ''' its scroll bars when a small grid has no columns.)
+        ''' </summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Columns.Count = 0 Then
+                e.Graphics.Clear(BackgroundColor)
+                Return
+            End If
+            MyBase.OnPaint(e)
+        End Sub
+
         Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
             MyBase.OnDataSourceChanged(e)
             _mainView?.OnDataSourceChanged()
