@@ -31,7 +31,6 @@ Namespace DevExpress.XtraRichEdit.API.Native
     End Class
 
     Public Class ParagraphStyle
-        Public Property Name As String = ""
     End Class
 
     Public Class Document
@@ -50,7 +49,6 @@ End Namespace
 Namespace DevExpress.XtraRichEdit
 
     Public Class RichEditDocumentServer
-        Implements IDisposable
 
         Private ReadOnly _document As New API.Native.Document()
 
@@ -59,9 +57,6 @@ Namespace DevExpress.XtraRichEdit
                 Return _document
             End Get
         End Property
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-        End Sub
     End Class
 
 End Namespace

@@ -42,14 +42,6 @@ Namespace DevExpress.Utils
             End Set
         End Property
 
-        ''' <summary>Formats a value with the format string, or as plain text when there is none.</summary>
-        Public Function GetDisplayText(value As Object) As String
-            If value Is Nothing OrElse value Is DBNull.Value Then Return ""
-            If _formatType <> FormatType.None AndAlso _formatString <> "" AndAlso TypeOf value Is IFormattable Then
-                Return DirectCast(value, IFormattable).ToString(_formatString, Nothing)
-            End If
-            Return value.ToString()
-        End Function
     End Class
 
 End Namespace

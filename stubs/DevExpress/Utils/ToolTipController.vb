@@ -43,10 +43,6 @@ Namespace DevExpress.Utils
             End If
         End Sub
 
-        Public Function GetToolTip(control As Control) As String
-            Return _toolTip.GetToolTip(control)
-        End Function
-
         Private Sub OnControlMouseHover(sender As Object, e As EventArgs)
             Dim hovered = TryCast(sender, Control)
             If hovered Is Nothing Then Return
@@ -65,21 +61,12 @@ Namespace DevExpress.Utils
         Inherits Component
         Implements ISupportInitialize
 
-        Private ReadOnly _controller As New ToolTipController()
-
         Public Sub New()
         End Sub
 
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub
-
-        ''' <summary>The controller used by controls that name no controller of their own.</summary>
-        Public ReadOnly Property DefaultController As ToolTipController
-            Get
-                Return _controller
-            End Get
-        End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -1,5 +1,5 @@
-' Stands in for DevExpress.XtraEditors.CheckEdit: a check box, here a Windows Forms CheckBox.
-' Properties.Caption is its text and EditValue its checked state.
+' Stands in for DevExpress.XtraEditors.CheckEdit: a check box, here a Windows Forms CheckBox whose
+' text is Properties.Caption.
 Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
@@ -8,8 +8,6 @@ Namespace DevExpress.XtraEditors
         Inherits CheckBox
 
         Private ReadOnly _properties As New RepositoryItemCheckEdit()
-
-        Public Event EditValueChanged As EventHandler
 
         Public Sub New()
             AddHandler _properties.PropertiesChanged, Sub(s, e) ApplyProperties()
@@ -20,20 +18,6 @@ Namespace DevExpress.XtraEditors
                 Return _properties
             End Get
         End Property
-
-        Public Property EditValue As Object
-            Get
-                Return Checked
-            End Get
-            Set(value As Object)
-                Checked = value IsNot Nothing AndAlso value IsNot DBNull.Value AndAlso CBool(value)
-            End Set
-        End Property
-
-        Protected Overrides Sub OnCheckedChanged(e As EventArgs)
-            MyBase.OnCheckedChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-        End Sub
 
         Private Sub ApplyProperties()
             If Text <> _properties.Caption Then Text = _properties.Caption

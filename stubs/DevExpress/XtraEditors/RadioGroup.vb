@@ -16,7 +16,6 @@ Namespace DevExpress.XtraEditors
         Private _updating As Boolean
 
         Public Event SelectedIndexChanged As EventHandler
-        Public Event EditValueChanged As EventHandler
 
         Public Sub New()
             AddHandler _properties.PropertiesChanged, Sub(s, e) RebuildButtons()
@@ -36,7 +35,6 @@ Namespace DevExpress.XtraEditors
             Set(value As Object)
                 _editValue = value
                 SelectIndex(FindIndex(value))
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -48,7 +46,6 @@ Namespace DevExpress.XtraEditors
                 If value < -1 OrElse value >= _properties.Items.Count Then Throw New ArgumentOutOfRangeException(NameOf(value))
                 _editValue = If(value < 0, Nothing, _properties.Items(value).Value)
                 SelectIndex(value)
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -102,7 +99,6 @@ Namespace DevExpress.XtraEditors
             Dim index = CInt(button.Tag)
             _editValue = _properties.Items(index).Value
             SelectIndex(index)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>Places the buttons in a grid of Properties.Columns columns (0: one row).</summary>

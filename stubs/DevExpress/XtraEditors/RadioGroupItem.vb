@@ -56,38 +56,4 @@ Namespace DevExpress.XtraEditors.Controls
         End Sub
     End Class
 
-    ''' <summary>The items of a combo box editor; changes are passed on to the combo box.</summary>
-    Public Class ComboBoxItemCollection
-        Inherits Collection(Of Object)
-
-        Public Event CollectionChanged As EventHandler
-
-        Public Sub AddRange(newItems As Object())
-            For Each entry In newItems
-                Items.Add(entry)
-            Next
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As Object)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As Object)
-            MyBase.SetItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-    End Class
-
 End Namespace

@@ -96,20 +96,9 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemComboBox
         Inherits RepositoryItemTextEdit
 
-        Private ReadOnly _items As New ComboBoxItemCollection()
         Private _textEditStyle As TextEditStyles = TextEditStyles.Standard
         Private _dropDownRows As Integer = 7
         Private _sorted As Boolean
-
-        Public Sub New()
-            AddHandler _items.CollectionChanged, Sub(s, e) OnPropertiesChanged()
-        End Sub
-
-        Public ReadOnly Property Items As ComboBoxItemCollection
-            Get
-                Return _items
-            End Get
-        End Property
 
         Public Property TextEditStyle As TextEditStyles
             Get
@@ -148,42 +137,8 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemLookUpEdit
         Inherits RepositoryItemTextEdit
 
-        Private _dataSource As Object
-        Private _displayMember As String = ""
-        Private _valueMember As String = ""
-
         ''' <summary>Never turns the editor into a plain text cell with no list to open.</summary>
         Public Property ShowDropDown As ShowDropDown = ShowDropDown.SingleClick
-
-        Public Property DataSource As Object
-            Get
-                Return _dataSource
-            End Get
-            Set(value As Object)
-                _dataSource = value
-                OnPropertiesChanged()
-            End Set
-        End Property
-
-        Public Property DisplayMember As String
-            Get
-                Return _displayMember
-            End Get
-            Set(value As String)
-                _displayMember = If(value, "")
-                OnPropertiesChanged()
-            End Set
-        End Property
-
-        Public Property ValueMember As String
-            Get
-                Return _valueMember
-            End Get
-            Set(value As String)
-                _valueMember = If(value, "")
-                OnPropertiesChanged()
-            End Set
-        End Property
     End Class
 
     Public Class RepositoryItemSpinEdit
@@ -222,10 +177,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         ''' <summary>True commits the typed value when Enter is pressed.</summary>
         Public Property ValidateOnEnterKey As Boolean
-    End Class
-
-    Public Class RepositoryItemDateEdit
-        Inherits RepositoryItemTextEdit
     End Class
 
     Public Class RepositoryItemColorEdit

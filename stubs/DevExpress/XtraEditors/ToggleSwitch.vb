@@ -13,7 +13,6 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly _properties As New RepositoryItemToggleSwitch()
 
         Public Event Toggled As EventHandler
-        Public Event EditValueChanged As EventHandler
 
         Public Sub New()
             AddHandler _properties.PropertiesChanged, Sub(s, e) ApplyProperties()
@@ -55,7 +54,6 @@ Namespace DevExpress.XtraEditors
             MyBase.OnCheckedChanged(e)
             Text = If(Checked, _properties.OnText, _properties.OffText)
             RaiseEvent Toggled(Me, EventArgs.Empty)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

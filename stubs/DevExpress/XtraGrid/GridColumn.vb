@@ -183,13 +183,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
-        ''' <summary>The view the column belongs to, or Nothing before it is added to one.</summary>
-        Public ReadOnly Property View As BaseView
-            Get
-                Return _view
-            End Get
-        End Property
-
         Friend Property OwnerView As BaseView
             Get
                 Return _view

@@ -51,15 +51,6 @@ Namespace DevExpress.XtraTreeList
             End Get
         End Property
 
-        Public Property FocusedNode As TreeListNode
-            Get
-                Return TryCast(SelectedNode, TreeListNode)
-            End Get
-            Set(value As TreeListNode)
-                SelectedNode = value
-            End Set
-        End Property
-
         Public Sub SetFocusedNode(node As TreeListNode)
             SelectedNode = node
         End Sub

@@ -13,7 +13,6 @@ Namespace DevExpress.XtraTreeList.Columns
         Public Property Name As String = ""
         Public Property FieldName As String = ""
         Public Property Caption As String = ""
-        Public Property Width As Integer = 75
         Public Property Visible As Boolean = True
         Public Property VisibleIndex As Integer = -1
 
@@ -44,26 +43,6 @@ Namespace DevExpress.XtraTreeList.Columns
 
         ''' <summary>Raised after columns are added or removed.</summary>
         Public Event CollectionChanged As EventHandler
-
-        ''' <summary>Adds a new, empty visible column and returns it.</summary>
-        Public Overloads Function Add() As TreeListColumn
-            Dim column As New TreeListColumn()
-            Add(column)
-            Return column
-        End Function
-
-        Public Sub AddRange(columns As TreeListColumn())
-            For Each column In columns
-                Add(column)
-            Next
-        End Sub
-
-        ''' <summary>The column showing the field, or Nothing.</summary>
-        Default Public Overloads ReadOnly Property Item(fieldName As String) As TreeListColumn
-            Get
-                Return ColumnByFieldName(fieldName)
-            End Get
-        End Property
 
         Public Function ColumnByFieldName(fieldName As String) As TreeListColumn
             For Each column In Items

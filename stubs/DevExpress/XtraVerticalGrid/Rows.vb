@@ -19,7 +19,7 @@ Namespace DevExpress.XtraVerticalGrid.Rows
         Public Property Name As String
 
         ''' <summary>The grid the row belongs to, once it is in one.</summary>
-        Public Property Grid As PropertyGridControl
+        Friend Property Grid As PropertyGridControl
 
         Public ReadOnly Property ChildRows As VGridRows
             Get
@@ -69,12 +69,6 @@ Namespace DevExpress.XtraVerticalGrid.Rows
         Protected Sub New(categoryName As String)
             MyBase.New(categoryName)
         End Sub
-
-        Public ReadOnly Property CategoryName As String
-            Get
-                Return Name
-            End Get
-        End Property
     End Class
 
     Public Class CategoryRow
