@@ -48,8 +48,9 @@ Namespace DevExpress.XtraTreeList.Nodes
         ''' <summary>The value in a column given by index, field name or TreeListColumn.</summary>
         Public Function GetValue(column As Object) As Object
             Dim index = IndexOf(column)
-            If index >= 0 Then Return If(index < _values.Count, _values(index), Nothing)
-            Dim fieldName = FieldNameOf(column)
+            If index >= 0 AndAlso index < _values.Count AndAlso _values(index) IsNot Nothing Then Return _values(index)
+            ' A value set by field name before the node was in a tree list is kept by name.
+            Dim fieldName = If(FieldNameOf(column), ColumnFieldName(index))
             If fieldName Is Nothing Then Return Nothing
             If _fields.ContainsKey(fieldName) Then Return _fields(fieldName)
             Return ReadRecordField(DataRecord, fieldName)
@@ -87,6 +88,11 @@ Namespace DevExpress.XtraTreeList.Nodes
                 If found IsNot Nothing Then Return found.AbsoluteIndex
             End If
             Return -1
+        End Function
+
+        Private Function ColumnFieldName(index As Integer) As String
+            If index < 0 OrElse TreeList Is Nothing OrElse index >= TreeList.Columns.Count Then Return Nothing
+            Return TreeList.Columns(index).FieldName
         End Function
 
         Private Shared Function FieldNameOf(column As Object) As String
