@@ -128,7 +128,7 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
             Set(value As Integer)
                 _width = Math.Max(_minWidth, If(_maxWidth > 0, Math.Min(_maxWidth, value), value))
-                ApplyToGridColumn()
+                ApplyWidth()
             End Set
         End Property
 
@@ -139,7 +139,7 @@ Namespace DevExpress.XtraGrid.Columns
             Set(value As Integer)
                 _minWidth = Math.Max(2, value)
                 If _width < _minWidth Then _width = _minWidth
-                ApplyToGridColumn()
+                ApplyWidth()
             End Set
         End Property
 
@@ -151,7 +151,7 @@ Namespace DevExpress.XtraGrid.Columns
             Set(value As Integer)
                 _maxWidth = Math.Max(0, value)
                 If _maxWidth > 0 AndAlso _width > _maxWidth Then _width = _maxWidth
-                ApplyToGridColumn()
+                ApplyWidth()
             End Set
         End Property
 
@@ -200,6 +200,7 @@ Namespace DevExpress.XtraGrid.Columns
             Set(value As DataGridViewColumn)
                 _gridColumn = value
                 ApplyToGridColumn()
+                ApplyWidth()
             End Set
         End Property
 
@@ -227,13 +228,18 @@ Namespace DevExpress.XtraGrid.Columns
             column.Name = If(_fieldName <> "", _fieldName, Name)
             column.DataPropertyName = _fieldName
             column.HeaderText = If(_caption <> "", _caption, _fieldName)
-            column.MinimumWidth = _minWidth
-            column.Width = _width
             column.ReadOnly = _optionsColumn.ReadOnly OrElse Not _optionsColumn.AllowEdit OrElse
                               (_columnEdit IsNot Nothing AndAlso _columnEdit.ReadOnly)
             column.Visible = (_visibleIndex >= 0)
             column.Tag = Me
             _appearanceCell.ApplyTo(column.DefaultCellStyle)
+        End Sub
+
+        ''' <summary>Gives the grid column the set width; a width the user drags stays until then.</summary>
+        Private Sub ApplyWidth()
+            If _gridColumn Is Nothing Then Return
+            _gridColumn.MinimumWidth = _minWidth
+            _gridColumn.Width = _width
         End Sub
 
         Public Overrides Function ToString() As String
