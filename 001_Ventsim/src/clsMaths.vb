@@ -18,7 +18,7 @@ Imports System.Reflection          ' required for PSYCHRONOMETRIC PROPERTIES ROU
 Imports System.Runtime.CompilerServices
 Imports VentsimData
 
-Public Class clsMaths
+Partial Public Class clsMaths
     Public maxIt As Integer
 
     ' I N T E R P O L A T E   D A T A
@@ -307,17 +307,17 @@ Public Class clsMaths
             radians = angle * (PI / 180)
 
 
-            Dim translate As New Matrix
+            Dim translate As New Matrix3x3
             translate.M11 = 1 : translate.M12 = 0 : translate.M13 = 0
             translate.M21 = 0 : translate.M22 = 1 : translate.M23 = 0
             translate.M31 = centre.X : translate.M32 = centre.Y : translate.M33 = 1
 
-            Dim invtranslate As New Matrix
+            Dim invtranslate As New Matrix3x3
             invtranslate.M11 = 1 : invtranslate.M12 = 0 : invtranslate.M13 = 0
             invtranslate.M21 = 0 : invtranslate.M22 = 1 : invtranslate.M23 = 0
             invtranslate.M31 = -centre.X : invtranslate.M32 = -centre.Y : invtranslate.M33 = 1
 
-            Dim rotation As New Matrix
+            Dim rotation As New Matrix3x3
             rotation.M11 = Cos(radians) : rotation.M12 = Sin(radians) : rotation.M13 = 0
             rotation.M21 = -Sin(radians) : rotation.M22 = Cos(radians) : rotation.M23 = 0
             rotation.M31 = 0 : rotation.M32 = 0 : rotation.M33 = 1
@@ -327,9 +327,9 @@ Public Class clsMaths
             ReDim points(0)
             points(0) = point
 
-            Vector3.Transform(points, invtranslate, points)
-            Vector3.Transform(points, rotation, points)
-            Vector3.Transform(points, translate, points)
+            points(0) = Vector3.Transform(points(0), invtranslate)
+            points(0) = Vector3.Transform(points(0), rotation)
+            points(0) = Vector3.Transform(points(0), translate)
 
             Return points(0)
 
@@ -337,90 +337,6 @@ Public Class clsMaths
 
             Return Nothing
         End Try
-
-    End Function
-    Public Function Rotate(ByVal point As vectorDbl3, ByVal angle As Single, ByVal centre As Vector3) As vectorDbl3
-        Try
-
-            Dim radians As Double
-            angle = 360 - angle
-            radians = angle * Pi / 180
-
-
-            Dim translate As New Matrix
-            translate.M11 = 1 : translate.M12 = 0 : translate.M13 = 0
-            translate.M21 = 0 : translate.M22 = 1 : translate.M23 = 0
-            translate.M31 = centre.X : translate.M32 = centre.Y : translate.M33 = 1
-
-            Dim invtranslate As New Matrix
-            invtranslate.M11 = 1 : invtranslate.M12 = 0 : invtranslate.M13 = 0
-            invtranslate.M21 = 0 : invtranslate.M22 = 1 : invtranslate.M23 = 0
-            invtranslate.M31 = -centre.X : invtranslate.M32 = -centre.Y : invtranslate.M33 = 1
-
-            Dim rotation As New Matrix
-            rotation.M11 = Cos(radians) : rotation.M12 = Sin(radians) : rotation.M13 = 0
-            rotation.M21 = -Sin(radians) : rotation.M22 = Cos(radians) : rotation.M23 = 0
-            rotation.M31 = 0 : rotation.M32 = 0 : rotation.M33 = 1
-
-            Dim points() As Vector3
-
-            ReDim points(0)
-            points(0) = point
-
-            Vector3.Transform(points, invtranslate, points)
-            Vector3.Transform(points, rotation, points)
-            Vector3.Transform(points, translate, points)
-
-            Return points(0)
-
-        Catch ex As Exception
-
-            Return Nothing
-
-        End Try
-
-
-    End Function
-    Public Function Rotate(point As vectorDbl3, angle As Single, ByVal centre As vectorDbl3) As vectorDbl3
-        Try
-
-            Dim radians As Double
-            angle = 360 - angle
-            radians = angle * Pi / 180.0
-
-            Dim translate As New Matrix
-            translate.M11 = 1 : translate.M12 = 0 : translate.M13 = 0
-            translate.M21 = 0 : translate.M22 = 1 : translate.M23 = 0
-            translate.M31 = centre.X : translate.M32 = centre.Y : translate.M33 = 1
-
-            Dim invtranslate As New Matrix
-            invtranslate.M11 = 1 : invtranslate.M12 = 0 : invtranslate.M13 = 0
-            invtranslate.M21 = 0 : invtranslate.M22 = 1 : invtranslate.M23 = 0
-            invtranslate.M31 = -centre.X : invtranslate.M32 = -centre.Y : invtranslate.M33 = 1
-
-            Dim rotation As New Matrix
-            rotation.M11 = Cos(radians) : rotation.M12 = Sin(radians) : rotation.M13 = 0
-            rotation.M21 = -Sin(radians) : rotation.M22 = Cos(radians) : rotation.M23 = 0
-            rotation.M31 = 0 : rotation.M32 = 0 : rotation.M33 = 1
-
-            Dim points() As Vector3
-
-            ReDim points(0)
-            points(0) = point
-
-            Vector3.Transform(points, invtranslate, points)
-            Vector3.Transform(points, rotation, points)
-            Vector3.Transform(points, translate, points)
-
-            Return points(0)
-
-        Catch ex As Exception
-
-            Return Nothing
-
-
-        End Try
-
 
     End Function
     Public Function Erf(ByVal z As Double) As Double
@@ -516,7 +432,7 @@ Public Class clsMaths
     Function TimeString(ByVal seconds As Integer, ByVal showExt As Boolean) As String
 
         Dim hr As Integer = seconds \ 3600
-        Dim min As Integer = seconds Mod 3600 \ 60
+        Dim min As Integer = (seconds Mod 3600) \ 60
         Dim sec As Integer = seconds Mod 60
 
         TimeString = sec.ToString + (If(showExt AndAlso sec <> 1, " seconds", If(showExt AndAlso sec = 1, " second",
@@ -678,12 +594,12 @@ Public Class clsMaths
     Public Function FromXml(ByVal Xml As String, ByVal ObjType As Type) As Object
         Try
             Dim ds As Runtime.Serialization.DataContractSerializer
-            Dim undoSer As ISerialisation = TryCast(Activator.CreateInstance(ObjType, New Object() {""}), ISerialisation)
+            Dim undoSer As ISerialisation = If(GetType(ISerialisation).IsAssignableFrom(ObjType), TryCast(Activator.CreateInstance(ObjType, New Object() {""}), ISerialisation), Nothing)
             If undoSer IsNot Nothing Then Return undoSer.Deserialise(Xml)
 
             ds = New Runtime.Serialization.DataContractSerializer(ObjType)
             Dim Stream1 As New MemoryStream()
-            Dim b As Byte() = System.Text.Encoding.Unicode.GetBytes(Xml)
+            Dim b As Byte() = System.Text.Encoding.UTF8.GetBytes(Xml)
             Stream1.Write(b, 0, b.Length)
             Stream1.Position = 0
 
@@ -694,39 +610,8 @@ Public Class clsMaths
             Return Nothing
         End Try
     End Function
-    Public Function BaroPressure(ByVal elevation As Single) As Single
-        Try
-
-            With mainForm.clsMine.airdata
-                Dim seaLevel As Single = 101.035 * 1000 ' 101.035 kpa is the avg atmospheric pressure at sea level
-                Dim reduction As Single = 0.00001121 ' .001121 % is the reduction per 8-9 meters aprox
-                Dim ans As Single = seaLevel - (seaLevel * reduction * elevation)
-                Return ans
-            End With
-        Catch ex As Exception
-
-            Return Nothing
-        End Try
-    End Function
 
 
-    Public Function BaroPressure(ByVal elevationHigh As Single, elevationLow As Single, ByVal BaroHigh As Single, ByVal BaroLow As Single, ByVal TempHigh As Single, ByVal TempLow As Single, ByVal HumidHigh As Single, ByVal humidLow As Single) As Single
-        Try
-            With mainForm.clsMine.airdata
-                Dim temp = ((TempHigh / 1000) + (TempLow / 1000)) / 2
-                Dim reduction2 = 1.0475 * (10 ^ -4)
-                Dim elevationdiff2 = (elevationHigh - elevationLow)
-                Dim baroHughelDiff2 = BaroHigh - (elevationdiff2 * reduction2)
-                Dim barolowelDiff2 = BaroLow - (elevationdiff2 * reduction2)
-                Dim average2 = ((baroHughelDiff2 + barolowelDiff2) / 2)
-
-                Return average2
-            End With
-        Catch ex As Exception
-
-            Return Nothing
-        End Try
-    End Function
     'MINE DATA
 
     Public Function MergeCombustArray(original() As TypeCombustibles, merged() As TypeCombustibles) As TypeCombustibles()
@@ -762,81 +647,7 @@ Public Class clsMaths
         End Try
     End Function
 
-    Public Function mergeArray(original() As Level, merged() As Level) As Level()
-        Try
 
-            Dim x, id, newid As Integer
-            Dim mx As Integer = -1
-            Dim found As Boolean
-
-            ReDim Preserve original(original.Length - 1 + merged.Length)
-            For x = 0 To merged.Length - 1
-                found = False
-                If x < merged.Length Then
-                    For newid = 0 To original.Length - 1 ' search loops for the new level  (only one work) and old level (merging this with othter file into that file)
-
-
-                        If original(newid).name = merged(x).name Then ' found the old level location to change to
-                            mx = newid ' mix is location of old to remap to.
-                            found = True
-                            Exit For
-                        End If
-                    Next
-                End If
-                If found = False Then
-                    mx += 1
-                End If
-                mx = (mx + original.Length) Mod original.Length
-                original(mx) = merged(x)
-            Next
-            ReDim Preserve original(mx)
-            For Y = 0 To original.Length - 1
-                original(Y).index = Y
-            Next
-            Return original
-        Catch ex As Exception
-
-            Return Nothing
-        End Try
-    End Function
-
-    Public Function mergeArray(original() As typePresetHeat, merged() As typePresetHeat) As typePresetHeat()
-        Try
-
-
-            Dim x, id, newid As Integer
-            Dim mx As Integer = -1
-            Dim found As Boolean
-
-            ReDim Preserve original(original.Length - 1 + merged.Length)
-            For x = 0 To merged.Length - 1
-                found = False
-                If x < merged.Length Then
-                    For newid = 0 To original.Length - 1 ' search loops for the new level  (only one work) and old level (merging this with othter file into that file)
-
-                        If original(newid).name = merged(x).name Then ' found the old level location to change to
-                            mx = newid ' mix is location of old to remap to.
-                            found = True
-                            Exit For
-                        End If
-                    Next
-                End If
-                If found = False Then
-                    mx += 1
-                End If
-                mx = (mx + original.Length) Mod original.Length
-                original(mx) = merged(x)
-            Next
-            ReDim Preserve original(mx)
-            For Y = 0 To original.Length - 1
-                original(Y).index = Y
-            Next
-            Return original
-        Catch ex As Exception
-
-            Return Nothing
-        End Try
-    End Function
 
     Public Function integerToArray(passingArray() As Integer, ByVal count As Integer) As Integer()
         Try
@@ -899,103 +710,8 @@ Public Class clsMaths
             Return Nothing
         End Try
     End Function
-    'MATHS PROBLEMS
-
-    Public Function intersectBox(ByVal line As lineSegment2d, box As WindowBox) As PointF
-        intersectBox = box.side0
-        Dim minD As Single = intersectLine2D(line, box.side0, box.side1)
-        Dim D As Single = 0
-
-        D = intersectLine2D(line, box.side1, box.side2)
-        If D < minD And D <> 0 Then minD = D
-        D = intersectLine2D(line, box.side2, box.side3)
-        If D < minD And D <> 0 Then minD = D
-        D = intersectLine2D(line, box.side3, box.side0)
-        If D < minD And D <> 0 Then minD = D
-
-        Return intersectBox
-
-    End Function
-    Public Function intersectLine2D(ByVal line As lineSegment2d, ByVal boxSide0 As PointF, boxSide1 As PointF) As Single
-        ' Get the intersection point.
-        Dim grad1, grad2 As Double
-        Dim intercept1, intercept2 As Double
-        Dim pIntersect As PointF
-
-        ' line's slope and intercept
-        Dim t As Double
-        If boxSide1.X - boxSide0.X = 0 Then
-            t = 4.94065645841247E-324
-        Else
-            t = boxSide1.X - boxSide0.X
-        End If
-        grad1 = (boxSide1.Y - boxSide0.Y) / t
-        intercept1 = boxSide0.Y - (grad1 * boxSide0.X)
-
-        ' boundary's slope and intercept
-        Dim T1 As Double
-        If line.P1.X - line.P0.X = 0 Then
-            T1 = 4.94065645841247E-324
-        Else
-            T1 = line.P1.X - line.P0.X
-        End If
-        grad2 = (line.P1.Y - line.P0.Y) / T1
-        intercept2 = line.P1.Y - (grad2 * line.P1.X)
-
-        ' Get the intersection point.
-        If grad1 = grad2 Then Return 0 ' check for parralel?
-
-        pIntersect.X = (intercept2 - intercept1) / (grad1 - grad2)
-        pIntersect.Y = (grad1 * pIntersect.X) + intercept1
-
-        '        ' Return the information.
-        Return pIntersect.X
-    End Function
-    Public Function distanceLineToLine3D(ByVal L1 As linesegment3d, ByVal L2 As linesegment3d) As Double
-        Return distanceSegmentToSegment(L1, L2).distance
-    End Function
-
-    Public Function distanceSegmentToSegment(ByVal S1 As linesegment3d, ByVal S2 As linesegment3d) As pointInfoType
-        ' Get the segments' parameters.
-        Dim retPointInfo As New pointInfoType
-        Dim dx As Single = S1.P1.X - S1.P0.X
-        Dim dy As Single = S1.P1.Y - S1.P0.Y
-        Dim dz As Single = S1.P1.Z - S1.P0.Z
-        Dim dx34 As Single = S2.P1.X - S2.P0.X
-        Dim dy34 As Single = S2.P1.Y - S2.P0.Y
-        Dim dz34 As Single = S2.P1.Z - S2.P0.Z
-
-        ' Solve for t1 and t2
-        Dim denominator As Single = (dy * dx34 - dx * dy34)
-
-        ' The denominator is 0, which means parallel lines, but we'll not divide this by 0.
-        ' this determines that the query line is outside the yz line, we use this as the distance to the box
-        If denominator = 0 Then
-            ' Parallel lines.
-            Return retPointInfo
-        End If
 
 
-        Dim t2 As Double = ((S1.P0.X - S2.P0.X) * dy - (S1.P0.Y - S2.P0.Y) * dx) / denominator
-        If (t2 < 0) OrElse (t2 > 1) Then
-            Return retPointInfo ' The point of intersection is outside of the window
-        Else
-            ' Find the intersection point.
-            retPointInfo.location.X = CSng(S2.P0.X + t2 * dx34)
-            retPointInfo.location.Y = CSng(S2.P0.Y + t2 * dy34)
-            retPointInfo.location.Z = CSng(S2.P0.Z + t2 * dz34)
-            retPointInfo.distance = distance2dPoints(S1.P0, retPointInfo.location)
-
-            Return retPointInfo
-        End If
-
-
-    End Function
-
-    Function distancePointLine2D(ByVal p As PointF, ByVal s As linesegment3d) As pointInfoType
-        Return distanceSegmentToSegment(New linesegment3d(p, p), New linesegment3d(s.P0, s.P1))
-
-    End Function
 
 
     Public Function ToColorBGRA(ByVal colorC As System.Drawing.Color) As SharpDX.Color
@@ -1012,57 +728,6 @@ Public Class clsMaths
     End Function
 
 
-    Public Function DistancePointLine3DQuick(ByVal pointCoord As Vector3, lineSeg As linesegment3d) As Single
-        With lineSeg
-            Return CSng(((pointCoord - .P0).Cross(pointCoord - .P1).Length / (.P1 - .P0).Length))
-        End With
-    End Function
-    Public Function DistancePointLine3D(ByVal pointCoord As Vector3, ByVal lineSeg As linesegment3d) As pointInfoType
-        ' finds the intersection point between linesegment representing the diameter of the line between the query point and the linesegment, 
-        ' if the intersection point does not lie on the linesegment, it finds the closest points of the linesegment
-        ' lineSeg is a struct of pairs of points composing a line
-        ' pointCoord is the query point vector 
-
-        With lineSeg
-            'first find the intersection point of the line segment an intersecting diameter line
-            Dim retpoint As pointInfoType = (GetCrossingPoint(.P0, .P1, pointCoord, (CType(.P1, Vector3) - .P0) + .P1))
-
-            If Math.Min(.P0.X, .P1.X) <= retpoint.location.X _
-                AndAlso retpoint.location.X <= Math.Max(.P0.X, .P1.X) _
-                AndAlso Math.Min(.P0.Y, .P1.Y) <= retpoint.location.Y _
-                AndAlso retpoint.location.Y <= Math.Max(.P0.Y, .P1.Y) _
-                AndAlso Math.Min(.P0.Z, .P1.Z) <= retpoint.location.Z _
-                AndAlso retpoint.location.Z <= Math.Max(.P0.Z, .P1.Z) Then ' if the points not inside the 
-                Return retpoint ' find the closest point on the line from a point
-            Else
-                Return GetLineClosestPointToPoint(.P0, .P1 - .P0, New Vector3(0))
-            End If
-
-        End With
-    End Function
-    Function DistancePointLine3D(ByVal pointCoord As vectorDbl3, ByVal lineSeg As lineSegmentDbl3) As pointInfoType
-        ' works like DistancePointLine3D but with double point values
-        With lineSeg
-            Dim retpoint As pointInfoType = (GetCrossingPoint(New Vector3(CSng(.P0.X), CSng(.P0.Y), CSng(.P0.Z)), New Vector3(CSng(.P1.X), CSng(.P1.Y), CSng(.P1.Z)),
-                                                             ToV3(pointCoord), ToV3(.P1 + (.P1 - .P0))))
-            If Math.Min(.P0.X, .P1.X) <= retpoint.location.X _
-                AndAlso retpoint.location.X <= Math.Max(.P0.X, .P1.X) _
-                AndAlso Math.Min(.P0.Y, .P1.Y) <= retpoint.location.Y _
-                AndAlso retpoint.location.Y <= Math.Max(.P0.Y, .P1.Y) _
-                AndAlso Math.Min(.P0.Z, .P1.Z) <= retpoint.location.Z _
-                AndAlso retpoint.location.Z <= Math.Max(.P0.Z, .P1.Z) Then  ' if the points not inside the line
-                Return retpoint ' find the closest point on the line from a point
-            Else
-                Return GetLineClosestPointToPoint(New Vector3(CSng(.P0.X), CSng(.P0.Y), CSng(.P0.Z)), New Vector3(CSng(.P1.X), CSng(.P1.Y), CSng(.P1.Z)) - New Vector3(CSng(.P0.X), CSng(.P0.Y), CSng(.P0.Z)), New Vector3(0)) '  close p1
-            End If
-
-        End With
-    End Function
-    Public Function distanceRay2Triangle(ByVal P1 As Vector3, ByVal P2 As Vector3, ByVal P3 As Vector3, ByVal Ray As linesegment3d) As pointInfoType
-        Dim retPointInfo = GetRayTriangleIntersect(Ray.P1, Ray.P0, P1, P3, P2)
-        Return retPointInfo
-
-    End Function
 
     Public Function roundDecimal(ByVal vector As Vector3, ByVal decimals As Integer) As Vector3
         Return New Vector3(CSng(System.Math.Round(CDbl(vector.X), decimals)), CSng(System.Math.Round(CDbl(vector.Y), decimals)), CSng(System.Math.Round(CDbl(vector.Z), decimals)))
@@ -1159,17 +824,6 @@ Public Class clsMaths
         If InStr(fileName, "\") <> 0 Then ExtractFileName = fileName.Substring(fileName.LastIndexOf("\") + 1) Else ExtractFileName = fileName
         Return ExtractFileName
     End Function
-    Public Function BlendTemps(ByVal air1 As TypeAirStates, ByVal air2 As TypeAirStates, ByVal ratio As Single) As TypeAirStates
-        Dim air As TypeAirStates
-        'ratio from 0 - 1
-        air.temp = air1.temp * (1 - ratio) + air2.temp * (ratio)
-        air.h = air1.h * (1 - ratio) + air2.h * (ratio)
-        air.x = air1.x * (1 - ratio) + air2.x * (ratio)
-        air.s = air1.s * (1 - ratio) + air2.s * (ratio)
-        air.p = air1.p * (1 - ratio) + air2.p * (ratio)
-        air.v = air1.v * (1 - ratio) + air2.v * (ratio)
-        Return air
-    End Function
 
     Public Function PsycroGetTemps(ByVal wetBulbGuess As Double, ByVal dryBulbGuess As Double, ByVal p As Double, ByVal Sadded As Double, ByVal Xadded As Double, Optional ByVal absoluteSX As Boolean = False) As TypeAirPyschro
         Dim TotalTemp As Double
@@ -1241,56 +895,5 @@ Public Class clsMaths
         a = b
         b = c
 
-    End Function
-    'ROUTINE TO INTERSECT a (possibly NON-straight) segment to a straight line
-
-    Public Function is2SegmentIntersection(ByVal p1 As lineSegment2d, ByVal p2 As lineSegment2d) As Vector3
-        Dim u, b As Double
-
-        Dim p3 As PointF = p2.P0
-        Dim p4 As PointF = p2.P1
-        Dim ua As Double
-
-        Dim s1 As Double
-        Dim s2 As Double
-        u = (p4.X - p3.X) * (p1.P0.Y - p3.Y) - (p4.Y - p3.Y) * (p1.P0.X - p3.X)
-        b = (p4.Y - p3.Y) * (p1.P1.X - p1.P0.X) - (p4.X - p3.X) * (p1.P1.Y - p1.P0.Y)
-
-
-        If b <> 0 Then
-            If True OrElse (u <= b AndAlso 0 <= u) Then
-
-                s1 = u / b
-                Return New Vector3((1 - s1) * p1.P0.X + s1 * p1.P1.X, (1 - s1) * p1.P0.Y + s1 * p1.P1.Y, 0)   '((1-s1)*p1(1).x)+(s1*p1(2).x),(1-s1)*p1(1).y+s1*p1(2).y
-
-            End If
-        End If
-
-        Return New Vector3(0)
-
-    End Function
-    Public Function pointBetween2PointOfSegment(ByVal p1 As lineSegment2d, point As PointF) As Boolean
-        Return False
-    End Function
-    Public Function getZOnLine(ByVal line As linesegment3d, point As PointF) As Single
-        Dim retPoint As Vector3 = DistancePointLine3D(New Vector3(point.X, point.Y, 0), line).location
-        Return retPoint.Z
-    End Function
-    Public Function Intersection3Dline(ByVal vector1 As linesegment3d, ByVal vector2 As linesegment3d) As Vector3
-        '   returns values of intersection(X, Y) at 0 if they're none
-
-        Dim denom As Single = ((vector2.P1.Y - vector2.P0.Y) * (vector1.P1.X - vector1.P0.X) - (vector2.P1.X - vector2.P0.X) * (vector1.P1.Y - vector1.P0.Y))
-        Dim numer1 As Single = ((vector2.P1.X - vector2.P0.X) * (vector1.P0.Y - vector2.P0.Y) - (vector2.P1.Y - vector2.P0.Y) * (vector1.P0.X - vector2.P0.X))
-        Dim numer2 As Single = ((vector1.P1.X - vector1.P0.X) * (vector1.P0.Y - vector2.P0.Y) - (vector1.P1.Y - vector1.P0.Y) * (vector1.P0.X - vector2.P0.X))
-
-        If denom = 0 Then Return New Vector3(0) ' the point is the same or the lines are parrallel.
-
-        Dim ua As Single = numer1 / denom
-        Dim ub As Single = numer2 / denom
-
-        If True OrElse (ua >= 0 AndAlso ub >= 0 AndAlso ua <= 1 AndAlso ub <= 1) Then
-            Return vector1.P0 + ua * Normalize(vector1.P1 - vector1.P0)
-        End If
-        Return New Vector3(0)
     End Function
 End Class

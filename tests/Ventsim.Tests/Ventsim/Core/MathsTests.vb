@@ -1,0 +1,81 @@
+Imports SharpDX
+Imports Xunit
+
+Namespace Core
+    ''' <summary>J35: clsMaths fits, error function, rotation, boxes, strings and serialisation.</summary>
+    Public Class MathsTests
+        Private ReadOnly m As New clsMaths
+
+        <Fact>
+        Public Sub LeastSquaresFitOfAParabola()
+            Dim pts = {-1, 0, 1, 2, 3}.Select(Function(x) New System.Drawing.PointF(x, x * x + x + 1)).ToList()
+            Dim c = m.FindPolynomialLeastSquaresFit(pts, 2)
+            Assert.Equal(3, c.Count)
+            For Each v In c
+                Assert.Equal(1.0, v, 6)
+            Next
+        End Sub
+
+        <Fact>
+        Public Sub LeastSquaresGivesHighestPowerFirstAndNothingWhenSingular()
+            Dim line = {0, 1, 2}.Select(Function(x) New System.Drawing.PointF(x, 2 * x + 1)).ToList()
+            Assert.Equal({2.0, 1.0}, m.FindPolynomialLeastSquaresFit(line, 1).Select(Function(v) Math.Round(v, 6)))
+            Dim sameX = {1, 1, 1}.Select(Function(y) New System.Drawing.PointF(1, y)).ToList()
+            Assert.Null(m.FindPolynomialLeastSquaresFit(sameX, 1))
+        End Sub
+
+        <Theory>
+        <InlineData(1.0, 0.8427)>
+        <InlineData(-1.0, -0.8427)>
+        <InlineData(0.0, 0.0)>
+        Public Sub ErrorFunction(z As Double, expected As Double)
+            Assert.Equal(expected, m.Erf(z), 4)
+        End Sub
+
+        <Fact>
+        Public Sub RotatesClockwiseAboutACentre()
+            Dim p = m.Rotate(New Vector3(2, 1, 1), 90, New Vector3(1, 1, 0))
+            Assert.Equal(1.0F, p.X, 4)
+            Assert.Equal(0.0F, p.Y, 4)
+        End Sub
+
+        <Fact>
+        Public Sub TimesBoxesAndDistances()
+            Assert.Equal("1 hour 2 minutes 5 seconds", m.TimeString(3725, True))
+            Assert.Equal("2 m 5 s", m.TimeString(125, False))
+            Dim box = m.GetBoundingBox(0.0F, 0.0F, 0.0F, 1.0F, 2.0F, 3.0F)
+            Assert.Equal(8, box.Length)
+            Assert.Equal(New Vector3(1, 2, 3), box(7))
+            Assert.Equal(5.0F, m.distance3dPoints(New Vector3(0, 0, 0), New Vector3(0, 3, 4)))
+            Assert.Equal((4 + 1) * (6 + 1), m.CreateSphereStrip(2, 2).Count)
+        End Sub
+
+        <Fact>
+        Public Sub StringsRoundTrip()
+            Dim g = Guid.NewGuid()
+            Assert.Equal(g, m.FromGUIDCompressedString(m.ToGUIDCompressedString(g)))
+            Assert.Equal("mine air", m.FromBase64String(m.ToBase64String("mine air")))
+            Assert.Null(m.FromBase64String("not base64!"))
+            Assert.Equal("file.vsm", m.ExtractFileName("C:\models\file.vsm"))
+        End Sub
+
+        <Fact>
+        Public Sub BinaryAndXmlSerialisationRoundTrip()
+            Dim data As New List(Of Integer) From {3, 1, 4}
+            Assert.Equal(data, m.Deserialize(Of List(Of Integer))(m.Serialize(data)))
+            Assert.Equal(data, CType(m.FromXmlSimple(m.ToXmlSimple(data, data.GetType), data.GetType), List(Of Integer)))
+            Dim xml = m.ToXml(data, data.GetType)
+            Assert.Contains("<int>4</int>", xml)
+            Assert.Equal(data, CType(m.FromXml(xml, data.GetType), List(Of Integer)))
+        End Sub
+
+        <Fact>
+        Public Sub CombustiblesMergeByName()
+            Dim a = {New TypeCombustibles With {.name = "diesel"}, New TypeCombustibles With {.name = "wood"}}
+            Dim b = {New TypeCombustibles With {.name = "wood"}, New TypeCombustibles With {.name = "rubber"}}
+            Dim merged = m.MergeCombustArray(a, b)
+            Assert.Equal({"diesel", "wood", "rubber"}, merged.Select(Function(c) c.name))
+            Assert.Equal({0, 1, 2}, merged.Select(Function(c) c.index))
+        End Sub
+    End Class
+End Namespace
