@@ -7,9 +7,6 @@ Imports System.Runtime.CompilerServices
 ''' </summary>
 Public Module CoreFunctions
 
-    ''' <summary> Standard air density, kg/m3. </summary>
-    Public Const kD As Double = 1.2
-
     ''' <summary>
     ''' Saturation vapour pressure (Pa) at a temperature in kelvin (clsMaths iterates in kelvin).
     ''' </summary>
