@@ -15,7 +15,6 @@ Imports VentsimSimulation
 
 Partial Public Class EditControl
     Inherits System.Windows.Forms.UserControl
-    Implements IVentSimEditPropertiesDisplay
 
     Public Enum cc
         ''' <summary>
