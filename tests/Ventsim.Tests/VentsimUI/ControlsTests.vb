@@ -29,6 +29,20 @@ Namespace UI
         End Sub
 
         <Fact>
+        Public Sub MultiComboBuildsReordersAndRemoves()
+            Using multi As New MultiCombo With {.ListItems = New List(Of Object) From {"a", "b", "c"}}
+                multi.Build(New List(Of Object) From {"b", "c"})
+                Assert.Equal(3, multi.Controls.Count)
+                Assert.Equal("b", multi.Controls(0).Text)
+                multi.MoveUp(1)
+                Assert.Equal(New Object() {"c", "b"}, multi.Items.ToArray())
+                multi.Remove(0)
+                Assert.Equal(New Object() {"b"}, multi.Items.ToArray())
+                Assert.Equal(2, multi.Controls.Count)
+            End Using
+        End Sub
+
+        <Fact>
         Public Sub HyperLinkLabelUnderlinesWhenShownAsLink()
             Using label As New HyperLinkStyleLabel
                 label.ShowAsLink = True
