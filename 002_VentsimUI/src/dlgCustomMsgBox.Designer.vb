@@ -1,6 +1,7 @@
 Imports System.Collections.Generic
 Imports System.Windows.Forms
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class dlgCustomMsgBox
     Inherits System.Windows.Forms.Form
 

@@ -20,6 +20,28 @@ Public Class dlgCustomMsgBox
     Public Message As String
     Public FormName As String
 
+    ''' <summary>
+    ''' Load copies the public fields onto the controls once, so callers set them before showing
+    ''' the form.
+    ''' </summary>
+    Private Sub dlgCustomMsgBox_Open(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' An empty or Nothing caption keeps the designer text, since Nothing compares equal to ""
+        ' in Visual Basic.
+        If buttonLeftName <> "" Then btnLeft.Text = buttonLeftName
+        If buttonMidName <> "" Then btnMid.Text = buttonMidName
+        If buttonRightName <> "" Then btnRight.Text = buttonRightName
+        ' Far-left is the only button that can be hidden. An empty or Nothing caption hides it, so
+        ' a three-button box needs no extra setting.
+        If buttonFarLeft = "" Then
+            btnFarLeft.Visible = False
+        Else
+            btnFarLeft.Text = buttonFarLeft
+        End If
+        msgText.Text = Message
+        Me.Text = FormName
+    End Sub
+
     Private Sub LeftButton_Click(sender As Object, e As EventArgs) Handles btnLeft.Click
         ResultCustom = Responses.LeftButton
         DialogResult = DialogResult.OK
