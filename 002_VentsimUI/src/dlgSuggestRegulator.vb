@@ -23,7 +23,7 @@ Public Class dlgSuggestRegulator
         ' Add any initialization after the InitializeComponent() call.
 
 
-        If String.IsNullOrEmpty(SimData.Regulators(vSimConst.ITEM_NONE).orifice_area) Then
+        If Not String.IsNullOrEmpty(SimData.Regulators(vSimConst.ITEM_NONE).orifice_area) Then
             _regulatorNull = False
 
             lblIntro.Text = "Please select a regulator of specific orifice area to change." & vbNewLine & vbNewLine & "At the current openings, this resistance material would give a 50% reduction in velocity:"
