@@ -368,7 +368,7 @@ Partial Public Class frmHeatEvent
     ''' SetMassFlowCombo must follow that enum. Index -1 matches neither case and changes nothing.
     ''' Lowering a Maximum below the current Value clamps the Value and raises ValueChanged.
     ''' </summary>
-    Private Sub cmbMassVolumeFlowListSelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbMassVolumeFlowListSelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbMassVolumeFlow.SelectedIndexChanged
         Select Case cmbMassVolumeFlow.SelectedIndex
             Case eFlowConstantType.mass_flow_constant
                 nmFixFlowEnd.Maximum = UserUnit.maxMassFlowConst
@@ -405,7 +405,7 @@ Partial Public Class frmHeatEvent
     ''' editable only when power is nonzero and fuel is not constrained. With gas shown, the label
     ''' and the linear checkbox are never visible together.
     ''' </summary>
-    Private Sub nmPowerValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nmPowerValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nmPower.ValueChanged
         If Not Me.nmEndTime.Equals(nmStartTime) And Me.btnResistance.Visible = True Then
             Me.btnResistance.Enabled = nmPower.Value = 0
         Else
