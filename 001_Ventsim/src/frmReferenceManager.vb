@@ -77,9 +77,9 @@ Public Class frmReferenceManager
             initUndo()
             Dim indices() As Integer = GetSelectedIndices()
             For Each j In indices
-                ' List positions from GetSelectedIndices have one subtracted to address
-                ' arrGraphics.
-                _scene.arrGraphics(j - 1).GraphicChecked = True
+                ' List positions from GetSelectedIndices are moved past the N + 1 graphics that
+                ' LoadBox leaves out, to address arrGraphics.
+                _scene.arrGraphics(j + N + 1).GraphicChecked = True
             Next
         End If
     End Sub
@@ -90,7 +90,7 @@ Public Class frmReferenceManager
             initUndo()
             Dim indices() As Integer = GetSelectedIndices()
             For Each j In indices
-                _scene.arrGraphics(j - 1).GraphicChecked = False
+                _scene.arrGraphics(j + N + 1).GraphicChecked = False
             Next
         End If
     End Sub
@@ -136,7 +136,7 @@ Public Class frmReferenceManager
                 PanelColour.BackColor = CurColor
                 initUndo()
                 For Each j In indices
-                    _scene.arrGraphics(j - 1).GraphicColour = CurColor
+                    _scene.arrGraphics(j + N + 1).GraphicColour = CurColor
                 Next
             End If
         End If
