@@ -59,6 +59,12 @@ End Class
 
 Public Class ReferenceScene
     Public arrGraphics As New ReferenceGraphicList
+
+    ''' <summary>Draws the view again with the graphics as they now are.</summary>
+    Public Sub drawView()
+        ControlForm.model.SetReDraw()
+        ControlForm.model.RePaint(True)
+    End Sub
 End Class
 
 Public Module ReferenceSceneGlobals

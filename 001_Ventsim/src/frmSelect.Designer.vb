@@ -23,7 +23,7 @@ Partial Class frmSelect
         Me.TreeView = New System.Windows.Forms.TreeView()
         Me.vsbLevels = New System.Windows.Forms.VScrollBar()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
-        Me.MenuStrip1 = New Ventsim.MenuStripEx()
+        Me.MenuStrip1 = New VentsimUI.MenuStripEx()
         Me.ShowAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuRefresh = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()

@@ -80,23 +80,27 @@ Public Class frmSelect
     Public showCopyPaste As Boolean
     Public treeCollapseStatus() As Boolean
     ''' <summary>
-    ''' Copies saved check states into the tree. For Node and Airway, a child with UIndex k under
+    ''' Copies saved check states into the tree; each group's own state is read from Values(0),
+    ''' where SaveTreeData writes it. For Node and Airway, a child with UIndex k under
     ''' airType is stored at airType * maxLevels + k, and under level at level * maxLevels + k. For
     ''' example, with maxLevels = 10, level child 3 maps to 2 * 10 + 3 = 23. UIndex must stay below
     ''' maxLevels or the blocks overlap.
     ''' </summary>
     Public Sub LoadTreeData()
         Dim i As Integer = 0
+        ' Each check set here would otherwise save the half-loaded tree over the states still to
+        ' be read.
+        RemoveHandler TreeView.AfterCheck, AddressOf TreeView_AfterCheck
         For Each n As TreeNode In TreeView.Nodes(0).Nodes
             If n.Index = t.Values Then
-                n.Checked = ArrTreeViewData(t.Values).Values(i)
+                n.Checked = ArrTreeViewData(t.Values).Values(0)
                 For Each j As TreeNodeEx In n.Nodes
                     ' Children of the Values group use their UIndex directly, with no block
                     ' offset.
                     j.Checked = ArrTreeViewData(t.Values).Values(j.UIndex)
                 Next
             ElseIf n.Index = t.Node Then
-                n.Checked = ArrTreeViewData(t.Node).Values(i)
+                n.Checked = ArrTreeViewData(t.Node).Values(0)
                 For Each j As TreeNodeEx In n.Nodes(c.airType).Nodes
                     j.Checked = ArrTreeViewData(t.Node).Values(c.airType * maxLevels + j.UIndex)
                 Next
@@ -104,7 +108,7 @@ Public Class frmSelect
                     j.Checked = ArrTreeViewData(t.Node).Values(c.level * maxLevels + j.UIndex)
                 Next
             ElseIf n.Index = t.Airway Then
-                n.Checked = ArrTreeViewData(t.Airway).Values(i)
+                n.Checked = ArrTreeViewData(t.Airway).Values(0)
                 For Each j As TreeNodeEx In n.Nodes(c.airType).Nodes
                     j.Checked = ArrTreeViewData(t.Airway).Values(c.airType * maxLevels + j.UIndex)
                 Next
@@ -112,10 +116,11 @@ Public Class frmSelect
                     j.Checked = ArrTreeViewData(t.Airway).Values(c.level * maxLevels + j.UIndex)
                 Next
             ElseIf n.Index = t.Free Then
-                n.Checked = ArrTreeViewData(t.Free).Values(i)
+                n.Checked = ArrTreeViewData(t.Free).Values(0)
             End If
             i += 1
         Next
+        AddHandler TreeView.AfterCheck, AddressOf TreeView_AfterCheck
     End Sub
     ''' <summary>
     ''' Writes the tree back using the same layout as LoadTreeData. Each group's own check state
@@ -127,7 +132,7 @@ Public Class frmSelect
             Dim x As TreeNode = n0.Nodes(i)
             Dim y As Integer = x.Index
             If y = t.Values Then
-                ArrTreeViewData(t.Values).Values(0) = n0.Nodes(0).Checked
+                ArrTreeViewData(t.Values).Values(0) = n0.Nodes(t.Values).Checked
                 For Each k As TreeNodeEx In x.Nodes
                     ArrTreeViewData(t.Values).Values(k.UIndex) = k.Checked
                 Next
@@ -367,10 +372,10 @@ Public Class frmSelect
     ''' whenever colourString equals "c".
     ''' </summary>
     Public Sub setNames()
-        frmSelect.levelString = TreeView.FindNodeByIndex(TreeView.Nodes(0), t.Node).Nodes(c.level).Name
-        frmSelect.colourString = IIf(showCopyPaste, TreeView.FindNodeByIndex(TreeView.Nodes(0), t.Values).Name, "c")
-        frmSelect.primaryString = TreeView.FindNodeByIndex(TreeView.Nodes(0), t.Node).Nodes(c.airType).Name
-        frmSelect.secondaryString = IIf(frmSelect.colourString = "c", strTreeMissing, frmSelect.colourString)
+        Me.levelString = TreeView.FindNodeByIndex(TreeView.Nodes(0), t.Node).Nodes(c.level).Name
+        Me.colourString = IIf(showCopyPaste, TreeView.FindNodeByIndex(TreeView.Nodes(0), t.Values).Name, "c")
+        Me.primaryString = TreeView.FindNodeByIndex(TreeView.Nodes(0), t.Node).Nodes(c.airType).Name
+        Me.secondaryString = IIf(Me.colourString = "c", strTreeMissing, Me.colourString)
     End Sub
     Private Sub OnTreeViewKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
 
