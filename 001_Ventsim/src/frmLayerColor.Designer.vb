@@ -38,6 +38,7 @@ Partial Class frmLayerColor
         '
         'DataGridLayer
         '
+        Me.DataGridLayer.AllowUserToAddRows = False
         Me.DataGridLayer.AllowUserToResizeColumns = False
         Me.DataGridLayer.AllowUserToResizeRows = False
         Me.DataGridLayer.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

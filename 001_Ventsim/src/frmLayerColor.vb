@@ -138,20 +138,21 @@ Partial Public Class frmLayerColor
     End Sub
 
     Public Sub UpdateDisplay()
-        ' For an unknown descriptor the rows and caption are left as they were.
+        ' One row per layer, as UpdateInfo reads row i from layer i. For an unknown descriptor the
+        ' rows and caption are left as they were.
         Select Case layerTypeDescriptor
             Case typ_Main
                 DataGridLayer.Rows.Clear()
-                DataGridLayer.Rows.Add(mainLayers.Count + 1)
+                DataGridLayer.Rows.Add(mainLayers.Count)
                 Text = "Main Layers"
             Case typ_Height
                 DataGridLayer.Rows.Clear()
-                DataGridLayer.Rows.Add(heightLayers.Count + 1)
+                DataGridLayer.Rows.Add(heightLayers.Count)
 
                 Me.Text = "Height Layers"
             Case typ_Surface
                 DataGridLayer.Rows.Clear()
-                DataGridLayer.Rows.Add(surfaceLayers.Count + 1)
+                DataGridLayer.Rows.Add(surfaceLayers.Count)
 
                 Me.Text = "Surface Layers"
         End Select
