@@ -18,6 +18,8 @@ Public Class SelectDevice
 
         'clear listview
         ListView1.Items.Clear()
+        ' The check state of each listed item, which the filter puts back on the items it matches.
+        orgState = New Dictionary(Of String, Boolean)
 
         'add all device in listview
         For Each x As Item In mIsMain.mObjectManager.ObjectList("smartdevice")
@@ -53,9 +55,11 @@ Public Class SelectDevice
             ' The shared option decides whether used devices are listed too.
             If mIsMain.mOptionsManager.mDeviceBrowser.ShowAllDevices Then
                 ListView1.Items.Add(li)
+                orgState(li.Text) = li.Checked
             Else
                 If sd.used = False Then
                     ListView1.Items.Add(li)
+                    orgState(li.Text) = li.Checked
                 End If
             End If
 
@@ -70,14 +74,14 @@ Public Class SelectDevice
     End Sub
 
     'search filter
-    Private Sub txtFilter_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtFilter_TextChanged(sender As Object, e As EventArgs) Handles txtFilter.TextChanged
         If FilterInProgress Then
             Exit Sub
         End If
         FilterInProgress = True
         For Each li As ListViewItem In ListView1.Items
             If CheckFilter(li.Text) Then
-                ' orgState must hold an entry for every listed item's text, or this lookup throws.
+                ' PopDevice holds an entry in orgState for every listed item's text.
                 li.Checked = orgState(li.Text)
             Else
                 li.ForeColor = Color.LightGray
@@ -100,28 +104,28 @@ Public Class SelectDevice
         Return False
     End Function
 
-    Private Sub rbUnUsed_AutoSizeChanged(sender As Object, e As EventArgs)
+    Private Sub rbUnUsed_AutoSizeChanged(sender As Object, e As EventArgs) Handles rbUnUsed.AutoSizeChanged
 
         mIsMain.mOptionsManager.mDeviceBrowser.ShowAllDevices = False
         PopDevice()
 
     End Sub
 
-    Private Sub rbAll_AutoSizeChanged(sender As Object, e As EventArgs)
+    Private Sub rbAll_AutoSizeChanged(sender As Object, e As EventArgs) Handles rbAll.AutoSizeChanged
 
         mIsMain.mOptionsManager.mDeviceBrowser.ShowAllDevices = True
         PopDevice()
 
     End Sub
 
-    Private Sub chkConnect_AutoSizeChanged(sender As Object, e As EventArgs)
+    Private Sub chkConnect_AutoSizeChanged(sender As Object, e As EventArgs) Handles chkConnect.AutoSizeChanged
 
         mIsMain.mOptionsManager.mDeviceBrowser.autoConnect = chkConnect.Checked
 
     End Sub
 
 
-    Private Sub chkLiveview_AutoSizeChanged(sender As Object, e As EventArgs)
+    Private Sub chkLiveview_AutoSizeChanged(sender As Object, e As EventArgs) Handles chkLiveview.AutoSizeChanged
 
         mIsMain.mOptionsManager.mDeviceBrowser.Liveview = chkLiveview.Checked
 
