@@ -7,4 +7,8 @@ Public Enum EnumBackgroundPresets
     ClassicVentsim
     LighterBlue
     DarkerBlue
+    ''' <summary>
+    ''' The preset that clsBackground.ResetCommonVariables restores.
+    ''' </summary>
+    BlackGround
 End Enum

@@ -3,6 +3,10 @@ Public Enum enumInstaller
   ''' There is no member for 0, so an unset field of this type matches no installer.
   ''' </summary>
   chasm = 1
+  ''' <summary>
+  ''' The installer HQClass.Installer is fixed to; 2 is the value the other two leave free.
+  ''' </summary>
+  Zalralor = 2
   truethingtone = 3
 End Enum
 

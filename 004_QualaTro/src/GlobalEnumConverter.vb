@@ -11,7 +11,6 @@ Imports System.ComponentModel.Design
 Imports Ventsim.PublicEnums
 Imports Ventsim.GlobalizedPropertyGrid
 
-Namespace GlobalizedPropertyGrid
 Public Class GlobalEnumConverter
     Inherits EnumConverter
     Public Sub New(ByVal type As Type)
@@ -56,4 +55,3 @@ Public Class GlobalEnumConverter
         Return value
     End Function
 End Class
-End Namespace
