@@ -719,6 +719,12 @@ Public Enum typeFanCondition
   ''' Set to 999, well clear of the conditions counted from OK = 0.
   ''' </summary>
   flagged = 999
+  ''' <summary>
+  ''' Reversing and SelfClosing are single bits clear of every value above (999 uses bits 0 to 9),
+  ''' so v_flag can And-test them in a combined BadFan and pack them as bits 11 and 12.
+  ''' </summary>
+  Reversing = 1024
+  SelfClosing = 2048
 End Enum
 
 #End Region

@@ -1,0 +1,31 @@
+Imports QualaTro
+Imports Xunit
+
+Namespace Core
+    ''' <summary>J38: an airway's flags packed into one number and unpacked.</summary>
+    Public Class FlagTests
+
+        <Fact>
+        Public Sub FlagsPackAndUnpack()
+            Dim f As New v_flag With {.FanBranch = True, .ErrorBranch = CType(5, errorEnum), .noExit = True,
+                                      .ductLeakage = True, .fixPower = True, .FixDirection = True}
+            f.BadFan = typeFanCondition.SelfClosing
+            Dim packed As Long = f.FlagReduceV4()
+            Assert.Equal((1L << 7) Or (5L << 8) Or (1L << 12) Or (1L << 21) Or (1L << 32) Or (1L << 34) Or (1L << 47), packed)
+            Dim back As New v_flag
+            back.FlagExpand(packed)
+            Assert.True(back.FanBranch And back.noExit And back.ductLeakage And back.fixPower And back.FixDirection)
+            Assert.False(back.SquareBranch Or back.RoundBranch Or back.noEntry)
+            Assert.Equal(5, CInt(back.ErrorBranch))
+            Assert.Equal(typeFanCondition.SelfClosing, back.BadFan)
+        End Sub
+
+        <Fact>
+        Public Sub CompareOnlyLeavesOutDirectionAndSelection()
+            Dim f As New v_flag With {.FixDirection = True, .selectionUser = True, .Deleted = True}
+            Assert.Equal((1L << 27).ToString, f.ToStringFile(False, True))
+            Assert.Equal(((1L << 21) Or (1L << 24) Or (1L << 27)).ToString, f.ToStringFile(False, False))
+            Assert.Equal("Data", f.ToStringFile(True, False))
+        End Sub
+    End Class
+End Namespace
