@@ -26,6 +26,7 @@ Partial Public Class frmMainForm
         InitializeComponent()
         InitializeLicenceMenus()
         gFrmMain = Me
+        VentsimMainForm = Me
     End Sub
 
     ''' <summary>
