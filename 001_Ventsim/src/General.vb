@@ -58,9 +58,6 @@ Partial Public Structure WindowBox3D
  
 End Structure
 
-Partial Public Structure VentModel
-End Structure
-
 Partial Public Structure TypeNode
 
 

@@ -5,7 +5,7 @@ Imports System.Drawing
 Imports System.Windows.Forms
 
 
-Namespace DropDownTreeView
+Namespace Global.Ventsim.DropDownTreeView
 
 ''' <summary>
 ''' A TreeNode subclass for the drop-down tree view. Its constructors mirror TreeNode's, so it can

@@ -5,6 +5,8 @@ Imports DropDownTreeView
 Imports VentsimObjects
 Imports System.ComponentModel.Design
 Imports System.Xml.Serialization
+Namespace Global.VentsimConnect
+
 ''' <summary>
 ''' Partial class; the Designer file declares the buttons and trees and overrides Dispose.
 ''' </summary>
@@ -49,3 +51,5 @@ Public Class EditDevicesTreeControl
 
     End Sub
 End Class
+
+End Namespace

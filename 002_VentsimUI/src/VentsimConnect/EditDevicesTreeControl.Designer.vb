@@ -1,3 +1,5 @@
+Namespace Global.VentsimConnect
+
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class EditDevicesTreeControl
     Inherits System.Windows.Forms.UserControl
@@ -22,3 +24,5 @@ Partial Class EditDevicesTreeControl
     Friend WithEvents btnSetupLiveLiew As Button
     Friend WithEvents btnOpenDeviceMonitor As Button
 End Class
+
+End Namespace

@@ -1,0 +1,2 @@
+Partial Public Structure VentModel
+End Structure
