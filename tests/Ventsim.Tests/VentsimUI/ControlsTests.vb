@@ -42,6 +42,42 @@ Namespace UI
             End Using
         End Sub
 
+        Private Class PaintableRotatedLabel
+            Inherits NinetyDegreeRotatedLabel
+            Public Function RedPixels() As Integer
+                Using bmp As New Bitmap(Width, Height), g = Graphics.FromImage(bmp)
+                    g.Clear(Color.White)
+                    OnPaint(New PaintEventArgs(g, ClientRectangle))
+                    Dim count = 0
+                    For x = 0 To Width - 1
+                        For y = 0 To Height - 1
+                            Dim p = bmp.GetPixel(x, y)
+                            If p.R > p.G + 40 Then count += 1
+                        Next
+                    Next
+                    Return count
+                End Using
+            End Function
+        End Class
+
+        <Fact>
+        Public Sub RotatedLabelKeepsAngleInOneTurnAndDrawsItsText()
+            Using label As New PaintableRotatedLabel With {.Size = New Size(120, 120), .RotationAngle = 450}
+                Assert.Equal(90, label.RotationAngle)
+                Assert.Equal(0, label.RedPixels())
+                label.Text = "Up"
+                Assert.True(label.RedPixels() > 0)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub ComboListItemsSortByRoundedValue()
+            Dim items As New List(Of ComboListItem) From {New ComboListItem(3, "c", 0), New ComboListItem(1.2, "a", 1), New ComboListItem(2, "b", 2)}
+            items.Sort()
+            Assert.Equal({"a", "b", "c"}, items.Select(Function(i) i.Name).ToArray())
+            Assert.Equal(0, items(0).Compare(New ComboListItem(0.8, "x", 3), items(0)))
+        End Sub
+
         <Fact>
         Public Sub HyperLinkLabelUnderlinesWhenShownAsLink()
             Using label As New HyperLinkStyleLabel
