@@ -1,4 +1,4 @@
-Public Module Constants
+Public Module UndoLimits
 
     ''' <summary>
     ''' How many undo records each airway keeps (undoStructure.SizeOf).
