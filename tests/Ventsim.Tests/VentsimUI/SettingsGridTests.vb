@@ -28,6 +28,17 @@ Namespace UI
             Assert.Contains(cmnDB.Messages, Function(m) m.Text.Contains(">= 0"))
         End Sub
 
+        <Theory>
+        <InlineData("abc", 101.3!)>
+        <InlineData("-2", 101.3!)>
+        <InlineData("95.5", 95.5!)>
+        Public Sub SurfacePressureTakesOnlyAPositiveNumber(entry As String, stored As Single)
+            gSimEnvironment.srfcAtmosphericPressure = 101.3
+            Dim page As New clsSimEnvironment
+            page.SurfacePressureBarometric = entry
+            Assert.Equal(stored, gSimEnvironment.srfcAtmosphericPressure)
+        End Sub
+
         <Fact>
         Public Sub SizePageStoresAndResetsThroughApplicationSettings()
             Dim page As New clsSizeSettings
@@ -37,6 +48,17 @@ Namespace UI
             page.RESETME = True
             Assert.Equal(10!, page.SizeNodes)
             Assert.Equal(20!, page.MaximumSizeIcons)
+        End Sub
+
+        <Fact>
+        Public Sub DynamicPageKeepsCountsInRange()
+            Dim page As New clsSimDynamic
+            page.MaximumAirwayDivisions = -3
+            page.DynamicAirMaxIterations = 0
+            page.MaximumCalculationIncrement = 30
+            Assert.Equal(0, page.MaximumAirwayDivisions)
+            Assert.Equal(1, page.DynamicAirMaxIterations)
+            Assert.Equal(30, New clsSimDynamic().MaximumCalculationIncrement)
         End Sub
 
         <Theory>
