@@ -13,9 +13,13 @@ Namespace UI
             Dim page As New clsSimEnvironment
             Using grid As New PropertyGrid
                 grid.SelectedObject = page
-                Dim props = TypeDescriptor.GetProperties(page, New Attribute() {BrowsableAttribute.Yes})
-                Assert.Equal(0.25!, props("WetnessFractionDefault").GetValue(page))
-                Assert.Null(props("elevationAboveSealevel"))
+                Dim root As GridItem = grid.SelectedGridItem
+                While root.Parent IsNot Nothing
+                    root = root.Parent
+                End While
+                Dim rows = root.GridItems.Cast(Of GridItem).SelectMany(Function(c) c.GridItems.Cast(Of GridItem)).ToList()
+                Assert.Equal(0.25!, rows.Single(Function(r) r.Label = "WetnessFractionDefault").Value)
+                Assert.DoesNotContain(rows, Function(r) r.Label = "elevationAboveSealevel")
             End Using
         End Sub
 
