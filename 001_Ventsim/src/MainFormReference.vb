@@ -6,4 +6,10 @@ Public Module MainFormReference
 
     Public VentsimMainForm As Form
 
+    ''' <summary>
+    ''' The window the defaults editor was opened for; frmDefaults.SetGrid sets it and clears it when
+    ''' the editor closes.
+    ''' </summary>
+    Public setForm As Form
+
 End Module
