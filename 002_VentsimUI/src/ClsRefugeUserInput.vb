@@ -502,26 +502,194 @@ Public Class ClsRefugeUserInput
     End Function
 
 
+    ''' <summary>
+    ''' The order of these Add calls is a contract. typerefuge1 reads sections by position, for
+    ''' example Item(1) for the main shelter room, so moving a section changes what the view reads.
+    ''' </summary>
     Public Sub populateStructrueInit()
+
+        InitSectionslist = New List(Of Sections)
+        InitSectionslist.Add(populate_Capacity())
+        InitSectionslist.Add(populate_Main_Shelter_Room_Dimensions())
+        InitSectionslist.Add(populate_Utility_Purging_Main_Scrubber_Room_Dimensions())
+        InitSectionslist.Add(populate_Connection_between_Utility_Purging_Main_Scrubber_Room_and_Main_Shelter_Room())
+        InitSectionslist.Add(populate_Main_Scrubber_Data())
+        InitSectionslist.Add(populate_General_Human_Scrubber_Equipment_Data())
+        InitSectionslist.Add(Populate_Initial_Conditions_Inside_the_RA())
+        InitSectionslist.Add(Populate_Initial_Conditions_Outside_the_RA())
+        InitSectionslist.Add(Populate_Data_for_Outside_Environment())
+        InitSectionslist.Add(Populate_RA_Side_Wall_Thermal_RA_Insulation())
+        InitSectionslist.Add(Populate_RA_Roof_Thermal_Insulation())
+        InitSectionslist.Add(Populate_RA_Floor_Thermal_Insulation())
+        InitSectionslist.Add(Populate_RA_Floor_Thermal_Insulation_Under_Occupants())
+        InitSectionslist.Add(Populate_Thermal_Personal_Insulation_under_Occupants())
+        InitSectionslist.Add(Populate_Miscellaneous_Data())
 
     End Sub
 
     Public Function FileExportMultiflexComma() As String
-
+        ' This passes vbTab, so the output is tab-separated, which is also the only separator the
+        ' loader splits on.
+        Return FileExportMultiflux(vbTab)
     End Function
-    ''' <summary>
-    ''' Exports information to Multiflux by Arranging information in a commma separated values to be loaded by excel
-    ''' sets values that have been loaded and generates a multiflux document for export.
-    ''' </summary>
-    ''' <returns></returns>
-    ''' <remarks></remarks>
-    Function FileExportMultiflux(sep As String) As String
+    Public Function FileExportMultiflux(sep As String) As String
+        Dim sb As New System.Text.StringBuilder
 
+        ' The first line holds the version, e.g. "Version<tab>Version 2"; the loader does not
+        ' check it.
+        sb.AppendLine("Version" + sep + "Version 2")
+
+
+        For i = 0 To InitSectionslist.Count - 1 Step 1
+            For j = 0 To InitSectionslist(i).questions.Count - 1
+                ' The title line is written before every question, not once per section. A section
+                ' with three questions gets three identical header lines, and a section with no
+                ' questions writes nothing.
+                sb.AppendLine(InitSectionslist(i).Title + sep + "Section")
+                ' Result is formatted by & with the current culture. An unanswered room width is
+                ' written as "3<tab><tab>0". A Description containing a tab would shift the fields
+                ' on reload.
+                sb.AppendLine(InitSectionslist(i).questions(j).Index & sep & InitSectionslist(i).questions(j).Description & sep & InitSectionslist(i).questions(j).Result)
+
+
+            Next
+
+        Next
+
+        Return sb.ToString
     End Function
 
     Public Function FileLoadMultiFlux(ByRef sr As StreamReader, sep As String) As Boolean
 
+        Dim l As String
+        Dim lst() As String
+        ' The first line read must already be a header. If the caller has not consumed the version
+        ' line, it becomes a section titled "Version".
+        l = sr.ReadLine() 'expect to be section
+
+
+        Dim count As Integer
+        Dim linesplit() As String
+        Dim Section1 As Sections
+        Dim question1 As Questions
+
+        Dim SectionList As List(Of Sections)
+        'register all questions
+        SectionList = New List(Of Sections)
+
+        Dim storedcount As Integer = 1
+        Dim storedline As String
+
+FileLoadMultiFluxLast:
+        'assume that the correct version types and correct
+        'START PROCESSING A SECTION-----------------------------------------------------------------------
+START:  'assume that a line exists as previously confirmed.
+        'verify if section
+        'start a section.
+        lst = l.Split(vbTab)
+
+        ' A line counts as a section header only when it contains a tab; its first field becomes
+        ' the title and the rest is ignored. Splitting always uses vbTab, so the sep argument has
+        ' no effect on loading.
+        If lst.Count > 1 Then
+
+
+            count = 0
+            ' Reset for each section because question lines are matched by their position counted
+            ' from 0. The field is public and keeps the last section's line count after loading.
+            questionindexcount = 0
+            Section1 = New Sections
+            Section1.Title = lst(0)
+            Section1.questions = New List(Of Questions)
+
+            'REGISTER ALL QUESTIONS
+            'add all answers
+
+            l = sr.ReadLine()
+
+            'FIND EACH ANSWER AND STORE
+STARTINSIDE:
+            ' `l = Nothing` on a String is also True for an empty string, so a blank line ends the
+            ' load just as the end of the stream does. The open section is kept, and the reader is
+            ' closed only on this path.
+            If l = Nothing Then
+                sr.Close()
+                'add last section
+                SectionList.Add(Section1)
+                GoTo ENDA
+            Else
+                'loop through each question in each section and add non question answers
+                linesplit = l.Split(vbTab)
+                ' Every line containing a tab is taken as a question line here, including a
+                ' repeated header such as "Capacity<tab>Section". Only a tabless line or the end
+                ' of data closes the section.
+                If linesplit.Count > 1 Then
+
+                    'line must be answer and not a question. startprocess a question
+                    question1 = New Questions
+
+                    ' IsNumeric is checked first so the string-to-number comparison below cannot
+                    ' throw on text. The first field must equal the line's 0-based position within
+                    ' the current section.
+                    If IsNumeric(linesplit(0)) Then
+                        If linesplit(0) = questionindexcount Then
+
+                            question1.Index = questionindexcount
+                            question1.Description = linesplit(1)
+                            ' A matching line needs a third field that converts to Double, or this
+                            ' assignment throws.
+                            question1.Result = linesplit(2)
+
+
+                        Else
+                            'order may be different
+                        End If
+                    Else
+                        'they are not following the provided format
+                    End If
+
+                    ' The question is added even when the index did not match, as a default value
+                    ' with Index 0 and Result 0. The list therefore keeps one entry per question
+                    ' line.
+                    Section1.questions.Add(question1)
+
+                    ' autoincrement the important value 
+                    questionindexcount = questionindexcount + 1
+                    l = sr.ReadLine()
+                    GoTo STARTINSIDE
+
+                Else
+                    'line is a section
+                    'end section above
+                    'begin new section
+                    SectionList.Add(Section1)
+                    If storedcount = 0 Then GoTo ENDA
+                    l = storedline
+                    storedcount = 0
+                    GoTo START
+
+                End If
+            End If
+        Else
+            ' A tabless line where a header is expected is remembered in storedline and skipped,
+            ' and reading continues with the next line.
+            storedline = l
+            l = sr.ReadLine
+            storedcount = 1
+            GoTo FileLoadMultiFluxLast
+        End If
+
+ENDA:
+
+        ' The whole list is replaced by what the file held, in file order. Sections missing from
+        ' the file are gone. typerefuge1 reads Item(1), Item(3) and Item(5) by position, so it
+        ' gets whatever landed there, or throws if the list is shorter.
+        InitSectionslist = SectionList
+
+        ' Always True; a malformed stream shows up as an exception, not as False.
         Return True
+
+
     End Function
 
     Public Function FileRevertCancel(ByRef sr As StringReader, count As Integer) As Boolean

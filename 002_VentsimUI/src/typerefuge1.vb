@@ -73,13 +73,13 @@ Public Class typerefuge1
     End Sub
 
     ''' <summary>
-    ''' The region is an ellipse from the origin spanning ScrubberRowsWidth by ScrubberRowsDown,
+    ''' The region is an ellipse from the origin spanning rowswidthScrubber by rowsdownScrubber,
     ''' whatever panel is passed.
     ''' </summary>
     Private Function CreatePanelRegion(panel As Panel) As System.Drawing.Region
 
-        Dim rowswidthPeoplepanel = ScrubberRowsWidth
-        Dim rowsdownPeoplePanel = ScrubberRowsDown
+        Dim rowswidthPeoplepanel = rowswidthScrubber
+        Dim rowsdownPeoplePanel = rowsdownScrubber
 
         logger.Info("Region Code should be cleared, otherwise band aid fix is here for blue square artifact")
         ' GraphicsPath must exist on entry, since Dispose is called on it directly; this releases
@@ -106,7 +106,7 @@ Public Class typerefuge1
     ''' Rows must exceed 3 for a positive diameter.
     ''' </summary>
     Public Function GetDiameter() As Double
-        Dim rowsdownPeoplePanel = ScrubberRowsDown
+        Dim rowsdownPeoplePanel = rowsdownScrubber
 
         'dlu = 6025 (allowing for three rows to be added for the ellipse size)
         Dim diameter As Double = (Panelheight / (rowsdownPeoplePanel - 3))
@@ -120,7 +120,7 @@ Public Class typerefuge1
     Public Sub autoarrangeobjects(panelVisual As Panel, PanelBack As Panel)
 
         'same as arrange scrubber data except we do it for the people
-        rectanglesList = New List(Of Rectangle)(ScrubberRowsWidth * ScrubberRowsDown)
+        rectanglesList = New List(Of Rectangle)(rowswidthScrubber * rowsdownScrubber)
 
     End Sub
 

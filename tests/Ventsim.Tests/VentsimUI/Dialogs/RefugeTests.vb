@@ -1,0 +1,49 @@
+Imports System.IO
+Imports Xunit
+Imports VentsimUI
+
+Namespace Dialogs
+    ''' <summary>J26: the refuge chamber questions and layout.</summary>
+    Public Class RefugeTests
+
+        ' Fifteen sections in a fixed order; questions are numbered from 1 across sections.
+        <Fact>
+        Public Sub QuestionPagesAreNumberedInOrder()
+            Dim input As New ClsRefugeUserInput()
+            input.populateStructrueInit()
+            Assert.Equal(15, input.InitSectionslist.Count)
+            Dim shelter = input.InitSectionslist(1)
+            Assert.Equal("Main Shelter Room Dimensions", shelter.Title)
+            Assert.Equal({"Main Shelter Room Length", "Main Shelter Room Width", "Main Shelter Room Height"}, shelter.questions.Select(Function(q) q.Description))
+            Assert.Equal({3, 4, 5}, shelter.questions.Select(Function(q) q.Index))
+        End Sub
+
+        ' The export writes the version, then a header line and a tab-separated line per question;
+        ' the loader reads a section header and its questions, numbered from 0, up to the end.
+        <Fact>
+        Public Sub ExportWritesQuestionLinesAndLoaderReadsASection()
+            Dim input As New ClsRefugeUserInput()
+            input.populateStructrueInit()
+            Dim q = input.InitSectionslist(1).questions(0)
+            q.Result = 12.5
+            input.InitSectionslist(1).questions(0) = q
+            Dim lines = input.FileExportMultiflexComma().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            Assert.Equal("Version" & vbTab & "Version 2", lines(0))
+            Assert.Equal({"Main Shelter Room Dimensions" & vbTab & "Section", "3" & vbTab & "Main Shelter Room Length" & vbTab & "12.5"}, lines.Skip(5).Take(2))
+            Dim back As New ClsRefugeUserInput()
+            Dim file = "Capacity" & vbTab & "Section" & vbLf & "0" & vbTab & "Occupants" & vbTab & "20" & vbLf & "1" & vbTab & "Scrubbers" & vbTab & "2" & vbLf
+            Using sr As New StreamReader(New MemoryStream(System.Text.Encoding.UTF8.GetBytes(file)))
+                Assert.True(back.FileLoadMultiFlux(sr, vbTab))
+            End Using
+            Assert.Equal("Capacity", back.InitSectionslist.Single().Title)
+            Assert.Equal({20.0, 2.0}, back.InitSectionslist(0).questions.Select(Function(x) x.Result))
+        End Sub
+
+        ' Three of the rows are held back for the ellipse: height 300 with 13 rows gives 30.
+        <Fact>
+        Public Sub LayoutDiameterHoldsBackThreeRows()
+            Dim layout As New typerefuge1 With {.Panelheight = 300, .rowsdownScrubber = 13}
+            Assert.Equal(30.0, layout.GetDiameter())
+        End Sub
+    End Class
+End Namespace
