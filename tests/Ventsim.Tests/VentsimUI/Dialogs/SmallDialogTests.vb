@@ -32,5 +32,18 @@ Namespace Dialogs
                 Assert.Equal(label, d.LblProgress.Text)
             End Using
         End Sub
+
+        ' One selected path fills the details; several show "N/A" and how many there are.
+        <Fact>
+        Public Sub EscapeRoutesShowTheSelectedPath()
+            Using d As New dlgEscapeRoutes()
+                Dim path As New EmergencyPathInfo With {.Destination = New EscapeDestination With {.Name = "Refuge 2"}, .PathNum = 4, .Time = 12.34F, .COMax = 0.5F, .OverTWAMinutes = 0.12345F}
+                path.LinksOrdered.AddRange({7, 8, 9})
+                d.ChartPathSelectedChanged(Nothing, New List(Of EmergencyPathInfo) From {path})
+                Assert.Equal({"Refuge 2", "4", "12.3", ".5", ".1235", "3"}, {d.ChartInfo_DestinationName.Text, d.ChartInfo_PathNumber.Text, d.ChartInfo_TotalTime.Text, d.ChartInfo_COMax.Text, d.ChartInfo_AboveTWA.Text, d.ChartInfo_SegmentCount.Text})
+                d.ChartPathSelectedChanged(Nothing, New List(Of EmergencyPathInfo) From {path, path})
+                Assert.Equal({"N/A", "", "2"}, {d.ChartInfo_PathNumber.Text, d.ChartInfo_TotalTime.Text, d.ChartInfo_SegmentCount.Text})
+            End Using
+        End Sub
     End Class
 End Namespace
