@@ -523,6 +523,10 @@ Partial Class dlgAnnualFlywheelResults
         Me.ChartAnnTemp.Name = "ChartAnnTemp"
         Me.ChartAnnTemp.Size = New System.Drawing.Size(393, 362)
         Me.ChartAnnTemp.TabIndex = 0
+        Me.ChartAnnTemp.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.ChartAnnTemp.Legends.Add(New System.Windows.Forms.DataVisualization.Charting.Legend("Legend1"))
+        Me.ChartAnnTemp.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Dry Bulb") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartAnnTemp.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Wet Bulb") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
         '
         'ChartAnnAirflow
         '
@@ -530,6 +534,9 @@ Partial Class dlgAnnualFlywheelResults
         Me.ChartAnnAirflow.Name = "ChartAnnAirflow"
         Me.ChartAnnAirflow.Size = New System.Drawing.Size(393, 362)
         Me.ChartAnnAirflow.TabIndex = 0
+        Me.ChartAnnAirflow.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.ChartAnnAirflow.Legends.Add(New System.Windows.Forms.DataVisualization.Charting.Legend("Legend1"))
+        Me.ChartAnnAirflow.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Airflow") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
         '
         'ChartAnnHeatAdded
         '
@@ -537,6 +544,11 @@ Partial Class dlgAnnualFlywheelResults
         Me.ChartAnnHeatAdded.Name = "ChartAnnHeatAdded"
         Me.ChartAnnHeatAdded.Size = New System.Drawing.Size(393, 362)
         Me.ChartAnnHeatAdded.TabIndex = 0
+        Me.ChartAnnHeatAdded.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.ChartAnnHeatAdded.Legends.Add(New System.Windows.Forms.DataVisualization.Charting.Legend("Legend1"))
+        Me.ChartAnnHeatAdded.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Mass Flow Rate") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartAnnHeatAdded.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Heat Added") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartAnnHeatAdded.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("WBT") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
         '
         'TabFuel
         '
@@ -554,6 +566,11 @@ Partial Class dlgAnnualFlywheelResults
         Me.ChartAnnFuel.Name = "ChartAnnFuel"
         Me.ChartAnnFuel.Size = New System.Drawing.Size(393, 362)
         Me.ChartAnnFuel.TabIndex = 0
+        Me.ChartAnnFuel.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.ChartAnnFuel.Legends.Add(New System.Windows.Forms.DataVisualization.Charting.Legend("Legend1"))
+        Me.ChartAnnFuel.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Net Fuel") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartAnnFuel.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Exhaust Waste") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartAnnFuel.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Total Fuel") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
         '
         'TabCoolerCost
         '
@@ -571,6 +588,11 @@ Partial Class dlgAnnualFlywheelResults
         Me.ChartAnnCoolerCost.Name = "ChartAnnCoolerCost"
         Me.ChartAnnCoolerCost.Size = New System.Drawing.Size(393, 362)
         Me.ChartAnnCoolerCost.TabIndex = 0
+        Me.ChartAnnCoolerCost.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.ChartAnnCoolerCost.Legends.Add(New System.Windows.Forms.DataVisualization.Charting.Legend("Legend1"))
+        Me.ChartAnnCoolerCost.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Initial Cost") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartAnnCoolerCost.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Electric Cost") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartAnnCoolerCost.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Total Cost") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
         '
         'TabEnergyContent
         '
@@ -588,6 +610,12 @@ Partial Class dlgAnnualFlywheelResults
         Me.ChartEnergyContent.Name = "ChartEnergyContent"
         Me.ChartEnergyContent.Size = New System.Drawing.Size(393, 362)
         Me.ChartEnergyContent.TabIndex = 0
+        Me.ChartEnergyContent.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.ChartEnergyContent.Legends.Add(New System.Windows.Forms.DataVisualization.Charting.Legend("Legend1"))
+        Me.ChartEnergyContent.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Wall Energy") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartEnergyContent.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Water Energy") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartEnergyContent.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Moisture Energy") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
+        Me.ChartEnergyContent.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Total Heat Added") With {.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line, .ChartArea = "ChartArea1", .Legend = "Legend1"})
         '
         'dlgAnnualFlywheelResults
         '
