@@ -1,0 +1,49 @@
+Imports Xunit
+Imports VentsimUI
+
+Namespace Dialogs
+    ''' <summary>J28: the small dialogs.</summary>
+    Public Class SmallDialogTests
+
+        ' The captions and message are copied on Load; an empty far-left caption hides that button,
+        ' and each button records which one closed the box.
+        <Fact>
+        Public Sub CustomMessageBoxShowsCaptionsAndRecordsTheButton()
+            Using d As New dlgCustomMsgBox With {.Message = "Save changes?", .FormName = "Model", .buttonLeftName = "Yes", .buttonMidName = "No"}
+                d.Show()
+                Assert.Equal({"Yes", "No", "Save changes?", "Model"}, {d.btnLeft.Text, d.btnMid.Text, d.msgText.Text, d.Text})
+                Assert.False(d.btnFarLeft.Visible)
+                d.btnMid.PerformClick()
+                Assert.Equal(dlgCustomMsgBox.Responses.MidButton, d.ResultCustom)
+                Assert.Equal(DialogResult.OK, d.DialogResult)
+            End Using
+        End Sub
+
+        ' Sizes up to 1,000,000 bytes show in KB, larger ones in MB; no total size means failure.
+        <Theory>
+        <InlineData(750000L, 375000L, 50.0, "Downloading 375 KB of 750 KB", "50%")>
+        <InlineData(2500000L, 500000L, 20.0, "Downloading 0.5 MB of 2.5 MB", "20%")>
+        <InlineData(Nothing, 1000L, Nothing, "Download Failed", "")>
+        Public Sub DownloadProgressShowsSizesInKilobytesOrMegabytes(total As Long?, done As Long, percent As Double?, message As String, label As String)
+            Using d As New dlgDownloadProgress()
+                d.LblProgress.Text = ""
+                d.updateDownloadHttpClient(total, done, percent)
+                Assert.Equal(message, d.txtMessage.Text)
+                Assert.Equal(label, d.LblProgress.Text)
+            End Using
+        End Sub
+
+        ' One selected path fills the details; several show "N/A" and how many there are.
+        <Fact>
+        Public Sub EscapeRoutesShowTheSelectedPath()
+            Using d As New dlgEscapeRoutes()
+                Dim path As New EmergencyPathInfo With {.Destination = New EscapeDestination With {.Name = "Refuge 2"}, .PathNum = 4, .Time = 12.34F, .COMax = 0.5F, .OverTWAMinutes = 0.12345F}
+                path.LinksOrdered.AddRange({7, 8, 9})
+                d.ChartPathSelectedChanged(Nothing, New List(Of EmergencyPathInfo) From {path})
+                Assert.Equal({"Refuge 2", "4", "12.3", ".5", ".1235", "3"}, {d.ChartInfo_DestinationName.Text, d.ChartInfo_PathNumber.Text, d.ChartInfo_TotalTime.Text, d.ChartInfo_COMax.Text, d.ChartInfo_AboveTWA.Text, d.ChartInfo_SegmentCount.Text})
+                d.ChartPathSelectedChanged(Nothing, New List(Of EmergencyPathInfo) From {path, path})
+                Assert.Equal({"N/A", "", "2"}, {d.ChartInfo_PathNumber.Text, d.ChartInfo_TotalTime.Text, d.ChartInfo_SegmentCount.Text})
+            End Using
+        End Sub
+    End Class
+End Namespace
