@@ -31,7 +31,7 @@ Partial Public Class ShowGoalSeekMatrix
     ''' </summary>
     Private Sub PopulateMatrix(matrix As List(Of List(Of Double)), adjusterIndices As List(Of Integer), targetIndices As List(Of Integer), targetNames As List(Of String))
         Dim rowEditor = New RepositoryItemLookUpEdit() With {.ShowDropDown = ShowDropDown.Never}
-        GridViewMatrix.Columns.Add(Application.CreateColumn("Adjusters", "Adjuster", 200))
+        GridViewMatrix.Columns.Add(Application.CreateColumn("Adjuster", "Adjusters", 200))
         GridViewMatrix.Columns.Add(Application.CreateColumn("Grade", "Grade", 50))
         GridViewMatrix.Columns("Grade").AppearanceCell.BackColor = Color.Black
         GridViewMatrix.Columns("Adjusters").ColumnEdit = rowEditor
