@@ -41,7 +41,7 @@ Public Class dlgError
 
 #Region "Error List Handling"
 
-    Public Sub TreeList1_NodeCellStyle(sender As Object, e As DevExpress.XtraTreeList.GetCustomNodeCellStyleEventArgs)
+    Public Sub TreeList1_NodeCellStyle(sender As Object, e As DevExpress.XtraTreeList.GetCustomNodeCellStyleEventArgs) Handles errorList.NodeCellStyle
 
         ' Column 1 holds the colour name. Only "red" and "orange" change the row background, and
         ' any other value keeps the default style.
@@ -361,7 +361,7 @@ Public Class dlgError
     End Sub
 
 
-    Private Sub btnColourErrors_Click(sender As Object, e As EventArgs)
+    Private Sub btnColourErrors_Click(sender As Object, e As EventArgs) Handles btnColourErrors.Click
 
         _isColouring = False
     End Sub
@@ -388,7 +388,7 @@ Public Class dlgError
     End Sub
 
 
-    Private Sub errorList_MouseClick(sender As Object, e As EventArgs)
+    Private Sub errorList_MouseClick(sender As Object, e As EventArgs) Handles errorList.MouseClick
         _isColouring = False
 
         Dim checkedErrorsAndWarningsWithOriginalIndices As List(Of (Integer, Integer)) = GetNodeList(errorList.GetNodeList()) _

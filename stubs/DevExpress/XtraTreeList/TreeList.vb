@@ -14,12 +14,31 @@ Namespace DevExpress.XtraTreeList
         Public Property PrintPreview As Boolean
     End Class
 
+    Public Class TreeListOptionsView
+        Private ReadOnly _owner As TreeView
+
+        Friend Sub New(owner As TreeView)
+            _owner = owner
+        End Sub
+
+        ''' <summary>Whether each node shows a check box.</summary>
+        Public Property ShowCheckBoxes As Boolean
+            Get
+                Return _owner.CheckBoxes
+            End Get
+            Set(value As Boolean)
+                _owner.CheckBoxes = value
+            End Set
+        End Property
+    End Class
+
     Public Class TreeList
         Inherits TreeView
         Implements ISupportInitialize
 
         Private ReadOnly _columns As New TreeListColumnCollection()
         Private ReadOnly _optionsPrint As New TreeListOptionsPrint()
+        Private _optionsView As TreeListOptionsView
         Private _lastFocused As TreeListNode
 
         Public Event NodeCellStyle As EventHandler(Of GetCustomNodeCellStyleEventArgs)
@@ -41,6 +60,13 @@ Namespace DevExpress.XtraTreeList
         Public ReadOnly Property OptionsPrint As TreeListOptionsPrint
             Get
                 Return _optionsPrint
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsView As TreeListOptionsView
+            Get
+                If _optionsView Is Nothing Then _optionsView = New TreeListOptionsView(Me)
+                Return _optionsView
             End Get
         End Property
 

@@ -54,6 +54,12 @@ Namespace DevExpress.XtraTreeList.Columns
             Return Nothing
         End Function
 
+        Public Sub AddRange(columns As TreeListColumn())
+            For Each column In columns
+                Add(column)
+            Next
+        End Sub
+
         Protected Overrides Sub InsertItem(index As Integer, column As TreeListColumn)
             MyBase.InsertItem(index, column)
             column.Owner = Me
