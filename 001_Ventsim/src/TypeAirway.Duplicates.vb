@@ -315,3 +315,96 @@ Public Structure TypeUnits
         Return CType(base, Decimal)
     End Function
 End Structure
+
+Public Structure TypeAirStates
+    ''' <summary>  the air at inlet  </summary>
+    Public inlet As TypeAirPyschro
+    ''' <summary>  the air at outlet  </summary>
+    Public outlet As TypeAirPyschro
+    ''' <summary>  the Guess in Heat Balancing the joints  </summary>
+    Public midIN As TypeAirPyschro
+    ''' <summary>  the Guess in Heat Balancing the joints  </summary>
+    Public midOUT As TypeAirPyschro
+    ''' <summary>  what it should have been if the heat wasn't there, pseudo air pyscho  </summary>
+    Public pseudo As TypeAirPyschro
+    ''' <summary>
+    ''' Only pseudo, outlet and inlet are averaged; midIN and midOUT are excluded.
+    ''' </summary>
+    Public Function DryBulbAverage() As Double
+        Return (pseudo.dryBulb + outlet.dryBulb + inlet.dryBulb) / 3.0
+    End Function
+    Public Function WetBulbAverage() As Double
+        Return (pseudo.wetBulb + outlet.wetBulb + inlet.wetBulb) / 3.0
+    End Function
+    'Strings
+    Public Overrides Function ToString() As String
+        ' The order is pseudo, midOUT, midIN, outlet, inlet, the reverse of the field order,
+        ' and readers of this text depend on it.
+        Return pseudo.ToString & vbTab & midOUT.ToString & vbTab & midIN.ToString & vbTab & outlet.ToString & vbTab & inlet.ToString
+    End Function
+    Public Function ToStringA() As String
+        Return pseudo.wetBulb & vbTab & midOUT.wetBulb & vbTab & midIN.wetBulb & vbTab & outlet.wetBulb & vbTab & inlet.wetBulb
+    End Function
+    'Properties 
+    Public WriteOnly Property allWetbulb() As Double
+        Set(ByVal value As Double)
+            inlet.wetBulb = value
+            outlet.wetBulb = value
+            midIN.wetBulb = value
+            midOUT.wetBulb = value
+            pseudo.wetBulb = value
+        End Set
+    End Property
+    Public WriteOnly Property allDrybulb() As Double
+        Set(ByVal value As Double)
+            inlet.dryBulb = value
+            outlet.dryBulb = value
+            midIN.dryBulb = value
+            midOUT.dryBulb = value
+            pseudo.dryBulb = value
+        End Set
+    End Property
+    ''' <summary>
+    ''' Pressure is stored without recalculation in each state. Set it before the temperatures
+    ''' so that their setters recompute with the new pressure.
+    ''' </summary>
+    Public WriteOnly Property pressure() As Double
+        Set(ByVal value As Double)
+            inlet.bPressure = value
+            outlet.bPressure = value
+            midIN.bPressure = value
+            midOUT.bPressure = value
+            pseudo.bPressure = value
+        End Set
+    End Property
+    ''' <summary>
+    ''' Every state, pseudo included, gets value / kD / 3 as its wet bulb, and each then
+    ''' recomputes its properties. kD must be non-zero.
+    ''' </summary>
+    Public WriteOnly Property wetDensity() As Double
+        Set(ByVal value As Double)
+            inlet.wetBulb = value / kD / 3.0
+            outlet.wetBulb = value / kD / 3.0
+            midIN.wetBulb = value / kD / 3.0
+            midOUT.wetBulb = value / kD / 3.0
+            pseudo.wetBulb = value / kD / 3.0
+        End Set
+    End Property
+    ''' <summary>
+    ''' The getter averages HWL over inlet, midIN, outlet and midOUT, leaving pseudo out. The
+    ''' setter instead writes value / kD / 3 into all five dry bulbs, so reading back does not
+    ''' return the value set.
+    ''' </summary>
+    Public Property dryDensity() As Double
+        Get
+            Return (inlet.HWL + midIN.HWL + outlet.HWL + midOUT.HWL) / 4
+        End Get
+        Set(ByVal value As Double)
+            inlet.dryBulb = value / kD / 3.0
+            outlet.dryBulb = value / kD / 3.0
+            midIN.dryBulb = value / kD / 3.0
+            midOUT.dryBulb = value / kD / 3.0
+            pseudo.dryBulb = value / kD / 3.0
+        End Set
+    End Property
+End Structure
