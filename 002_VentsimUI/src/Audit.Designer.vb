@@ -15,6 +15,63 @@ Partial Class Audit
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.Topic = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.Title = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.Result = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.PassFail = New DevExpress.XtraGrid.Columns.GridColumn()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(0, 0)
+        Me.GridControl1.MainView = Me.GridView
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(784, 461)
+        Me.GridControl1.TabIndex = 0
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView})
+        '
+        'GridView
+        '
+        Me.GridView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.Topic, Me.Title, Me.Result, Me.PassFail})
+        Me.GridView.GridControl = Me.GridControl1
+        Me.GridView.Name = "GridView"
+        Me.Topic.Caption = "Topic"
+        Me.Topic.FieldName = "title"
+        Me.Topic.Name = "Topic"
+        Me.Topic.Visible = True
+        Me.Topic.VisibleIndex = 0
+        Me.Title.Caption = "Question"
+        Me.Title.FieldName = "Question"
+        Me.Title.Name = "Title"
+        Me.Title.Visible = True
+        Me.Title.VisibleIndex = 1
+        Me.Result.Caption = "Comment"
+        Me.Result.FieldName = "Comment"
+        Me.Result.Name = "Result"
+        Me.Result.Visible = True
+        Me.Result.VisibleIndex = 2
+        Me.PassFail.Caption = "Response"
+        Me.PassFail.FieldName = "responseType"
+        Me.PassFail.Name = "PassFail"
+        Me.PassFail.Visible = True
+        Me.PassFail.VisibleIndex = 3
+        '
+        'Audit
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(784, 461)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Name = "Audit"
+        Me.Text = "Audit Report"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
 
     End Sub
 

@@ -17,7 +17,7 @@ Public Class Audit
     ''' <summary>
     '''     Primary accessor for the part of the backend that deals with the audit.
     ''' </summary>
-    Private ReadOnly helper As AuditHelper
+    Private ReadOnly helper As New AuditHelper()
 
     ''' <summary>
     ''' Sets up a logger for this class.
