@@ -18,7 +18,28 @@ Public Class PropertyGridPropertyValue
   ''' Declared as Object, so it can hold Nothing as well as a Boolean.
   ''' </summary>
   Public Property BooleanValue As Object
-  Public Property DateTimeValue As DateTime
+  ''' <summary>
+  ''' A date, or a time held as a Single (SaveDateTimeAsSingle).
+  ''' </summary>
+  Public Property DateTimeValue As Object
+  Public Property YearMonthDateTimeValue As Double
+
+  ''' <summary>
+  ''' The value as the grid shows it, and the setting it stands for (which differ for a list,
+  ''' whose display is an item's value and whose setting is its index).
+  ''' </summary>
+  Public Property DisplayValue As Object
+  Public Property Setting As Object
+  Public Property DisplayValueHighlighted As Highlighted
+  Public Property DateTimeValueHighlighted As Highlighted
+  Public Property SetColumnSettings As Object
+  Public Property SetColumnDisplayValues As Object
+
+  ''' <summary>
+  ''' The items of a list value and the index of the one chosen.
+  ''' </summary>
+  Public Property CollectionBackingList As List(Of ComboListItem)
+  Public Property CollectionSelectedIndex As Integer = -1
 
   Private Property SelectedIndex As Integer
 

@@ -6,4 +6,6 @@ Public Enum Highlighted
     fixed
     heating
     cooling
+    Different
+    Unknown
 End Enum
