@@ -13,9 +13,13 @@ Namespace UI
             Dim page As New clsSimEnvironment
             Using grid As New PropertyGrid
                 grid.SelectedObject = page
-                Dim props = TypeDescriptor.GetProperties(page, New Attribute() {BrowsableAttribute.Yes})
-                Assert.Equal(0.25!, props("WetnessFractionDefault").GetValue(page))
-                Assert.Null(props("elevationAboveSealevel"))
+                Dim root As GridItem = grid.SelectedGridItem
+                While root.Parent IsNot Nothing
+                    root = root.Parent
+                End While
+                Dim rows = root.GridItems.Cast(Of GridItem).SelectMany(Function(c) c.GridItems.Cast(Of GridItem)).ToList()
+                Assert.Equal(0.25!, rows.Single(Function(r) r.Label = "WetnessFractionDefault").Value)
+                Assert.DoesNotContain(rows, Function(r) r.Label = "elevationAboveSealevel")
             End Using
         End Sub
 
@@ -28,6 +32,17 @@ Namespace UI
             Assert.Contains(cmnDB.Messages, Function(m) m.Text.Contains(">= 0"))
         End Sub
 
+        <Theory>
+        <InlineData("abc", 101.3!)>
+        <InlineData("-2", 101.3!)>
+        <InlineData("95.5", 95.5!)>
+        Public Sub SurfacePressureTakesOnlyAPositiveNumber(entry As String, stored As Single)
+            gSimEnvironment.srfcAtmosphericPressure = 101.3
+            Dim page As New clsSimEnvironment
+            page.SurfacePressureBarometric = entry
+            Assert.Equal(stored, gSimEnvironment.srfcAtmosphericPressure)
+        End Sub
+
         <Fact>
         Public Sub SizePageStoresAndResetsThroughApplicationSettings()
             Dim page As New clsSizeSettings
@@ -37,6 +52,17 @@ Namespace UI
             page.RESETME = True
             Assert.Equal(10!, page.SizeNodes)
             Assert.Equal(20!, page.MaximumSizeIcons)
+        End Sub
+
+        <Fact>
+        Public Sub DynamicPageKeepsCountsInRange()
+            Dim page As New clsSimDynamic
+            page.MaximumAirwayDivisions = -3
+            page.DynamicAirMaxIterations = 0
+            page.MaximumCalculationIncrement = 30
+            Assert.Equal(0, page.MaximumAirwayDivisions)
+            Assert.Equal(1, page.DynamicAirMaxIterations)
+            Assert.Equal(30, New clsSimDynamic().MaximumCalculationIncrement)
         End Sub
 
         <Theory>
