@@ -123,7 +123,7 @@ Public Class frmVMS
         Dim reader As MySqlDataReader
 
 
-        ConnectionString = "datasource=127.0.0.1;port=3306;username=root;password=;database=selectionRegions"
+        ConnectionString = VmsConnectionString
         Query = String.Concat("SELECT DISTINCT Region from ", QuoteName(DataBaseName))
 
         databaseConnection = New MySqlConnection(ConnectionString)
@@ -161,7 +161,7 @@ Public Class frmVMS
         Dim reader As MySqlDataReader
 
 
-        ConnectionString = "datasource=127.0.0.1;port=3306;username=root;password=;database=selectionRegions"
+        ConnectionString = VmsConnectionString
         Query = String.Concat("SELECT DISTINCT CTRLTYPE from ", QuoteName(DataBaseName))
 
         databaseConnection = New MySqlConnection(ConnectionString)
@@ -206,7 +206,7 @@ Public Class frmVMS
         Dim reader As MySqlDataReader
 
 
-        ConnectionString = "datasource=127.0.0.1;port=3306;username=root;password=;database=selectionRegions"
+        ConnectionString = VmsConnectionString
         Query = String.Concat("SELECT DISTINCT CTRLSTAT from ", QuoteName(DataBaseName))
 
         databaseConnection = New MySqlConnection(ConnectionString)
@@ -264,7 +264,7 @@ Public Class frmVMS
         Cond3 = "Region = @Region"
 
         'Query Languange Statement
-        ConnectionString = "datasource=127.0.0.1;port=3306;username=root;password=;database=selectionRegions"
+        ConnectionString = VmsConnectionString
         Query = "SELECT " & _
                   MainTable & ".LOGTIME," & _
                   MainTable & ".CTRLTYPE," & _
@@ -295,7 +295,7 @@ Public Class frmVMS
 
         dbDataSet = New DataSet()
         sda = New MySqlDataAdapter(Query, databaseConnection)
-        sda.SelectCommand.Parameters.AddWithValue("@MaxTime", FormatDateTime(MaxTime, DateFormat.LongDate))
+        sda.SelectCommand.Parameters.AddWithValue("@MaxTime", MaxTime)
         sda.SelectCommand.Parameters.AddWithValue("@Region", If(SelectionRegion, String.Empty))
 
         sda.Fill(dbDataSet)
