@@ -126,7 +126,7 @@ Public Class frmImport
 
         End If
     End Sub
-    Private Sub label5_Click(sender As Object, e As EventArgs)
+    Private Sub label5_Click(sender As Object, e As EventArgs) Handles Label5.Click
         ColorDialog1.ShowDialog()
 
         ' On cancel the dialog's Color keeps its last value.
@@ -146,7 +146,7 @@ Public Class frmImport
         End If
     End Sub
 
-    Private Sub chkWireframedOnly_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkWireframedOnly_CheckedChanged(sender As Object, e As EventArgs) Handles chkWireframedOnly.CheckedChanged
         ' Centreline import follows Wireframes Only and can be changed only while that box is
         ' ticked.
         chkImportCentreLines.Checked = chkWireframedOnly.Checked
