@@ -50,7 +50,7 @@ Public Class frmNewVentlogStation
         End If
     End Sub
 
-    Private Sub btnOK_Click(sender As Object, e As EventArgs)
+    Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles cmdOK.Click
         Me.Close()
 
     End Sub

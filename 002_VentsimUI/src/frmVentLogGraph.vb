@@ -46,6 +46,7 @@ Public Class frmVentLogGraph
         ChartSet = False
         _LocationID = LocationIDVal
         _StationName = StationNameVal
+        ConnectionString = ConnectionStringVal
         ChartTitle.Text = _StationName
 
     End Sub

@@ -34,3 +34,14 @@ CREATE TABLE IF NOT EXISTS VMSModel_Events (
     EventVariable DOUBLE,
     CaseID INT
 );
+
+-- The VentLog readings that frmVentLogGraph charts: one row a reading of a station's location.
+CREATE DATABASE IF NOT EXISTS VentLog;
+USE VentLog;
+
+CREATE TABLE IF NOT EXISTS VentLogData (
+    LocationID INT NOT NULL,
+    RecordTime DATETIME NOT NULL,
+    RecordType VARCHAR(64) NOT NULL,
+    Value DOUBLE
+);
