@@ -43,10 +43,10 @@ Public Class TypeVentsimSensor
 
     Public Property Name() As String
         Get
-
+            Return _name
         End Get
         Set(ByVal value As String)
-
+            _name = value
         End Set
     End Property
 
@@ -96,10 +96,10 @@ Public Class TypeVentsimSensor
     Private _dataTrue As Single
     Public Property DataTrue() As Single 'true data in sensor units or V if unit type is undefined
         Get
-
+            Return _dataTrue
         End Get
         Set(ByVal value As Single)
-
+            _dataTrue = value
         End Set
     End Property
 
@@ -338,10 +338,10 @@ Public Class TypeVentsimSensor
     Private _timeSeconds As Double
     Public Property timeSeconds() As Double
         Get
-
+            Return _timeSeconds
         End Get
         Set(ByVal value As Double)
-
+            _timeSeconds = value
         End Set
     End Property
 
