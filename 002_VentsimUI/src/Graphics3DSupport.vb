@@ -1,0 +1,15 @@
+Namespace Global.VentsimObjects
+
+    ''' <summary>The view a 3D window shows.</summary>
+    Public Class ActiveView
+    End Class
+
+    ''' <summary>The colours a 3D window draws the model in.</summary>
+    Public Class ColorManager
+    End Class
+
+End Namespace
+
+''' <summary>A text box drawn in a 3D window.</summary>
+Public Class TypeTextBox3D
+End Class
