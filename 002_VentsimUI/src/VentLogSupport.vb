@@ -42,7 +42,7 @@ Public Class PaintBoxView
 End Class
 
 ''' <summary>The parts of the user interface the VentLog forms call on.</summary>
-Public Class UserInterface
+Partial Public Class UserInterface
     Public ReadOnly Property GoCavePaintBoxView As New PaintBoxView
 End Class
 
