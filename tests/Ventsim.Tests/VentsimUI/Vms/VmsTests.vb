@@ -75,5 +75,18 @@ Namespace Vms
             End Using
         End Sub
 
+        ' A model name holding a backtick stays inside the quoted table name; a model with no
+        ' controls gives no regions.
+        <Fact>
+        Public Sub ModelNameIsQuotedAsOneTableName()
+            Exec("DROP TABLE IF EXISTS `vms``quote`")
+            Exec("CREATE TABLE `vms``quote` LIKE VMSModel")
+            Using f As New frmVMS()
+                Assert.Empty(f.GetRegionList("vms`quote"))
+                Exec("INSERT INTO `vms``quote` (ID, Region) VALUES (@p0, @p1)", 1, "East")
+                Assert.Equal({"East"}, f.GetRegionList("vms`quote"))
+            End Using
+        End Sub
+
     End Class
 End Namespace
