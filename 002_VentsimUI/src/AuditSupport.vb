@@ -34,7 +34,7 @@ Namespace Global.VentsimData
         Public Property CurrentIndent As Single
 
         ''' <summary>Takes the family, size and style of the label's font.</summary>
-        Public Sub ExtractFont(sample As Control)
+        Public Sub ExtractFont(sample As System.Windows.Forms.Control)
             If sample Is Nothing Then Return
             FontFamily = sample.Font.FontFamily.Name
             FontSize = sample.Font.Size

@@ -73,10 +73,10 @@ End Class
 ''' dialog font.
 ''' </summary>
 Public Class BaseSettings
-    Public Shared cWork As New Control
-    Public Shared DialogFont As Font = Control.DefaultFont
+    Public Shared cWork As New System.Windows.Forms.Control
+    Public Shared DialogFont As Font = System.Windows.Forms.Control.DefaultFont
 
-    Public Shared Sub SetFonts(frm As Control)
+    Public Shared Sub SetFonts(frm As System.Windows.Forms.Control)
         frm.Font = DialogFont
     End Sub
 End Class
