@@ -1,3 +1,4 @@
+Imports VentsimObjects
 ''' <summary>
 ''' The control that shows an airway's property collections in a property grid.
 ''' </summary>
