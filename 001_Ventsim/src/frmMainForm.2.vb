@@ -529,4 +529,14 @@ Partial Public Class frmMainForm
 
 #End Region
 
+#Region " Dialogs opened from the menus "
+
+    Private Sub mnuCavingBlastSimulation_Click(sender As Object, e As EventArgs) Handles mnuCavingBlastSimulation.Click
+        Using dialog As New dlgCavingBlast()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+#End Region
+
 End Class
