@@ -24,6 +24,19 @@ Namespace UI
         End Sub
 
         <Fact>
+        Public Sub EverySettingsPageShowsItsRows()
+            Dim pages = GetType(GlobalizedObject).Assembly.GetTypes().Where(Function(t) t.IsSubclassOf(GetType(GlobalizedObject)) AndAlso Not t.IsAbstract AndAlso t.GetConstructor(Type.EmptyTypes) IsNot Nothing).ToList()
+            Assert.True(pages.Count >= 20)
+            For Each t In pages
+                Dim page = Activator.CreateInstance(t)
+                For Each pd As PropertyDescriptor In TypeDescriptor.GetProperties(page, New Attribute() {BrowsableAttribute.Yes})
+                    pd.GetValue(page)
+                Next
+                Assert.True(TypeDescriptor.GetProperties(page).Count > 0, t.Name)
+            Next
+        End Sub
+
+        <Fact>
         Public Sub NegativeElevationIsRefused()
             gSimEnvironment.elevationAboveSealevel = 120
             Dim page As New clsSimEnvironment
