@@ -31,7 +31,7 @@ End Enum
 ''' The names the unit kinds go by. A unit's measure setting is looked up by its name, so kinds
 ''' given the same name here share one setting.
 ''' </summary>
-Public Module UnitNames
+Public NotInheritable Class UnitNames
     Public Const distance As String = "Distance"
     Public Const area As String = "Area"
     Public Const heat As String = "Heat"
@@ -53,9 +53,11 @@ Public Module UnitNames
     Public Const kFactor As String = "K Factor"
     Public Const EddyConstantKd As String = "Dispersion Constant Kd"
     Public Const eCurrent As String = "Electric Current"
+End Class
 
-    ''' <summary>
-    ''' One unit per IndexTypes member; loadUnitTypes gives each its name.
-    ''' </summary>
+''' <summary>
+''' One unit per IndexTypes member; loadUnitTypes gives each its name.
+''' </summary>
+Public Module UnitTypes
     Public floatTypes(IndexTypes.eCurrent) As QualaTro.TypeUnits
 End Module
