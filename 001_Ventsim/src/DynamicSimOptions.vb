@@ -10,23 +10,24 @@ Public Module LightsOut
 
 End Module
 
-Namespace Globals
+''' <summary>The program's global objects, as the dialogs name them (Globals.Ventsim.Options).</summary>
+Public NotInheritable Class Globals
 
-    ''' <summary>The program's dynamic simulation options, as dlgDynamicSim names them.</summary>
-    Public NotInheritable Class Ventsim
+    Public Shared ReadOnly Ventsim As New GlobalProgram
 
-        Public Shared ReadOnly Options As New DynamicModes
+    Private Sub New()
+    End Sub
 
-        Private Sub New()
-        End Sub
+End Class
 
-    End Class
+''' <summary>The running program: its simulation options.</summary>
+Public Class GlobalProgram
+    Public ReadOnly Options As New DynamicModes
+End Class
 
-    Public Class DynamicModes
+Public Class DynamicModes
 
-        ''' <summary>Include gas diffusion in the dynamic simulation.</summary>
-        Public Modes As Boolean = True
+    ''' <summary>Include gas diffusion in the dynamic simulation.</summary>
+    Public Modes As Boolean = True
 
-    End Class
-
-End Namespace
+End Class
