@@ -537,6 +537,84 @@ Partial Public Class frmMainForm
         End Using
     End Sub
 
+    Private Sub ReferenceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReferenceToolStripMenuItem.Click
+        Using dialog As New frmReferenceManager()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub MenuFileNote_Click(sender As Object, e As EventArgs) Handles MenuFileNote.Click
+        Using dialog As New frmFileNote()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub SelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectToolStripMenuItem.Click
+        Using dialog As New frmSelect()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub AdvancedSelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AdvancedSelectToolStripMenuItem.Click
+        Using dialog As New dlgAdvancedSelect()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub OpenEULAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenEULAToolStripMenuItem.Click
+        Using dialog As New ViewEULA()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub BuildVentDuctToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BuildVentDuctToolStripMenuItem.Click
+        Using dialog As New frmDuctBuild()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub AuditToolToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AuditToolToolStripMenuItem.Click
+        Using dialog As New Audit()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub DynamicScriptToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles DynamicScriptToolStripMenuItem1.Click
+        Using dialog As New dlgDynamicScript()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub ViewScaleManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewScaleManagerToolStripMenuItem.Click
+        Using dialog As New dlgScaleManager()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub AnnualFlywheelResultsTool_Click(sender As Object, e As EventArgs) Handles AnnualFlywheelResultsTool.Click
+        Using dialog As New dlgAnnualFlywheelResults()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub VMSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VMSToolStripMenuItem.Click
+        Using dialog As New frmVMS()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub EscapeRoutesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EscapeRoutesToolStripMenuItem.Click
+        Using dialog As New dlgEscapeRoutes()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub CheckToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckToolStripMenuItem.Click
+        Using dialog As New dlgError()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
 #End Region
 
 End Class
