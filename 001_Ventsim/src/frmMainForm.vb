@@ -11,8 +11,10 @@ Partial Public Class frmMainForm
 
     ''' <summary>
     ''' Creates the controls the fields below declare: each menu item goes under the menu or
-    ''' drop-down whose field comes before it, buttons and the stage combo go on SimStrip, status
-    ''' labels on StatusStrip, and the dock panel fills the rest of the window.
+    ''' drop-down whose field comes before it; buttons, the separators after them and the stage
+    ''' combo go on SimStrip, status labels on StatusStrip, and the dock panel fills the rest of the
+    ''' window. A split button with no items of its own drops down the options menu its name pairs
+    ''' it with.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
@@ -1490,12 +1492,12 @@ Partial Public Class frmMainForm
         Me.SimStrip.Items.Add(Me.ApplyToolStripButton)
         Me.ApplyToolStripButton.Name = "ApplyToolStripButton"
         Me.ApplyToolStripButton.Text = "Apply"
-        Me.ToolSimContaminant.DropDownItems.Add(Me.ToolStripSeparatorBeforeUndoRedoTool)
-        Me.ToolSimContaminant.DropDownItems.Add(Me.ToolStripSeparator3)
+        Me.SimStrip.Items.Add(Me.ToolStripSeparatorBeforeUndoRedoTool)
+        Me.SimStrip.Items.Add(Me.ToolStripSeparator3)
         Me.SimStrip.Items.Add(Me.ToolNewWindow)
         Me.ToolNewWindow.Name = "ToolNewWindow"
         Me.ToolNewWindow.Text = "New Window"
-        Me.ToolSimContaminant.DropDownItems.Add(Me.ToolStripSeparatorAfterMeasureTool)
+        Me.SimStrip.Items.Add(Me.ToolStripSeparatorAfterMeasureTool)
         Me.SimStrip.Items.Add(Me.ToolView2)
         Me.ToolView2.Name = "ToolView2"
         Me.ToolView2.Text = "View2"
@@ -1533,7 +1535,7 @@ Partial Public Class frmMainForm
         Me.SimStrip.Items.Add(Me.ToolFilter)
         Me.ToolFilter.Name = "ToolFilter"
         Me.ToolFilter.Text = "Filter"
-        Me.ToolSmoke2.DropDownItems.Add(Me.toolStripSeparatorBeforeFinancialSimTool)
+        Me.SimStrip.Items.Add(Me.toolStripSeparatorBeforeFinancialSimTool)
         Me.SimStrip.Items.Add(Me.ToolSimRecirc)
         Me.ToolSimRecirc.Name = "ToolSimRecirc"
         Me.ToolSimRecirc.Text = "Sim Recirc"
@@ -1614,7 +1616,7 @@ Partial Public Class frmMainForm
         Me.SimStrip.Items.Add(Me.ToolText)
         Me.ToolText.Name = "ToolText"
         Me.ToolText.Text = "Text"
-        Me.TooSimFinancial.DropDownItems.Add(Me.ToolStripMenuItem40)
+        Me.SimStrip.Items.Add(Me.ToolStripMenuItem40)
         Me.TooSimFinancial.DropDownItems.Add(Me.mainMenuSectionLevel)
         Me.mainMenuSectionLevel.Name = "mainMenuSectionLevel"
         Me.mainMenuSectionLevel.Text = "Section Level"
@@ -1637,7 +1639,7 @@ Partial Public Class frmMainForm
         Me.SimStrip.Items.Add(Me.tooJacobian)
         Me.tooJacobian.Name = "tooJacobian"
         Me.tooJacobian.Text = "too Jacobian"
-        Me.ToolShowAll.DropDownItems.Add(Me.ToolStripMenuItem46)
+        Me.SimStrip.Items.Add(Me.ToolStripMenuItem46)
         Me.ToolShowAll.DropDownItems.Add(Me.SetLockOffsetToolStripMenuItem)
         Me.SetLockOffsetToolStripMenuItem.Name = "SetLockOffsetToolStripMenuItem"
         Me.SetLockOffsetToolStripMenuItem.Text = "Set Lock Offset"
@@ -1871,8 +1873,8 @@ Partial Public Class frmMainForm
         Me.SimStrip.Items.Add(Me.ToolStripButton3)
         Me.ToolStripButton3.Name = "ToolStripButton3"
         Me.ToolStripButton3.Text = "ToolStripButton3"
-        Me.ToolRunMF.DropDownItems.Add(Me.ToolStripSeparatorBeforeStandardSimTool)
-        Me.ToolRunMF.DropDownItems.Add(Me.ToolStripMenuItem74)
+        Me.SimStrip.Items.Add(Me.ToolStripSeparatorBeforeStandardSimTool)
+        Me.SimStrip.Items.Add(Me.ToolStripMenuItem74)
         Me.ToolRunMF.DropDownItems.Add(Me.FreeSplitToolStripMenuItem2)
         Me.FreeSplitToolStripMenuItem2.Name = "FreeSplitToolStripMenuItem2"
         Me.FreeSplitToolStripMenuItem2.Text = "Free Split"
@@ -2738,6 +2740,17 @@ Partial Public Class frmMainForm
         Me.menuWindow.DropDownItems.Add(Me.nextGenModelingMenuItem)
         Me.nextGenModelingMenuItem.Name = "nextGenModelingMenuItem"
         Me.nextGenModelingMenuItem.Text = "next Gen Modeling"
+        Me.ToolSimDyna.DropDown = Me.mnuDynaOptions
+        Me.ToolSimFire.DropDown = Me.mnuFireOptions
+        Me.toolStripLocked.DropDown = Me.ContextMenuLock
+        Me.buttonPlay.DropDown = Me.ToolPlayOptionsMenu
+        Me.ToolAdd2.DropDown = Me.ToolAddOptionMenu
+        Me.ToolDelete.DropDown = Me.ToolDeleteOptionsMenu
+        Me.ToolMove.DropDown = Me.ToolMoveOptions
+        Me.ToolSimContaminant.DropDown = Me.ToolContamOptionMenu
+        Me.ToolVideo.DropDown = Me.ToolVideoOptions
+        Me.btnMeasureItems.DropDown = Me.mnuMeasureItems
+        Me.ToolsimAir.DropDown = Me.mnuAirSimOptions
         Me.MainMenu.Name = "MainMenu"
         Me.MainMenu.Dock = System.Windows.Forms.DockStyle.Top
         Me.SimStrip.Name = "SimStrip"
