@@ -10,9 +10,9 @@ Namespace Global.VentsimObjects.Presets
     End Enum
 
     ''' <summary>
-    ''' A preset entry of the model.
+    ''' A preset entry of the model; a class, as the property pages import it (an interface cannot be imported).
     ''' </summary>
-    Public Interface IPreset
-    End Interface
+    Public Class IPreset
+    End Class
 
 End Namespace
