@@ -61,3 +61,11 @@ Public Module CustomProperties
     End Function
 
 End Module
+
+''' <summary>
+''' How an airway's age is given on the heat page: as an age, or as the date it was mined.
+''' </summary>
+Public Enum AgeOptionType
+    Age
+    MinedDate
+End Enum
