@@ -87,8 +87,14 @@ Namespace DevExpress.XtraEditors
                 Controls.Add(button)
             Next
             _properties.Appearance.ApplyTo(Me)
-            _selectedIndex = -1
-            SelectIndex(FindIndex(_editValue))
+            ' The items changed, not the value: the choice is shown again without a change event,
+            ' as the designer sets the value before it adds the items.
+            _selectedIndex = FindIndex(_editValue)
+            _updating = True
+            For i = 0 To _buttons.Count - 1
+                _buttons(i).Checked = (i = _selectedIndex)
+            Next
+            _updating = False
             ResumeLayout(False)
             LayoutButtons()
         End Sub

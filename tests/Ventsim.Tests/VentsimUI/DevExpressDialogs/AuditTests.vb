@@ -38,6 +38,21 @@ Namespace UI.DevExpressDialogs
             End Using
         End Sub
 
+        <Theory>
+        <InlineData("Heading 1", False, True, False)>
+        <InlineData("Normal", True, False, True)>
+        Public Sub StylesFormOffersTheControlsOfTheChosenStyle(style As String, alignment As Boolean, indentType As Boolean, leftIndent As Boolean)
+            Dim styles = HtmlParams.GetDefaultStyles()
+            Using form As New AuditStyles(styles)
+                form.RadioGroup1.EditValue = "Heading 2"
+                form.RadioGroup1.EditValue = style
+                Assert.Equal(alignment, form.cbeAlignment.Enabled)
+                Assert.Equal(indentType, form.cbeIndentType.Enabled)
+                Assert.Equal(leftIndent, form.txtLeftIndent.Enabled)
+                Assert.Same(styles(style).AuditSample, If(style = "Normal", form.lblTitle, form.lblComment))
+            End Using
+        End Sub
+
         <Fact>
         Public Sub DocumentTakesTheLastMarginOfTheAudit()
             Dim helper As New AuditHelper
