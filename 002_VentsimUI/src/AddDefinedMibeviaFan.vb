@@ -150,7 +150,7 @@ Public Class AddDefinedMibeviaFan
     ''' empty value, so blank cells are bold too. Both branches set a font, so each cell gets an
     ''' explicit style.
     ''' </summary>
-    Private Sub TreeList_GetCustomNodeCellStyle(sender As Object, e As GetCustomNodeCellStyleEventArgs)
+    Private Sub TreeList_GetCustomNodeCellStyle(sender As Object, e As GetCustomNodeCellStyleEventArgs) Handles TreeList.NodeCellStyle
         Dim node As TreeListNode = e.Node
 
         Select Case e.Column.FieldName
@@ -191,7 +191,7 @@ Public Class AddDefinedMibeviaFan
         Return Nothing
     End Function
 
-    Private Async Sub cmbRegion_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Async Sub cmbRegion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRegion.SelectedIndexChanged
         ' Changes made while the form is loading do not mark it as changed; only user selections
         ' do.
         If Not Me._isLoading Then
