@@ -32,6 +32,14 @@ Public Module CoreFunctions
     ''' <summary>
     ''' The pressure curve a fan is read from, as its record line writes it: the curve's name.
     ''' </summary>
+    ''' <summary>
+    ''' The cross product a x b, called on the first vector: (1,0,0).Cross((0,1,0)) gives (0,0,1).
+    ''' </summary>
+    <Extension()>
+    Public Function Cross(ByVal a As Vector3, ByVal b As Vector3) As Vector3
+        Return Vector3.Cross(a, b)
+    End Function
+
     <Extension()>
     Public Function ToStringFile(ByVal curve As fanPressureCurve, ByVal compareOnly As Boolean) As String
         Return curve.ToString

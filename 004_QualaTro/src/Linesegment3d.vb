@@ -173,6 +173,37 @@ Public Structure linesegment3d
         endp = New PointThreeD(p1)
     End Sub
 
+    ''' <summary>
+    ''' A flat segment: each PointF gives X and Y, and Z is 0.
+    ''' </summary>
+    Public Sub New(p0 As PointF, p1 As PointF)
+        Me.New(New Vector3(p0.X, p0.Y, 0), New Vector3(p1.X, p1.Y, 0))
+    End Sub
+
+    ''' <summary>
+    ''' The start as a single-precision vector of its true position; setting it replaces the start.
+    ''' </summary>
+    Public Property P0 As Vector3
+        Get
+            Return CType(start.TruePos, Vector3)
+        End Get
+        Set(value As Vector3)
+            start = New PointThreeD(value)
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The end as a single-precision vector of its true position; setting it replaces the end.
+    ''' </summary>
+    Public Property P1 As Vector3
+        Get
+            Return CType(endp.TruePos, Vector3)
+        End Get
+        Set(value As Vector3)
+            endp = New PointThreeD(value)
+        End Set
+    End Property
+
     Public Function ToLocal() As linesegmentLocal
 
     End Function

@@ -76,6 +76,13 @@ Public Structure vectordbl3
     Public Shared Narrowing Operator CType(ByVal c As vectordbl3) As SharpDX.Vector3
         Return New SharpDX.Vector3(c.x, c.y, c.z)
     End Operator
+    ''' <summary>
+    ''' Each Single is widened to Double and tag starts at 0. Declared Narrowing, like its reverse,
+    ''' so mixed Vector3 and vectordbl3 arithmetic keeps choosing the operators it chose before.
+    ''' </summary>
+    Public Shared Narrowing Operator CType(ByVal c As SharpDX.Vector3) As vectordbl3
+        Return New vectordbl3(c.X, c.Y, c.Z)
+    End Operator
     Public Shared Operator /(ByVal c As vectordbl3, d As Double) As vectordbl3
         Return New vectordbl3(c.x / d, c.y / d, c.z / d)
     End Operator

@@ -1,0 +1,43 @@
+Imports QualaTro
+Imports SharpDX
+Imports VentsimUI
+Imports Xunit
+
+Namespace Core
+    ''' <summary>J35: clsMaths segment intersections and distances, and rotation of double points.</summary>
+    Public Class SegmentTests
+        Private ReadOnly m As New clsMaths
+
+        <Fact>
+        Public Sub CrossingSegmentsMeetWhereTheyCross()
+            Dim a As New lineSegment2d(New System.Drawing.PointF(0, 0), New System.Drawing.PointF(2, 2))
+            Dim b As New lineSegment2d(New System.Drawing.PointF(0, 2), New System.Drawing.PointF(2, 0))
+            Assert.Equal(New Vector3(1, 1, 0), m.is2SegmentIntersection(a, b))
+            Assert.Equal(New Vector3(0), m.is2SegmentIntersection(a, a))
+            Dim c As New linesegment3d(New Vector3(0, 0, 0), New Vector3(2, 2, 0))
+            Dim d As New linesegment3d(New Vector3(0, 2, 0), New Vector3(2, 0, 0))
+            Assert.Equal(New Vector3(1, 1, 0), m.Intersection3Dline(c, d))
+            Assert.Equal(New Vector3(0), m.Intersection3Dline(c, c))
+        End Sub
+
+        <Fact>
+        Public Sub SegmentToSegmentHitsOnlyWithinTheSecondSegment()
+            Dim s1 As New linesegment3d(New Vector3(0, 0, 0), New Vector3(2, 0, 0))
+            Dim hit = m.distanceSegmentToSegment(s1, New linesegment3d(New Vector3(1, -1, 5), New Vector3(1, 1, 5)))
+            Assert.Equal(New Vector3(1, 0, 5), hit.location)
+            Assert.Equal(1.0F, hit.distance)
+            Dim parallel = m.distanceSegmentToSegment(s1, New linesegment3d(New Vector3(0, 1, 0), New Vector3(2, 1, 0)))
+            Dim short1 = m.distanceSegmentToSegment(s1, New linesegment3d(New Vector3(1, 1, 0), New Vector3(1, 3, 0)))
+            Assert.Equal(New pointInfoType, parallel)
+            Assert.Equal(New pointInfoType, short1)
+            Assert.Equal(1.0F, m.DistancePointLine3DQuick(New Vector3(0, 1, 0), s1), 5)
+        End Sub
+
+        <Fact>
+        Public Sub RotatesDoublePointAboutACentre()
+            Dim p As vectordbl3 = m.Rotate(New vectordbl3(2, 1, 1), 90, New vectordbl3(1, 1, 0))
+            Assert.Equal(1.0, p.x, 4)
+            Assert.Equal(0.0, p.y, 4)
+        End Sub
+    End Class
+End Namespace
