@@ -109,6 +109,43 @@ Partial Public Class clsMaths
     End Function
     'MATHS PROBLEMS
 
+    Public Function mergeArray(original() As typePresetHeat, merged() As typePresetHeat) As typePresetHeat()
+        Try
+
+
+            Dim x, id, newid As Integer
+            Dim mx As Integer = -1
+            Dim found As Boolean
+
+            ReDim Preserve original(original.Length - 1 + merged.Length)
+            For x = 0 To merged.Length - 1
+                found = False
+                If x < merged.Length Then
+                    For newid = 0 To original.Length - 1 ' search loops for the new level  (only one work) and old level (merging this with othter file into that file)
+
+                        If original(newid).name = merged(x).name Then ' found the old level location to change to
+                            mx = newid ' mix is location of old to remap to.
+                            found = True
+                            Exit For
+                        End If
+                    Next
+                End If
+                If found = False Then
+                    mx += 1
+                End If
+                mx = (mx + original.Length) Mod original.Length
+                original(mx) = merged(x)
+            Next
+            ReDim Preserve original(mx)
+            For Y = 0 To original.Length - 1
+                original(Y).index = Y
+            Next
+            Return original
+        Catch ex As Exception
+
+            Return Nothing
+        End Try
+    End Function
     Public Function intersectLine2D(ByVal line As lineSegment2d, ByVal boxSide0 As PointF, boxSide1 As PointF) As Single
         ' Get the intersection point.
         Dim grad1, grad2 As Double

@@ -20,9 +20,9 @@ Imports VentsimData
 
 ''' <summary>
 ''' The rest of clsMaths still waiting on types the parts below lack: the barometric pressure of
-''' the mine (mainForm.clsMine.airdata), the level and heat-preset merges (Level.name and index,
-''' typePresetHeat.index), the window-box intersection (WindowBox.side0 to side3) and the air-state
-''' blend (TypeAirStates temp, h, x, s, p and v).
+''' the mine (mainForm.clsMine.airdata), the level merge (Level.name and index), the window-box
+''' intersection (WindowBox.side0 to side3) and the air-state blend (TypeAirStates temp, h, x, s, p
+''' and v).
 ''' </summary>
 Partial Public Class clsMaths
     Public Function BaroPressure(ByVal elevation As Single) As Single
@@ -69,43 +69,6 @@ Partial Public Class clsMaths
                 If x < merged.Length Then
                     For newid = 0 To original.Length - 1 ' search loops for the new level  (only one work) and old level (merging this with othter file into that file)
 
-
-                        If original(newid).name = merged(x).name Then ' found the old level location to change to
-                            mx = newid ' mix is location of old to remap to.
-                            found = True
-                            Exit For
-                        End If
-                    Next
-                End If
-                If found = False Then
-                    mx += 1
-                End If
-                mx = (mx + original.Length) Mod original.Length
-                original(mx) = merged(x)
-            Next
-            ReDim Preserve original(mx)
-            For Y = 0 To original.Length - 1
-                original(Y).index = Y
-            Next
-            Return original
-        Catch ex As Exception
-
-            Return Nothing
-        End Try
-    End Function
-    Public Function mergeArray(original() As typePresetHeat, merged() As typePresetHeat) As typePresetHeat()
-        Try
-
-
-            Dim x, id, newid As Integer
-            Dim mx As Integer = -1
-            Dim found As Boolean
-
-            ReDim Preserve original(original.Length - 1 + merged.Length)
-            For x = 0 To merged.Length - 1
-                found = False
-                If x < merged.Length Then
-                    For newid = 0 To original.Length - 1 ' search loops for the new level  (only one work) and old level (merging this with othter file into that file)
 
                         If original(newid).name = merged(x).name Then ' found the old level location to change to
                             mx = newid ' mix is location of old to remap to.

@@ -1,14 +1,5 @@
 Option Strict Off
 ''' <summary>
-''' A default instance has vNum 0 and vStr Nothing.
-''' </summary>
-Public Structure dataValue
-    Public vNum As Single
-    Public vStr As String
-    Public Sub New(ByVal vS As String, ByVal vN As Single)
-    End Sub
-End Structure
-''' <summary>
 ''' Every member is an Integer that defaults to 0, so a member never assigned cannot be told apart
 ''' from one set to 0.
 ''' </summary>
@@ -130,17 +121,14 @@ Public Structure dataTypes
     Dim airTypeName As Integer
 End Structure
 Public Structure typePresetHeat
+    ''' <summary>
+    ''' The preset's place in its list; clsMaths.mergeArray renumbers it after a merge.
+    ''' </summary>
+    Dim index As Integer
     Dim name As String
     Dim heat As TypeHeatSource
     Dim sortOrder As Single
     Dim icon As Byte
-End Structure
-Public Structure colorArray
-    Dim red As Integer
-    Dim green As Integer
-    Dim blue As Integer
-    Public Sub New(ByVal r As Integer, ByVal g As Integer, ByVal b As Integer)
-    End Sub
 End Structure
 ''' <summary>
 ''' dataRange is Nothing on a default instance and is shared between copies.
@@ -157,24 +145,10 @@ Public Structure dataValueType
     Dim multiTypeSpreadsheet As Integer
     Dim dataRange As Integer()
     Dim format As String
-    Dim unitNumber As Ventsim.uT
-    Public Sub New(ByVal n As String, ByVal includeInDropDownMenu As Boolean, ByVal includeInColourLegend As Boolean, ByVal multipos As Boolean, ByVal stringFormat As String, ByVal unitType As Ventsim.uT, ByVal description As String)
+    Dim unitNumber As uT
+    Public Sub New(ByVal n As String, ByVal includeInDropDownMenu As Boolean, ByVal includeInColourLegend As Boolean, ByVal multipos As Boolean, ByVal stringFormat As String, ByVal unitType As uT, ByVal description As String)
 
     End Sub
-End Structure
-''' <summary>
-''' ranges and colors are arrays, so copies of this structure share them. Replace the array, rather
-''' than editing elements, to keep copies independent.
-''' </summary>
-Public Structure colorConstructor
-    Dim ranges As PointF()
-    Dim colors() As colorArray
-    Dim low As Integer
-    Dim high As Integer
-    Dim lowHide As Boolean
-    Dim highHide As Boolean
-    Dim makeStaticFlag As Boolean
-    Dim spreadMethod As Integer
 End Structure
 Public Structure TypeSimulationState
     Dim airSimulated As Boolean
@@ -260,17 +234,6 @@ Public Structure displayStructure
         Set(ByVal value As Boolean)
         End Set
     End Property
-End Structure
-''' <summary>
-''' Assignment copies the nested structures by value, but profiles.coords is still a shared array.
-''' </summary>
-Public Structure TypeAirwayParameters
-    Dim wall As airAttribute       'Name, resistance, icon
-    Dim res As airAttribute        'Minimum area and distance, resistance and icon
-    Dim shock As airAttribute      'Minimum area, icon and both resistance
-    Dim rock As TypeRockProperties
-    Dim tunnel As TypeTunnels
-    Dim profiles As TypeProfiles
 End Structure
 Public Structure layersType
     Private privateprimaryName As String

@@ -4,7 +4,7 @@ Imports VentsimUI
 Imports Xunit
 
 Namespace Core
-    ''' <summary>J35: clsMaths segment intersections and distances, and rotation of double points.</summary>
+    ''' <summary>J35: clsMaths segment intersections and distances, preset merges, rotation of double points.</summary>
     Public Class SegmentTests
         Private ReadOnly m As New clsMaths
 
@@ -31,6 +31,18 @@ Namespace Core
             Assert.Equal(New pointInfoType, parallel)
             Assert.Equal(New pointInfoType, short1)
             Assert.Equal(1.0F, m.DistancePointLine3DQuick(New Vector3(0, 1, 0), s1), 5)
+        End Sub
+
+        <Fact>
+        Public Sub MergedPresetsReplaceByNameAppendTheRestAndRenumber()
+            Dim a As New typePresetHeat With {.name = "A"}
+            Dim b As New typePresetHeat With {.name = "B", .sortOrder = 1}
+            Dim b2 As New typePresetHeat With {.name = "B", .sortOrder = 2}
+            Dim c As New typePresetHeat With {.name = "C"}
+            Dim merged = m.mergeArray({a, b}, {b2, c})
+            Assert.Equal({"A", "B", "C"}, merged.Select(Function(p) p.name))
+            Assert.Equal(2.0F, merged(1).sortOrder)
+            Assert.Equal({0, 1, 2}, merged.Select(Function(p) p.index))
         End Sub
 
         <Fact>
