@@ -39,26 +39,6 @@ Public Class SortVector3EW
     End Function
 End Class
 ''' <summary>
-''' A differing Z puts the highest Z first here. Ties then go lowest Northing, then lowest Easting,
-''' with the same CInt rounding.
-''' </summary>
-Public Class SortVector3LoHi
-    Public Function Compare(ByVal x As SlimDX.Vector3, ByVal y As SlimDX.Vector3) As Integer
-        If x.Z = y.Z Then
-            'else sort in Z then Y then X (Northing, Easting)
-            If x.Y = y.Y Then
-                Return CInt(x.X - y.X)
-            Else
-                Return CInt(x.Y - y.Y)
-            End If
-        Else
-            'sort in Z so lower z's come first. This allows pushing the vector upwards along cns paths
-            'when it gets to an intersection (High Z inter) it upramps by the difference in the hi z's
-            Return CInt(y.Z - x.Z)
-        End If
-    End Function
-End Class
-''' <summary>
 ''' Highest X first; Y, Z and W play no part.
 ''' </summary>
 Public Class SortVector4HiLo
@@ -94,10 +74,10 @@ Public Class SortLevels : Implements IComparer(Of levelType)
 
             ElseIf x.isShaft = True Then
                 ' x lies wholly below y, so the positive gap puts x after y.
-                If x.MaximumElevation < y.MinimumElevation Then
-                    Return CInt(y.MinimumElevation - x.MaximumElevation)
-                ElseIf y.maximumElevation < x.MinimumElevation Then
-                    Return CInt(y.MaximumElevation - x.minimumElevation)
+                If x.maxRL < y.minRL Then
+                    Return CInt(y.minRL - x.maxRL)
+                ElseIf y.maxRL < x.minRL Then
+                    Return CInt(y.maxRL - x.minRL)
                 Else
                     Return 0
                 End If
@@ -106,31 +86,6 @@ Public Class SortLevels : Implements IComparer(Of levelType)
         End If
 
 
-    End Function
-End Class
-''' <summary>
-''' Highest X first, by plain Integer subtraction with no rounding step.
-''' </summary>
-Public Class SortPoints : Implements IComparer(Of Point)
-
-    Public Function Compare(ByVal x As System.Drawing.Point, ByVal y As System.Drawing.Point) As Integer Implements IComparer(Of System.Drawing.Point).Compare
-        Return y.X - x.X
-    End Function
-End Class
-Public Class SortPointFDesc : Implements IComparer(Of PointF)
-
-
-    Public Function Compare(ByVal x As System.Drawing.PointF, ByVal y As System.Drawing.PointF) As Integer Implements IComparer(Of System.Drawing.PointF).Compare
-        Return CInt(y.Y - x.Y)
-    End Function
-End Class
-''' <summary>
-''' CompareTo yields only -1, 0 or 1, so a gap under 0.5 still orders here, unlike the subtracting
-''' comparers. Lowest Y comes first.
-''' </summary>
-Public Class SortPointFAsc : Implements IComparer(Of PointF)
-    Public Function Compare(ByVal x As System.Drawing.PointF, ByVal y As System.Drawing.PointF) As Integer Implements IComparer(Of System.Drawing.PointF).Compare
-        Return CInt(x.Y.CompareTo(y.Y))
     End Function
 End Class
 ''' <summary>
@@ -150,59 +105,5 @@ End Class
 Public Class SortComboPairByData : Implements IComparer(Of TypeComboPair)
     Public Function Compare(ByVal x As TypeComboPair, ByVal y As TypeComboPair) As Integer Implements IComparer(Of TypeComboPair).Compare
         Return CInt(x.Data - y.Data)
-    End Function
-End Class
-''' <summary>
-''' Higher assignedRes comes first. Within one assignedRes, end bulkheads come first and two end
-''' bulkheads tie. The rest go higher fixedHeight first, then higher index.
-''' </summary>
-Public Class ResSort : Implements IComparer(Of meshStructure)
-
-
-    Public Function Compare(ByVal x As meshStructure, ByVal y As meshStructure) As Integer Implements IComparer(Of meshStructure).Compare
-        If (y.assignedRes = x.assignedRes) Then
-            'sort by bulkhead: isEnd first then RL
-            If y.IsEndBulkhead = True Then
-                If x.IsEndBulkhead = False Then
-                    Return 1
-                End If
-            ElseIf x.IsEndBulkhead = True Then
-                Return -1
-            Else
-                If y.fixedHeight = x.fixedHeight Then
-                    Return y.index - x.index
-                Else
-                    Return CInt(y.fixedHeight - x.fixedHeight)
-                End If
-            End If
-        Else
-            Return CInt(y.assignedRes - x.assignedRes)
-        End If
-    End Function
-End Class
-''' <summary>
-''' Farthest from the camera first.
-''' </summary>
-Public Class TextSortHiLow : Implements IComparer(Of indexTextStructure)
-    Public Function Compare(ByVal x As indexTextStructure, ByVal y As indexTextStructure) As Integer Implements IComparer(Of indexTextStructure).Compare
-        Return CInt(y.distFromCamera - x.distFromCamera)
-    End Function
-End Class
-Public Class TextSortLowHi : Implements IComparer(Of indexTextStructure)
-    Public Function Compare(ByVal x As indexTextStructure, ByVal y As indexTextStructure) As Integer Implements IComparer(Of indexTextStructure).Compare
-        Return CInt(x.distFromCamera - y.distFromCamera)
-    End Function
-End Class
-''' <summary>
-''' Same order as SortPointFDesc: highest Y first.
-''' </summary>
-Public Class PointSortFbyY : Implements IComparer(Of PointF)
-    Public Function Compare(ByVal x As System.Drawing.PointF, ByVal y As System.Drawing.PointF) As Integer Implements IComparer(Of System.Drawing.PointF).Compare
-        Return CInt(y.Y - x.Y)
-    End Function
-End Class
-Public Class PointSortbyY : Implements IComparer(Of Point)
-    Public Function Compare(ByVal x As System.Drawing.Point, ByVal y As System.Drawing.Point) As Integer Implements IComparer(Of System.Drawing.Point).Compare
-        Return y.Y - x.Y
     End Function
 End Class

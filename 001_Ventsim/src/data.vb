@@ -278,6 +278,14 @@ Public Structure levelType
     Dim minRL As Decimal
     Dim maxRL As Decimal
     Dim levelSet As Boolean
+    ''' <summary>
+    ''' What SortLevels orders by: a fixed height first, then the undercreek diagonals by
+    ''' azimuth and the shafts by their RL ranges.
+    ''' </summary>
+    Dim FixedHeight As Single
+    Dim IsShaft As Boolean
+    Dim IsUnderCreekDiag As Boolean
+    Dim MinimumAzimuth As Single
 End Structure
 Public Structure TypeTunnels
     Dim name As String

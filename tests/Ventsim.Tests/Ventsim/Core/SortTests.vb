@@ -1,0 +1,30 @@
+Imports QualaTro
+Imports Xunit
+
+Namespace Core
+    ''' <summary>The core comparers: levels by fixed height, diagonals and shaft RL ranges; vectors by height.</summary>
+    Public Class SortTests
+
+        <Fact>
+        Public Sub LevelsSortByFixedHeightThenDiagonalsThenShaftRanges()
+            Dim s As New SortLevels
+            Assert.True(s.Compare(New levelType With {.FixedHeight = 1}, New levelType With {.FixedHeight = 3}) > 0)
+            Dim diag As New levelType With {.IsUnderCreekDiag = True}
+            Assert.Equal(1, s.Compare(diag, New levelType))
+            Dim low As New levelType With {.IsShaft = True, .minRL = 0, .maxRL = 10}
+            Dim high As New levelType With {.IsShaft = True, .minRL = 20, .maxRL = 30}
+            Dim overlap As New levelType With {.IsShaft = True, .minRL = 5, .maxRL = 25}
+            Dim levels = New List(Of levelType) From {low, high}
+            levels.Sort(s)
+            Assert.Equal(20D, levels(0).minRL)
+            Assert.Equal(0, s.Compare(low, overlap))
+        End Sub
+
+        <Fact>
+        Public Sub VectorsGoLowestFirstThenHighestNorthing()
+            Dim pts = New List(Of SharpDX.Vector3) From {New SharpDX.Vector3(0, 0, 5), New SharpDX.Vector3(0, 0, 1), New SharpDX.Vector3(0, 9, 1)}
+            pts.Sort(AddressOf New SortVector3HiLow().Compare)
+            Assert.Equal({New SharpDX.Vector3(0, 9, 1), New SharpDX.Vector3(0, 0, 1), New SharpDX.Vector3(0, 0, 5)}, pts)
+        End Sub
+    End Class
+End Namespace
