@@ -46,6 +46,16 @@ Namespace Core
         End Sub
 
         <Fact>
+        Public Sub SegmentPairsKeyByTheirCrossTermsAndCompareInOrder()
+            Dim d As New VectorDuo(1, New Vector3(1, 0, 0), New Vector3(0, 1, 0))
+            Dim r As New VectorDuo(1, d.p2, d.p1)
+            Assert.Equal(1.0, d.ToUnique())
+            Assert.Equal(-1.0, r.ToUnique())
+            Assert.True(d <> r)
+            Assert.True(d = New VectorDuo(9, d.p1, d.p2))
+        End Sub
+
+        <Fact>
         Public Sub RotatesDoublePointAboutACentre()
             Dim p As vectordbl3 = m.Rotate(New vectordbl3(2, 1, 1), 90, New vectordbl3(1, 1, 0))
             Assert.Equal(1.0, p.x, 4)
