@@ -26,14 +26,25 @@ Public Structure linesegment3d_Sorted
     Public Overrides Function Equals(obj As Object) As Boolean
         Return True
     End Function
+
+    ''' <summary>
+    ''' The start as a single-precision vector of its true position, as SortByLineSegment reads it.
+    ''' </summary>
+    Public ReadOnly Property p0 As Vector3
+        Get
+            Return CType(start.TruePos, Vector3)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The end as a single-precision vector of its true position.
+    ''' </summary>
+    Public ReadOnly Property p1 As Vector3
+        Get
+            Return CType(endp.TruePos, Vector3)
+        End Get
+    End Property
 End Structure
-
-Public Class SortByLineSegment
-
-    Public Function Compare(x As linesegment3d_Sorted, y As linesegment3d_Sorted) As Integer
-        Return 0
-    End Function
-End Class
 
 <Serializable>
 Public Structure TypeGeometryArray
