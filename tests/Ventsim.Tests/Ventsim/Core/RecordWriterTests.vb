@@ -49,5 +49,18 @@ Namespace Core
                 File.Delete(path)
             End Try
         End Sub
+
+        <Theory>
+        <InlineData(1, 1, "fixed time", "gasSource fan")>
+        <InlineData(0, 2, "decay rate", "gasSource user/airway")>
+        Public Sub SmokeLineNamesOnlyTheFirstKindsOfDispersionAndSource(disType As Integer, source As Integer, dispersion As String, gasSource As String)
+            Dim s As New v_smoke With {.sourceConcentration = 2, .dynamicConcentration = 1, .simConcentrationIn = 2, .simConcentrationOut = 4,
+                                       .dispersionType = disType, .gassource = source}
+            Dim line = s.ToString()
+            Assert.Contains("disType " & dispersion, line)
+            Assert.Contains(gasSource & " |", line)
+            Assert.Equal(3.0F, s.getSourceConcentration)
+            Assert.Equal(3.0, s.simConcentrationAverage)
+        End Sub
     End Class
 End Namespace
