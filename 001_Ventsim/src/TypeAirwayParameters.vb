@@ -1,3 +1,5 @@
+Imports VentsimObjects
+
 ''' <summary>
 ''' Assignment copies the nested structures by value, but profiles.coords is still a shared array.
 ''' </summary>
