@@ -26,14 +26,25 @@ Public Structure linesegment3d_Sorted
     Public Overrides Function Equals(obj As Object) As Boolean
         Return True
     End Function
+
+    ''' <summary>
+    ''' The start as a single-precision vector of its true position, as SortByLineSegment reads it.
+    ''' </summary>
+    Public ReadOnly Property p0 As Vector3
+        Get
+            Return CType(start.TruePos, Vector3)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The end as a single-precision vector of its true position.
+    ''' </summary>
+    Public ReadOnly Property p1 As Vector3
+        Get
+            Return CType(endp.TruePos, Vector3)
+        End Get
+    End Property
 End Structure
-
-Public Class SortByLineSegment
-
-    Public Function Compare(x As linesegment3d_Sorted, y As linesegment3d_Sorted) As Integer
-        Return 0
-    End Function
-End Class
 
 <Serializable>
 Public Structure TypeGeometryArray
@@ -172,6 +183,37 @@ Public Structure linesegment3d
         start = New PointThreeD(p0)
         endp = New PointThreeD(p1)
     End Sub
+
+    ''' <summary>
+    ''' A flat segment: each PointF gives X and Y, and Z is 0.
+    ''' </summary>
+    Public Sub New(p0 As PointF, p1 As PointF)
+        Me.New(New Vector3(p0.X, p0.Y, 0), New Vector3(p1.X, p1.Y, 0))
+    End Sub
+
+    ''' <summary>
+    ''' The start as a single-precision vector of its true position; setting it replaces the start.
+    ''' </summary>
+    Public Property P0 As Vector3
+        Get
+            Return CType(start.TruePos, Vector3)
+        End Get
+        Set(value As Vector3)
+            start = New PointThreeD(value)
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The end as a single-precision vector of its true position; setting it replaces the end.
+    ''' </summary>
+    Public Property P1 As Vector3
+        Get
+            Return CType(endp.TruePos, Vector3)
+        End Get
+        Set(value As Vector3)
+            endp = New PointThreeD(value)
+        End Set
+    End Property
 
     Public Function ToLocal() As linesegmentLocal
 
