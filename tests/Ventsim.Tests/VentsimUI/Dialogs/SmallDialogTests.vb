@@ -45,5 +45,24 @@ Namespace Dialogs
                 Assert.Equal({"N/A", "", "2"}, {d.ChartInfo_PathNumber.Text, d.ChartInfo_TotalTime.Text, d.ChartInfo_SegmentCount.Text})
             End Using
         End Sub
+
+        ' Each message is a row of subject, status and sender; an unread one shows "(unread)" until
+        ' it is opened, which marks it read; delete all collapses the rows.
+        <Fact>
+        Public Sub MessageListShowsUnreadUntilOpened()
+            Dim mail As New ZalnorexLicensing.VentsimMailMessages()
+            mail.info.Add(New List(Of String) From {"Licence renewal", "office@example.com", "2026-12-01", "False", "17", "normal"})
+            mail.info.Add(New List(Of String) From {"Update ready", "office@example.com", "2026-12-02", "True", "18", "normal"})
+            Using d As New dlgMessageListForm()
+                d.PopulateForm(mail)
+                Dim rows = d.FlowLayoutPanel1.Controls.Cast(Of Control)().ToList()
+                Assert.Equal(2, rows.Count)
+                Assert.Equal({"Licence renewal", "(unread)"}, {rows(0).Controls(0).Text, rows(0).Controls(1).Text})
+                Assert.Equal(" ", rows(1).Controls(1).Text)
+                d.DisplayFullMessage(0)
+                Assert.Equal("True", mail.info(0)(mail.info_readLoc))
+                Assert.Equal(" ", rows(0).Controls(1).Text)
+            End Using
+        End Sub
     End Class
 End Namespace
