@@ -165,7 +165,7 @@ Public Class CustomPrintPreviewDialog
     Private Sub _preview_PrintPage(ByVal sender As Object, ByVal e As PrintEventArgs)
     End Sub
 
-    Private Sub _preview_StartPageChanged(ByVal sender As Object, ByVal e As PrintEventArgs)
+    Private Sub _preview_StartPageChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _preview.StartPageChanged
         ' StartPage is zero-based and the box is one-based, so StartPage 0 shows "1".
         _txtStartPage.Text = (_preview.StartPage + 1).ToString()
     End Sub
@@ -229,7 +229,7 @@ Public Class CustomPrintPreviewDialog
 
     Private Sub _btnLast_Click(ByVal sender As Object, ByVal e As EventArgs) Handles _btnLast.Click
 
-        _preview.StartPage = _preview.PageCount
+        _preview.StartPage = _preview.PageCount - 1
     End Sub
 
     Private Sub _btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles _btnCancel.Click
