@@ -64,5 +64,25 @@ Namespace Dialogs
                 Assert.Equal(" ", rows(0).Controls(1).Text)
             End Using
         End Sub
+
+        ' The first load sets the grid up; a load at the same timeline does nothing; a changed
+        ' timeline refills the grid with the active route's segments.
+        <Fact>
+        Public Sub EscapeSegmentsRefillOnlyWhenTheTimelineChanges()
+            CurrentVsetup.ActiveEscape.Segments.Clear()
+            CurrentVsetup.ActiveEscape.Segments.Add(New Object() {"1", "120"})
+            MaxModelTimeline = 0
+            Using d As New dlgEscapeSegments With {.SegmentColumnNames = {"Segment", "Length"}}
+                d.LoadPaths()
+                Assert.True(d.DataGridView1.ReadOnly)
+                Assert.Equal(0, d.DataGridView1.Columns.Count)
+                d.LoadSegmentGrid()
+                Assert.Equal(0, d.DataGridView1.Columns.Count)
+                MaxModelTimeline = 10
+                d.LoadSegmentGrid()
+                Assert.Equal(2, d.DataGridView1.Columns.Count)
+                Assert.Equal("120", d.DataGridView1.Rows(0).Cells(1).Value)
+            End Using
+        End Sub
     End Class
 End Namespace
