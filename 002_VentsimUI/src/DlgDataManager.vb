@@ -54,7 +54,7 @@ Partial Public Class dlgDataManager
     ''' Closing only hides the form and cancels the close, so the same instance is reused; the
     ''' height is put back first so it reopens at DesiredHeight.
     ''' </summary>
-    Private Sub dlgDataManager_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub dlgDataManager_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If DesiredHeight <> Me.Height Then
             Me.Height = DesiredHeight
         End If
@@ -63,7 +63,7 @@ Partial Public Class dlgDataManager
     End Sub
 #End Region
 
-    Private Sub dlgDataManager_HelpButtonClicked(sender As Object, e As EventArgs)
+    Private Sub dlgDataManager_HelpButtonClicked(sender As Object, e As EventArgs) Handles Me.HelpButtonClicked
         WebHelp("1 Home Screen/12 Ventsim Display Options.html")
     End Sub
 
@@ -83,7 +83,7 @@ Partial Public Class dlgDataManager
 
     End Sub
 
-    Private Sub TrackBarGraphSize_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub TrackBarGraphSize_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarGraphSize.ValueChanged
         ' Slider percent becomes a factor: 150 gives 1.5, and the 20 to 400 range gives 0.2 to
         ' 4.0.
         SetTextSize(TrackBarGraphSize.Value / 100)
