@@ -46,18 +46,17 @@ Namespace Dialogs
         End Sub
 
         ' The cylinder from a 0.5 m diameter and the ellipse from a 0.5 x 0.5 m base, both 2 m high.
-        ' Mono's chart throws in BeginInit, so the dialog is taken without its designer and given
-        ' the three inputs the volumes read.
         <Fact>
         Public Sub CavingBlastVolumesOfCylinderAndEllipse()
-            Dim d = DirectCast(Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(dlgCavingBlast)), dlgCavingBlast)
-            d.nmDiameter = New NumericUpDown With {.DecimalPlaces = 2, .Value = 0.5D}
-            d.nmLength = New NumericUpDown With {.DecimalPlaces = 2, .Value = 0.5D}
-            d.nmWidth = New NumericUpDown With {.DecimalPlaces = 2, .Value = 0.5D}
-            d.txtCaveHeight = New TextBox With {.Text = "2"}
-            Dim volume = Function(name As String) GetType(dlgCavingBlast).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, Nothing)
-            Assert.Equal(0.39D, volume("CaveVol"))
-            Assert.Equal(0.39D, volume("EllipticVol"))
+            Using d As New dlgCavingBlast()
+                d.nmDiameter.Value = 0.5D
+                d.nmLength.Value = 0.5D
+                d.nmWidth.Value = 0.5D
+                d.txtCaveHeight.Text = "2"
+                Dim volume = Function(name As String) GetType(dlgCavingBlast).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, Nothing)
+                Assert.Equal(0.39D, volume("CaveVol"))
+                Assert.Equal(0.39D, volume("EllipticVol"))
+            End Using
         End Sub
 
         ' Fixed resistance reads only the fixed box; switching to linear zeroes it.

@@ -36,5 +36,30 @@ Namespace Dialogs
                 Assert.True(d.IsDisposed)
             End Using
         End Sub
+
+        ' The result boxes take the temperatures in the model's units, and each chart series the
+        ' list it charts; the X axes span the heat distribution's points.
+        <Fact>
+        Public Sub ResultsFillTheBoxesAndChartSeries()
+            Dim heat = Enumerable.Range(1, 4).Select(Function(i) Tuple.Create(CSng(i * 10), CSng(i), CSng(i * 2), CSng(i * 3))).ToList()
+            ClsSimulation.annualFlywheelData = New AnnualFlywheelDataType With {
+                .DryBulbColdestOrientationTemperature = 20.5F, .AnnualWetBulbMinimumTemperature = 8, .AnnualDryBulbMaximumTemperature = 31,
+                .AnnualAirwayLagTime = 3, .AnnualPreserveFlywheelData = True, .FlywheelResultType = FlywheelResultMode.AnnualAveragedResult,
+                .AnnualDryBulbTemperature = New List(Of Single) From {10, 12, 14}, .AnnualWetBulbTemperature = New List(Of Single) From {8, 9, 10},
+                .AlphaList = New List(Of Single) From {1, 2, 3}, .HeatDistribution = heat, .CoolerDistribution = heat, .FuelUse = heat}
+            Using d As New dlgAnnualFlywheelResults()
+                d.UpdateData()
+                Assert.Equal({"20.5", "3", "(C)"}, {d.txtSimTempDB.Text, d.txtFlywheelPhaseLag.Text, d.lblTemperatureUnits1.Text})
+                ' The charts are read late-bound, as the tests do not reference the chart assembly.
+                Dim chartOf = Function(name As String) GetType(dlgAnnualFlywheelResults).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+                Dim temp As Object = chartOf("ChartAnnTemp")
+                Dim values = Function(chart As String, series As Integer) DirectCast(chartOf(chart).Series(series).Points, IEnumerable).Cast(Of Object)().Select(Function(p) CDbl(p.YValues(0))).ToArray()
+                Assert.Equal({10.0, 12.0, 14.0}, values("ChartAnnTemp", 0))
+                Assert.Equal({8.0, 9.0, 10.0}, values("ChartAnnHeatAdded", 2))
+                Assert.Equal({10.0, 20.0, 30.0, 40.0}, values("ChartEnergyContent", 3))
+                Assert.Equal(4.0, CDbl(temp.ChartAreas(0).AxisX.Maximum))
+                Assert.Equal({8.0, 31.0}, {CDbl(temp.ChartAreas(0).AxisY.Minimum), CDbl(temp.ChartAreas(0).AxisY.Maximum)})
+            End Using
+        End Sub
     End Class
 End Namespace

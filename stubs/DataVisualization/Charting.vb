@@ -1,0 +1,277 @@
+' Stand-in for System.Windows.Forms.DataVisualization.Charting (see DataVisualization.vbproj):
+' the members the program's charts call, with the values the real enumerations give them.
+Imports System.Collections.ObjectModel
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Windows.Forms
+
+Namespace Global.System.Windows.Forms.DataVisualization.Charting
+
+    Public Enum SeriesChartType
+        Point = 0
+        FastPoint = 1
+        Bubble = 2
+        Line = 3
+        Spline = 4
+        StepLine = 5
+        FastLine = 6
+        Bar = 7
+        StackedBar = 8
+        StackedBar100 = 9
+        Column = 10
+        StackedColumn = 11
+        StackedColumn100 = 12
+        Area = 13
+        SplineArea = 14
+        StackedArea = 15
+        StackedArea100 = 16
+        Pie = 17
+    End Enum
+
+    Public Enum ChartColorPalette
+        None = 0
+        Bright = 1
+        Grayscale = 2
+        Excel = 3
+        Light = 4
+        Pastel = 5
+        EarthTones = 6
+        SemiTransparent = 7
+        Berry = 8
+        Chocolate = 9
+        Fire = 10
+        SeaGreen = 11
+        BrightPastel = 12
+    End Enum
+
+    Public Enum ChartDashStyle
+        NotSet = 0
+        Dash = 1
+        DashDot = 2
+        DashDotDot = 3
+        Dot = 4
+        Solid = 5
+    End Enum
+
+    Public Enum IntervalAutoMode
+        FixedCount = 0
+        VariableCount = 1
+    End Enum
+
+    Public Class LabelStyle
+        Public Property Format As String = ""
+    End Class
+
+    Public Class BorderSkin
+        Public Property BackSecondaryColor As Color = Color.Empty
+    End Class
+
+    Public Class Grid
+        Public Property Enabled As Boolean = True
+        Public Property LineColor As Color = Color.Black
+    End Class
+
+    Public Class TickMark
+        Public Property Enabled As Boolean = True
+    End Class
+
+    ''' <summary>
+    ''' An axis of a chart area. Minimum and Maximum are NaN until set, which means automatic.
+    ''' </summary>
+    Public Class Axis
+        Public Property Minimum As Double = Double.NaN
+        Public Property Maximum As Double = Double.NaN
+        Public Property Interval As Double
+        Public Property IntervalOffset As Double
+        Public Property IntervalAutoMode As IntervalAutoMode
+        Public Property IsStartedFromZero As Boolean = True
+        Public Property IsMarginVisible As Boolean = True
+        Public Property Title As String = ""
+        Public ReadOnly Property LabelStyle As New LabelStyle
+        Public ReadOnly Property MajorGrid As New Grid
+        Public ReadOnly Property MinorGrid As New Grid With {.Enabled = False}
+        Public ReadOnly Property MajorTickMark As New TickMark
+        Public ReadOnly Property MinorTickMark As New TickMark With {.Enabled = False}
+    End Class
+
+    Public Class ChartArea
+        Public Property Name As String = ""
+        Public Property BackColor As Color = Color.Empty
+        Public ReadOnly Property AxisX As New Axis
+        Public ReadOnly Property AxisY As New Axis
+        Public ReadOnly Property AxisX2 As New Axis
+        Public ReadOnly Property AxisY2 As New Axis
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(name As String)
+            Me.Name = name
+        End Sub
+    End Class
+
+    Public Class Legend
+        Public Property Name As String = ""
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(name As String)
+            Me.Name = name
+        End Sub
+    End Class
+
+    Public Class DataPoint
+        Public Property XValue As Double
+        Public Property YValues As Double()
+
+        Public Sub New(xValue As Double, yValue As Double)
+            Me.XValue = xValue
+            Me.YValues = {yValue}
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' The points of a series. Points added by Y value alone take their position, counted from 1,
+    ''' as X.
+    ''' </summary>
+    Public Class DataPointCollection
+        Inherits Collection(Of DataPoint)
+
+        Public Function AddXY(xValue As Double, yValue As Double) As Integer
+            Add(New DataPoint(xValue, yValue))
+            Return Count - 1
+        End Function
+
+        Public Function AddY(yValue As Double) As Integer
+            Return AddXY(Count + 1, yValue)
+        End Function
+
+        ''' <summary>
+        ''' Replaces the points with one per value of the first list; Nothing leaves no points.
+        ''' </summary>
+        Public Sub DataBindY(ParamArray yValue As IEnumerable())
+            Clear()
+            If yValue Is Nothing OrElse yValue.Length = 0 OrElse yValue(0) Is Nothing Then Return
+            For Each y As Object In yValue(0)
+                AddY(Convert.ToDouble(y))
+            Next
+        End Sub
+    End Class
+
+    Public Class Series
+        Public Property Name As String = ""
+        Public Property ChartArea As String = ""
+        Public Property Legend As String = ""
+        Public Property ChartType As SeriesChartType = SeriesChartType.Column
+        Public Property Color As Color = Color.Empty
+        Public Property BorderWidth As Integer = 1
+        Public ReadOnly Property Points As New DataPointCollection
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(name As String)
+            Me.Name = name
+        End Sub
+    End Class
+
+    Public Class ChartAreaCollection
+        Inherits Collection(Of ChartArea)
+
+        Default Public Overloads ReadOnly Property Item(name As String) As ChartArea
+            Get
+                Return Me.First(Function(a) a.Name = name)
+            End Get
+        End Property
+
+        Public Overloads Function Add(name As String) As ChartArea
+            Dim area As New ChartArea(name)
+            Add(area)
+            Return area
+        End Function
+    End Class
+
+    Public Class LegendCollection
+        Inherits Collection(Of Legend)
+
+        Public Overloads Function Add(name As String) As Legend
+            Dim legend As New Legend(name)
+            Add(legend)
+            Return legend
+        End Function
+    End Class
+
+    Public Class SeriesCollection
+        Inherits Collection(Of Series)
+
+        Default Public Overloads ReadOnly Property Item(name As String) As Series
+            Get
+                Return Me.First(Function(s) s.Name = name)
+            End Get
+        End Property
+
+        Public Overloads Function Add(name As String) As Series
+            Dim series As New Series(name)
+            Add(series)
+            Return series
+        End Function
+
+        Public Sub SuspendUpdates()
+        End Sub
+
+        Public Sub ResumeUpdates()
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' A chart that draws each series as a line through its points, scaled to the control.
+    ''' </summary>
+    Public Class Chart
+        Inherits Control
+        Implements ISupportInitialize
+
+        Public ReadOnly Property Series As New SeriesCollection
+        Public ReadOnly Property ChartAreas As New ChartAreaCollection
+        Public ReadOnly Property Legends As New LegendCollection
+        Public Property Palette As ChartColorPalette = ChartColorPalette.BrightPastel
+        Public Property BorderlineDashStyle As ChartDashStyle
+        Public Property BorderlineColor As Color = Color.Black
+        Public Property BorderlineWidth As Integer = 1
+        Public ReadOnly Property BorderSkin As New BorderSkin
+
+        Public Sub New()
+            SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+
+        Public Sub SaveImage(imageFileName As String, format As Imaging.ImageFormat)
+            Using image As New Bitmap(Math.Max(1, Width), Math.Max(1, Height))
+                DrawToBitmap(image, New Rectangle(0, 0, image.Width, image.Height))
+                image.Save(imageFileName, format)
+            End Using
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim points = Series.SelectMany(Function(s) s.Points).ToList()
+            If points.Count = 0 OrElse Width < 2 OrElse Height < 2 Then Return
+            Dim minX = points.Min(Function(p) p.XValue), maxX = points.Max(Function(p) p.XValue)
+            Dim minY = points.Min(Function(p) p.YValues(0)), maxY = points.Max(Function(p) p.YValues(0))
+            Dim spanX = If(maxX > minX, maxX - minX, 1), spanY = If(maxY > minY, maxY - minY, 1)
+            For Each s In Series.Where(Function(x) x.Points.Count > 1)
+                Dim line = s.Points.Select(Function(p) New PointF(CSng((p.XValue - minX) / spanX * (Width - 1)),
+                                                                    CSng((1 - (p.YValues(0) - minY) / spanY) * (Height - 1)))).ToArray()
+                Using pen As New Pen(If(s.Color.IsEmpty, ForeColor, s.Color), s.BorderWidth)
+                    e.Graphics.DrawLines(pen, line)
+                End Using
+            Next
+        End Sub
+    End Class
+
+End Namespace
