@@ -84,5 +84,23 @@ Namespace Dialogs
                 Assert.Equal("120", d.DataGridView1.Rows(0).Cells(1).Value)
             End Using
         End Sub
+
+        ' Hourly intervals: 24 back-to-back hours from midnight, each with 0 to 5 machines and a
+        ' derate below one half; the entries the dialog was given stay as they were.
+        <Fact>
+        Public Sub TrackTimesMakesHourlyIntervals()
+            Dim given As New List(Of typeTrackMachineTimeInput)
+            Using d As New dlgTrackTimes(given, "Decline", "Truck")
+                d.Show()
+                d.SetHourlyIntervals.PerformClick()
+                Dim times = DirectCast(GetType(dlgTrackTimes).GetField("mInputTimes", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d), List(Of typeTrackMachineTimeInput))
+                Assert.Equal(24, times.Count)
+                Assert.Equal(Date.Today, times(0).IntervalStart)
+                Assert.True(times.Zip(times.Skip(1), Function(a, b) a.IntervalEnd = b.IntervalStart).All(Function(x) x))
+                Assert.Equal(Date.Today.AddDays(1), times(23).IntervalEnd)
+                Assert.True(times.All(Function(t) t.TrackMachineCount <= 5 AndAlso t.DerateFraction < 0.5D))
+                Assert.Empty(given)
+            End Using
+        End Sub
     End Class
 End Namespace
