@@ -77,7 +77,7 @@ Public Class PrincipalParent
     End Sub
 End Class
 
-Public Class VentsimVisual
+Partial Public Class VentsimVisual
     ''' <summary>
     ''' Puts the whole grid on the clipboard as text, headers included.
     ''' </summary>

@@ -53,6 +53,36 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Solid = 5
     End Enum
 
+    Public Enum ChartValueType
+        Auto = 0
+        [Double] = 1
+        [Single] = 2
+        Int32 = 3
+        Int64 = 4
+        UInt32 = 5
+        UInt64 = 6
+        [String] = 7
+        Int16 = 8
+        UInt16 = 9
+        DateTime = 10
+        [Date] = 11
+        Time = 12
+        DateTimeOffset = 13
+    End Enum
+
+    Public Enum MarkerStyle
+        None = 0
+        Square = 1
+        Circle = 2
+        Diamond = 3
+        Triangle = 4
+        Cross = 5
+        Star4 = 6
+        Star5 = 7
+        Star6 = 8
+        Star10 = 9
+    End Enum
+
     Public Enum IntervalAutoMode
         FixedCount = 0
         VariableCount = 1
@@ -143,6 +173,14 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Return Count - 1
         End Function
 
+        ''' <summary>
+        ''' A date as X is kept as its OLE automation date, as the real chart keeps it.
+        ''' </summary>
+        Public Function AddXY(xValue As Object, ParamArray yValue As Object()) As Integer
+            Dim x As Double = If(TypeOf xValue Is Date, CDate(xValue).ToOADate(), Convert.ToDouble(xValue))
+            Return AddXY(x, Convert.ToDouble(yValue(0)))
+        End Function
+
         Public Function AddY(yValue As Double) As Integer
             Return AddXY(Count + 1, yValue)
         End Function
@@ -166,7 +204,24 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property ChartType As SeriesChartType = SeriesChartType.Column
         Public Property Color As Color = Color.Empty
         Public Property BorderWidth As Integer = 1
+        Public Property XValueType As ChartValueType
+        Public Property MarkerSize As Integer = 5
+        Public Property MarkerStyle As MarkerStyle
         Public ReadOnly Property Points As New DataPointCollection
+        Private ReadOnly customProperties As New Dictionary(Of String, String)
+
+        ''' <summary>
+        ''' A custom property of the series, such as "PointWidth"; "" when not set.
+        ''' </summary>
+        Default Public Property Item(name As String) As String
+            Get
+                Dim value As String = Nothing
+                Return If(customProperties.TryGetValue(name, value), value, "")
+            End Get
+            Set(value As String)
+                customProperties(name) = value
+            End Set
+        End Property
 
         Public Sub New()
         End Sub
@@ -202,6 +257,27 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         End Function
     End Class
 
+    Public Class Title
+        Public Property Text As String = ""
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(text As String)
+            Me.Text = text
+        End Sub
+    End Class
+
+    Public Class TitleCollection
+        Inherits Collection(Of Title)
+
+        Public Overloads Function Add(text As String) As Title
+            Dim title As New Title(text)
+            Add(title)
+            Return title
+        End Function
+    End Class
+
     Public Class SeriesCollection
         Inherits Collection(Of Series)
 
@@ -215,6 +291,13 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Dim series As New Series(name)
             Add(series)
             Return series
+        End Function
+
+        Public Overloads Function IndexOf(name As String) As Integer
+            For i As Integer = 0 To Count - 1
+                If Me(i).Name = name Then Return i
+            Next
+            Return -1
         End Function
 
         Public Sub SuspendUpdates()
@@ -234,6 +317,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Series As New SeriesCollection
         Public ReadOnly Property ChartAreas As New ChartAreaCollection
         Public ReadOnly Property Legends As New LegendCollection
+        Public ReadOnly Property Titles As New TitleCollection
         Public Property Palette As ChartColorPalette = ChartColorPalette.BrightPastel
         Public Property BorderlineDashStyle As ChartDashStyle
         Public Property BorderlineColor As Color = Color.Black
