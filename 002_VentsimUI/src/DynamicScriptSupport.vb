@@ -2,7 +2,7 @@ Imports System.IO
 Imports QualaTro
 
 ''' <summary>The open project: its full path and its file name.</summary>
-Public Class VentsimVisual
+Partial Public Class VentsimVisual
     Public Shared Property ProjectPath As String = ""
     Public Shared Property ProjectFileName As String = ""
 End Class
