@@ -301,8 +301,8 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub OnAboutClick(ByVal e As Object, ByVal m As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        frmAboutBox.ShowDialog(Me)
+    Private Sub OnAboutClick(ByVal e As Object, ByVal m As System.EventArgs)
+
     End Sub
 
     Private Sub OnExitClick(ByVal e As Object, ByVal m As System.EventArgs)
@@ -530,6 +530,12 @@ Partial Public Class frmMainForm
 #End Region
 
 #Region " Dialogs opened from the menus "
+
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
+        Using dialog As New frmAboutBox()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
 
     Private Sub mnuCavingBlastSimulation_Click(sender As Object, e As EventArgs) Handles mnuCavingBlastSimulation.Click
         Using dialog As New dlgCavingBlast()
