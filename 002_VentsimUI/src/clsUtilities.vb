@@ -15,6 +15,11 @@ Public Enum DirectXTimer
     GetApplicationTime
     GetElapsedTime
     GetElapsedTime2
+    Reset_Elapsed
+    Elapsed
+    TickCount
+    TickCountPerSec
+    Elapsedx1000
 End Enum
 
 Public Structure TypeStringValues
