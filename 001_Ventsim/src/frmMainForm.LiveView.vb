@@ -1,0 +1,26 @@
+''' <summary>
+''' The live simulation the main window holds for the live view: the running mine, the locks
+''' around its display, and the sound player.
+''' </summary>
+Partial Public Class frmMainForm
+
+    ''' <summary>The mine the live view runs; Nothing until one is loaded.</summary>
+    Public CurMine As LiveMine
+
+    ''' <summary>Plays the live view's alarm sound.</summary>
+    Public myPlayer1 As New System.Media.SoundPlayer
+
+    Private ReadOnly _displayLocks As New NumberedLocks
+
+    ''' <summary>
+    ''' Takes display lock id for the caller numbered holder, waiting while another thread holds it.
+    ''' </summary>
+    Public Sub Lock(ByVal id As Integer, ByVal holder As Integer)
+        _displayLocks.Lock(id)
+    End Sub
+
+    Public Sub Unlock(ByVal id As Integer)
+        _displayLocks.Unlock(id)
+    End Sub
+
+End Class
