@@ -329,6 +329,7 @@ Partial Class frmSensorEdit
         'cmbMetricImperial
         '
         Me.cmbMetricImperial.FormattingEnabled = True
+        Me.cmbMetricImperial.Items.AddRange(New Object() {"Metric", "Imperial"})
         Me.cmbMetricImperial.Location = New System.Drawing.Point(308, 27)
         Me.cmbMetricImperial.Name = "cmbMetricImperial"
         Me.cmbMetricImperial.Size = New System.Drawing.Size(49, 21)

@@ -105,7 +105,7 @@ Public Class frmSensorEdit
     ''' </summary>
     Public ChangeMade As Boolean
 
-    Private Sub txtDescription_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txtDescription_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtDescription.TextChanged
         ChangeMade = True
     End Sub
 
@@ -113,7 +113,7 @@ Public Class frmSensorEdit
 
     End Sub
 
-    Private Sub txtDescription_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtDescription_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtDescription.KeyPress
         ValidateEntryField(sender, e)
     End Sub
 
@@ -129,12 +129,12 @@ Public Class frmSensorEdit
 
     End Sub
 
-    Private Sub cmbMetricImperial_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cmbMetricImperial_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbMetricImperial.SelectedIndexChanged
         REM updates cmbUnitType with the correct SI unit. when the user toggles between metric and imperial
         cmbUnitType.Text = UnitTypeAsUnitString(SelectedItem.Default_Reading.UnitsOfMeasurement)
     End Sub
 
-    Private Sub cmbEquipType_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cmbEquipType_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbEquipType.SelectedIndexChanged
         ChangeMade = True
     End Sub
 

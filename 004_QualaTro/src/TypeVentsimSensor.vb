@@ -17,10 +17,10 @@ Public Class TypeVentsimSensor
     Private _active As Boolean
     Public Property Active() As Boolean
         Get
-            Return True
+            Return _active
         End Get
         Set(ByVal value As Boolean)
-
+            _active = value
         End Set
     End Property
 
@@ -318,10 +318,10 @@ Public Class TypeVentsimSensor
     Private _comment As String
     Public Property Comment() As String 'comments concerning the sensor
         Get
-
+            Return _comment
         End Get
         Set(ByVal value As String)
-
+            _comment = value
         End Set
     End Property
 
