@@ -70,10 +70,13 @@ Public Class frmVentLogDataView
 
         ' When the bound table does not leave exactly eight visible columns, the columns are
         ' removed and the table is reloaded, which re-enters this method through RefreshTable.
-        If VLDataGrid.Columns.GetColumnCount(DataGridViewElementStates.Visible) <> 8 Then
-            For intIndex As Integer = 0 To VLDataGrid.Columns.Count - 1
+        ' The grid lets go of its source first, so the reload builds the columns afresh. The
+        ' visible columns are counted one by one: Mono's GetColumnCount always gives 0.
+        If VLDataGrid.Columns.Cast(Of DataGridViewColumn)().Count(Function(c) c.Visible) <> 8 Then
+            For intIndex As Integer = VLDataGrid.Columns.Count - 1 To 0 Step -1
                 VLDataGrid.Columns.RemoveAt(intIndex)
             Next
+            VLDataGrid.DataSource = Nothing
             RefreshTable()
         End If
 
