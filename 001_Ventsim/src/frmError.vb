@@ -52,7 +52,7 @@ Public Class frmError
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
 
         ' This flips the flag instead of reading Checked, so errorDisplay must start in step with
         ' the box.
