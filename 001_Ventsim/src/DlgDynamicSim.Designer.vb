@@ -26,7 +26,7 @@ Partial Class dlgDynamicSim
         Me.btnStep = New System.Windows.Forms.Button()
         Me.btnPause = New System.Windows.Forms.Button()
         Me.BtnCancel = New System.Windows.Forms.Button()
-        Me.timerProgressBarDynamic = New Ventsim.SmoothProgressBar()
+        Me.timerProgressBarDynamic = New Global.VentsimUI.SmoothProgressBar()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.ChkDynaConstrain = New System.Windows.Forms.CheckBox()
         Me.chkDiffusion = New System.Windows.Forms.CheckBox()

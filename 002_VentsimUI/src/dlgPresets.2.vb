@@ -47,7 +47,7 @@ Partial Public Class dlgPresets
         Get
             ' SelectedIndex is -1 when no tab is selected, and CType does not check the result
             ' against the enum, so callers can get a PresetType value with no named member.
-            Return CType(TabControl1.SelectedIndex, PresetType)
+            Return CType(tabPresets.SelectedIndex, PresetType)
         End Get
     End Property
 

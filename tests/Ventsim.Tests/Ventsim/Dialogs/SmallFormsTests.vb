@@ -22,7 +22,7 @@ Namespace Ventsim.Dialogs
         ' number reads as 0, and a half rounds to even.
         <Fact>
         Public Sub TimeControlRaisesTheRoundedSecondsAsTheyAreTyped()
-            Using t As New Global.Ventsim.UserTimeControl()
+            Using t As New Global.VentsimUI.UserTimeControl()
                 Dim seen As New List(Of Integer)
                 AddHandler t.TimeChanged, Sub(total) seen.Add(total)
                 t.TextBoxS1.Text = "2.5"
