@@ -13,4 +13,9 @@ Public Class VentSimModel
     ''' </summary>
     Public Shared NumberOfNodes As Integer
 
+    ''' <summary>
+    ''' The file the model was read from.
+    ''' </summary>
+    Public Property Path As String
+
 End Class

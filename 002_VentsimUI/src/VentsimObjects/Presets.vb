@@ -1,18 +1,26 @@
-Namespace Global.VentsimObjects.Presets
+Namespace Global.VentsimObjects
 
     ''' <summary>
-    ''' The kinds of preset the model keeps (ventilation types, shock losses and the rest).
+    ''' The model's preset libraries (ventilation types, shock losses and the rest); a set of them is
+    ''' what a file's presets load into (clsManagerFiling.CleanUpAirTypeColors).
     ''' </summary>
-    Public Enum PresetType
-        None = 0
-        Ventilation
-        ShockLoss
-    End Enum
+    Public Class Presets
 
-    ''' <summary>
-    ''' A preset entry of the model.
-    ''' </summary>
-    Public Interface IPreset
-    End Interface
+        ''' <summary>
+        ''' The kinds of preset the model keeps.
+        ''' </summary>
+        Public Enum PresetType
+            None = 0
+            Ventilation
+            ShockLoss
+        End Enum
+
+        ''' <summary>
+        ''' A preset entry of the model.
+        ''' </summary>
+        Public Interface IPreset
+        End Interface
+
+    End Class
 
 End Namespace
