@@ -64,5 +64,43 @@ Namespace Dialogs
                 Assert.Equal(" ", rows(0).Controls(1).Text)
             End Using
         End Sub
+
+        ' The first load sets the grid up; a load at the same timeline does nothing; a changed
+        ' timeline refills the grid with the active route's segments.
+        <Fact>
+        Public Sub EscapeSegmentsRefillOnlyWhenTheTimelineChanges()
+            CurrentVsetup.ActiveEscape.Segments.Clear()
+            CurrentVsetup.ActiveEscape.Segments.Add(New Object() {"1", "120"})
+            MaxModelTimeline = 0
+            Using d As New dlgEscapeSegments With {.SegmentColumnNames = {"Segment", "Length"}}
+                d.LoadPaths()
+                Assert.True(d.DataGridView1.ReadOnly)
+                Assert.Equal(0, d.DataGridView1.Columns.Count)
+                d.LoadSegmentGrid()
+                Assert.Equal(0, d.DataGridView1.Columns.Count)
+                MaxModelTimeline = 10
+                d.LoadSegmentGrid()
+                Assert.Equal(2, d.DataGridView1.Columns.Count)
+                Assert.Equal("120", d.DataGridView1.Rows(0).Cells(1).Value)
+            End Using
+        End Sub
+
+        ' Hourly intervals: 24 back-to-back hours from midnight, each with 0 to 5 machines and a
+        ' derate below one half; the entries the dialog was given stay as they were.
+        <Fact>
+        Public Sub TrackTimesMakesHourlyIntervals()
+            Dim given As New List(Of typeTrackMachineTimeInput)
+            Using d As New dlgTrackTimes(given, "Decline", "Truck")
+                d.Show()
+                d.SetHourlyIntervals.PerformClick()
+                Dim times = DirectCast(GetType(dlgTrackTimes).GetField("mInputTimes", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d), List(Of typeTrackMachineTimeInput))
+                Assert.Equal(24, times.Count)
+                Assert.Equal(Date.Today, times(0).IntervalStart)
+                Assert.True(times.Zip(times.Skip(1), Function(a, b) a.IntervalEnd = b.IntervalStart).All(Function(x) x))
+                Assert.Equal(Date.Today.AddDays(1), times(23).IntervalEnd)
+                Assert.True(times.All(Function(t) t.TrackMachineCount <= 5 AndAlso t.DerateFraction < 0.5D))
+                Assert.Empty(given)
+            End Using
+        End Sub
     End Class
 End Namespace
