@@ -8,17 +8,6 @@ Public Class DoubleTrackBar
 End Class
 
 ''' <summary>
-''' A progress bar drawn as one smooth block.
-''' </summary>
-Public Class SmoothProgressBar
-    Inherits ProgressBar
-
-    Public Sub New()
-        Style = ProgressBarStyle.Continuous
-    End Sub
-End Class
-
-''' <summary>
 ''' The 3D screen as the data manager reaches it: the rollover label that shows the item under the
 ''' mouse.
 ''' </summary>

@@ -16,10 +16,10 @@ Namespace Global.VentsimObjects
         End Enum
 
         ''' <summary>
-        ''' A preset entry of the model.
+        ''' A preset entry of the model; a class, as the property pages import it (an interface cannot be imported).
         ''' </summary>
-        Public Interface IPreset
-        End Interface
+        Public Class IPreset
+        End Class
 
     End Class
 
