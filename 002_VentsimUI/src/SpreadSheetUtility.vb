@@ -6,7 +6,7 @@ Imports DevExpress.XtraEditors
 ''' Builds the airway tables: one row for each selected airway in each scenario that contains any,
 ''' grouped in scenario order.
 ''' </summary>
-Public Class SpreadSheetUtility
+Partial Public Class SpreadSheetUtility
     Public Columns As List(Of SpreadSheetColumn)
 
     ''' <summary>

@@ -267,7 +267,7 @@ Public Class Spreadsheet
 
     End Sub
 
-    Private Sub EditMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EditMenuItem_Click(sender As Object, e As EventArgs) Handles EditMenuItem.Click
 
         ' Reads as (EditContextMenuItem Is Nothing) = False, so the block runs only when the item
         ' exists.
@@ -468,7 +468,7 @@ Public Class Spreadsheet
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub SelectAllAirways_Click(sender As Object, e As EventArgs)
+    Private Sub SelectAllAirways_Click(sender As Object, e As EventArgs) Handles SelectAllAirwaysToolStripMenuItem.Click
         ' Same steps as SelectAll_Airways_Click, so a change to one needs the same change in the
         ' other.
         Dim selectedAirways As New List(Of Integer)
@@ -585,7 +585,7 @@ Public Class Spreadsheet
     ''' <summary>
     ''' Saves the current layout and selection through SaveStateSpreadsheet into the active view.
     ''' </summary>
-    Private Sub SaveSavedView_Click(sender As Object, e As EventArgs)
+    Private Sub SaveSavedView_Click(sender As Object, e As EventArgs) Handles btnSaveSavedView.Click
 
         'save the filter system so that the saved view can  remainsthe same next time it is opened
         SaveStateSpreadsheet()

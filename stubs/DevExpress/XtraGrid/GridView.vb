@@ -205,6 +205,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>Replaces the columns by one visible column for each field of the data source.</summary>
         Public Sub PopulateColumns()
+            ' Mono's DataGridView fails to move its current cell off a column being removed.
+            If _grid IsNot Nothing Then _grid.CurrentCell = Nothing
             _columns.Clear()
             If _grid Is Nothing OrElse _grid.DataSource Is Nothing Then Return
             For Each field As PropertyDescriptor In ItemFields(DataList())

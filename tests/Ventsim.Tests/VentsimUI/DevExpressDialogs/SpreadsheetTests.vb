@@ -1,0 +1,86 @@
+Imports System.Windows.Forms
+Imports Xunit
+Imports VentsimUI
+
+Namespace UI.DevExpressDialogs
+    ''' <summary>J16: the spreadsheet's table of airways and its saved views.</summary>
+    Public Class SpreadsheetTests
+        Implements IDisposable
+
+        Public Sub New()
+            TheApp = New VentsimApplication()
+            Dim first As New cScenario With {.ScenarioRef = 7}
+            first.collectAirwayObjects.Add(3, New Dictionary(Of String, Object) From {{"Name", "Drive A"}, {"Quantity", 12.5}})
+            first.collectAirwayObjects.Add(4, New Dictionary(Of String, Object) From {{"Name", "Shaft"}, {"Quantity", 80}})
+            Dim second As New cScenario With {.ScenarioRef = 9}
+            second.collectAirwayObjects.Add(5, New Dictionary(Of String, Object) From {{"Name", "Ramp"}})
+            TheApp.CurrentModel.Scenarios.AddRange({first, second})
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            TheApp = New VentsimApplication()
+        End Sub
+
+        Private Shared Function Columns(ParamArray names As String()) As List(Of SpreadSheetColumn)
+            Return names.Select(Function(n, i) New SpreadSheetColumn(n, True) With {.Ordinal = i + 3}).ToList()
+        End Function
+
+        Private Shared Function ViewOf(form As Spreadsheet) As DevExpress.XtraGrid.Views.Grid.GridView
+            Return DirectCast(form.Controls.Find("gridControl", True).Single(), DevExpress.XtraGrid.GridControl).MainView
+        End Function
+
+        <Fact>
+        Public Sub TableListsTheModelsAirwaysByScenarioWithTheirColumns()
+            Using form As New Spreadsheet
+                form.BuildSpreadSheet(Columns("Name", "Quantity"), "")
+                Dim view = ViewOf(form)
+                Assert.Equal(3, view.RowCount)
+                Assert.Equal({"Row", "Airway", "Display", "Name", "Quantity"},
+                             view.Columns.OrderBy(Function(c) c.VisibleIndex).Select(Function(c) c.FieldName).ToArray())
+                Assert.Equal("4", view.GetRowCellValue(1, "Airway"))
+                Assert.Equal("80", view.GetRowCellValue(1, "Quantity"))
+                Assert.Equal("Ramp", view.GetRowCellValue(2, "Name"))
+                Assert.Equal("", view.GetRowCellValue(2, "Quantity"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub OnlySelectedAirwaysAreListedAndTheFilterKeepsMatchingRows()
+            TheApp.CurrentModel.SelectedAirways.AddRange({5, 3})
+            Using form As New Spreadsheet
+                form.BuildSpreadSheet(Columns("Name"), "")
+                Dim view = ViewOf(form)
+                Assert.Equal({"Drive A", "Ramp"}, {view.GetRowCellValue(0, "Name"), view.GetRowCellValue(1, "Name")})
+                form.BuildSpreadSheet(Columns("Name"), "Name = 'Ramp'")
+                Assert.Equal(1, view.RowCount)
+                Assert.Equal("5", view.GetRowCellValue(0, "Airway"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub SavedViewKeepsNameFilterAndLayoutAndBuildsAgain()
+            Using form As New Spreadsheet
+                form.BuildSpreadSheet(Columns("Name", "Quantity"), "Quantity = '80'")
+                ViewOf(form).Columns.ColumnByFieldName("Quantity").Visible = False
+                form.NewSavedView("Shafts")
+                Dim saved = form.GetView("Shafts")
+                Assert.Equal("Quantity = '80'", saved.FilterString)
+                Assert.False(saved.Columns.Single(Function(c) c.Name = "Quantity").Visible)
+                form.BuildSpreadSheet(saved)
+                Dim view = ViewOf(form)
+                Assert.Equal(1, view.RowCount)
+                Assert.False(view.Columns.ColumnByFieldName("Quantity").Visible)
+                Assert.Equal("Shaft", view.GetRowCellValue(0, "Name"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub BuildWithoutColumnsLeavesTheGridEmpty()
+            Using form As New Spreadsheet
+                form.BuildSpreadSheet(Nothing, "")
+                Assert.Equal(0, ViewOf(form).RowCount)
+            End Using
+        End Sub
+
+    End Class
+End Namespace
