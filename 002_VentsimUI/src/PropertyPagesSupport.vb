@@ -70,3 +70,10 @@ Public Enum AgeOptionType
     Age
     MinedDate
 End Enum
+
+''' <summary>
+''' The fan page's model or fan type changed (SyncFanPropertyPage.FanModelOrTypeChanged).
+''' </summary>
+Public Class FanModelOrTypeChangedEventArgs
+    Inherits EventArgs
+End Class
