@@ -49,7 +49,7 @@ Partial Public Class PropertyGridEditBase
 
 
       ' = CBaseVM переопределяется в классах-наследниках BaseAirwayEditVM, BrakingVM, FaceVM
-      baseViewModel = CType(viewModelHelper.GetViewModel(viewModelType), BaseAirwayEditVM)
+      baseViewModel = CType(viewModelHelper.GetViewModelData(viewModelType), BaseAirwayEditVM)
 
     Catch ex As ArgumentNullException
       ' Only ArgumentNullException is rethrown as NotImplementedException. An InvalidCastException

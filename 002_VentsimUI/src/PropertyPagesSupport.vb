@@ -77,3 +77,9 @@ End Enum
 Public Class FanModelOrTypeChangedEventArgs
     Inherits EventArgs
 End Class
+
+''' <summary>
+''' The view model an airway property grid edits (PropertyGridEditBase.SetViewModelHelper).
+''' </summary>
+Public Class BaseAirwayEditVM
+End Class
