@@ -74,6 +74,35 @@ Namespace UI.DevExpressDialogs
             End Using
         End Sub
 
+        <Theory>
+        <InlineData(4, 0, True, 0)>
+        <InlineData(4, 0, False, 2)>
+        <InlineData(5, 0, True, 0)>
+        <InlineData(6, 9, False, 2)>
+        <InlineData(6, 8, True, 0)>
+        Public Sub ColumnSelectionIsReadByDataTypeOrByPosition(dataType As Integer, position As Integer, visible As Boolean, expected As Integer)
+            Dim oneType As New SpreadSheetColumn("Quantity", visible) With {.DataType = 4}
+            Dim multiple As New SpreadSheetColumn("Gases", visible) With {.DataType = 5, .ShowMultipleDataTypes = True, .ShowMultiplepositions = New List(Of Integer) From {9}}
+            Dim utility As New SpreadSheetUtility(TheApp.SpreadSheet) With {.Columns = New List(Of SpreadSheetColumn) From {oneType, multiple}}
+            Assert.Equal(expected, utility.IsSelected(dataType, position))
+        End Sub
+
+        <Fact>
+        Public Sub SelectAllAirwaysAddsEachListedAirwayOnceToTheModelSelection()
+            For Each airway In TheApp.CurrentModel.Scenarios.SelectMany(Function(sc) sc.collectAirwayObjects)
+                airway.Value("RaKey") = airway.Key
+                airway.Value("RaUPoint.X") = 10
+                airway.Value("RaUPoint.Y") = 20
+            Next
+            Using form As New Spreadsheet
+                form.BuildSpreadSheet(Columns("RaKey", "RaUPoint.X", "RaUPoint.Y"), "")
+                form.SelectAllAirwaysToolStripMenuItem.PerformClick()
+                form.SelectAllAirwaysToolStripMenuItem.PerformClick()
+            End Using
+            Assert.Equal({3, 4, 5}, TheApp.CurrentModel.SelectedAirways)
+            Assert.Equal(DataRangeOption.ShowAirways, TheApp.SpreadSheet.ActiveView.DataRangeOption)
+        End Sub
+
         <Fact>
         Public Sub BuildWithoutColumnsLeavesTheGridEmpty()
             Using form As New Spreadsheet
