@@ -4,9 +4,10 @@ Imports System.ComponentModel
 
 ''' <summary>
 ''' Holds the grid entries for one property page of an airway; the page id is fixed when the object
-''' is built.
+''' is built. The grid shows its entries as the collection's properties.
 ''' </summary>
 Public Class PropertyGridAirwayPropertyCollection
+  Inherits CustomTypeDescriptor
   Private _propertyPageId As PropertyPageId
   Private _objectId As Integer
   Private _Parent As AirwayProperties
@@ -16,6 +17,8 @@ Public Class PropertyGridAirwayPropertyCollection
 
   ' allows soft coding of list
   Private _propertyIndexList As Dictionary(Of String, Integer)
+
+  Private ReadOnly _properties As New List(Of PropertyGridPropertyDescriptor)
 
   ''' <summary>
   ''' The name-to-index dictionary starts empty on each new collection.
@@ -42,9 +45,25 @@ Public Class PropertyGridAirwayPropertyCollection
 
   Public ReadOnly Property Properties As List(Of PropertyGridPropertyDescriptor)
     Get
-      Return Nothing
+      Return _properties
     End Get
   End Property
+
+  Public Function GetEnumerator() As IEnumerator(Of PropertyGridPropertyDescriptor)
+    Return _properties.GetEnumerator()
+  End Function
+
+  Public Overrides Function GetProperties() As PropertyDescriptorCollection
+    Return New PropertyDescriptorCollection(_properties.ToArray(), True)
+  End Function
+
+  Public Overrides Function GetProperties(attributes() As Attribute) As PropertyDescriptorCollection
+    Return GetProperties()
+  End Function
+
+  Public Overrides Function GetPropertyOwner(pd As PropertyDescriptor) As Object
+    Return Me
+  End Function
 
   Public Property Parent As AirwayProperties
     Set(value As AirwayProperties)
@@ -135,8 +154,25 @@ Public Class PropertyGridAirwayPropertyCollection
   End Function
 
   Public Function GetProperty(fieldName As Integer) As PropertyGridPropertyDescriptor
-    Return Nothing
+    Return _properties.FirstOrDefault(Function(pd) pd.PropertyId = fieldName)
   End Function
+
+  Public Sub RemoveProperty(fieldName As Integer)
+    _properties.RemoveAll(Function(pd) pd.PropertyId = fieldName)
+  End Sub
+
+  ''' <summary>
+  ''' Keeps only the entries the selection's collection holds, with the values it holds for them.
+  ''' </summary>
+  Public Sub RestrictCollection(allProperties As AirwayProperties)
+    Dim selection = allProperties.AirwayZero
+    _properties.RemoveAll(Function(pd) selection Is Nothing OrElse selection.GetProperty(pd.PropertyId) Is Nothing)
+    For Each pd In _properties
+      Dim held = selection.GetProperty(pd.PropertyId)
+      pd.OriginalValue = held.OriginalValue
+      pd.CurrentValue = held.CurrentValue
+    Next
+  End Sub
 
 
 End Class

@@ -157,6 +157,9 @@ Public Class SyncAirwayPropertyPage
         CheckMaterialPresetProfile(propertyCollection, theAirway)
         CheckResistanceRegulatorPresetProfile(propertyCollection, theAirway)
         CheckAutoRegulatorProfile(propertyCollection, theAirway)
+
+        m_pgcPropertyGridControl.SelectedObject = propertyCollection
+        m_pgcPropertyGridControl.RetrieveFields()
     End Sub
 
     Private Sub CheckEntryExitNames(ByRef propertyCollection As PropertyGridAirwayPropertyCollection, Optional ByVal theAirway As Airway = Nothing)

@@ -80,9 +80,8 @@ End Class
 End Namespace
 
 ''' <summary>
-''' Edited values are not held by the descriptor itself. GetValue returns Nothing and SetValue does
-''' nothing, so each property keeps an OriginalValue/CurrentValue pair. IsDirty compares only the
-''' two Setting values.
+''' Each property keeps an OriginalValue/CurrentValue pair: the grid reads CurrentValue's display
+''' value and an edit sets CurrentValue. IsDirty compares only the two Setting values.
 ''' </summary>
 Public Class PropertyGridPropertyDescriptor
 	Inherits PropertyDescriptor
@@ -93,8 +92,40 @@ Public Class PropertyGridPropertyDescriptor
 		MyBase.New(name, attrs)
 	End Sub
 
+	''' <summary>A row of an airway page: its id, name and values.</summary>
+	Public Sub New(propertyId As Integer, name As String)
+		MyBase.New(name, New Attribute() {})
+		_PropertyId = propertyId
+		OriginalValue = New PropertyGridPropertyValue
+		CurrentValue = New PropertyGridPropertyValue
+	End Sub
+
 	Public ReadOnly Property PropertyPageId As PropertyPageId
 	Public ReadOnly Property PropertyId As Integer
+
+	''' <summary>The row's name; the page renames array elements.</summary>
+	Public Shadows Property Name As String
+		Get
+			Return If(_rowName, MyBase.Name)
+		End Get
+		Set(value As String)
+			_rowName = value
+		End Set
+	End Property
+	Private _rowName As String
+	Public Overrides ReadOnly Property DisplayName As String
+		Get
+			Return Name
+		End Get
+	End Property
+	Public Property HeaderName As String = ""
+	Public Property IsArray As Boolean
+	Public Property ArrayLength As Integer
+	Public Property GUIIndex As Integer
+	''' <summary>The items a list row offers, the values the selection holds, and the one chosen.</summary>
+	Public Property EditMask As New List(Of ComboListItem)
+	Public Property Values As New List(Of Object)
+	Public Property SelectedItem As ComboListItem
 	Public Property PresetType As Presets.PresetType
 
 	Public Overrides ReadOnly Property Category As String
@@ -329,23 +360,24 @@ Public Class PropertyGridPropertyDescriptor
 
 	Public Overrides ReadOnly Property ComponentType As Type
 		Get
-			Return Nothing
+			Return GetType(PropertyGridAirwayPropertyCollection)
 		End Get
 	End Property
 
 	Public Overrides ReadOnly Property PropertyType As Type
 		Get
-			Return Nothing
+			If Me.CurrentValue?.DisplayValue Is Nothing Then Return GetType(String)
+			Return Me.CurrentValue.DisplayValue.GetType()
 		End Get
 	End Property
 
 	Public Overrides Function GetValue(component As Object) As Object
-		Return Nothing
+		Return Me.CurrentValue?.DisplayValue
 	End Function
 
 	Public Overrides ReadOnly Property IsReadOnly As Boolean
 		Get
-			Return True
+			Return IsReadonlyProperty
 		End Get
 	End Property
 
@@ -392,7 +424,11 @@ Public Class PropertyGridPropertyDescriptor
 		HighlightValue(Highlighted.Unknown)
 	End Sub
 
+	''' <summary>An edit: the value becomes the current setting; a read-only row keeps its value.</summary>
 	Public Overrides Sub SetValue(component As Object, value As Object)
+		If IsReadOnly Then Return
+		Me.CurrentValue.DisplayValue = value
+		Me.CurrentValue.Setting = value
 	End Sub
 
 	Public Sub SetHighlightedValue(component As Object, value As Object, highlighted As Highlighted, Optional allowHighlightOfZero As Boolean = Nothing, Optional doUnitConversion As Boolean = Nothing)
