@@ -255,3 +255,8 @@ Partial Public Class SyncAirwayPropertyPage
     End Sub
 
 End Class
+
+''' <summary>The HVAC page of the airway editor (EditControl's HVAC tab).</summary>
+Public Class HVACEditPage
+    Inherits UserControl
+End Class

@@ -750,4 +750,79 @@ Partial Public Class EditControl
 
     Private ChkUnsavedChanges As Boolean
 
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.ToolTip1 = New ToolTip(Me.components)
+        Me.mnuEdit = New MenuStripEx()
+        Me.EditTab = New TabControl()
+        Me.frmAirway = New TabPage()
+        Me.frmInfo = New TabPage()
+        Me.frmFan = New TabPage()
+        Me.TabFans = New TabControl()
+        Me.TabPage1 = New TabPage()
+        Me.TabPage2 = New TabPage()
+        Me.TabPage3 = New TabPage()
+        Me.frmHeat = New TabPage()
+        Me.frmContam = New TabPage()
+        Me.frmGas = New TabPage()
+        Me.tabRadon = New TabPage()
+        Me.tabDynamic = New TabPage()
+        Me.tabVentlog = New TabPage()
+        Me.frmRecords = New TabPage()
+        Me.tabConnect = New TabPage()
+        Me.HQFireTab = New TabPage()
+        Me.tabHVAC = New TabPage()
+        Me.HvacEditPage1 = New HVACEditPage()
+        Me.SuspendLayout()
+        '
+        'mnuEdit
+        '
+        Me.mnuEdit.Name = "mnuEdit"
+        Me.mnuEdit.Dock = DockStyle.Top
+        '
+        'EditTab
+        '
+        Me.EditTab.Name = "EditTab"
+        Me.EditTab.Dock = DockStyle.Fill
+        Me.EditTab.TabPages.AddRange(New TabPage() {Me.frmAirway, Me.frmInfo, Me.frmFan, Me.frmHeat, Me.frmContam, Me.frmGas, Me.tabRadon, Me.tabDynamic, Me.tabVentlog, Me.frmRecords, Me.tabConnect, Me.HQFireTab, Me.tabHVAC})
+        Me.frmAirway.Name = "frmAirway"
+        Me.frmInfo.Name = "frmInfo"
+        Me.frmFan.Name = "frmFan"
+        Me.frmHeat.Name = "frmHeat"
+        Me.frmContam.Name = "frmContam"
+        Me.frmGas.Name = "frmGas"
+        Me.tabRadon.Name = "tabRadon"
+        Me.tabDynamic.Name = "tabDynamic"
+        Me.tabVentlog.Name = "tabVentlog"
+        Me.frmRecords.Name = "frmRecords"
+        Me.tabConnect.Name = "tabConnect"
+        Me.HQFireTab.Name = "HQFireTab"
+        Me.tabHVAC.Name = "tabHVAC"
+        '
+        'TabFans
+        '
+        Me.TabFans.Name = "TabFans"
+        Me.TabFans.Dock = DockStyle.Fill
+        Me.TabFans.TabPages.AddRange(New TabPage() {Me.TabPage1, Me.TabPage2, Me.TabPage3})
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage3.Name = "TabPage3"
+        Me.frmFan.Controls.Add(Me.TabFans)
+        '
+        'HvacEditPage1
+        '
+        Me.HvacEditPage1.Name = "HvacEditPage1"
+        Me.HvacEditPage1.Dock = DockStyle.Fill
+        Me.tabHVAC.Controls.Add(Me.HvacEditPage1)
+        '
+        'EditControl
+        '
+        Me.Controls.Add(Me.EditTab)
+        Me.Controls.Add(Me.mnuEdit)
+        Me.Name = "EditControl"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
 End Class
