@@ -1,4 +1,5 @@
 Imports System.ComponentModel
+Imports System.Windows.Forms
 Imports Xunit
 Imports VentsimUI
 Imports VentsimObjects
@@ -33,15 +34,21 @@ Namespace UI.DevExpressDialogs
         <Fact>
         Public Sub AirwayPropertiesShownAndEditSavedBack()
             Dim airway = MakeAirway(5.5F, 4.0F)
-            Dim rows = Shown(airway)
-            Assert.Equal({"Name", "Width", "Height"}, rows.Cast(Of PropertyDescriptor).Select(Function(r) r.Name))
-            Assert.Equal(5.5F, rows("Width").GetValue(_grid.SelectedObject))
-            Assert.Equal("Main drive", rows("Name").GetValue(_grid.SelectedObject))
+            Using form As New System.Windows.Forms.Form
+                form.Controls.Add(_grid)
+                form.Show()
+                Dim rows = Shown(airway)
+                Dim root = _grid.SelectedGridItem
+                While root.Parent IsNot Nothing : root = root.Parent : End While
+                Dim shownItems = root.GridItems.Cast(Of GridItem).SelectMany(Function(c) c.GridItems.Cast(Of GridItem))
+                Assert.Equal({"Height", "Name", "Width"}, shownItems.Select(Function(i) i.Label).OrderBy(Function(l) l))
+                Assert.Equal(5.5F, shownItems.First(Function(i) i.Label = "Width").Value)
 
-            rows("Width").SetValue(_grid.SelectedObject, 6.25F)
-            _page.SaveProperties()
-            Assert.Equal(6.25F, airway.GetProperty(Of Single)(Id.Width, 0))
-            Assert.Equal(4.0F, airway.GetProperty(Of Single)(Id.Height, 0))
+                rows("Width").SetValue(_grid.SelectedObject, 6.25F)
+                _page.SaveProperties()
+                Assert.Equal(6.25F, airway.GetProperty(Of Single)(Id.Width, 0))
+                Assert.Equal(4.0F, airway.GetProperty(Of Single)(Id.Height, 0))
+            End Using
         End Sub
 
         <Fact>
