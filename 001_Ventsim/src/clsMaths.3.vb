@@ -19,16 +19,14 @@ Imports System.Runtime.CompilerServices
 Imports VentsimData
 
 ''' <summary>
-''' The rest of clsMaths still waiting on types the parts below lack: the barometric pressure of
-''' the mine (mainForm.clsMine.airdata), the level merge (Level.name and index), the window-box
-''' intersection (WindowBox.side0 to side3) and the air-state blend (TypeAirStates temp, h, x, s, p
-''' and v).
+''' The rest of clsMaths: barometric pressure, the level merge, the window-box intersection and the
+''' air-state blend.
 ''' </summary>
 Partial Public Class clsMaths
     Public Function BaroPressure(ByVal elevation As Single) As Single
         Try
 
-            With mainForm.clsMine.airdata
+            With frmMainForm.clsMine.airdata
                 Dim seaLevel As Single = 101.035 * 1000 ' 101.035 kpa is the avg atmospheric pressure at sea level
                 Dim reduction As Single = 0.00001121 ' .001121 % is the reduction per 8-9 meters aprox
                 Dim ans As Single = seaLevel - (seaLevel * reduction * elevation)
@@ -41,7 +39,7 @@ Partial Public Class clsMaths
     End Function
     Public Function BaroPressure(ByVal elevationHigh As Single, elevationLow As Single, ByVal BaroHigh As Single, ByVal BaroLow As Single, ByVal TempHigh As Single, ByVal TempLow As Single, ByVal HumidHigh As Single, ByVal humidLow As Single) As Single
         Try
-            With mainForm.clsMine.airdata
+            With frmMainForm.clsMine.airdata
                 Dim temp = ((TempHigh / 1000) + (TempLow / 1000)) / 2
                 Dim reduction2 = 1.0475 * (10 ^ -4)
                 Dim elevationdiff2 = (elevationHigh - elevationLow)

@@ -576,6 +576,28 @@ Public Structure WindowBox
         P0 = New Point(CInt((window.P0.X / scale)), CInt((window.P0.Y / scale)))
         P1 = New Point(CInt((window.P1.X / scale)), CInt((window.P1.Y / scale)))
     End Sub
+
+    ''' <summary>The four corners in order round the box, from P0 to P1 and back.</summary>
+    Public ReadOnly Property side0 As PointF
+        Get
+            Return P0
+        End Get
+    End Property
+    Public ReadOnly Property side1 As PointF
+        Get
+            Return New PointF(P1.X, P0.Y)
+        End Get
+    End Property
+    Public ReadOnly Property side2 As PointF
+        Get
+            Return P1
+        End Get
+    End Property
+    Public ReadOnly Property side3 As PointF
+        Get
+            Return New PointF(P0.X, P1.Y)
+        End Get
+    End Property
 End Structure
 
 ''' <summary>

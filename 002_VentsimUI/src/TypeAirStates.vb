@@ -71,11 +71,23 @@ Public Structure TypeAirStates
 	''' Ignorable
 	''' </summary>
 	Public totalH As Double
+	''' <summary>
+	''' Air state blended by clsMaths.BlendTemps: temperature, enthalpy, moisture, pressure and specific volume
+	''' </summary>
+	Public temp, h, x, p, v As Double
 
 
-	Public Function S() As Double
-		Return sensible
-	End Function
+	''' <summary>
+	''' Sensible heat; setting it sets sensible.
+	''' </summary>
+	Public Property S() As Double
+		Get
+			Return sensible
+		End Get
+		Set(value As Double)
+			sensible = value
+		End Set
+	End Property
 	Public Function M() As Double
 		Return latent
 	End Function

@@ -4,7 +4,9 @@ Namespace Global.VentsimObjects
     ''' A named elevation level of the model.
     ''' </summary>
     <Serializable()>
-    Public Class Level
-    End Class
+    Public Structure Level
+        Public name As String
+        Public index As Integer
+    End Structure
 
 End Namespace

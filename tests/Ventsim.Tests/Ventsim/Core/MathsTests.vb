@@ -77,5 +77,32 @@ Namespace Core
             Assert.Equal({"diesel", "wood", "rubber"}, merged.Select(Function(c) c.name))
             Assert.Equal({0, 1, 2}, merged.Select(Function(c) c.index))
         End Sub
+
+        <Fact>
+        Public Sub BarometricPressureFallsWithElevation()
+            Assert.Equal(101035.0F, m.BaroPressure(0.0F))
+            Assert.Equal(99902.4F, m.BaroPressure(1000.0F), 0)
+            Assert.Equal(95499.9F, m.BaroPressure(1000, 0, 90000, 101000, 0, 0, 0, 0), 0)
+        End Sub
+
+        <Fact>
+        Public Sub BlendTempsMixesEachStateByTheRatio()
+            Dim a As New VentsimUI.TypeAirStates With {.temp = 20, .h = 40, .x = 0.01, .S = 10, .p = 100000, .v = 0.8}
+            Dim b As New VentsimUI.TypeAirStates With {.temp = 40, .h = 80, .x = 0.03, .S = 30, .p = 90000, .v = 1.0}
+            Dim air = m.BlendTemps(a, b, 0.25)
+            Assert.Equal({25.0, 50.0, 0.015, 15.0, 97500.0, 0.85}, {air.temp, air.h, air.x, air.S, air.p, air.v}.Select(Function(v) Math.Round(v, 6)))
+        End Sub
+
+        <Fact>
+        Public Sub BoxIntersectionStartsAtTheFirstCornerAndLevelsMergeByName()
+            Dim box As New VentsimUI.WindowBox With {.P0 = New System.Drawing.Point(0, 0), .P1 = New System.Drawing.Point(4, 2)}
+            Dim line As New VentsimUI.lineSegment2d(New System.Drawing.PointF(1, -1), New System.Drawing.PointF(3, 3))
+            Assert.Equal(1.5F, m.intersectLine2D(line, box.side0, box.side1), 4)
+            Assert.Equal(New System.Drawing.PointF(0, 0), m.intersectBox(line, box))
+            Dim merged = m.mergeArray({New VentsimObjects.Level With {.name = "L1"}, New VentsimObjects.Level With {.name = "L2"}},
+                                      {New VentsimObjects.Level With {.name = "L2"}, New VentsimObjects.Level With {.name = "L3"}})
+            Assert.Equal({"L1", "L2", "L3"}, merged.Select(Function(l) l.name))
+            Assert.Equal({0, 1, 2}, merged.Select(Function(l) l.index))
+        End Sub
     End Class
 End Namespace
