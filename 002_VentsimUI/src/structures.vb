@@ -301,3 +301,20 @@ Public Structure TypeVentLogLocationCombo
 
 
 End Structure
+
+''' <summary>
+''' The resistance sort keys of a mesh entry (ResSort): its assigned resistance, whether it is an
+''' end bulkhead, and its fixed height.
+''' </summary>
+Partial Public Structure meshStructure
+    Public assignedRes As Single
+    Public IsEndBulkhead As Boolean
+    Public fixedHeight As Single
+End Structure
+
+''' <summary>
+''' The camera distance of a text entry (TextSortHiLow, TextSortLowHi).
+''' </summary>
+Partial Public Structure indexTextStructure
+    Public distFromCamera As Single
+End Structure

@@ -26,5 +26,21 @@ Namespace Core
             pts.Sort(AddressOf New SortVector3HiLow().Compare)
             Assert.Equal({New SharpDX.Vector3(0, 9, 1), New SharpDX.Vector3(0, 0, 1), New SharpDX.Vector3(0, 0, 5)}, pts)
         End Sub
+
+        <Fact>
+        Public Sub MeshesGoHighestResistanceThenEndBulkheadsThenHighestFixedHeight()
+            Dim s As New ResSort
+            Dim m = Function(res As Single, bulk As Boolean, h As Single, i As Integer) New VentsimUI.meshStructure With {.assignedRes = res, .IsEndBulkhead = bulk, .fixedHeight = h, .index = i}
+            Assert.True(s.Compare(m(1, True, 0, 0), m(5, False, 0, 1)) > 0)
+            Assert.Equal(-1, s.Compare(m(5, True, 0, 0), m(5, False, 9, 1)))
+            Assert.Equal(1, s.Compare(m(5, False, 9, 0), m(5, True, 0, 1)))
+            Assert.Equal(0, s.Compare(m(5, True, 1, 0), m(5, True, 2, 1)))
+            Assert.True(s.Compare(m(5, False, 1, 0), m(5, False, 3, 1)) > 0)
+            Assert.True(s.Compare(m(5, False, 3, 0), m(5, False, 3, 1)) > 0)
+            Dim near As New VentsimUI.indexTextStructure With {.distFromCamera = 2}
+            Dim far As New VentsimUI.indexTextStructure With {.distFromCamera = 9}
+            Assert.True(New TextSortHiLow().Compare(far, near) < 0)
+            Assert.True(New TextSortLowHi().Compare(far, near) > 0)
+        End Sub
     End Class
 End Namespace
