@@ -42,5 +42,16 @@ Namespace Core
             Assert.True(New TextSortHiLow().Compare(far, near) < 0)
             Assert.True(New TextSortLowHi().Compare(far, near) > 0)
         End Sub
+
+        <Fact>
+        Public Sub AirwaysGoHighestResistanceFirstOrLowestIdentifierFirst()
+            Dim a As New TypeVentsimAirway With {.identifier = 7, .ventresistance = New VentsimObjects.airAttribute With {.value = 0.5}}
+            Dim b As New TypeVentsimAirway With {.identifier = 2, .ventresistance = New VentsimObjects.airAttribute With {.value = 3}}
+            Dim byRes As New List(Of TypeVentsimAirway) From {a, b}
+            byRes.Sort(New SortVentAirwaysR)
+            Assert.Equal({2, 7}, byRes.Select(Function(w) w.identifier))
+            Assert.Equal(1, New SortByAirway().Compare(a, b))
+            Assert.Equal(0, New SortVentAirwaysR().Compare(a, a))
+        End Sub
     End Class
 End Namespace
