@@ -26,12 +26,4 @@ Public Class SortByPolgyon
         Return 0
     End Function
 End Class
-
-Public Class SortByLineSegment
-    Private _descending As Boolean
-
-    Function Compare(x As linesegment3d_Sorted, y As linesegment3d_Sorted) As Integer
-        Return 0
-    End Function
-End Class
 End Namespace
