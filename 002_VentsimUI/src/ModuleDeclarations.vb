@@ -389,6 +389,8 @@ Public Structure TypeComboArray
     Implements IComparer(Of TypeComboArray)
     Public data As Single
     Public text As String()
+    ''' <summary>The name and raw data path SortCustom.SortTypeComboArray orders by.</summary>
+    Public Name, RawDataPath As String
 
     Public Function Compare(x As TypeComboArray, y As TypeComboArray) As Integer Implements IComparer(Of TypeComboArray).Compare
         ' The order is ascending by data; Single.CompareTo places NaN before every number.
@@ -746,6 +748,8 @@ Public Structure single2d
 End Structure
 
 Public Structure Point5F
+    ''' <summary>The point SortCustom.SortPoint5F orders by.</summary>
+    Public Point As Point4F
     Public X As Single
     Public A As Single
     Public B As Single

@@ -13,6 +13,13 @@ Public Structure point2ID
         value = _value
     End Sub
 
+    ''' <summary>The value in single precision (Point2IDSortFbyValue sorts by it).</summary>
+    Public ReadOnly Property valueF As Single
+        Get
+            Return CSng(value)
+        End Get
+    End Property
+
 End Structure
 
 <Serializable()>
@@ -43,6 +50,9 @@ End Structure
 
 <Serializable()>
 Public Structure typeDynamicQueue
+    ''' <summary>The dates and plank flags SortTimeQueue orders entries by.</summary>
+    Public dateStartDynamics, dateEnd As Date
+    Public PlankDim, PlankFS, PlankRamp As Boolean
 
     Public timeInQueue As Double
     Public timeOld As Double
@@ -303,13 +313,16 @@ Public Structure TypeVentLogLocationCombo
 End Structure
 
 ''' <summary>
-''' The resistance sort keys of a mesh entry (ResSort): its assigned resistance, whether it is an
-''' end bulkhead, and its fixed height.
+''' The sort keys of a mesh entry (ResSort): its assigned resistance, whether it is an end
+''' bulkhead, and its fixed height.
 ''' </summary>
 Partial Public Structure meshStructure
     Public assignedRes As Single
     Public IsEndBulkhead As Boolean
     Public fixedHeight As Single
+    ''' <summary>The region and height SortCustom.ResSort bundles entries by.</summary>
+    Public Region As Integer
+    Public Y As Single
 End Structure
 
 ''' <summary>
@@ -317,4 +330,6 @@ End Structure
 ''' </summary>
 Partial Public Structure indexTextStructure
     Public distFromCamera As Single
+    ''' <summary>The height and northing SortCustom.TextSortHiLow and TextSortLowHi order by.</summary>
+    Public y, z As Single
 End Structure

@@ -15,6 +15,10 @@
 	''' </summary>
 	Public Property Value As Single
 	Public Property Dimension As Integer
+	''' <summary>
+	''' The position of the point along its series (SortCustom.SortPoint5F orders by it).
+	''' </summary>
+	Public Property Point As Single
 
 	''' <summary>
 	''' This and the properties below always read 0 and discard any value written to them.
