@@ -45,7 +45,7 @@ Public Class ConvertFansToDuctFans
                 Dim p1 As QualaTro.FanPointType = fanPoints(i)
                 Dim p2 As QualaTro.FanPointType = fanPoints(i + 1)
                 If p1.volume_m3ps = p2.volume_m3ps Then
-                    fanPoints.RemoveAt(i)
+                    fanPoints.RemoveAt(i + 1)
                 End If
             Next
             ' Add the converted points.

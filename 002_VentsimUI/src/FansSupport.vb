@@ -52,3 +52,63 @@ End Module
 Partial Public Class ComboBoxSeperator
     Public Property disProperty As Boolean
 End Class
+
+''' <summary>
+''' The current database's fan library, as the fan import places and numbers a new fan.
+''' </summary>
+Public Module FanDatabaseState
+    Public gDatabase As New VentsimData.clsVentsimDatabase
+
+    ''' <summary>One more than the highest fan number in the library; 1 for an empty library.</summary>
+    Public ReadOnly Property nextFanID As Integer
+        Get
+            Dim fans = VentsimObjects.FanDatabaseCreatorUI.GetDatabase(gDatabase).fans
+            Return If(fans.Count = 0, 1, fans.Max(Function(f) f.fanID) + 1)
+        End Get
+    End Property
+
+    ''' <summary>The length unit the model shows.</summary>
+    Public ReadOnly Property visibleUnitLength As QualaTro.AllUnitType
+        Get
+            Return If(Old_UnitsConversion.metricUnits, QualaTro.AllUnitType.Length_m, QualaTro.AllUnitType.Length_ft)
+        End Get
+    End Property
+
+    ''' <summary>A length in metres or feet in the other unit (or the same).</summary>
+    Public Function ConvertUnitsAndGet(value As Single, fromUnit As QualaTro.AllUnitType, toUnit As QualaTro.AllUnitType) As Single
+        If fromUnit = toUnit Then Return value
+        If fromUnit = QualaTro.AllUnitType.Length_m AndAlso toUnit = QualaTro.AllUnitType.Length_ft Then Return CSng(value / 0.3048)
+        If fromUnit = QualaTro.AllUnitType.Length_ft AndAlso toUnit = QualaTro.AllUnitType.Length_m Then Return CSng(value * 0.3048)
+        Throw New ArgumentException("Cannot convert " & fromUnit.ToString() & " to " & toUnit.ToString() & ".")
+    End Function
+
+    ''' <summary>A fan from the service starts from empty fan data, as a new fan of the library.</summary>
+    Public Sub ApiFanUpdateWithDB(fan As VentsimObjects.Fan)
+        fan.fanData = New VentsimObjects.FanData
+    End Sub
+
+    ''' <summary>The fan details the library keeps: its number and its description (the model).</summary>
+    Public Function packet(apiFan As RecommendFan.ApiFan, fanID As Integer) As Object
+        Dim table As New Hashtable
+        table("ID") = fanID
+        table("DESCRIPTION") = If(apiFan.FanDatabase Is Nothing, "", apiFan.FanDatabase.Model)
+        Return table
+    End Function
+End Module
+
+''' <summary>
+''' Where the fan library puts a new fan.
+''' </summary>
+Public Module FanLibraryUI
+    Private Const Spacing As Double = 10
+
+    ''' <summary>The first place along x, a spacing apart, that no fan of the library stands on.</summary>
+    Public Function GetOpenSpace() As QualaTro.VectorType
+        Dim fans = VentsimObjects.FanDatabaseCreatorUI.GetDatabase(gDatabase).fans
+        Dim x As Double = 0
+        While fans.Any(Function(f) f.location.x = x AndAlso f.location.y = 0 AndAlso f.location.z = 0)
+            x += Spacing
+        End While
+        Return New QualaTro.VectorType(x, 0, 0)
+    End Function
+End Module

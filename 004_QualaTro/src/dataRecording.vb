@@ -53,6 +53,13 @@ Public Class FanPointType
     Private mQuantityPower As Single
     Private mSimPressure As Single
     Private mSimQuantity As Single
+    ' A curve point as the fan library holds it: flow, pressure, the speed it was measured at and
+    ' how the pressure is read.
+    Public volume_m3ps As Single
+    Public pressure_kPa As Single
+    Public frequency_hz As Single
+    Public fanEfficiency As Single
+    Public pressureType As PressureConvert
     Public Property StaticPressure As Single
         Get
             Return 0
@@ -209,3 +216,10 @@ Public Class FanPointType
         Return Nothing
     End Function
 End Class
+
+''' <summary>
+''' How a fan curve point's pressure is read.
+''' </summary>
+Public Enum PressureConvert
+    vacuum
+End Enum

@@ -1,0 +1,7 @@
+''' <summary>
+''' The shape of a fan's tube.
+''' </summary>
+Public Enum TubeShapeType
+    Circular
+    Rectangular
+End Enum
