@@ -113,7 +113,7 @@ Public Class frmLevels
         End Function
     End Class
 
-    Private Sub Undo(sender As Object, e As EventArgs)
+    Private Sub Undo(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click
         PerformUndo()
     End Sub
 
