@@ -112,3 +112,12 @@ Public Module FanLibraryUI
         Return New QualaTro.VectorType(x, 0, 0)
     End Function
 End Module
+
+Partial Public Class ComboBoxSeperator
+    ''' <summary>What the list keeps apart.</summary>
+    Public Enum AddItem
+        SeperateFan
+    End Enum
+
+    Public Property Type As AddItem
+End Class

@@ -1,0 +1,31 @@
+Imports Xunit
+Imports VentsimUI
+
+Namespace Dialogs
+    ''' <summary>J28: the door editor's information page.</summary>
+    Public Class EditDoorTests
+
+        ' The index comes from the door, the wet bulbs from the entry named by g_Doorname; with no
+        ' entry of that name the entry shown before stays.
+        <Fact>
+        Public Sub UpdateInfoShowsTheNamedEntry()
+            Dim shown As New DoorEntry With {.name = "Old"}
+            shown.pressureElement.WB_IN = 1
+            Dim named As New DoorEntry With {.name = "Main door"}
+            named.pressureElement.WB_IN = 21.5F
+            named.pressureElement.WB_OUT = 24
+            g_soe = New DoorEntryStore
+            g_soe.doors.Add(named)
+            g_doorSheffer = shown
+            g_Doorname = "Main door"
+            Using d As New dlgEditDoor()
+                d.UpdateInfo(New VentsimObjects.Door With {.Index = 7})
+                Assert.Equal({"7", (21.5).ToString(), "24"}, {d.txtIndexMain.Text, d.txtMIN.Text, d.txtMOUT.Text})
+                g_Doorname = "No such door"
+                g_doorSheffer = shown
+                d.UpdateInfo(New VentsimObjects.Door With {.Index = 8})
+                Assert.Equal("1", d.txtMIN.Text)
+            End Using
+        End Sub
+    End Class
+End Namespace
