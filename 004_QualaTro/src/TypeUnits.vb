@@ -43,6 +43,27 @@ Public Structure TypeUnits
     Public mappedName As String
 
 #Region "Constructors"
+    ''' <summary>The model's length unit (metres, feet shown in imperial).</summary>
+    Public Shared ReadOnly Property Length As TypeUnits
+        Get
+            Return UnitOf(uT.length, "m", "ft", 3.28084F)
+        End Get
+    End Property
+
+    ''' <summary>A plain number with no unit.</summary>
+    Public Shared ReadOnly Property NoUnits As TypeUnits
+        Get
+            Return UnitOf(uT.none, "", "", 1)
+        End Get
+    End Property
+
+    ''' <summary>The model's unit of this kind once the units are set up (uV); before that the unit
+    ''' made from the symbols given.</summary>
+    Private Shared Function UnitOf(kind As uT, si As String, bi As String, convert As Single) As TypeUnits
+        If uV IsNot Nothing AndAlso kind < uV.Length Then Return uV(kind)
+        Return New TypeUnits(si, si, bi, convert, 0, 2, 2)
+    End Function
+
     Public Function UnitName() As String
         Return _unitSymbol
     End Function
