@@ -70,3 +70,16 @@ Public Enum AgeOptionType
     Age
     MinedDate
 End Enum
+
+''' <summary>
+''' The fan page's model or fan type changed (SyncFanPropertyPage.FanModelOrTypeChanged).
+''' </summary>
+Public Class FanModelOrTypeChangedEventArgs
+    Inherits EventArgs
+End Class
+
+''' <summary>
+''' The view model an airway property grid edits (PropertyGridEditBase.SetViewModelHelper).
+''' </summary>
+Public Class BaseAirwayEditVM
+End Class
