@@ -66,6 +66,16 @@ Namespace UI.DevExpressDialogs
         End Sub
 
         <Fact>
+        Public Sub EmptySelectionLeavesTheGridAsItWas()
+            Dim airway = MakeAirway(5.0F, 4.0F)
+            Dim shownBefore = Shown(airway).Count
+            SharedData.TheModel.EditAirways.SelectedAirways.Clear()
+            _page.MarkNonIdenticalProperties(airway, _properties)
+            Assert.Equal(3, shownBefore)
+            Assert.Equal(shownBefore, TypeDescriptor.GetProperties(_grid.SelectedObject).Count)
+        End Sub
+
+        <Fact>
         Public Sub ReadOnlyPropertyRefusesAnEdit()
             Dim pd As New PropertyGridPropertyDescriptor(Id.IndexNumber, "IndexNumber") With {.IsReadonlyProperty = True}
             pd.InitialiseInteger(12)
