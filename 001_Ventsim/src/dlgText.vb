@@ -109,8 +109,8 @@ Public Class dlgText
     ''' Walks the whole control tree. Every control whose flag reads 1 (multi) or 2 (isSet) gets Tag
     ''' "0" and the dataUnChanged back colour.
     ''' </summary>
-    Public Sub ResetControlColourFlag(ByVal page As Control)
-        For Each c As Control In page.Controls
+    Public Sub ResetControlColourFlag(ByVal page As System.Windows.Forms.Control)
+        For Each c As System.Windows.Forms.Control In page.Controls
             Dim ct As String = CStr(c.Tag)
             If ct = "" Then ct = CStr(c.Text)
             Dim val As Integer

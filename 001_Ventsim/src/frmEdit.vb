@@ -1,4 +1,4 @@
-Imports System.Math
+﻿Imports System.Math
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmEdit
     Inherits System.Windows.Forms.Form
@@ -128,8 +128,7 @@ Partial Public Class frmEdit
     Friend WithEvents TabFans As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     ''' <summary>
-    ''' The three graph fields are Super2d3dGraphLibrary types, so the form cannot build or load
-    ''' unless that library is referenced.
+    ''' The three graph fields are Super2d3dGraphLibrary types (stubs/Super2d3dGraphLibrary).
     ''' </summary>
     Friend WithEvents GraphPressure As Super2d3dGraphLibrary.Super2d3dGraph
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
@@ -277,10 +276,9 @@ Partial Public Class frmEdit
     Friend WithEvents RBIndividualShow As System.Windows.Forms.RadioButton
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     ''' <summary>
-    ''' MenuStrip1 is typed Ventsim.MenuStripEx rather than the stock MenuStrip, so that type has to
-    ''' be built before the designer can open this form.
+    ''' MenuStrip1 is typed MenuStripEx (002's VentsimUI.MenuStripEx) rather than the stock MenuStrip.
     ''' </summary>
-    Friend WithEvents MenuStrip1 As Ventsim.MenuStripEx
+    Friend WithEvents MenuStrip1 As VentsimUI.MenuStripEx
     Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetFixedFlowResistanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EnterPressureSurveyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

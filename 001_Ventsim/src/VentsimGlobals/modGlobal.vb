@@ -8,7 +8,7 @@ Module modGlobal
     ''' once, when the module is first used, so a later UI culture change leaves these names
     ''' unchanged unless they are reassigned.
     ''' </summary>
-    Public shapeNames() As String = {My.Resources.Resources.Enum_square, My.Resources.Resources.Enum_round, My.Resources.Resources.Enum_arched, My.Resources.Resources.Enum_shanty, My.Resources.Resources.Enum_irregular}
+    Public shapeNames() As String = {QualaTro.My.Resources.Resources.Enum_square, QualaTro.My.Resources.Resources.Enum_round, QualaTro.My.Resources.Resources.Enum_arched, QualaTro.My.Resources.Resources.Enum_shanty, QualaTro.My.Resources.Resources.Enum_irregular}
     Private selectedContourSensorName As String = ""
 
     ''' <summary>
@@ -16,8 +16,8 @@ Module modGlobal
     ''' culture change through My.Application does not update these fields; they keep referring to
     ''' the earlier culture.
     ''' </summary>
-    Public currencyFormat As System.Globalization.CultureInfo = My.Application.Culture
-    Public numberFormat As System.Globalization.NumberFormatInfo = My.Application.Culture.NumberFormat
+    Public currencyFormat As System.Globalization.CultureInfo = Global.Ventsim.My.Application.Culture
+    Public numberFormat As System.Globalization.NumberFormatInfo = Global.Ventsim.My.Application.Culture.NumberFormat
     Private lastFormName As String = ""
     Private lastMessage As String = ""
 

@@ -86,6 +86,13 @@ Public Class LineofTwoPoints
         Return Nothing
     End Function
 
+    'foot of the perpendicular from P to this line (through Origin with Slope; an infinite slope is a vertical line)
+    Public Function getFoot(ByVal P As myPoint) As myPoint
+        If Single.IsInfinity(Slope) Then Return New myPoint(Origin.X, P.Y)
+        Dim t As Single = ((P.X - Origin.X) + (P.Y - Origin.Y) * Slope) / (1 + Slope * Slope)
+        Return New myPoint(Origin.X + t, Origin.Y + t * Slope)
+    End Function
+
     Public Function isPerpendicularTo(line2 As LineofTwoPoints) As Boolean
 
 

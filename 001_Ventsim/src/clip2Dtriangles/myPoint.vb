@@ -34,8 +34,8 @@ Namespace clip2Dtriangles
             Return P2
         End Function
         Public Function ifContainedIn(rect As myRectangle) As Boolean
-            ' Any crossing count of one or more counts as inside; zero means outside.
-            Return If(rect.getCrossingNumber(Me) >= 1, True, False)
+            ' An odd crossing count means inside; an even one (0, or 2 left of the box) outside.
+            Return If(rect.getCrossingNumber(Me) Mod 2 = 1, True, False)
         End Function
     End Class
 End Namespace

@@ -112,6 +112,18 @@ Public Class myRectangle
         Return Nothing
     End Function
 
+    'number of the box's sides that a ray from P towards +X crosses (each side taken half-open in Y)
+    Public Function getCrossingNumber(ByVal P As myPoint) As Integer
+        Dim v() As myPoint = {TopLeft, TopRight, BottomRight, BottomLeft, TopLeft}
+        Dim cn As Integer = 0
+        For i As Integer = 0 To 3
+            If (v(i).Y <= P.Y AndAlso v(i + 1).Y > P.Y) OrElse (v(i).Y > P.Y AndAlso v(i + 1).Y <= P.Y) Then
+                If P.X < v(i).X + (P.Y - v(i).Y) / (v(i + 1).Y - v(i).Y) * (v(i + 1).X - v(i).X) Then cn += 1
+            End If
+        Next
+        Return cn
+    End Function
+
 End Class
 
 End Namespace
