@@ -121,3 +121,11 @@ Partial Public Class ComboBoxSeperator
 
     Public Property Type As AddItem
 End Class
+
+Partial Public Class ApiFanImportUtility
+    ''' <summary>Whether the fan library already holds a fan imported for this model.</summary>
+    Public Function IsExistingImportedFolder(model As String) As Boolean
+        Dim fans = VentsimObjects.FanDatabaseCreatorUI.GetDatabase(gDatabase).fans
+        Return fans.Any(Function(f) f.fanData IsNot Nothing AndAlso f.fanData.description = model)
+    End Function
+End Class

@@ -27,6 +27,8 @@ Namespace Dialogs
             Assert.Equal(4.0, fan.fanData.curvePoints(1).volume_m3ps, 3)
             Assert.Equal(5.1, fan.fanData.curvePoints(1).pressure_kPa, 3)
             Assert.Equal(100.0F, fan.lowSpeed)
+            Assert.True(New ApiFanImportUtility().IsExistingImportedFolder("AXM-1000"))
+            Assert.False(New ApiFanImportUtility().IsExistingImportedFolder("AXM-2800"))
         End Sub
 
         Private Shared Function LibraryFan(shape As TubeShapeType, ParamArray curve As Single()()) As VentsimObjects.Fan
