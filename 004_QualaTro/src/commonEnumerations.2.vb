@@ -768,6 +768,7 @@ Public Enum typeVP
   auto = 0
   ignore = 1
   include = 2
+  overall = 3
 End Enum
 
 
@@ -810,6 +811,7 @@ End Enum
 Public Enum ShockLoss
   EquivalentLength
   ShockFactor
+  Automatic_Sprung
 End Enum
 
 Public Enum TypeWaterCoolantIsCalculatedFrom
