@@ -389,6 +389,8 @@ Public Structure TypeComboArray
     Implements IComparer(Of TypeComboArray)
     Public data As Single
     Public text As String()
+    ''' <summary>The name and raw data path SortCustom.SortTypeComboArray orders by.</summary>
+    Public Name, RawDataPath As String
 
     Public Function Compare(x As TypeComboArray, y As TypeComboArray) As Integer Implements IComparer(Of TypeComboArray).Compare
         ' The order is ascending by data; Single.CompareTo places NaN before every number.
@@ -576,6 +578,28 @@ Public Structure WindowBox
         P0 = New Point(CInt((window.P0.X / scale)), CInt((window.P0.Y / scale)))
         P1 = New Point(CInt((window.P1.X / scale)), CInt((window.P1.Y / scale)))
     End Sub
+
+    ''' <summary>The four corners in order round the box, from P0 to P1 and back.</summary>
+    Public ReadOnly Property side0 As PointF
+        Get
+            Return P0
+        End Get
+    End Property
+    Public ReadOnly Property side1 As PointF
+        Get
+            Return New PointF(P1.X, P0.Y)
+        End Get
+    End Property
+    Public ReadOnly Property side2 As PointF
+        Get
+            Return P1
+        End Get
+    End Property
+    Public ReadOnly Property side3 As PointF
+        Get
+            Return New PointF(P0.X, P1.Y)
+        End Get
+    End Property
 End Structure
 
 ''' <summary>
@@ -724,6 +748,8 @@ Public Structure single2d
 End Structure
 
 Public Structure Point5F
+    ''' <summary>The point SortCustom.SortPoint5F orders by.</summary>
+    Public Point As Point4F
     Public X As Single
     Public A As Single
     Public B As Single
