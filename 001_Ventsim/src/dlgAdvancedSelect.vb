@@ -253,7 +253,7 @@ Public Class dlgAdvancedSelect
         Next
 
 
-        'Used for changing text of function
+        'Used for changing text of function; the selection type box lists them in list order too.
         SelectionTypes = New List(Of String)
         SelectionTypes.Add("Legend Text")
         SelectionTypes.Add("Branches")
@@ -263,6 +263,11 @@ Public Class dlgAdvancedSelect
         SelectionTypes.Add("Nodes")
         SelectionTypes.Add("SmartDuct")
         SelectionTypes.Add("Multi-Select")
+
+        SelectionTypeComboBox1.Items.Clear()
+        For Each x In SelectionTypes
+            SelectionTypeComboBox1.Items.Add(x)
+        Next
 
 
         Saved_SelectionTypes1 = New List(Of String)

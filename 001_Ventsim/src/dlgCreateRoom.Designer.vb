@@ -367,6 +367,7 @@ Partial Class dlgCreateRoom
         '
         'AccButton
         '
+        Me.AccButton.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.AccButton.Location = New System.Drawing.Point(619, 628)
         Me.AccButton.Name = "AccButton"
         Me.AccButton.Size = New System.Drawing.Size(83, 34)
@@ -376,6 +377,7 @@ Partial Class dlgCreateRoom
         '
         'CancButton
         '
+        Me.CancButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.CancButton.Location = New System.Drawing.Point(619, 668)
         Me.CancButton.Name = "CancButton"
         Me.CancButton.Size = New System.Drawing.Size(83, 34)

@@ -531,6 +531,13 @@ Partial Public Class frmMainForm
 
 #Region " Dialogs opened from the menus "
 
+    ' Windows that only hide when closed: one of each is kept and shown again beside the main
+    ' window, with what was entered in it.
+    Private fileNote As frmFileNote
+    Private advancedSelect As dlgAdvancedSelect
+    Private scaleManager As dlgScaleManager
+    Private errorCheck As dlgError
+
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         Using dialog As New frmAboutBox()
             dialog.ShowDialog(Me)
@@ -550,9 +557,8 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub MenuFileNote_Click(sender As Object, e As EventArgs) Handles MenuFileNote.Click
-        Using dialog As New frmFileNote()
-            dialog.ShowDialog(Me)
-        End Using
+        If fileNote Is Nothing Then fileNote = New frmFileNote()
+        fileNote.Show(Me)
     End Sub
 
     Private Sub SelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectToolStripMenuItem.Click
@@ -562,9 +568,11 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub AdvancedSelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AdvancedSelectToolStripMenuItem.Click
-        Using dialog As New dlgAdvancedSelect()
-            dialog.ShowDialog(Me)
-        End Using
+        If advancedSelect Is Nothing Then
+            advancedSelect = New dlgAdvancedSelect()
+            advancedSelect.InitLists()
+        End If
+        advancedSelect.Show(Me)
     End Sub
 
     Private Sub OpenEULAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenEULAToolStripMenuItem.Click
@@ -575,6 +583,7 @@ Partial Public Class frmMainForm
 
     Private Sub BuildVentDuctToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BuildVentDuctToolStripMenuItem.Click
         Using dialog As New frmDuctBuild()
+            dialog.ShowData()
             dialog.ShowDialog(Me)
         End Using
     End Sub
@@ -592,9 +601,8 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ViewScaleManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewScaleManagerToolStripMenuItem.Click
-        Using dialog As New dlgScaleManager()
-            dialog.ShowDialog(Me)
-        End Using
+        If scaleManager Is Nothing Then scaleManager = New dlgScaleManager()
+        scaleManager.Show(Me)
     End Sub
 
     Private Sub AnnualFlywheelResultsTool_Click(sender As Object, e As EventArgs) Handles AnnualFlywheelResultsTool.Click
@@ -615,10 +623,29 @@ Partial Public Class frmMainForm
         End Using
     End Sub
 
-    Private Sub CheckToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckToolStripMenuItem.Click
-        Using dialog As New dlgError()
+    Private Sub ToolConstructRoomFreeForm_Click(sender As Object, e As EventArgs) Handles ToolConstructRoomFreeForm.Click
+        Using dialog As New dlgCreateRoom()
+            dialog.RoomPoints = New List(Of PointF)
             dialog.ShowDialog(Me)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The defaults editor stays open beside the main window, which it redraws as settings change.
+    ''' </summary>
+    Private Sub OptionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionsToolStripMenuItem.Click
+        Dim editor As New frmDefaults()
+        editor.Show(Me)
+        editor.SetGrid(OptionsToolStripMenuItem.Text, Me)
+    End Sub
+
+    Private Sub CheckToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckToolStripMenuItem.Click
+        ' The error list hides itself when it first loads, so it is loaded once before it is shown.
+        If errorCheck Is Nothing Then
+            errorCheck = New dlgError()
+            errorCheck.Show(Me)
+        End If
+        errorCheck.Show(Me)
     End Sub
 
 #End Region
