@@ -1,13 +1,12 @@
-Partial Public Class SplashScreen
+Public Class SplashScreen
 
     ''' <summary>
-    ''' Runs once, before the splash form is first shown.
+    ''' Releasing any key while the splash has focus closes it.
     ''' </summary>
-    Private Sub SplashScreen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
+    Private Sub SplashScreen_KeyUp(sender As Object, e As EventArgs) Handles MyBase.KeyUp
+        Me.Close()
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs)
-
+    Private Sub Splash_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
     End Sub
 End Class

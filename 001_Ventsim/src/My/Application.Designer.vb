@@ -22,7 +22,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateSplashScreen()
-            Me.SplashScreen = Global.Ventsim.SplashScreen
+            Me.SplashScreen = New Global.VentsimUI.SplashScreen()
         End Sub
 
     End Class

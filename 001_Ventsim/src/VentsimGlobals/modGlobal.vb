@@ -52,13 +52,13 @@ Module modGlobal
     Sub FormStarting(ByRef frm As System.Windows.Forms.Form)
     End Sub
 
-    Sub SplashScreenStarting(ByRef splash As Ventsim.SplashScreen)
+    Sub SplashScreenStarting(ByRef splash As VentsimUI.SplashScreen)
     End Sub
 
     Sub FormEnded(ByRef frm As System.Windows.Forms.Form)
     End Sub
 
-    Sub SplashScreenEnded(ByRef splash As Ventsim.SplashScreen)
+    Sub SplashScreenEnded(ByRef splash As VentsimUI.SplashScreen)
     End Sub
 
     Public Function GetHashForm(Optional ByVal text As String = "") As Integer
