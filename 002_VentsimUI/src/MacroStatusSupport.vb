@@ -10,10 +10,10 @@ Partial Public Class MacroStatus
 
     ''' <summary>
     ''' Adds a command's row: its index under Airway Index for a macro by airway, else under Index;
-    ''' the current value as its text when it has one; Delay and Status empty. The row's tag is the
-    ''' device's identifier.
+    ''' the picture of its device's type; the current value as its text when it has one; Delay and
+    ''' Status empty. The row's tag is the device's identifier.
     ''' </summary>
-    Private Sub AddMacroRow(airwaywise As Boolean, deviceID As Guid, index As Integer, name As String, type As String,
+    Private Sub AddMacroRow(airwaywise As Boolean, deviceID As Guid, index As Integer, name As String, type As System.Drawing.Image,
                             currentString As String, current As Single, setpoint As Single, order As String)
         Dim row As Integer = MacroGrid.Rows.Add(If(airwaywise, CObj(index), ""), If(airwaywise, "", CObj(index)), order, name, type,
                                                 If(String.IsNullOrEmpty(currentString), CObj(current), currentString), setpoint, "", "")

@@ -25,7 +25,8 @@ Namespace Global.VentsimObjects
     Public Class ConnectCmd
         Public deviceID As Guid
         Public Name As String
-        Public Type As String
+        ''' <summary>The picture of the device's type.</summary>
+        Public Type As System.Drawing.Image
         Public currentString As String
         Public currentvalue As ConnectValue
         Public setpointvalue As ConnectValue
