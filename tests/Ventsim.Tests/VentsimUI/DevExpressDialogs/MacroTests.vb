@@ -39,6 +39,20 @@ Namespace UI.DevExpressDialogs
         <Theory>
         <InlineData(True)>
         <InlineData(False)>
+        Public Sub ExecuteMarksRowsRunningOnlyWithAnExplorerToRunIt(withExplorer As Boolean)
+            Dim macro As New ConnectMacro With {.DevicesAndCommands = New List(Of List(Of ConnectCmd)) From {
+                New List(Of ConnectCmd) From {Cmd(Guid.NewGuid(), "Main fan", "", 0, 1)}}}
+            Using explorer As New ModelExplorer(), form As New MacroStatus(New VentSimModel, macro, If(withExplorer, explorer, Nothing))
+                form.Show()
+                form.PrepareMacro()
+                form.ExecuteMacro.PerformClick()
+                Assert.Equal(If(withExplorer, "Running", ""), CStr(form.MacroGrid.Rows(0).Cells("Status").Value))
+            End Using
+        End Sub
+
+        <Theory>
+        <InlineData(True)>
+        <InlineData(False)>
         Public Sub ConfigureMacroMakesANewMacroOrClosesWhenNoneMayBeAdded(addNew As Boolean)
             Using form As New ConfigureMacro()
                 form.ConnetMacros1.AddNew = addNew
