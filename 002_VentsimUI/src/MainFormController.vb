@@ -739,6 +739,22 @@ Partial Public Class MainFormController
     ''' </summary>
     Private disposedValue As Boolean
 
+    ''' <summary>
+    ''' Stops and releases the timers, the sensor demo timer and the file watcher the controller holds.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If disposedValue Then Return
+        For Each timer As System.Windows.Forms.Timer In {TimerConnect, TimerSensorUpdater, USBTimer, TimerHighlightFlash, ZoomTimer,
+                TimerAutoSim, TimerMouseClick, TimerAutoSave, TimerScrollWheelComplete, timerSplashKill, MouseHoverer,
+                TimerSimulationUpdater, NetworkTimer, timerLicenseChange, timerVideoFlash, TimerFlashStage, timerLicenseRecheck,
+                timerFail, timerLicenseCheckFirst, timerLicenseCheckMidTerm, timerFinalLicenseCheck, TimerBorrowed, TimerAutoArchiveTick}
+            timer?.Dispose()
+        Next
+        sensorDemoTimer?.Dispose()
+        FileSystemWatcherOnedriveLoad?.Dispose()
+        disposedValue = True
+    End Sub
+
     Private mEditDisplayForm As IVentSimEditPropertiesDisplay
 
 End Class
