@@ -1,9 +1,9 @@
 Imports System.Drawing
 Imports System.IO
 Imports Xunit
-Imports VentsimUI
+Imports QualaTro
 
-Namespace Dialogs
+Namespace QualaTro
     ''' <summary>J20: the LZW encoder's output, framed as a GIF, decodes back with System.Drawing.</summary>
     Public Class GifEncodingTests
 
