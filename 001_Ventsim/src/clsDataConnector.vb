@@ -15,6 +15,52 @@ Public Class clsDataConnector
     ''' </summary>
     Private Shared decoderFallback As New System.Text.DecoderExceptionFallback
 
+    ' The source's own name, and the table name the dialogs type in.
+    Public name As String = ""
+    Public tableName As String = ""
+
+    ' Text (script) source settings written by frmSourceText.
+    Public scriptGrid As DataTable
+    Public scriptTextFileName As String = ""
+    Public scriptFirstRowHeading As Boolean = True
+    Public scriptDateFormat As String = ""
+    Private scriptEncoding As System.Text.Encoding = System.Text.Encoding.UTF8
+
+    ' MSAccess source settings written by frmSourceAccess; "Empty" is the path of a source not yet chosen.
+    Public MSAccessDatabaseName As String = ""
+    Public MSAccessPassword As String = ""
+    Public MSAccessTable As String = ""
+    Public MSAccessFilePath As String = "Empty"
+    Public MSAccessDateFormat As String = ""
+
+    ''' <summary>
+    ''' The tables of the MSAccess source; this connector opens no database, so it lists none.
+    ''' </summary>
+    Public Overridable ReadOnly Property MSAccessTables As ArrayList
+        Get
+            Return Nothing
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Sets the encoding the text file is read with, by its name; an empty name keeps the current one.
+    ''' </summary>
+    Public Sub SetStringEncoding(encodingName As String)
+        If encodingName = "" Then Return
+        scriptEncoding = System.Text.Encoding.GetEncoding(encodingName)
+    End Sub
+
+    ''' <summary>
+    ''' Tests the text source. Return values as the source dialogs read them:
+    '''   0 = the file was read and has a heading row of columns
+    '''   1 = no table: the file is missing or holds no columns
+    ''' </summary>
+    Public Overridable Function TestConnection() As Integer
+        If scriptTextFileName = "" OrElse Not System.IO.File.Exists(scriptTextFileName) Then Return 1
+        If GetCSVHeader(scriptTextFileName) = "" Then Return 1
+        Return 0
+    End Function
+
     Sub New(ByRef connectionDetails As LiveViewDataConnector)
 
     End Sub
@@ -95,12 +141,31 @@ Public Class clsDataConnector
     End Function
 
     Private Function FillCSV(ByVal filename As String) As DataTable
-        Return Nothing
+        Dim dt As New DataTable(tableName)
+        Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(filename, scriptEncoding)
+            parser.SetDelimiters(",")
+            Dim first As Boolean = True
+            While Not parser.EndOfData
+                Dim fields() As String = parser.ReadFields()
+                If first Then
+                    For i As Integer = 0 To fields.Length - 1
+                        dt.Columns.Add(If(scriptFirstRowHeading, fields(i), "Column" & (i + 1).ToString), GetType(String))
+                    Next
+                    first = False
+                    If scriptFirstRowHeading Then Continue While
+                End If
+                dt.Rows.Add(fields)
+            End While
+        End Using
+        Return dt
     End Function
 
+    ''' <summary>
+    ''' Every row of the text source, as read from its file.
+    ''' </summary>
     Public Function GetDataRaw() As DataTable
 
-        Return Nothing
+        Return FillCSV(scriptTextFileName)
 
     End Function
 
@@ -112,7 +177,10 @@ Public Class clsDataConnector
 
     Private Function GetCSVHeader(ByVal filename As String) As String
 
-        Return Nothing
+        Using reader As New System.IO.StreamReader(filename, scriptEncoding)
+            Dim header As String = reader.ReadLine()
+            Return If(header, "")
+        End Using
 
     End Function
     Public Function TestConnection(throwError As Boolean) As Boolean

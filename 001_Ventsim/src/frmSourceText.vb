@@ -1,6 +1,6 @@
 Public Class frmSourceText
     Public result As Windows.Forms.DialogResult
-    Private _dataConnector As clsDataConnector
+    Private _dataConnector As New clsDataConnector(New LiveViewDataConnector)
 
     Private Sub btnFindTextFile_Click(sender As Object, e As EventArgs)
         Dim x As frmFindMine
@@ -35,7 +35,7 @@ Public Class frmSourceText
 
     End Sub
 
-    Private ReadOnly Property CurrentDataConnector() As clsDataConnector
+    Friend ReadOnly Property CurrentDataConnector() As clsDataConnector
         Get
             Return _dataConnector
         End Get
@@ -48,13 +48,13 @@ Public Class frmSourceText
         ' "", "*" and "..." all count as unnamed, and "*" is the name clear() writes.
         If _dataConnector.name = "" Or _dataConnector.name = "*" Or _dataConnector.name = "..." Then
             MsgBox("Need to name the object first by typing a name in the box or naming the heading row")
-            _dataConnector.name = frmMain.GetAutoName("Source_Text")
+            _dataConnector.name = frmMainForm.GetAutoName("Source_Text")
         End If
 
 
     End Sub
 
-    Private Sub btnFindTextFile_Click_1(sender As Object, e As System.EventArgs)
+    Private Sub btnFindTextFile_Click_1(sender As Object, e As System.EventArgs) Handles btnFindTextFile.Click
         Dim dlg As New OpenFileDialog
         dlg.Filter = "Comma Separated File (*.csv)|*.csv|All Files (*.*)|*.*"
 
@@ -75,7 +75,7 @@ Public Class frmSourceText
     End Sub
     Private Sub btnTableSource_Click(sender As Object, e As EventArgs) Handles btnTableSource.Click
         Dim g As New Global_Vars
-        g.showDatasetTable_Click(sender, e, frmMain.ActiveForm)
+        g.showDatasetTable_Click(sender, e, frmMainForm.ActiveForm)
 
     End Sub
 
@@ -83,12 +83,12 @@ Public Class frmSourceText
     Private Sub bntMapMe_Click(sender As Object, e As EventArgs) Handles bntMapMe.Click
         ' Saves first so snapTo sees the current field values.
         SaveData()
-        frmMain.snapTo(CurrentDataConnector)
+        frmMainForm.snapTo(CurrentDataConnector)
     End Sub
 
 
     Private Sub btnTableFiltered_Click(sender As Object, e As EventArgs) Handles btnTableFiltered.Click
-        frmMain.savescreenshot()
+        frmMainForm.savescreenshot()
 
     End Sub
 

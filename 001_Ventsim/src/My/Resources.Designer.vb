@@ -55,5 +55,53 @@ Namespace My.Resources
                 Return CType(ResourceManager.GetObject("VentsimAutofillLaunchScreen", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
+
+        Friend ReadOnly Property greenball16() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("greenball16", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property redbullet16() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("redbullet16", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property yellowball16() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("yellowball16", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property violincapture() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("violincapture", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property clearcapture() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("clearcapture", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property connectionInactive() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("connectionInactive", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property OpenConnect() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("OpenConnect", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Link() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Link", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
