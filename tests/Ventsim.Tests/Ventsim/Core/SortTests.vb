@@ -53,5 +53,17 @@ Namespace Core
             Assert.Equal(1, New SortByAirway().Compare(a, b))
             Assert.Equal(0, New SortVentAirwaysR().Compare(a, a))
         End Sub
+
+        <Fact>
+        Public Sub ObjectAirwaysByResistanceEntriesAndLevelsByRlEntries()
+            Dim w = Function(r As Single()) New VentsimObjects.Airway With {.data = New VentsimObjects.AirwayData With {.R0 = r}}
+            Dim airways = New List(Of VentsimObjects.Airway) From {w({2, 0, 0, 0}), w({1, 5, 0, 0}), w({1, 3, 0, 0})}
+            airways.Sort(AddressOf New Global.Ventsim.SortCustom.SortVentAirwaysR().Compare)
+            Assert.Equal({3.0F, 5.0F, 0F}, airways.Select(Function(a) a.data.R0(1)))
+            Dim l = Function(r As Single()) New VentsimObjects.Level With {.data = New VentsimObjects.LevelData With {.Rlevel = r}}
+            Dim s As New Global.Ventsim.SortCustom.SortLevels
+            Assert.Equal(1, s.Compare(l({0, 0, 0, 9}), l({0, 0, 0, 4})))
+            Assert.Equal(0, s.Compare(l({1, 2, 3, 4}), l({1, 2, 3, 4})))
+        End Sub
     End Class
 End Namespace
