@@ -141,10 +141,6 @@ Public Class ReferenceLayer
     End Sub
 
     ''' <summary>
-    ''' Linear search of the list for _type. Returns the first element with a matching Index, or
-    ''' Nothing when none matches.
-    ''' </summary>
-    ''' <summary>
     ''' The layer's list that holds elements of this type: lines in Elements2D, triangles in
     ''' Elements3D, texts in ElementsText.
     ''' </summary>
@@ -159,6 +155,10 @@ Public Class ReferenceLayer
         End Select
     End Function
 
+    ''' <summary>
+    ''' Linear search of the list for _type. Returns the first element with a matching Index, or
+    ''' Nothing when none matches.
+    ''' </summary>
     Public Function GetReferenceElement(_type As ReferenceElementType, _index As Integer) As ReferenceElement
         Dim list = GetReferenceElementList(_type)
         For Each element As ReferenceElement In list
