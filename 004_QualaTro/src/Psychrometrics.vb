@@ -23,8 +23,7 @@ Public Module Psychrometrics
 
     ''' <summary>Moisture content of saturated air at t and pressure p.</summary>
     Public Function CalcWS(t As Double, p As Double) As Double
-        Dim pws As Double = SaturationPressure(t)
-        Return Epsilon * pws / (p - pws)
+        Return MoistureFromVapourPressure(SaturationPressure(t), p)
     End Function
 
     ''' <summary>Enthalpy of water vapour at t, J/kg.</summary>
