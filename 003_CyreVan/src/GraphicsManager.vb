@@ -100,11 +100,8 @@ Public NotInheritable Class GraphicsManager
     ''' <summary>
     ''' Yields each value once, where it first occurs, and only as the result is enumerated.
     ''' </summary>
-    Private Shared Iterator Function YieldDistinct(_values As Integer()) As IEnumerable(Of Integer)
-        Dim seen As New HashSet(Of Integer)
-        For Each v In _values
-            If seen.Add(v) Then Yield v
-        Next
+    Private Shared Function YieldDistinct(_values As Integer()) As IEnumerable(Of Integer)
+        Return _values.Distinct()
     End Function
 
 #End Region
