@@ -1,6 +1,7 @@
 #Region "Point4F.vb"
 ''' <summary>
-''' Only X, Y, Z and W keep a value. These auto properties are what binary serialization stores.
+''' Only X, Y, Z, W, Value, Dimension and Point keep a value. These auto properties are what binary
+''' serialization stores.
 ''' </summary>
 <Serializable> Public Structure Point4F
 
