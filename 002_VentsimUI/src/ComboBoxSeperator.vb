@@ -12,7 +12,7 @@ Public Class ComboBoxSeperator
     Inherits ComboBox
     Private index As List(Of Integer)
     Private NumOfSeperators As Integer
-    Private SeprateorIndex As List(Of Point)
+    Private SeprateorIndex As New List(Of Point)
     ''' <summary>
     ''' These start at the type defaults: Solid dash, Color.Empty, zero width and zero margin.
     ''' </summary>
@@ -47,11 +47,9 @@ Public Class ComboBoxSeperator
         End If
     End Sub
     Private Sub AddSeperator(ByVal a As Integer)
-        If SeprateorIndex Is Nothing Then SeprateorIndex = New List(Of Point)
         If a < 0 OrElse SeprateorIndex.Exists(Function(p) p.X = a) Then Return
         ' X is the item the line is drawn under; Y is 1 for a bold line.
         SeprateorIndex.Add(New Point(a, 0))
-        NumOfSeperators += 1
         Me.Invalidate()
     End Sub
     Sub AddRange(ByVal s() As Object, Optional ByVal addSeperator As Boolean = False)
@@ -65,11 +63,9 @@ Public Class ComboBoxSeperator
         End If
     End Sub
     Sub SetSeparator(ByVal pos As Integer, ByVal value As Boolean, ByVal bold As Boolean)
-        If SeprateorIndex Is Nothing Then SeprateorIndex = New List(Of Point)
-        NumOfSeperators -= SeprateorIndex.RemoveAll(Function(p) p.X = pos)
+        SeprateorIndex.RemoveAll(Function(p) p.X = pos)
         If value Then
             SeprateorIndex.Add(New Point(pos, If(bold, 1, 0)))
-            NumOfSeperators += 1
         End If
         Me.Invalidate()
     End Sub
@@ -197,16 +193,11 @@ Public Class ComboBoxSeperator
             e.DrawBackground()
         End If
 
-        Dim separator As Point = Point.Empty
-        Dim hasSeparator As Boolean = False
-        If SeprateorIndex IsNot Nothing Then
-            For Each p In SeprateorIndex
-                If p.X = e.Index Then separator = p : hasSeparator = True : Exit For
-            Next
-        End If
+        Dim hasSeparator As Boolean = SeprateorIndex.Exists(Function(p) p.X = e.Index)
+        Dim boldSeparator As Boolean = SeprateorIndex.Exists(Function(p) p.X = e.Index AndAlso p.Y = 1)
 
         If Not _customText Then
-            Using f As New Font(e.Font, If(hasSeparator AndAlso separator.Y = 1, FontStyle.Bold, e.Font.Style))
+            Using f As New Font(e.Font, If(boldSeparator, FontStyle.Bold, e.Font.Style))
                 TextRenderer.DrawText(e.Graphics, Me.GetItemText(Me.Items(e.Index)), f, e.Bounds,
                                       If(selected, SystemColors.HighlightText, e.ForeColor),
                                       TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
