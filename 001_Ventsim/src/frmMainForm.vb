@@ -3568,6 +3568,11 @@ Partial Public Class frmMainForm
 
 #Region " Declarations "
 
+    ''' <summary>
+    ''' Nothing until an instance is assigned.
+    ''' </summary>
+    Private _propertyGridEditControl As PropertyGridEditControl
+
     Private _mainTab As MainTab
 
     ''' <summary>
@@ -3588,6 +3593,12 @@ Partial Public Class frmMainForm
     ''' before a location is stored would place the window at the top-left corner of the screen.
     ''' </summary>
     Private _lastLocation As Point
+
+    ''' <summary>
+    ''' Nothing until an instance is assigned. It is a separate field from
+    ''' ModelExplorerFormToolWindow, which has the EditToolWindow type.
+    ''' </summary>
+    Private _modelExplorer As ModelExplorer
 
     ''' <summary>
     ''' Nothing until an array is assigned. A For Each or a Length read before then throws
