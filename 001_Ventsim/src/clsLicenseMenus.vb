@@ -3,7 +3,7 @@ Public Class clsLicenseMenus
   Sub EnableAll()
     With frmMainForm
       .mnuEditCopy.Enabled = True
-      .mnuEditPaste.Enabled = True
+      .menuPaste.Enabled = True
       .mnuEditPasteSpecial.Enabled = True
       .mnuFileExportWizard.Visible = True
       .mnuFileImportWizard.Visible = True
@@ -84,7 +84,7 @@ Public Class clsLicenseMenus
   Sub MenuDisableCopyPaste()
     With frmMainForm
       .mnuEditCopy.Enabled = False
-      .mnuEditPaste.Enabled = False
+      .menuPaste.Enabled = False
       .mnuEditPasteSpecial.Enabled = False
       .mnuToolBar_AddFavourite.Enabled = False
       .mnuToolBar_RemoveFavourite.Enabled = False

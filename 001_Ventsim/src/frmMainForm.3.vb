@@ -11,7 +11,6 @@ Partial Public Class frmMainForm
     Friend WithEvents mnuExportSTL As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuLinkedProjects As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuEditCopy As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuEditPaste As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuEditPasteSpecial As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuEditFindFire As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MnuEditCAC As System.Windows.Forms.ToolStripMenuItem
@@ -96,8 +95,6 @@ Partial Public Class frmMainForm
         Me.menuFile.DropDownItems.Add(Me.mnuLinkedProjects)
         Me.mnuEditCopy = New System.Windows.Forms.ToolStripMenuItem() With {.Name = "mnuEditCopy", .Text = "Copy"}
         Me.menuEdit.DropDownItems.Add(Me.mnuEditCopy)
-        Me.mnuEditPaste = New System.Windows.Forms.ToolStripMenuItem() With {.Name = "mnuEditPaste", .Text = "Paste"}
-        Me.menuEdit.DropDownItems.Add(Me.mnuEditPaste)
         Me.mnuEditPasteSpecial = New System.Windows.Forms.ToolStripMenuItem() With {.Name = "mnuEditPasteSpecial", .Text = "Paste Special"}
         Me.menuEdit.DropDownItems.Add(Me.mnuEditPasteSpecial)
         Me.mnuEditFindFire = New System.Windows.Forms.ToolStripMenuItem() With {.Name = "mnuEditFindFire", .Text = "Find Fire"}
