@@ -50,12 +50,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property VentsimAutofillLaunchScreen() As System.Drawing.Bitmap
-            Get
-                Return CType(ResourceManager.GetObject("VentsimAutofillLaunchScreen", resourceCulture), System.Drawing.Bitmap)
-            End Get
-        End Property
-
         Friend ReadOnly Property greenball16() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("greenball16", resourceCulture), System.Drawing.Bitmap)
