@@ -59,9 +59,16 @@ Partial Public Class VentSimModel
 
 End Class
 
-''' <summary>The open model the property pages work on.</summary>
+''' <summary>The open model the property pages work on: the application's current model.</summary>
 Public Module SharedData
-    Public Property TheModel As New VentSimModel
+    Public Property TheModel As VentSimModel
+        Get
+            Return SpreadsheetApp.TheApp.CurrentModel
+        End Get
+        Set(value As VentSimModel)
+            SpreadsheetApp.TheApp.CurrentModel = value
+        End Set
+    End Property
 End Module
 
 Public Module PGCTransformations
