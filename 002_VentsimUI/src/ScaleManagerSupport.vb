@@ -12,11 +12,11 @@ End Class
 
 Public Module ScaleManagerSupport
     ''' <summary>
-    ''' The program's main window: the first form it opened.
+    ''' The program's main window (Module1.MainUI).
     ''' </summary>
     Public ReadOnly Property MDIMainForm As Form
         Get
-            Return If(Application.OpenForms.Count > 0, Application.OpenForms(0), Nothing)
+            Return MainUI
         End Get
     End Property
 
