@@ -11,6 +11,8 @@ Namespace Global.VentsimObjects
     ''' SetExitDoor).
     ''' </summary>
     Public Class Door
+        ''' <summary>The door's number in the model.</summary>
+        Public Index As Integer
     End Class
 
 End Namespace
