@@ -35,7 +35,6 @@ Public Module DataManagerSupport
     Public Const eventLevels As DataManagerEvent = DataManagerEvent.eventLevels
     Public TextSizeFactor As Single = 1
     Public Transparency As Integer
-    Public LastAppliedToAll As DataManagerEvent?
 
     ''' <summary>
     ''' Opens a page of the help, given by its path under the help folder beside the program.
@@ -53,7 +52,10 @@ Public Module DataManagerSupport
         Transparency = value
     End Sub
 
+    ''' <summary>
+    ''' Applies the data setting to every selected object; the objects are the 3D view's, which is
+    ''' not part of this library.
+    ''' </summary>
     Public Sub SetAllDataBasedOnCurrentObjectSelection(data As DataManagerEvent)
-        LastAppliedToAll = data
     End Sub
 End Module

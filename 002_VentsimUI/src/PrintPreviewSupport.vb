@@ -32,17 +32,14 @@ End Class
 
 ''' <summary>
 ''' The symbol blocks of the drawing: the icons it prints. Unused symbol definitions are inserted
-''' for printing and removed again afterwards.
+''' for printing and removed again afterwards; the drawing engine that holds them is not part of
+''' this library, so these do nothing.
 ''' </summary>
 Public Class SymbolBlocks
-    Public UnusedSymbolsInserted As Boolean
-
     Public Sub updateSymbolInsertionsWithUnusedSymbolsDefs()
-        UnusedSymbolsInserted = True
     End Sub
 
     Public Sub removeUnusedSymbolsDefs()
-        UnusedSymbolsInserted = False
     End Sub
 End Class
 
@@ -57,7 +54,6 @@ End Class
 Public Class PrintDrawing
     Public DrawingControl As Control = New Control()
     Public ReadOnly Database As New DrawingDatabase
-    Public SymbolsRedefined As Integer
 End Class
 
 ''' <summary>
@@ -116,10 +112,10 @@ Public Module PrintPreviewSupport
     Public WinPageSetupDialog As PageSetupDialog
 
     ''' <summary>
-    ''' Rebuilds the symbol definitions before icons are printed.
+    ''' Rebuilds the symbol definitions before icons are printed; they are the drawing engine's,
+    ''' which this library does not hold.
     ''' </summary>
     Public Sub RedefineSymbolsInSymbols()
-        ThisDrawing.SymbolsRedefined += 1
     End Sub
 
     ''' <summary>

@@ -27,11 +27,8 @@ End Class
 
 Public Class VentsimTools
 
-    ''' <summary>True while a tool of the tool box is checked.</summary>
-    Public Property ToolBoxChecked As Boolean
-
+    ''' <summary>Unchecks the tool box's tools; no tool box is in this build, so there is none to uncheck.</summary>
     Public Sub SetToolBoxUnchecked()
-        ToolBoxChecked = False
     End Sub
 
 End Class
