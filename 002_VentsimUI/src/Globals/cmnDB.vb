@@ -24,8 +24,7 @@ Public Class TypeUserMessage
 End Class
 
 ''' <summary>
-''' The messages for the user that the settings pages raise: each is logged and kept in Messages,
-''' and MessageAdded tells the window that lists them.
+''' The messages for the user that the settings pages raise: each is logged and kept in Messages.
 ''' </summary>
 Public NotInheritable Class cmnDB
 
@@ -33,15 +32,12 @@ Public NotInheritable Class cmnDB
 
     Public Shared ReadOnly Messages As New List(Of TypeUserMessage)
 
-    Public Shared Event MessageAdded(message As TypeUserMessage)
-
     Public Shared Sub message(text As String, level As eMsgLevel, type As eMsgType, showUser As Boolean)
         Dim item As New TypeUserMessage With {.Text = text, .Level = level, .Type = type, .ShowUser = showUser}
         SyncLock Messages
             Messages.Add(item)
         End SyncLock
         log.Info(text)
-        RaiseEvent MessageAdded(item)
     End Sub
 
 End Class
