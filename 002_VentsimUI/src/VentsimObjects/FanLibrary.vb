@@ -88,15 +88,16 @@ Namespace Global.VentsimObjects
     End Class
 
     ''' <summary>
-    ''' The fans of a model's fan library, with a summary line for each.
+    ''' The fans of a model's fan library.
     ''' </summary>
     Public Class clsFanDatabase
         Public fans As New List(Of Fan)
-        ''' <summary>Each fan's description, by its number.</summary>
-        Public summary As New Dictionary(Of Integer, String)
 
+        ''' <summary>
+        ''' Adds the fan's summary line; a fan's number and description are read from fans itself,
+        ''' so nothing more is kept.
+        ''' </summary>
         Public Sub summary_add(fan As Fan)
-            summary(fan.fanID) = If(fan.fanData Is Nothing, "", fan.fanData.description)
         End Sub
     End Class
 
