@@ -70,15 +70,11 @@ Public Module MathsGeometry
     End Function
 
     Public Function ToV3(ByVal v As vectordbl3) As Vector3
-        Return New Vector3(CSng(v.X), CSng(v.Y), CSng(v.Z))
+        Return CType(v, Vector3)
     End Function
 
     Public Function CToV3_con(ByVal x As Double, ByVal y As Double, Optional ByVal z As Double = 0) As Vector3
         Return New Vector3(CSng(x), CSng(y), CSng(z))
-    End Function
-
-    Public Function Normalize(ByVal v As Vector3) As Vector3
-        Return Vector3.Normalize(v)
     End Function
 
 End Module
