@@ -30,9 +30,6 @@ Public Module CoreFunctions
     End Function
 
     ''' <summary>
-    ''' The pressure curve a fan is read from, as its record line writes it: the curve's name.
-    ''' </summary>
-    ''' <summary>
     ''' The cross product a x b, called on the first vector: (1,0,0).Cross((0,1,0)) gives (0,0,1).
     ''' </summary>
     <Extension()>
@@ -40,6 +37,9 @@ Public Module CoreFunctions
         Return Vector3.Cross(a, b)
     End Function
 
+    ''' <summary>
+    ''' The pressure curve a fan is read from, as its record line writes it: the curve's name.
+    ''' </summary>
     <Extension()>
     Public Function ToStringFile(ByVal curve As fanPressureCurve, ByVal compareOnly As Boolean) As String
         Return curve.ToString
