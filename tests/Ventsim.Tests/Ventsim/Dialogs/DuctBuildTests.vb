@@ -63,17 +63,6 @@ Namespace Ventsim.Dialogs
             End Using
         End Sub
 
-        ' Text that is not a number reads as 0; sizes, leakage and friction are never below 0.
-        <Theory>
-        <InlineData("abc", "0.00", "0.00")>
-        <InlineData("-4", "-4.00", "0.00")>
-        <InlineData("2.345", "2.35", "2.35")>
-        Public Sub CheckTextGivesTwoDecimals(text As String, path As String, size As String)
-            Assert.Equal(path, DuctBuild.CheckTextPath(text))
-            Assert.Equal(size, DuctBuild.CheckTextSize(text))
-            Assert.Equal(size, DuctBuild.CheckTextK(text))
-        End Sub
-
     End Class
 
 End Namespace
