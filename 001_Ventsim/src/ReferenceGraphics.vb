@@ -19,39 +19,22 @@ End Class
 
 ''' <summary>The scene's graphics in drawing order, from position 0.</summary>
 Public Class ReferenceGraphicList
-
-    Private ReadOnly items As New List(Of ReferenceGraphic)
-
-    Default Public ReadOnly Property Item(ByVal index As Integer) As ReferenceGraphic
-        Get
-            Return items(index)
-        End Get
-    End Property
+    Inherits List(Of ReferenceGraphic)
 
     Public ReadOnly Property num_graphics As Integer
         Get
-            Return items.Count
+            Return Count
         End Get
     End Property
 
     ''' <summary>The names of all graphics, in order.</summary>
     Public Function strGraphicName() As String()
-        Return items.Select(Function(graphic) graphic.GraphicName).ToArray()
+        Return Me.Select(Function(graphic) graphic.GraphicName).ToArray()
     End Function
-
-    Public Sub Add(ByVal graphic As ReferenceGraphic)
-        items.Add(graphic)
-    End Sub
-
-    Public Sub RemoveAt(ByVal index As Integer)
-        items.RemoveAt(index)
-    End Sub
 
     Public Function Clone() As ReferenceGraphicList
         Dim copy As New ReferenceGraphicList
-        For Each graphic As ReferenceGraphic In items
-            copy.Add(graphic.Clone())
-        Next
+        copy.AddRange(Me.Select(Function(graphic) graphic.Clone()))
         Return copy
     End Function
 
