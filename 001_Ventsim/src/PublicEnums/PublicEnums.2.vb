@@ -26,7 +26,6 @@ Public Enum HeatSimResult As Integer
     TooCold = 2
     TooWet = 3
     TooDry = 4
-    AO_ENTHALPYFORMOISTURE = 5
 End Enum
 
 ''' <summary>
