@@ -14,8 +14,7 @@ Public Class frmSourceText
     End Sub
 
     ''' <summary>
-    ''' Copies the dialog fields onto _dataConnector, so _dataConnector must be set before this runs
-    ''' or every line below throws.
+    ''' Copies the dialog fields onto _dataConnector.
     ''' </summary>
     Public Sub SaveData()
         ' A grid the connector already holds is kept; dataContainer.grid is only a fallback.
