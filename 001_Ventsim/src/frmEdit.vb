@@ -1,4 +1,4 @@
-﻿Imports System.Math
+Imports System.Math
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmEdit
     Inherits System.Windows.Forms.Form
