@@ -7,4 +7,5 @@ Public Enum HeatSimResult
     TooCold
     TooWet
     TooDry
+    AO_ENTHALPYFORMOISTURE
 End Enum

@@ -78,7 +78,7 @@ Partial Public Structure TypeAirPyschro
     Public Sub resetPyschro()
         flag = 0
         FlagBalanceOK = True
-        FlagHeatOK = HeatSimResult.AllOK
+        FlagHeatOK = HeatSimResult.AO_ENTHALPYFORMOISTURE
         surfaceFlag = False
 
         _pApparent = -1
