@@ -1,5 +1,5 @@
 ' Stands in for the event arguments of the DevExpress grid views that the parts handle: cell
-' drawing and styling, row indicator drawing, cell clicks, value changes and custom sorting.
+' drawing and styling, row indicator drawing, cell clicks and value changes.
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
 
@@ -38,48 +38,14 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property Value As Object
     End Class
 
+    ''' <summary>Taken by a handler that nothing raises; it carries nothing.</summary>
     Public Class CustomColumnSortEventArgs
         Inherits EventArgs
-
-        Public Sub New(column As GridColumn, value1 As Object, value2 As Object, listSourceRowIndex1 As Integer, listSourceRowIndex2 As Integer)
-            Me.Column = column
-            Me.Value1 = value1
-            Me.Value2 = value2
-            Me.ListSourceRowIndex1 = listSourceRowIndex1
-            Me.ListSourceRowIndex2 = listSourceRowIndex2
-        End Sub
-
-        Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property Value1 As Object
-        Public ReadOnly Property Value2 As Object
-        Public ReadOnly Property ListSourceRowIndex1 As Integer
-        Public ReadOnly Property ListSourceRowIndex2 As Integer
-        ''' <summary>Order of the two rows a handler decides: negative, zero or positive.</summary>
-        Public Property Result As Integer
-        ''' <summary>Set by a handler that decided the order; otherwise the values are compared.</summary>
-        Public Property Handled As Boolean
     End Class
 
+    ''' <summary>Taken by a handler that nothing raises; it carries nothing.</summary>
     Public Class CustomColumnDataEventArgs
         Inherits EventArgs
-
-        Public Sub New(column As GridColumn, listSourceRowIndex As Integer, value As Object, isGetData As Boolean)
-            Me.Column = column
-            Me.ListSourceRowIndex = listSourceRowIndex
-            Me.Value = value
-            Me.IsGetData = isGetData
-        End Sub
-
-        Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property ListSourceRowIndex As Integer
-        Public Property Value As Object
-        Public ReadOnly Property IsGetData As Boolean
-
-        Public ReadOnly Property IsSetData As Boolean
-            Get
-                Return Not IsGetData
-            End Get
-        End Property
     End Class
 
 End Namespace

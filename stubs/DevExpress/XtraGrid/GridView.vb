@@ -57,7 +57,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event CustomDrawRowIndicator As EventHandler(Of RowIndicatorCustomDrawEventArgs)
         Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
         Public Event RowCellClick As EventHandler(Of RowCellClickEventArgs)
-        Public Event CustomColumnSort As EventHandler(Of CustomColumnSortEventArgs)
         Public Event ShowingEditor As CancelEventHandler
         Public Event KeyDown As KeyEventHandler
         Public Event KeyUp As KeyEventHandler
@@ -117,7 +116,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler _grid.RowPrePaint, AddressOf OnRowPrePaint
             AddHandler _grid.CellValueChanged, AddressOf OnGridCellValueChanged
             AddHandler _grid.CellMouseClick, AddressOf OnCellMouseClick
-            AddHandler _grid.SortCompare, AddressOf OnSortCompare
             AddHandler _grid.CellBeginEdit, AddressOf OnCellBeginEdit
             AddHandler _grid.KeyDown, AddressOf OnGridKeyDown
             AddHandler _grid.KeyUp, AddressOf OnGridKeyUp
@@ -128,7 +126,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RemoveHandler _grid.RowPrePaint, AddressOf OnRowPrePaint
             RemoveHandler _grid.CellValueChanged, AddressOf OnGridCellValueChanged
             RemoveHandler _grid.CellMouseClick, AddressOf OnCellMouseClick
-            RemoveHandler _grid.SortCompare, AddressOf OnSortCompare
             RemoveHandler _grid.CellBeginEdit, AddressOf OnCellBeginEdit
             RemoveHandler _grid.KeyDown, AddressOf OnGridKeyDown
             RemoveHandler _grid.KeyUp, AddressOf OnGridKeyUp
@@ -544,16 +541,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Not IsMain() OrElse e.RowIndex < 0 Then Return
             Dim column = ColumnOf(e.ColumnIndex)
             RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(e, e.RowIndex, column, GetRowCellValue(e.RowIndex, column)))
-        End Sub
-
-        Private Sub OnSortCompare(sender As Object, e As DataGridViewSortCompareEventArgs)
-            If Not IsMain() Then Return
-            Dim args As New CustomColumnSortEventArgs(TryCast(e.Column.Tag, GridColumn), e.CellValue1, e.CellValue2, e.RowIndex1, e.RowIndex2)
-            RaiseEvent CustomColumnSort(Me, args)
-            If args.Handled Then
-                e.SortResult = args.Result
-                e.Handled = True
-            End If
         End Sub
 
         Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
