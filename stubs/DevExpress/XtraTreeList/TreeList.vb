@@ -39,12 +39,8 @@ Namespace DevExpress.XtraTreeList
         Private ReadOnly _columns As New TreeListColumnCollection()
         Private ReadOnly _optionsPrint As New TreeListOptionsPrint()
         Private _optionsView As TreeListOptionsView
-        Private _lastFocused As TreeListNode
 
         Public Event NodeCellStyle As EventHandler(Of GetCustomNodeCellStyleEventArgs)
-        Public Event FocusedNodeChanged As EventHandler(Of FocusedNodeChangedEventArgs)
-        Public Event AfterCheckNode As EventHandler(Of NodeEventArgs)
-        Public Event RowCellClick As EventHandler(Of RowCellClickEventArgs)
 
         Public Sub New()
             HideSelection = False
@@ -202,25 +198,6 @@ Namespace DevExpress.XtraTreeList
                 RefreshNode(node)
             Next
             EndUpdate()
-        End Sub
-
-        Protected Overrides Sub OnAfterSelect(e As TreeViewEventArgs)
-            MyBase.OnAfterSelect(e)
-            Dim node = TryCast(e.Node, TreeListNode)
-            Dim oldNode = _lastFocused
-            _lastFocused = node
-            RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(oldNode, node))
-        End Sub
-
-        Protected Overrides Sub OnAfterCheck(e As TreeViewEventArgs)
-            MyBase.OnAfterCheck(e)
-            RaiseEvent AfterCheckNode(Me, New NodeEventArgs(TryCast(e.Node, TreeListNode)))
-        End Sub
-
-        Protected Overrides Sub OnNodeMouseClick(e As TreeNodeMouseClickEventArgs)
-            MyBase.OnNodeMouseClick(e)
-            Dim column = _columns.Where(Function(c) c.Visible).FirstOrDefault()
-            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(e, TryCast(e.Node, TreeListNode), column))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -6,25 +6,14 @@ Imports DevExpress.XtraTreeList.Nodes
 
 Namespace DevExpress.XtraTreeList
 
+    ''' <summary>Taken by handlers that nothing raises; it carries nothing.</summary>
     Public Class NodeEventArgs
         Inherits EventArgs
-
-        Public Sub New(node As TreeListNode)
-            Me.Node = node
-        End Sub
-
-        Public ReadOnly Property Node As TreeListNode
     End Class
 
+    ''' <summary>Taken by handlers that nothing raises; it carries nothing.</summary>
     Public Class FocusedNodeChangedEventArgs
         Inherits NodeEventArgs
-
-        Public Sub New(oldNode As TreeListNode, node As TreeListNode)
-            MyBase.New(node)
-            Me.OldNode = oldNode
-        End Sub
-
-        Public ReadOnly Property OldNode As TreeListNode
     End Class
 
     Public Class GetCustomNodeCellStyleEventArgs
@@ -42,17 +31,9 @@ Namespace DevExpress.XtraTreeList
         Public ReadOnly Property Appearance As AppearanceObject
     End Class
 
+    ''' <summary>Taken by a handler that nothing raises; it carries nothing.</summary>
     Public Class RowCellClickEventArgs
-        Inherits MouseEventArgs
-
-        Public Sub New(mouse As MouseEventArgs, node As TreeListNode, column As TreeListColumn)
-            MyBase.New(mouse.Button, mouse.Clicks, mouse.X, mouse.Y, mouse.Delta)
-            Me.Node = node
-            Me.Column = column
-        End Sub
-
-        Public ReadOnly Property Node As TreeListNode
-        Public ReadOnly Property Column As TreeListColumn
+        Inherits EventArgs
     End Class
 
 End Namespace
