@@ -4,26 +4,15 @@ Imports System.ComponentModel
 
 Namespace DevExpress.Utils
 
+    ''' <summary>Taken by handlers that nothing raises; it carries nothing.</summary>
     Public Class ToolTipControllerGetActiveObjectInfoEventArgs
         Inherits EventArgs
-
-        Public Sub New(selectedControl As Control, controlMousePosition As Point)
-            Me.SelectedControl = selectedControl
-            Me.ControlMousePosition = controlMousePosition
-        End Sub
-
-        Public ReadOnly Property SelectedControl As Control
-        Public ReadOnly Property ControlMousePosition As Point
-        ''' <summary>Text a handler sets to show for the object under the mouse.</summary>
-        Public Property Info As String
     End Class
 
     Public Class ToolTipController
         Inherits Component
 
         Private ReadOnly _toolTip As New ToolTip()
-
-        Public Event GetActiveObjectInfo As EventHandler(Of ToolTipControllerGetActiveObjectInfoEventArgs)
 
         Public Sub New()
         End Sub
@@ -37,18 +26,6 @@ Namespace DevExpress.Utils
         ''' <summary>Shows the text as the control's tooltip; Nothing or empty removes it.</summary>
         Public Sub SetToolTip(control As Control, text As String)
             _toolTip.SetToolTip(control, text)
-            If control IsNot Nothing Then
-                RemoveHandler control.MouseHover, AddressOf OnControlMouseHover
-                AddHandler control.MouseHover, AddressOf OnControlMouseHover
-            End If
-        End Sub
-
-        Private Sub OnControlMouseHover(sender As Object, e As EventArgs)
-            Dim hovered = TryCast(sender, Control)
-            If hovered Is Nothing Then Return
-            Dim args As New ToolTipControllerGetActiveObjectInfoEventArgs(hovered, hovered.PointToClient(Control.MousePosition))
-            RaiseEvent GetActiveObjectInfo(Me, args)
-            If Not String.IsNullOrEmpty(args.Info) Then _toolTip.SetToolTip(hovered, args.Info)
         End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)
