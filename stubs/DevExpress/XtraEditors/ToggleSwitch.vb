@@ -12,8 +12,6 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly _properties As New RepositoryItemToggleSwitch()
 
-        Public Event Toggled As EventHandler
-
         Public Sub New()
             AddHandler _properties.PropertiesChanged, Sub(s, e) ApplyProperties()
             ApplyProperties()
@@ -53,7 +51,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)
             MyBase.OnCheckedChanged(e)
             Text = If(Checked, _properties.OnText, _properties.OffText)
-            RaiseEvent Toggled(Me, EventArgs.Empty)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
