@@ -1,5 +1,5 @@
 ' Stands in for the event arguments of the DevExpress grid views that the parts handle: cell
-' drawing and styling, row indicator drawing, cell clicks and value changes.
+' drawing, row indicator drawing and value changes.
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
 
@@ -75,35 +75,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property Appearance As AppearanceObject
     End Class
 
+    ''' <summary>Taken by a handler that nothing raises; it carries nothing.</summary>
     Public Class RowCellStyleEventArgs
         Inherits EventArgs
-
-        Public Sub New(rowHandle As Integer, column As GridColumn, cellValue As Object, appearance As AppearanceObject)
-            Me.RowHandle = rowHandle
-            Me.Column = column
-            Me.CellValue = cellValue
-            Me.Appearance = appearance
-        End Sub
-
-        Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property CellValue As Object
-        Public ReadOnly Property Appearance As AppearanceObject
     End Class
 
+    ''' <summary>Taken by a handler that nothing raises; it carries nothing.</summary>
     Public Class RowCellClickEventArgs
-        Inherits MouseEventArgs
-
-        Public Sub New(mouse As MouseEventArgs, rowHandle As Integer, column As GridColumn, cellValue As Object)
-            MyBase.New(mouse.Button, mouse.Clicks, mouse.X, mouse.Y, mouse.Delta)
-            Me.RowHandle = rowHandle
-            Me.Column = column
-            Me.CellValue = cellValue
-        End Sub
-
-        Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property CellValue As Object
+        Inherits EventArgs
     End Class
 
 End Namespace

@@ -53,11 +53,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _settingValue As Boolean
 
         Public Event CustomDrawCell As EventHandler(Of RowCellCustomDrawEventArgs)
-        Public Event RowCellStyle As EventHandler(Of RowCellStyleEventArgs)
         Public Event CustomDrawRowIndicator As EventHandler(Of RowIndicatorCustomDrawEventArgs)
         Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
-        Public Event RowCellClick As EventHandler(Of RowCellClickEventArgs)
-        Public Event ShowingEditor As CancelEventHandler
         Public Event KeyDown As KeyEventHandler
         Public Event KeyUp As KeyEventHandler
 
@@ -115,7 +112,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler _grid.CellFormatting, AddressOf OnCellFormatting
             AddHandler _grid.RowPrePaint, AddressOf OnRowPrePaint
             AddHandler _grid.CellValueChanged, AddressOf OnGridCellValueChanged
-            AddHandler _grid.CellMouseClick, AddressOf OnCellMouseClick
             AddHandler _grid.CellBeginEdit, AddressOf OnCellBeginEdit
             AddHandler _grid.KeyDown, AddressOf OnGridKeyDown
             AddHandler _grid.KeyUp, AddressOf OnGridKeyUp
@@ -125,7 +121,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RemoveHandler _grid.CellFormatting, AddressOf OnCellFormatting
             RemoveHandler _grid.RowPrePaint, AddressOf OnRowPrePaint
             RemoveHandler _grid.CellValueChanged, AddressOf OnGridCellValueChanged
-            RemoveHandler _grid.CellMouseClick, AddressOf OnCellMouseClick
             RemoveHandler _grid.CellBeginEdit, AddressOf OnCellBeginEdit
             RemoveHandler _grid.KeyDown, AddressOf OnGridKeyDown
             RemoveHandler _grid.KeyUp, AddressOf OnGridKeyUp
@@ -509,9 +504,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 End If
             End If
             Dim cellValue = GetRowCellValue(e.RowIndex, column)
-            Dim styleArgs As New RowCellStyleEventArgs(e.RowIndex, column, cellValue, New AppearanceObject())
-            RaiseEvent RowCellStyle(Me, styleArgs)
-            styleArgs.Appearance.ApplyTo(e.CellStyle)
             Dim drawArgs As New RowCellCustomDrawEventArgs(e.RowIndex, column, cellValue, New AppearanceObject())
             RaiseEvent CustomDrawCell(Me, drawArgs)
             drawArgs.Appearance.ApplyTo(e.CellStyle)
@@ -537,22 +529,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(e.RowIndex, column, _grid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value))
         End Sub
 
-        Private Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
-            If Not IsMain() OrElse e.RowIndex < 0 Then Return
-            Dim column = ColumnOf(e.ColumnIndex)
-            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(e, e.RowIndex, column, GetRowCellValue(e.RowIndex, column)))
-        End Sub
-
         Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             If Not IsMain() Then Return
             Dim column = ColumnOf(e.ColumnIndex)
-            If column IsNot Nothing AndAlso Not column.OptionsColumn.AllowFocus Then
-                e.Cancel = True
-                Return
-            End If
-            Dim args As New CancelEventArgs()
-            RaiseEvent ShowingEditor(Me, args)
-            e.Cancel = args.Cancel
+            If column IsNot Nothing AndAlso Not column.OptionsColumn.AllowFocus Then e.Cancel = True
         End Sub
 
         Private Sub OnGridKeyDown(sender As Object, e As KeyEventArgs)
