@@ -18,17 +18,10 @@ Namespace DevExpress.XtraWizard
         Inherits WizardPage
     End Class
 
+    ''' <summary>Taken by handlers that nothing raises; it carries nothing.</summary>
     Public Class WizardCommandButtonClickEventArgs
         Inherits EventArgs
 
-        Public Sub New(page As WizardPage)
-            Me.Page = page
-        End Sub
-
-        ''' <summary>The page shown when the button was clicked.</summary>
-        Public ReadOnly Property Page As WizardPage
-        ''' <summary>Set by a handler to keep the wizard on the page.</summary>
-        Public Property Handled As Boolean
     End Class
 
     Public Class WizardPageCollection
@@ -83,10 +76,6 @@ Namespace DevExpress.XtraWizard
         Private ReadOnly _cancelButton As New Button() With {.Text = "Cancel"}
         Private _selectedPage As WizardPage
 
-        Public Event PrevClick As EventHandler(Of WizardCommandButtonClickEventArgs)
-        Public Event NextClick As EventHandler(Of WizardCommandButtonClickEventArgs)
-        Public Event FinishClick As CancelEventHandler
-
         Public Sub New()
             _pages = New WizardPageCollection(Me)
             Dock = DockStyle.Fill
@@ -97,8 +86,8 @@ Namespace DevExpress.XtraWizard
             Controls.Add(_buttonBar)
             AddHandler _backButton.Click, AddressOf OnBackClick
             AddHandler _nextButton.Click, AddressOf OnNextClick
-            AddHandler _finishButton.Click, AddressOf OnFinishClick
-            AddHandler _cancelButton.Click, AddressOf OnCancelClick
+            AddHandler _finishButton.Click, AddressOf OnCloseClick
+            AddHandler _cancelButton.Click, AddressOf OnCloseClick
             UpdateButtons()
         End Sub
 
@@ -144,28 +133,16 @@ Namespace DevExpress.XtraWizard
         End Sub
 
         Private Sub OnBackClick(sender As Object, e As EventArgs)
-            Dim args As New WizardCommandButtonClickEventArgs(_selectedPage)
-            RaiseEvent PrevClick(Me, args)
-            If args.Handled Then Return
             Dim index = _pages.IndexOf(_selectedPage)
             If index > 0 Then SelectedPage = _pages(index - 1)
         End Sub
 
         Private Sub OnNextClick(sender As Object, e As EventArgs)
-            Dim args As New WizardCommandButtonClickEventArgs(_selectedPage)
-            RaiseEvent NextClick(Me, args)
-            If args.Handled Then Return
             Dim index = _pages.IndexOf(_selectedPage)
             If index >= 0 AndAlso index < _pages.Count - 1 Then SelectedPage = _pages(index + 1)
         End Sub
 
-        Private Sub OnFinishClick(sender As Object, e As EventArgs)
-            Dim args As New CancelEventArgs()
-            RaiseEvent FinishClick(Me, args)
-            If Not args.Cancel Then FindForm()?.Close()
-        End Sub
-
-        Private Sub OnCancelClick(sender As Object, e As EventArgs)
+        Private Sub OnCloseClick(sender As Object, e As EventArgs)
             FindForm()?.Close()
         End Sub
 
