@@ -10,8 +10,6 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly _properties As New RepositoryItemSpinEdit()
 
-        Public Event EditValueChanged As EventHandler
-
         Public Sub New()
             ' The editor has no range of its own; the widest Decimal range stands for none.
             Minimum = Decimal.MinValue
@@ -33,11 +31,6 @@ Namespace DevExpress.XtraEditors
                 Me.Value = If(value Is Nothing OrElse value Is DBNull.Value, 0D, CDec(value))
             End Set
         End Property
-
-        Protected Overrides Sub OnValueChanged(e As EventArgs)
-            MyBase.OnValueChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-        End Sub
 
         Private Sub ApplyProperties()
             Increment = _properties.Increment

@@ -10,8 +10,6 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly _properties As New RepositoryItemTextEdit()
 
-        Public Event EditValueChanged As EventHandler
-
         Public Sub New()
             AddHandler _properties.PropertiesChanged, Sub(s, e) ApplyProperties()
         End Sub
@@ -32,11 +30,6 @@ Namespace DevExpress.XtraEditors
                 Text = If(value Is Nothing OrElse value Is DBNull.Value, "", value.ToString())
             End Set
         End Property
-
-        Protected Overrides Sub OnTextChanged(e As EventArgs)
-            MyBase.OnTextChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-        End Sub
 
         Private Sub ApplyProperties()
             [ReadOnly] = _properties.ReadOnly
