@@ -98,7 +98,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
     Public Class Grid
         Public Property Enabled As Boolean = True
-        Public Property LineColor As Color = Color.Black
     End Class
 
     Public Class TickMark
@@ -121,7 +120,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property MajorGrid As New Grid
         Public ReadOnly Property MinorGrid As New Grid With {.Enabled = False}
         Public ReadOnly Property MajorTickMark As New TickMark
-        Public ReadOnly Property MinorTickMark As New TickMark With {.Enabled = False}
     End Class
 
     Public Class ChartArea
@@ -129,7 +127,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property BackColor As Color = Color.Empty
         Public ReadOnly Property AxisX As New Axis
         Public ReadOnly Property AxisY As New Axis
-        Public ReadOnly Property AxisX2 As New Axis
         Public ReadOnly Property AxisY2 As New Axis
 
         Public Sub New()
@@ -181,10 +178,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Return AddXY(x, Convert.ToDouble(yValue(0)))
         End Function
 
-        Public Function AddY(yValue As Double) As Integer
-            Return AddXY(Count + 1, yValue)
-        End Function
-
         ''' <summary>
         ''' Replaces the points with one per value of the first list; Nothing leaves no points.
         ''' </summary>
@@ -192,7 +185,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Clear()
             If yValue Is Nothing OrElse yValue.Length = 0 OrElse yValue(0) Is Nothing Then Return
             For Each y As Object In yValue(0)
-                AddY(Convert.ToDouble(y))
+                AddXY(Count + 1, Convert.ToDouble(y))
             Next
         End Sub
     End Class
