@@ -1,6 +1,6 @@
 ' Stands in for DevExpress.XtraEditors.Controls.RadioGroupItem and its collection: one choice of a
 ' RadioGroup, a value with the caption shown beside its radio button.
-Imports System.Collections.ObjectModel
+Imports DevExpress.Utils
 
 Namespace DevExpress.XtraEditors.Controls
 
@@ -23,36 +23,13 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class RadioGroupItemCollection
-        Inherits Collection(Of RadioGroupItem)
-
-        ''' <summary>Raised after any change to the items.</summary>
-        Public Event CollectionChanged As EventHandler
+        Inherits ChangeNotifyingCollection(Of RadioGroupItem)
 
         Public Sub AddRange(newItems As RadioGroupItem())
             For Each entry In newItems
                 Items.Add(entry)
             Next
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RadioGroupItem)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As RadioGroupItem)
-            MyBase.SetItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+            OnCollectionChanged()
         End Sub
     End Class
 

@@ -1,6 +1,6 @@
 ' Stands in for DevExpress.XtraTreeList.Columns.TreeListColumn and its collection: a column of a
 ' tree list, naming the data field whose value each node shows in it.
-Imports System.Collections.ObjectModel
+Imports DevExpress.Utils
 Imports System.ComponentModel
 
 Namespace DevExpress.XtraTreeList.Columns
@@ -39,10 +39,7 @@ Namespace DevExpress.XtraTreeList.Columns
     End Class
 
     Public Class TreeListColumnCollection
-        Inherits Collection(Of TreeListColumn)
-
-        ''' <summary>Raised after columns are added or removed.</summary>
-        Public Event CollectionChanged As EventHandler
+        Inherits ChangeNotifyingCollection(Of TreeListColumn)
 
         Public Function ColumnByFieldName(fieldName As String) As TreeListColumn
             For Each column In Items
@@ -61,22 +58,19 @@ Namespace DevExpress.XtraTreeList.Columns
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, column As TreeListColumn)
-            MyBase.InsertItem(index, column)
             column.Owner = Me
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+            MyBase.InsertItem(index, column)
         End Sub
 
         Protected Overrides Sub RemoveItem(index As Integer)
             Items(index).Owner = Nothing
             MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub SetItem(index As Integer, column As TreeListColumn)
             Items(index).Owner = Nothing
-            MyBase.SetItem(index, column)
             column.Owner = Me
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+            MyBase.SetItem(index, column)
         End Sub
 
         Protected Overrides Sub ClearItems()
@@ -84,7 +78,6 @@ Namespace DevExpress.XtraTreeList.Columns
                 column.Owner = Nothing
             Next
             MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 

@@ -1,7 +1,7 @@
 ' Stands in for the rows of DevExpress.XtraVerticalGrid: BaseRow (a row of a property grid that
 ' can be shown, hidden, expanded and collapsed), the category and editor rows, the row collection
 ' and RowOperation (an action applied to rows).
-Imports System.Collections.ObjectModel
+Imports DevExpress.Utils
 Imports System.ComponentModel
 
 Namespace DevExpress.XtraVerticalGrid.Rows
@@ -89,29 +89,7 @@ Namespace DevExpress.XtraVerticalGrid.Rows
     End Class
 
     Public Class VGridRows
-        Inherits Collection(Of BaseRow)
-
-        Public Event CollectionChanged As EventHandler
-
-        Protected Overrides Sub InsertItem(index As Integer, row As BaseRow)
-            MyBase.InsertItem(index, row)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, row As BaseRow)
-            MyBase.SetItem(index, row)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
+        Inherits ChangeNotifyingCollection(Of BaseRow)
     End Class
 
     ''' <summary>An action the grid applies to its rows, one row at a time.</summary>
