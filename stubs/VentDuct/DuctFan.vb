@@ -1,5 +1,5 @@
 ' Stand-in for the VentDuct assembly: a fan of the duct network, made from a fan's place, speed,
-' efficiency, active times and curve points. A plain stand-in: it keeps what it is given.
+' efficiency, active times and curve points. A plain stand-in: it keeps only the values read back.
 Namespace VentDuct
 
     Public Class DuctFan
@@ -7,12 +7,8 @@ Namespace VentDuct
         Public ReadOnly Property X As Double
         Public ReadOnly Property Y As Double
         Public ReadOnly Property Z As Double
-        Public ReadOnly Property Length As Single
-        Public ReadOnly Property Offset As Single
         ''' <summary>Speed in percent.</summary>
         Public ReadOnly Property Speed As Single
-        Public ReadOnly Property Efficiency As Single
-        Public ReadOnly Property StaticPercent As Single
         ''' <summary>The times the fan runs; Nothing when it always runs.</summary>
         Public ReadOnly Property ActiveTimes As Single()
         ''' <summary>The fan curve: x the flow in m³/s, y the pressure in kPa.</summary>
@@ -25,11 +21,7 @@ Namespace VentDuct
             _X = x
             _Y = y
             _Z = z
-            _Length = length
-            _Offset = offset
             _Speed = speed
-            _Efficiency = efficiency
-            _StaticPercent = staticPercent
             _ActiveTimes = activeTimes
             _Points = points
         End Sub
