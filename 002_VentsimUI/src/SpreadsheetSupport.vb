@@ -142,9 +142,9 @@ Public Class SpreadSheetSettings
         Grid = gridControl
         Dim view = TryCast(gridControl.MainView, Views.Grid.GridView)
         If view Is Nothing OrElse ActiveView Is Nothing Then Return
-        For Each saved In ActiveView.Columns
-            Dim column = view.Columns.ColumnByFieldName(saved.Name)
-            If column IsNot Nothing Then column.Visible = saved.Visible
+        For Each savedColumn In ActiveView.Columns
+            Dim column = view.Columns.ColumnByFieldName(savedColumn.Name)
+            If column IsNot Nothing Then column.Visible = savedColumn.Visible
         Next
     End Sub
 

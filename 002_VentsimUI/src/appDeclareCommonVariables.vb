@@ -18,7 +18,6 @@ Imports teighaimport
 ''' order when the module is first used, so a field used as an array size must be declared earlier.
 ''' </summary>
 Public Module appDeclareCommonVariables
-    Public myCacheSettings As ClsMySettings
     Public SplashForm As SplashScreen
     Public gFileColumnFormat As typeColumnPoint
     Private mainWindowLocationValue As System.Drawing.Point
