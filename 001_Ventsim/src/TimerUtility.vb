@@ -6,9 +6,28 @@ Public Class TimerUtility
     'high resolution timer functions
 
     <System.Security.SuppressUnmanagedCodeSecurity()>
-    Private Declare Function QueryPerformanceCounter Lib "kernel32" (ByRef lpPerformanceCount As Long) As Boolean
+    Private Declare Function QueryPerformanceCounterKernel32 Lib "kernel32" Alias "QueryPerformanceCounter" (ByRef lpPerformanceCount As Long) As Boolean
     <System.Security.SuppressUnmanagedCodeSecurity()>
-    Private Declare Function QueryPerformanceFrequency Lib "kernel32" (ByRef lpFrequency As Long) As Boolean
+    Private Declare Function QueryPerformanceFrequencyKernel32 Lib "kernel32" Alias "QueryPerformanceFrequency" (ByRef lpFrequency As Long) As Boolean
+    ''' <summary>
+    ''' kernel32's counter; where there is no kernel32 (Mono off Windows), Stopwatch's timestamp, the same counter.
+    ''' </summary>
+    Private Shared Function QueryPerformanceCounter(ByRef lpPerformanceCount As Long) As Boolean
+        Try
+            Return QueryPerformanceCounterKernel32(lpPerformanceCount)
+        Catch ex As DllNotFoundException
+            lpPerformanceCount = Stopwatch.GetTimestamp()
+            Return True
+        End Try
+    End Function
+    Private Shared Function QueryPerformanceFrequency(ByRef lpFrequency As Long) As Boolean
+        Try
+            Return QueryPerformanceFrequencyKernel32(lpFrequency)
+        Catch ex As DllNotFoundException
+            lpFrequency = Stopwatch.Frequency
+            Return True
+        End Try
+    End Function
     <System.Security.SuppressUnmanagedCodeSecurity()>
     Public Declare Function timeGetTime Lib "winmm.dll" () As Integer
     Private Shared TimerStarted As Boolean = False
