@@ -5,6 +5,10 @@ Partial Class dlgVentlogAddNew
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
     End Sub
 
     'Required by the Windows Form Designer
@@ -15,6 +19,66 @@ Partial Class dlgVentlogAddNew
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.StationIDVal = New System.Windows.Forms.TextBox()
+        Me.StationName = New System.Windows.Forms.TextBox()
+        Me.PickLocation = New System.Windows.Forms.Button()
+        Me.txtArea = New System.Windows.Forms.TextBox()
+        Me.lblAreaUnits = New System.Windows.Forms.Label()
+        Me.DateTimeValDateTimePicker = New System.Windows.Forms.DateTimePicker()
+        Me.cmb_Name = New System.Windows.Forms.ComboBox()
+        Me.ReasonForReading = New System.Windows.Forms.ComboBox()
+        Me.Activity = New System.Windows.Forms.ComboBox()
+        Me.SiteStatus = New System.Windows.Forms.ComboBox()
+        Me.RespiratoryProtection = New System.Windows.Forms.ComboBox()
+        Me.PersonnelPresent = New System.Windows.Forms.TextBox()
+        Me.CommentsTextBox = New System.Windows.Forms.TextBox()
+        Me.cmdOK = New System.Windows.Forms.Button()
+        Me.StationIDVal.Location = New System.Drawing.Point(12, 12)
+        Me.StationIDVal.Name = "StationIDVal"
+        Me.StationName.Location = New System.Drawing.Point(140, 12)
+        Me.StationName.Name = "StationName"
+        Me.PickLocation.Location = New System.Drawing.Point(268, 11)
+        Me.PickLocation.Name = "PickLocation"
+        Me.PickLocation.Text = "Pick Site"
+        Me.txtArea.Location = New System.Drawing.Point(12, 40)
+        Me.txtArea.Name = "txtArea"
+        Me.lblAreaUnits.Location = New System.Drawing.Point(140, 43)
+        Me.lblAreaUnits.Name = "lblAreaUnits"
+        Me.DateTimeValDateTimePicker.Location = New System.Drawing.Point(12, 68)
+        Me.DateTimeValDateTimePicker.Name = "DateTimeValDateTimePicker"
+        Me.DateTimeValDateTimePicker.Size = New System.Drawing.Size(200, 20)
+        Me.cmb_Name.Location = New System.Drawing.Point(268, 68)
+        Me.cmb_Name.Name = "cmb_Name"
+        Me.ReasonForReading.Location = New System.Drawing.Point(12, 96)
+        Me.ReasonForReading.Name = "ReasonForReading"
+        Me.Activity.Location = New System.Drawing.Point(140, 96)
+        Me.Activity.Name = "Activity"
+        Me.SiteStatus.Location = New System.Drawing.Point(268, 96)
+        Me.SiteStatus.Name = "SiteStatus"
+        Me.RespiratoryProtection.Location = New System.Drawing.Point(12, 124)
+        Me.RespiratoryProtection.Name = "RespiratoryProtection"
+        Me.PersonnelPresent.Location = New System.Drawing.Point(140, 124)
+        Me.PersonnelPresent.Name = "PersonnelPresent"
+        Me.CommentsTextBox.Location = New System.Drawing.Point(12, 152)
+        Me.CommentsTextBox.Name = "CommentsTextBox"
+        Me.CommentsTextBox.Size = New System.Drawing.Size(376, 20)
+        Me.cmdOK.Location = New System.Drawing.Point(313, 180)
+        Me.cmdOK.Name = "cmdOK"
+        Me.cmdOK.Text = "OK"
+        Me.ClientSize = New System.Drawing.Size(400, 215)
+        Me.Controls.Add(Me.StationIDVal)
+        Me.Controls.Add(Me.StationName)
+        Me.Controls.Add(Me.PickLocation)
+        Me.Controls.Add(Me.DateTimeValDateTimePicker)
+        Me.Controls.Add(Me.cmb_Name)
+        Me.Controls.Add(Me.ReasonForReading)
+        Me.Controls.Add(Me.Activity)
+        Me.Controls.Add(Me.SiteStatus)
+        Me.Controls.Add(Me.RespiratoryProtection)
+        Me.Controls.Add(Me.PersonnelPresent)
+        Me.Controls.Add(Me.CommentsTextBox)
+        Me.Controls.Add(Me.cmdOK)
+        Me.Name = "dlgVentlogAddNew"
     End Sub
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
