@@ -7,7 +7,7 @@ Namespace Ventsim.Dialogs
     <Collection("MainWindow")>
     Public Class SimProgressAndVentlogTests
 
-        ' The window shows without taking the activation; its button takes the mouse capture.
+        ' Shown, the window holds no mouse capture; its button takes it.
         <Fact>
         Public Sub SimProgressButtonTakesTheMouseCapture()
             Using f As New Global.Ventsim.dlgSimInProgress()
