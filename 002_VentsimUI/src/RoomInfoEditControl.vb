@@ -14,4 +14,9 @@ Public Class RoomInfoEditControl
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
+
+    ''' <summary>Shows the results of the room with this data index, from the simulation the dialogs read.</summary>
+    Public Sub UpdateControl(ByVal dataIndex As Integer)
+        propertyGrid.SelectedObject = SimulationHelper.ActiveOrRunningGenericSimulation.GetRoomInfoValue(dataIndex)
+    End Sub
 End Class

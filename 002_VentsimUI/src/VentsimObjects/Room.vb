@@ -4,6 +4,13 @@ Namespace Global.VentsimObjects
     ''' A room of the model (clsManagerAction.CreateRoom, CalculateRoomVolume).
     ''' </summary>
     Public Class Room
+        Public ObjectName As String
+        ''' <summary>The room's row in the simulation's current data.</summary>
+        Public DataIndex As Integer
+
+        Public Function CurrentDataIndex() As Integer
+            Return DataIndex
+        End Function
     End Class
 
     ''' <summary>
