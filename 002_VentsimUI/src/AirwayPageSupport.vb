@@ -85,13 +85,15 @@ End Module
 Public Module MiscFunctions
 
     ''' <summary>
-    ''' The rows of the airway page: one for each property the page names, then one for each stage.
-    ''' No property is known to be an array, so includeArrays adds nothing.
+    ''' The rows of a page (the airway page unless another is named): one for each property the
+    ''' page names, then one for each stage. No property is known to be an array, so includeArrays
+    ''' adds nothing.
     ''' </summary>
-    Public Function CreateAndInitialiseAirwayPropertyGridDataSource(maxStages As Integer, includeArrays As Boolean) As PropertyGridAirwayPropertyCollection
-        Dim collection As New PropertyGridAirwayPropertyCollection(PropertyPageId.Airway)
-        For Each id As SyncAirwayPropertyPage.AirwayPropertyPage In [Enum].GetValues(GetType(SyncAirwayPropertyPage.AirwayPropertyPage))
-            If id < SyncAirwayPropertyPage.AirwayPropertyPage.Stage1 Then collection.Properties.Add(New PropertyGridPropertyDescriptor(id, id.ToString()))
+    Public Function CreateAndInitialiseAirwayPropertyGridDataSource(maxStages As Integer, includeArrays As Boolean, Optional pageId As PropertyPageId = PropertyPageId.Airway) As PropertyGridAirwayPropertyCollection
+        Dim collection As New PropertyGridAirwayPropertyCollection(pageId)
+        Dim pageProperties As Type = If(pageId = PropertyPageId.Contamination, GetType(SyncContaminantPropertyPage.ContaminantPropertyPage), GetType(SyncAirwayPropertyPage.AirwayPropertyPage))
+        For Each id As Integer In [Enum].GetValues(pageProperties)
+            If id < SyncAirwayPropertyPage.AirwayPropertyPage.Stage1 Then collection.Properties.Add(New PropertyGridPropertyDescriptor(id, [Enum].GetName(pageProperties, id)))
         Next
         For i As Integer = 1 To maxStages
             collection.Properties.Add(New PropertyGridPropertyDescriptor(SyncAirwayPropertyPage.AirwayPropertyPage.Stage1 + i - 1, "Stage" & i))
@@ -111,6 +113,15 @@ Public Module MiscFunctions
             If selectedAirways.All(Function(a) a.HasProperty(id) AndAlso Object.Equals(a.GetProperty(Of Object)(id, Nothing), value)) Then identical.SetProperty(id, value)
         Next
         Return identical
+    End Function
+
+    ''' <summary>
+    ''' The key an airway holds a page's property under. The airway page's ids are the keys; the
+    ''' other pages' ids also start at 0, so they are offset by 1000 times the page's id.
+    ''' </summary>
+    Public Function AirwayPropertyKey(pageId As PropertyPageId, propertyId As Integer) As Integer
+        If pageId = PropertyPageId.Airway Then Return propertyId
+        Return pageId * 1000 + propertyId
     End Function
 
     Public Function For_Append(Of T)(ParamArray parts As IEnumerable(Of T)()) As IEnumerable(Of T)
@@ -141,16 +152,19 @@ End Class
 
 Partial Public Class AirwayProperties
 
+    ''' <summary>The page whose rows RestrictCollection gives.</summary>
+    Public Property PageId As PropertyPageId = PropertyPageId.Airway
+
     ''' <summary>
-    ''' The rows of the airway page that the airway holds (and, once AirwayZero is set, that it
-    ''' holds too), with the airway's values.
+    ''' The rows of the page that the airway holds (and, once AirwayZero is set, that it holds
+    ''' too), with the airway's values.
     ''' </summary>
     Public Function RestrictCollection(airway As Airway) As PropertyGridAirwayPropertyCollection
-        Dim restricted = MiscFunctions.CreateAndInitialiseAirwayPropertyGridDataSource(maxStages:=32, includeArrays:=True)
+        Dim restricted = MiscFunctions.CreateAndInitialiseAirwayPropertyGridDataSource(maxStages:=32, includeArrays:=True, pageId:=PageId)
         restricted.Airway = airway
-        restricted.Properties.RemoveAll(Function(pd) Not airway.HasProperty(pd.PropertyId) OrElse (AirwayZero IsNot Nothing AndAlso AirwayZero.GetProperty(pd.PropertyId) Is Nothing))
+        restricted.Properties.RemoveAll(Function(pd) Not airway.HasProperty(AirwayPropertyKey(PageId, pd.PropertyId)) OrElse (AirwayZero IsNot Nothing AndAlso AirwayZero.GetProperty(pd.PropertyId) Is Nothing))
         For Each pd In restricted
-            Dim value = airway.GetProperty(Of Object)(pd.PropertyId, Nothing)
+            Dim value = airway.GetProperty(Of Object)(AirwayPropertyKey(PageId, pd.PropertyId), Nothing)
             If TypeOf value Is Single Then
                 pd.InitialiseSingle(value)
             ElseIf TypeOf value Is Integer Then
@@ -167,6 +181,7 @@ Partial Public Class AirwayProperties
 End Class
 
 Partial Public Class SyncAirwayPropertyPage
+    Inherits SyncPropertyPageBase
 
     ''' <summary>A shape of an airway's cross-section; nothing sets one for the page yet.</summary>
     Public Class Profile
@@ -181,59 +196,14 @@ Partial Public Class SyncAirwayPropertyPage
         ShockX_CustomValue
     End Enum
 
-    Private ReadOnly Property m_theModel As VentSimModel
-        Get
-            Return SharedData.TheModel
-        End Get
-    End Property
-
     Private ReadOnly Property PropertyPresets As List(Of AirwayFavourite)
         Get
             Return m_theModel.PropertyPresets
         End Get
     End Property
 
-    ''' <summary>Expands or collapses the grid's rows named in the dictionary.</summary>
-    Private Sub setExpandedRows(expandedRows As Dictionary(Of String, Boolean))
-        If expandedRows Is Nothing Then Return
-        For Each row In AllRows(m_pgcPropertyGridControl.Rows)
-            Dim expanded As Boolean
-            If expandedRows.TryGetValue(row.Name, expanded) Then row.Expanded = expanded
-        Next
-    End Sub
-
-    ''' <summary>Reads the grid's rows' expanded state into the dictionary, making it when Nothing.</summary>
-    Private Sub getExpandedRows(ByRef expandedRows As Dictionary(Of String, Boolean))
-        If expandedRows Is Nothing Then expandedRows = New Dictionary(Of String, Boolean)
-        For Each row In AllRows(m_pgcPropertyGridControl.Rows)
-            expandedRows(row.Name) = row.Expanded
-        Next
-    End Sub
-
-    Private Shared Function AllRows(rows As VGridRows) As IEnumerable(Of BaseRow)
-        Return rows.Cast(Of BaseRow)().SelectMany(Function(r) {r}.Concat(AllRows(r.ChildRows)))
-    End Function
-
-    ''' <summary>
-    ''' Writes each edited row of the grid to every airway, then takes the edit as the row's value.
-    ''' </summary>
-    Private Sub SaveAirwayProperties(airways As List(Of Airway))
-        Dim shown = TryCast(m_pgcPropertyGridControl.SelectedObject, PropertyGridAirwayPropertyCollection)
-        If shown Is Nothing Then Return
-        For Each pd In shown
-            If Not pd.IsDirty() Then Continue For
-            For Each airway In airways
-                airway.SetProperty(pd.PropertyId, pd.CurrentValue.Setting)
-            Next
-            pd.MarkNotDirty()
-        Next
-    End Sub
-
     ' The page calls these; nothing in the code says what they do beyond their names.
     Private Sub setExpandedRowProfiles(shape As Profile, expandedRows As Dictionary(Of String, Boolean))
-    End Sub
-
-    Private Sub RefreshUnits()
     End Sub
 
     Private Sub AssignDefaultValue(collection As PropertyGridAirwayPropertyCollection, pd As PropertyGridPropertyDescriptor, theAirway As Airway)
@@ -253,12 +223,6 @@ Partial Public Class SyncAirwayPropertyPage
     End Sub
 
     Private Sub CheckAutoRegulatorProfile(collection As PropertyGridAirwayPropertyCollection, theAirway As Airway)
-    End Sub
-
-    Private Sub CheckIndividualPreset(pd As PropertyGridPropertyDescriptor)
-    End Sub
-
-    Private Sub SetFromPresetCombos()
     End Sub
 
 End Class

@@ -69,7 +69,7 @@ Public Class SyncContaminantPropertyPage
     Public Function GetPropertiesDefinition() As PropertyGridAirwayPropertyCollection Implements IVPropertyPage.GetPropertiesDefinition
         ' Unlike the airway page, this definition is returned as built, with all 32 stage rows
         ' kept.
-        Dim pgpcProperties As PropertyGridAirwayPropertyCollection = MiscFunctions.CreateAndInitialiseAirwayPropertyGridDataSource(maxStages:=32, includeArrays:=True)
+        Dim pgpcProperties As PropertyGridAirwayPropertyCollection = MiscFunctions.CreateAndInitialiseAirwayPropertyGridDataSource(maxStages:=32, includeArrays:=True, pageId:=PropertyPageId.Contamination)
         Return pgpcProperties
     End Function
 
@@ -152,7 +152,7 @@ Public Class SyncContaminantPropertyPage
 
         ' Injection quantities are recomputed after the save because they depend on the saved
         ' values. For example, 50 ppm × 2 m × 100 m gives 10000.
-        SaveAirwayContaminantProperties(airways)
+        SaveAirwayProperties(airways)
         ' ... Now we have 
         ' ...(1) the actual dye concentration length, given in metres;
         ' ... (2) the dye injection rate;
