@@ -5,21 +5,21 @@
 Partial Public Class frmMainForm
 
     ''' <summary>The mine the live view runs; Nothing until one is loaded.</summary>
-    Public CurMine As LiveMine
+    Public Property CurMine As LiveMine Implements IMainForm.CurMine
 
     ''' <summary>Plays the live view's alarm sound.</summary>
-    Public myPlayer1 As New System.Media.SoundPlayer
+    Public ReadOnly Property myPlayer1 As New System.Media.SoundPlayer Implements IMainForm.myPlayer1
 
     Private ReadOnly _displayLocks As New NumberedLocks
 
     ''' <summary>
     ''' Takes display lock id for the caller numbered holder, waiting while another thread holds it.
     ''' </summary>
-    Public Sub Lock(ByVal id As Integer, ByVal holder As Integer)
+    Public Sub Lock(ByVal id As Integer, ByVal holder As Integer) Implements IMainForm.Lock
         _displayLocks.Lock(id)
     End Sub
 
-    Public Sub Unlock(ByVal id As Integer)
+    Public Sub Unlock(ByVal id As Integer) Implements IMainForm.Unlock
         _displayLocks.Unlock(id)
     End Sub
 

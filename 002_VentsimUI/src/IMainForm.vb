@@ -44,4 +44,13 @@ Public Interface IMainForm
     ''' page changed it.
     ''' </summary>
     Sub CalculateEnvironmentValues()
+
+    ''' <summary>
+    ''' The live view's running mine (Nothing until one is loaded), the display locks taken around
+    ''' it and the sound player, which dlgLiveView reads.
+    ''' </summary>
+    Property CurMine As LiveMine
+    ReadOnly Property myPlayer1 As System.Media.SoundPlayer
+    Sub Lock(id As Integer, holder As Integer)
+    Sub Unlock(id As Integer)
 End Interface

@@ -1,4 +1,5 @@
 Imports Xunit
+Imports VentsimUI
 
 Namespace Ventsim.MainWindow
 
@@ -24,7 +25,8 @@ Namespace Ventsim.MainWindow
         ' green; closing saves the refresh interval and is cancelled, so the view stays for reuse.
         <Fact>
         Public Sub StepShowsTheClockAndClosingSavesTheInterval()
-            Dim main = Global.Ventsim.My.MyProject.Forms.frmMainForm
+            ' A new main window is the one the view reads (gFrmMain).
+            Dim main As New frmMainForm()
             Dim mine As New LiveMine With {.Running = True}
             mine.manager.CurrentTime = 3724
             main.CurMine = mine

@@ -2,7 +2,7 @@ Imports System.Runtime.CompilerServices
 Imports System.Threading
 
 ''' <summary>
-''' The mine that the live view runs (frmMainForm.CurMine): whether it runs, its manager's clock,
+''' The mine that the live view runs (the main window's CurMine): whether it runs, its manager's clock,
 ''' and a step that advances it and tells the views.
 ''' </summary>
 Public Class LiveMine

@@ -2,9 +2,9 @@ Public Class dlgLiveView
 
     Private Sub pictOnOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pictOnOff.Click
         ' With no mine loaded, a click does nothing.
-        If frmMainForm.CurMine Is Nothing Then Return
+        If gFrmMain.CurMine Is Nothing Then Return
 
-        If frmMainForm.CurMine.Running Then frmMainForm.CurMine.Running = False Else frmMainForm.CurMine.Running = True
+        If gFrmMain.CurMine.Running Then gFrmMain.CurMine.Running = False Else gFrmMain.CurMine.Running = True
 
     End Sub
 
@@ -17,11 +17,11 @@ Public Class dlgLiveView
 
     Private Sub btnStep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStep.Click
         ' Lock(2) and Unlock(2) must stay paired around the single step.
-        frmMainForm.CurMine.manager.Lock(2)
+        gFrmMain.CurMine.manager.Lock(2)
 
-        frmMainForm.CurMine.SimStep(1)
+        gFrmMain.CurMine.SimStep(1)
     
-        frmMainForm.CurMine.manager.Unlock(2)
+        gFrmMain.CurMine.manager.Unlock(2)
 
     End Sub
 
@@ -32,15 +32,15 @@ Public Class dlgLiveView
         ' interval is saved on every close attempt.
         e.Cancel = True
         Me.Hide()
-        RemoveHandler frmMainForm.CurMine.SimUpdate, AddressOf UpdateForm
+        RemoveHandler gFrmMain.CurMine.SimUpdate, AddressOf UpdateForm
     End Sub
 
 
     Private Sub UpdateForm()
-        frmMainForm.Lock(1, 1)
+        gFrmMain.Lock(1, 1)
         txtStatus.UiThreadEx(Sub()
-                                 If frmMainForm.CurMine Is Nothing OrElse frmMainForm.CurMine.manager Is Nothing Then Return
-                                 If frmMainForm.CurMine.Running Then
+                                 If gFrmMain.CurMine Is Nothing OrElse gFrmMain.CurMine.manager Is Nothing Then Return
+                                 If gFrmMain.CurMine.Running Then
                                      txtStatus.BackColor = Color.Green
 
                                  Else
@@ -49,7 +49,7 @@ Public Class dlgLiveView
 
                                  Dim hh, mm, ss, tt As Integer
 
-                                 tt = frmMainForm.CurMine.manager.CurrentTime
+                                 tt = gFrmMain.CurMine.manager.CurrentTime
                                  ' Integer division splits seconds into fields, e.g. 3725 gives
                                  ' 01:02:05. Hours do not wrap at 24, so 90000 shows 25:00:00.
                                  hh = tt \ 3600
@@ -57,24 +57,24 @@ Public Class dlgLiveView
                                  ss = tt - 3600 * hh - 60 * mm
                                  txtStatus.Text = "LV " + hh.ToString("D2") + ":" + mm.ToString("D2") + ":" + ss.ToString("D2")
                              End Sub)
-        frmMainForm.Unlock(1)
+        gFrmMain.Unlock(1)
 
     End Sub
 
     Private Sub dlgLiveView_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' The handler is added on each activation and removed on deactivation, so the display only
         ' refreshes while this form is active.
-        AddHandler frmMainForm.CurMine.SimUpdate, AddressOf UpdateForm
+        AddHandler gFrmMain.CurMine.SimUpdate, AddressOf UpdateForm
 
     End Sub
 
     Private Sub dlgLiveView_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
-        RemoveHandler frmMainForm.CurMine.SimUpdate, AddressOf UpdateForm
+        RemoveHandler gFrmMain.CurMine.SimUpdate, AddressOf UpdateForm
 
     End Sub
 
 
     Private Sub btnSound_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSound.Click
-        frmMainForm.myPlayer1.Play()
+        gFrmMain.myPlayer1.Play()
     End Sub
 End Class
