@@ -22,6 +22,8 @@ Partial Public Class frmMainForm
     Private ModelStatisticsFrame As ModelStatistics
     Private CustomLegendFrame As CustomLegendForm
 
+    Public ReadOnly Property Controller As New MainFormController With {.ParentForm = Me} Implements IMainForm.Controller
+
     Public Sub New()
         InitializeComponent()
         InitializeLicenceMenus()

@@ -53,4 +53,9 @@ Public Interface IMainForm
     ReadOnly Property myPlayer1 As System.Media.SoundPlayer
     Sub Lock(id As Integer, holder As Integer)
     Sub Unlock(id As Integer)
+
+    ''' <summary>
+    ''' The window's controller, whose ParentForm is this window.
+    ''' </summary>
+    ReadOnly Property Controller As MainFormController
 End Interface

@@ -440,10 +440,10 @@ Partial Public Class MainFormController
 
         Get
             ' Reading this needs ParentForm and its Controller to be set, or it throws
-            ' NullReferenceException. Tools.TrueOffset is read only while an edit selection
+            ' NullReferenceException. TheApp.Tools.TrueOffset is read only while an edit selection
             ' exists; otherwise a vector built from 0 is returned.
             If Me.ParentForm.Controller.editSelection IsNot Nothing Then
-                Return Tools.TrueOffset
+                Return TheApp.Tools.TrueOffset
 
             Else
                 Return New vectordbl3(0)
@@ -638,6 +638,12 @@ Partial Public Class MainFormController
 
     Private liveViewDialog As dlgLiveView
     Private storedSelection As List(Of Integer)
+
+    ''' <summary>
+    ''' The airways selected for editing; Nothing while none is, and the status bar then shows no
+    ''' offset.
+    ''' </summary>
+    Public editSelection As List(Of Integer)
 
 #End Region
 

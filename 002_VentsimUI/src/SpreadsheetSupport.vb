@@ -27,6 +27,12 @@ End Class
 
 Public Class VentsimTools
 
+    ''' <summary>
+    ''' How far, in true coordinates, the active tool has moved the edit selection; the status bar
+    ''' shows it while there is an edit selection.
+    ''' </summary>
+    Public Property TrueOffset As QualaTro.vectordbl3
+
     ''' <summary>Unchecks the tool box's tools; no tool box is in this build, so there is none to uncheck.</summary>
     Public Sub SetToolBoxUnchecked()
     End Sub

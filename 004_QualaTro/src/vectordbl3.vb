@@ -22,6 +22,13 @@ Public Structure vectordbl3
         Me.y = y
         Me.z = z
     End Sub
+
+    ''' <summary>
+    ''' A vector with all three components the given value: New vectordbl3(0) is the origin.
+    ''' </summary>
+    Sub New(value As Double)
+        Me.New(value, value, value)
+    End Sub
     ''' <summary>
     ''' Turns the point about centre in the XY plane by angle in radians and keeps z. The offsets
     ''' pass through Single, so large coordinates lose precision. (1,0) turned about the origin by
