@@ -10,23 +10,34 @@ Public Class TimerUtility
     <System.Security.SuppressUnmanagedCodeSecurity()>
     Private Declare Function QueryPerformanceFrequencyKernel32 Lib "kernel32" Alias "QueryPerformanceFrequency" (ByRef lpFrequency As Long) As Boolean
     ''' <summary>
-    ''' kernel32's counter; where there is no kernel32 (Mono off Windows), Stopwatch's timestamp, the same counter.
+    ''' Set at the first call that finds no kernel32 (Mono off Windows); from then on the counter is
+    ''' Stopwatch's, the same counter, without a failed call each time.
+    ''' </summary>
+    Private Shared kernel32Missing As Boolean = False
+    ''' <summary>
+    ''' kernel32's counter; where there is no kernel32, Stopwatch's timestamp.
     ''' </summary>
     Private Shared Function QueryPerformanceCounter(ByRef lpPerformanceCount As Long) As Boolean
-        Try
-            Return QueryPerformanceCounterKernel32(lpPerformanceCount)
-        Catch ex As DllNotFoundException
-            lpPerformanceCount = Stopwatch.GetTimestamp()
-            Return True
-        End Try
+        If Not kernel32Missing Then
+            Try
+                Return QueryPerformanceCounterKernel32(lpPerformanceCount)
+            Catch ex As DllNotFoundException
+                kernel32Missing = True
+            End Try
+        End If
+        lpPerformanceCount = Stopwatch.GetTimestamp()
+        Return True
     End Function
     Private Shared Function QueryPerformanceFrequency(ByRef lpFrequency As Long) As Boolean
-        Try
-            Return QueryPerformanceFrequencyKernel32(lpFrequency)
-        Catch ex As DllNotFoundException
-            lpFrequency = Stopwatch.Frequency
-            Return True
-        End Try
+        If Not kernel32Missing Then
+            Try
+                Return QueryPerformanceFrequencyKernel32(lpFrequency)
+            Catch ex As DllNotFoundException
+                kernel32Missing = True
+            End Try
+        End If
+        lpFrequency = Stopwatch.Frequency
+        Return True
     End Function
     <System.Security.SuppressUnmanagedCodeSecurity()>
     Public Declare Function timeGetTime Lib "winmm.dll" () As Integer
