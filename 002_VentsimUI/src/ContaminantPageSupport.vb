@@ -59,21 +59,17 @@ End Class
 Namespace Global.VentsimObjects
 
     ''' <summary>
-    ''' A contaminant built on the contaminant library: its profiles, the release equation types
-    ''' with their names, and its dynamic contaminant type.
+    ''' A contaminant built on the contaminant library: its profiles and its dynamic contaminant
+    ''' type. The release equation maps are passed in, but nothing here reads them.
     ''' </summary>
     Public Class Contaminant
         Private ReadOnly m_libraryProfiles As List(Of String)
-        Private ReadOnly m_equationTypeToString As Dictionary(Of Integer, String)
-        Private ReadOnly m_equationStringToType As Dictionary(Of String, Integer)
         Private ReadOnly m_profiles As New List(Of String)
 
         Public Property DynamicContaminantType As Integer
 
         Public Sub New(libraryProfiles As List(Of String), equationTypeToString As Dictionary(Of Integer, String), equationStringToType As Dictionary(Of String, Integer))
             m_libraryProfiles = libraryProfiles
-            m_equationTypeToString = equationTypeToString
-            m_equationStringToType = equationStringToType
         End Sub
 
         ''' <summary>Takes the library's profiles as the contaminant's own, with no dynamic type set.</summary>
