@@ -114,7 +114,7 @@ Public Structure TypeUnits
             _conversionSetting = value
             If Me._conversionSetting < 0 Or Me._conversionSetting > Me.Conversions.GetUpperBound(0) Then
                 Me._currency = False
-                Conversions = New UnitConversions() {New UnitConversions()}
+                Me._conversionSetting = 0
 
             End If
 

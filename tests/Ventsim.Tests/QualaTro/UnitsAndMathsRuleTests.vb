@@ -16,6 +16,14 @@ Namespace QualaTro
         End Sub
 
         <Fact>
+        Public Sub OutOfRangeSettingLeavesTheUnitUsable()
+            Dim u = JobTests.Celsius()
+            u.ConversionSetting = 5
+            u.ConversionSetting = 1
+            Assert.Equal(68.0F, u.extract(20.0F), 3)
+        End Sub
+
+        <Fact>
         Public Sub ExtractBCarriesValueAndText()
             Dim u = JobTests.Celsius()
             u.ConversionSetting = 1
