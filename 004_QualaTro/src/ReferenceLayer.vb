@@ -61,10 +61,10 @@ Public Class ReferenceLayer
     <System.ComponentModel.Browsable(False)>
     Public Property Hidden As Boolean
         Get
-            Return True
+            Return _hidden
         End Get
         Set(value As Boolean)
-
+            _hidden = value
             ShowAll()
         End Set
     End Property

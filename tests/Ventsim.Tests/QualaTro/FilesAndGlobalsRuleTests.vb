@@ -29,6 +29,7 @@ Namespace QualaTro
             layer.FromString1({"plan.png", "Plan A", "", "", "", "True", "", "", "", "", "False", "255"})
             Assert.Equal("Plan A", layer.LayerName.ToString)
             Assert.True(layer.Remove)
+            Assert.False(layer.Hidden)
             Assert.Equal(255, layer.BaseColor)
             layer.Elements2D = New List(Of ReferenceElement) From {New ReferenceLine With {.Index = 4}}
             Assert.Same(layer.Elements2D(0), layer.GetReferenceElement(New ReferenceIndex(0, ReferenceElementType.LINE, 4)))
