@@ -50,6 +50,7 @@ Public Class Layer
     ''' reference element. _colors and _texturePoints are arrays supplied by the caller.
     ''' </summary>
     Public Sub AddTriangle(_v0 As Vector3, _v1 As Vector3, _v2 As Vector3, _colors As Integer(), _texturePoints As Vector2(), Optional _refElement As ReferenceElement = Nothing)
+        MeshData.ReferenceTriangles.Elements.Add(MeshData.ReferenceTriangles.Elements.Count, New Triangle(_v0, _v1, _v2))
     End Sub
 
 
@@ -57,6 +58,7 @@ Public Class Layer
     ''' As with AddTriangle, the edge may be added with no reference element.
     ''' </summary>
     Public Sub AddEdge(_v0 As Vector3, _v1 As Vector3, _colors As Integer(), Optional _refElement As ReferenceElement = Nothing)
+        MeshData.ReferenceEdges.Elements.Add(MeshData.ReferenceEdges.Elements.Count, New Edge(_v0, _v1))
     End Sub
 
     Public Sub AddText(_text As ReferenceText, Optional _refElement As ReferenceElement = Nothing)

@@ -32,6 +32,20 @@ Namespace CyreVan
             Assert.Same(GraphicsManager.Layers(0).MeshData.ReferenceEdges.Elements(4), edges(0).Item1)
         End Sub
 
+        <Fact>
+        Public Sub TrianglesAndEdgesAddedToALayerAreYielded()
+            Dim l As New Layer
+            l.AddTriangle(Vector3.Zero, Vector3.UnitX, Vector3.UnitY, Nothing, Nothing)
+            l.AddTriangle(Vector3.Zero, Vector3.UnitY, Vector3.UnitZ, Nothing, Nothing)
+            l.AddEdge(Vector3.Zero, Vector3.UnitZ, Nothing)
+            GraphicsManager.Layers.Clear()
+            GraphicsManager.Layers.Add(l)
+
+            Dim tris = GraphicsManager.YieldReferenceTriangles({0}).Select(Function(t) t.Item1.Vertices(2).Position).ToList()
+            Assert.Equal({Vector3.UnitY, Vector3.UnitZ}, tris)
+            Assert.Equal(Vector3.UnitZ, GraphicsManager.YieldReferenceEdges({0}).Single().Item1.Vertices(1).Position)
+        End Sub
+
         ' The layers are read as the result is enumerated: the call itself never throws, and an
         ' index outside Layers throws only when it is reached.
         <Fact>
