@@ -650,10 +650,10 @@ Public Class ClsMySettings
         VentsimServerLicNumber = My.Settings.VentsimServerLicNumber
         UseUserAgent = My.Settings.UseUserAgent
         UseNetworkCredentials = My.Settings.UseNetworkCredentials
-        ToolDataVisible = My.Settings.ToolDataVisible
-        ToolDataLocation = My.Settings.ToolDataLocation
-        ToolViewVisible = My.Settings.ToolViewVisible
-        ToolViewLocation = My.Settings.ToolViewLocation
+        ToolDataVisible = My.Settings.visibleToolData
+        ToolDataLocation = My.Settings.locationToolData
+        ToolViewVisible = My.Settings.visibleToolView
+        ToolViewLocation = My.Settings.locationToolView
         ToolDataAnchor = My.Settings.ToolDataAnchor
         ToolViewAnchor = My.Settings.ToolViewAnchor
         optionDynaDUST = My.Settings.optionDynaDUST
@@ -700,6 +700,7 @@ Public Class ClsMySettings
         ChartingUpperColour = My.Settings.ChartingUpperColour
         ChartingLowerColour = My.Settings.ChartingLowerColour
         ChartColoursReset = My.Settings.ChartColoursReset
+        MonitorChartDefaultType = My.Settings.MonitorChartDefaultType
         VentlogAutoAddVolume = My.Settings.VentlogAutoAddVolume
         VentlogAutoAddWBTemp = My.Settings.VentlogAutoAddWBTemp
         VentlogAutoAddFavourites = My.Settings.VentlogAutoAddFavourites
@@ -907,6 +908,8 @@ Public Class ClsMySettings
         My.Settings.OfflineMode = OfflineMode
         My.Settings.Win8Mode = Win8Mode
         My.Settings.cloneNoteSet = cloneNoteSet
+        My.Settings.InvertZoom = InvertZoom
+        My.Settings.SensorDateLimitUpperCheck = SensorDateLimitUpperCheck
         My.Settings.vectorRefShow = vectorRefShow
         My.Settings.smoothGraphs = smoothGraphs
         ' Cuts ScaleMessages to two decimals towards zero before saving, so 1.257 becomes 1.25 and

@@ -9,12 +9,21 @@ Namespace Settings
 
         <Fact>
         Public Sub ChangedSettingIsSavedAndReadBackAfterReload()
+            ' Defaults first, so that nothing an earlier run saved can pass for what this run writes.
+            MySettings.Default.Reset()
             Dim changed As New ClsMySettings(False)
             changed.DuctSize = 2.5F
             changed.ExportWire = True
             changed.cloneRock = True
             changed.VentlogShowActivity = True
             changed.ScaleMessages = 1.257F
+            changed.InvertZoom = True
+            changed.SensorDateLimitUpperCheck = True
+            changed.MonitorChartDefaultType = "Bar"
+            changed.ToolDataLocation = New Point(30, 40)
+            changed.ToolViewLocation = New Point(50, 60)
+            changed.ToolDataVisible = True
+            changed.ToolViewVisible = True
             changed.CopyToSettings()
 
             ' A new settings object has nothing in memory, so it reads user.config as the next run would.
@@ -28,6 +37,9 @@ Namespace Settings
             Assert.True(read.cloneRock)
             Assert.True(read.VentlogShowActivity)
             Assert.Equal(1.25F, read.ScaleMessages)
+            Assert.True(read.InvertZoom And read.SensorDateLimitUpperCheck And read.ToolDataVisible And read.ToolViewVisible)
+            Assert.Equal("Bar", read.MonitorChartDefaultType)
+            Assert.Equal({New Point(30, 40), New Point(50, 60)}, {read.ToolDataLocation, read.ToolViewLocation})
         End Sub
 
         <Theory>
