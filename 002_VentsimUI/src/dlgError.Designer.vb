@@ -33,7 +33,6 @@ Partial Class dlgError
         Me.colRecordID = New DevExpress.XtraTreeList.Columns.TreeListColumn()
         Me.colID = New DevExpress.XtraTreeList.Columns.TreeListColumn()
         Me.ToolTipController1 = New DevExpress.Utils.ToolTipController(Me.components)
-        Me.btnClose = New System.Windows.Forms.Button()
         Me.btnEditForm = New System.Windows.Forms.Button()
         Me.BtnSelect = New System.Windows.Forms.Button()
         Me.btnSim = New System.Windows.Forms.Button()
@@ -91,12 +90,6 @@ Partial Class dlgError
         '
         'buttons
         '
-        Me.btnClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnClose.Location = New System.Drawing.Point(497, 340)
-        Me.btnClose.Name = "btnClose"
-        Me.btnClose.Size = New System.Drawing.Size(75, 23)
-        Me.btnClose.TabIndex = 7
-        Me.btnClose.Text = "Close"
         Me.btnEditForm.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnEditForm.Location = New System.Drawing.Point(12, 340)
         Me.btnEditForm.Name = "btnEditForm"
@@ -140,7 +133,6 @@ Partial Class dlgError
         Me.Controls.Add(Me.btnSim)
         Me.Controls.Add(Me.BtnSelect)
         Me.Controls.Add(Me.btnEditForm)
-        Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.errorList)
         Me.Controls.Add(Me.MenuStripEx1)
         Me.KeyPreview = True

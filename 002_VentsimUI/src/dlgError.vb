@@ -244,12 +244,12 @@ Public Class dlgError
             parentNode = myError.ParentNode
 
             If parentNode IsNot Nothing Then
-                errorNode = errorList.AppendNode(New Object() {myError.ID, GetCellType(myError, "color"), GetCellType(myError, "deposit"), GetCellType(myError, "range"), GetCellType(myError, "message"), myError.RecordID, myError.ID}, parentNode)
+                errorNode = errorList.AppendNode(New Object() {myError.ID, GetCellType(myError, "color"), GetCellType(myError, "deposit"), GetCellType(myError, "range"), GetCellType(myError, "message"), myError.RecordID, myError.ID}, parentNode, myError)
 
             Else
-                parentNode = errorList.AppendNode(New Object() {If(myError.Hidden, "Hidden", "Visible"), GetCellType(myError, "color"), GetCellType(myError, "deposit"), GetCellType(myError, "range"), GetCellType(myError, "message"), myError.RecordID, myError.ID}, Nothing)
+                parentNode = errorList.AppendNode(New Object() {If(myError.Hidden, "Hidden", "Visible"), GetCellType(myError, "color"), GetCellType(myError, "deposit"), GetCellType(myError, "range"), GetCellType(myError, "message"), myError.RecordID, myError.ID}, Nothing, myError)
 
-                errorNode = errorList.AppendNode(New Object() {myError.ID, GetCellType(myError, "color"), GetCellType(myError, "deposit"), GetCellType(myError, "range"), GetCellType(myError, "message"), myError.RecordID, myError.ID}, parentNode)
+                errorNode = errorList.AppendNode(New Object() {myError.ID, GetCellType(myError, "color"), GetCellType(myError, "deposit"), GetCellType(myError, "range"), GetCellType(myError, "message"), myError.RecordID, myError.ID}, parentNode, myError)
             End If
 
             Return

@@ -79,12 +79,14 @@ Namespace DevExpress.XtraTreeList
 
         ''' <summary>
         ''' Adds a node under parentNode (Nothing: at the root). nodeData is either the values in
-        ''' column order, or a data object whose fields fill the columns.
+        ''' column order, whose node keeps record as its data object, or a data object whose fields
+        ''' fill the columns.
         ''' </summary>
-        Public Function AppendNode(nodeData As Object, parentNode As TreeListNode) As TreeListNode
+        Public Function AppendNode(nodeData As Object, parentNode As TreeListNode, Optional record As Object = Nothing) As TreeListNode
             Dim node As New TreeListNode()
             Dim values = TryCast(nodeData, Object())
             If values IsNot Nothing Then
+                node.DataRecord = record
                 node.SetValues(values)
             ElseIf nodeData IsNot Nothing Then
                 node.DataRecord = nodeData
@@ -118,9 +120,9 @@ Namespace DevExpress.XtraTreeList
             Next
         End Sub
 
-        ''' <summary>The data objects of the nodes made from data objects, in node order.</summary>
+        ''' <summary>The data objects the nodes keep, in node order, each once.</summary>
         Public Function GetDataRecordsByNode() As List(Of Object)
-            Return GetNodeList().Where(Function(n) n.DataRecord IsNot Nothing).Select(Function(n) n.DataRecord).ToList()
+            Return GetNodeList().Where(Function(n) n.DataRecord IsNot Nothing).Select(Function(n) n.DataRecord).Distinct().ToList()
         End Function
 
         Public Function GetDataRecordByNode(node As TreeListNode) As Object

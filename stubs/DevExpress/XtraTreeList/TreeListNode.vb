@@ -14,7 +14,7 @@ Namespace DevExpress.XtraTreeList.Nodes
         Public Sub New()
         End Sub
 
-        ''' <summary>The data object the node was made from, or Nothing for a node of plain values.</summary>
+        ''' <summary>The data object the node was made from or keeps, or Nothing for a node of plain values.</summary>
         Friend Property DataRecord As Object
 
         Public ReadOnly Property TreeList As TreeList

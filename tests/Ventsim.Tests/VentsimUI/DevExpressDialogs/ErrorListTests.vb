@@ -45,6 +45,26 @@ Namespace UI.DevExpressDialogs
             End Using
         End Sub
 
+        ' The rebuilt rows keep their records: a kept check still finds its record, and a second
+        ' load with the filter on lists the records again.
+        <Fact>
+        Public Sub RowsKeepTheirRecordsThroughALoad()
+            Using dlg As New dlgError
+                dlg.errorList.AppendNode(Record(1, True, "red", False, 5), Nothing).Checked = True
+                dlg.errorList.AppendNode(Record(2, False, "orange", True, 6), Nothing)
+                dlg.errorList.AppendNode(Record(3, False, "orange", False, 7), Nothing)
+                dlg.Show()
+                dlg.LoadErrorList()
+
+                dlg.UpdateEditButtonVisibility()
+                dlg.chkFilterHidden.Checked = True
+                dlg.LoadErrorList()
+
+                Assert.True(dlg.btnEditForm.Visible)
+                Assert.Equal({1, 3}, dlg.errorList.GetNodeList().Where(Function(n) n.ParentNode IsNot Nothing).Select(Function(n) CInt(n.GetValue(6))))
+            End Using
+        End Sub
+
         <Theory>
         <InlineData(True, False, True)>
         <InlineData(False, False, False)>
