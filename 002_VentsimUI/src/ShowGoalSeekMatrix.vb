@@ -95,9 +95,9 @@ Partial Public Class ShowGoalSeekMatrix
             Dim rowData As List(Of Double) = resultsMatrix.Item(i)
             GridViewMatrix.AddNewRow()
             ' The loop runs to Count inclusive because j = 0 is the Adjusters cell. Values
-            ' then map as rowData(k) to the column at collection index k + 2, where index 0 is
-            ' Adjusters and 1 is Grade. A row longer than 3 × target count has no column for
-            ' its last values.
+            ' then map as rowData(k) to the column at collection index k + 1, where index 0 is
+            ' Adjusters and 1 is Grade. A row longer than 3 × target count + 1 has no column
+            ' for its last values.
             For j As Integer = 0 To rowData.Count
                 If j = 0 Then
                     ' & binds looser than +, so row 0 gives "Adjuster1". The caption is reset
@@ -105,7 +105,7 @@ Partial Public Class ShowGoalSeekMatrix
                     GridViewMatrix.Columns("Adjusters").Caption = "Adjuster" & i + 1
                     GridViewMatrix.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "Adjusters", If(adjusterIndices.Any, i + 1, 0))
                 Else
-                    GridViewMatrix.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, GridViewMatrix.Columns(j + 1), rowData.Item(j - 1))
+                    GridViewMatrix.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, GridViewMatrix.Columns(j), rowData.Item(j - 1))
                 End If
             Next
             ' Values written to the new-item row become a data row only at this commit.

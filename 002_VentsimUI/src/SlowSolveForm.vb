@@ -14,7 +14,7 @@ Public Class SlowSolveForm
         End If
     End Sub
 
-    Friend Sub PopulateGrid(ByVal multiData As MultiGoalSeekData)
+    Public Sub PopulateGrid(ByVal multiData As MultiGoalSeekData)
         Dim editors = New RepositoryItemLookUpEdit() With {.ShowDropDown = ShowDropDown.Never}
         colName.ColumnEdit = editors
         GridViewTargetCombinations.Columns("Adjusters").Caption = "Adjuster Combination"

@@ -19,9 +19,9 @@ Namespace UI.DevExpressDialogs
                 Assert.Equal("Adjuster2", view.Columns("Adjusters").Caption)
                 Assert.Equal(2, view.RowCount)
                 Assert.Equal(2, CInt(view.GetRowCellValue(1, "Adjusters")))
-                ' a row's values fill the columns from Column2 on: grade first
-                Assert.Equal(0.8, CDbl(view.GetRowCellValue(1, "Column2")))
-                Assert.Equal(2.1, CDbl(view.GetRowCellValue(1, "Column4")))
+                ' a row's values fill the columns from Grade on: grade first
+                Assert.Equal(0.8, CDbl(view.GetRowCellValue(1, "Grade")))
+                Assert.Equal(2.2, CDbl(view.GetRowCellValue(1, "Column4")))
             End Using
         End Sub
 
