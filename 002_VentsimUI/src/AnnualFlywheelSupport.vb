@@ -92,6 +92,11 @@ Public Class ClsTemperature
     Public Shared Function TempValue(celsius As Single) As Single
         Return If(Old_UnitsConversion.metricUnits, celsius, celsius * 9 / 5 + 32)
     End Function
+
+    ''' <summary>A difference of temperatures in degrees C as the model shows it: 3.5 C is 6.3 F.</summary>
+    Public Shared Function TempDifference(celsius As Single) As Single
+        Return If(Old_UnitsConversion.metricUnits, celsius, celsius * 9 / 5)
+    End Function
 End Class
 
 Public Class ClsVentsim
@@ -130,10 +135,18 @@ Partial Public Class dlgAnnualFlywheelResults
     ''' Puts the chart on the selected tab on the clipboard as an image.
     ''' </summary>
     Private Sub CopyToClipboardHelper(sender As Object, selectedTab As TabPage, selectedTabIndex As Integer)
+        Dim image = ChartImage(selectedTab)
+        If image IsNot Nothing Then Clipboard.SetImage(image)
+    End Sub
+
+    ''' <summary>
+    ''' The chart on the tab as an image, or Nothing when the tab holds no chart.
+    ''' </summary>
+    Private Function ChartImage(selectedTab As TabPage) As Bitmap
         Dim chart = selectedTab?.Controls.OfType(Of DataVisualization.Charting.Chart)().FirstOrDefault()
-        If chart Is Nothing Then Return
+        If chart Is Nothing Then Return Nothing
         Dim image As New Bitmap(chart.Width, chart.Height)
         chart.DrawToBitmap(image, New Rectangle(0, 0, chart.Width, chart.Height))
-        Clipboard.SetImage(image)
-    End Sub
+        Return image
+    End Function
 End Class

@@ -84,10 +84,10 @@ Public Class dlgAnnualFlywheelResults
             txtFlywheelMinWB.Text = ClsTemperature.TempValue(ClsSimulation.annualFlywheelData.AnnualWetBulbMinimumTemperature)
 #Enable Warning BC42016 ' Conversion from 'Double' to 'String'.
 #Disable Warning BC42016 ' Conversion from 'Double' to 'String'.
-            txtFlywheelVarDB.Text = ClsTemperature.TempValue(ClsSimulation.annualFlywheelData.AnnualDryBulbColdestOrientationTemperatureVariance)
+            txtFlywheelVarDB.Text = ClsTemperature.TempDifference(ClsSimulation.annualFlywheelData.AnnualDryBulbColdestOrientationTemperatureVariance)
 #Enable Warning BC42016 ' Conversion from 'Double' to 'String'.
 #Disable Warning BC42016 ' Conversion from 'Double' to 'String'.
-            txtFlywheelVarWB.Text = ClsTemperature.TempValue(ClsSimulation.annualFlywheelData.AnnualWetBulbColdestOrientationTemperatureVariance)
+            txtFlywheelVarWB.Text = ClsTemperature.TempDifference(ClsSimulation.annualFlywheelData.AnnualWetBulbColdestOrientationTemperatureVariance)
 #Enable Warning BC42016 ' Conversion from 'Double' to 'String'.
 #Disable Warning BC42016 ' Conversion from 'Double' to 'String'.
             ' The lag time is in hours, so it is not passed through TempValue like the temperature
@@ -379,21 +379,8 @@ Public Class dlgAnnualFlywheelResults
 
         Dim selectedTab As TabPage = GraphTabs.SelectedTab ' Capture the selected tab
 
-        ' Check which tab is active
-        If selectedTab Is TabTemperatures Then
-            Dim lBitmap As New Bitmap(ChartAnnTemp.Width, ChartAnnTemp.Height)
-            ' The whole chart control is drawn from its origin at its current on-screen size.
-            ChartAnnTemp.DrawToBitmap(lBitmap, New Rectangle(0, 0, ChartAnnTemp.Width, ChartAnnTemp.Height))
-            dlgImage.TakeBitmap = lBitmap
-        ElseIf selectedTab Is TabAirflows Then
-            Dim lBitmap As New Bitmap(ChartAnnAirflow.Width, ChartAnnAirflow.Height)
-            ChartAnnAirflow.DrawToBitmap(lBitmap, New Rectangle(0, 0, ChartAnnAirflow.Width, ChartAnnAirflow.Height))
-            dlgImage.TakeBitmap = lBitmap
-        ElseIf selectedTab Is TabHeatAdded Then
-            Dim lBitmap As New Bitmap(ChartAnnHeatAdded.Width, ChartAnnHeatAdded.Height)
-            ChartAnnHeatAdded.DrawToBitmap(lBitmap, New Rectangle(0, 0, ChartAnnHeatAdded.Width, ChartAnnHeatAdded.Height))
-            dlgImage.TakeBitmap = lBitmap
-        End If
+        ' The chart on the active tab is drawn from its origin at its current on-screen size.
+        dlgImage.TakeBitmap = ChartImage(selectedTab)
 
         ' The image dialog is always opened at a fixed size of 449 by 466, whatever the chart
         ' size.

@@ -61,5 +61,36 @@ Namespace Dialogs
                 Assert.Equal({8.0, 31.0}, {CDbl(temp.ChartAreas(0).AxisY.Minimum), CDbl(temp.ChartAreas(0).AxisY.Maximum)})
             End Using
         End Sub
+
+        ' A variance is a difference: in imperial units 3.5 C shows as 6.3 F. Image Form shows the
+        ' chart on the selected tab, here Fuel.
+        <Fact>
+        Public Sub ImperialVarianceIsADifferenceAndImageFormShowsTheSelectedChart()
+            ClsSimulation.annualFlywheelData = New AnnualFlywheelDataType With {.AnnualDryBulbColdestOrientationTemperatureVariance = 3.5F}
+            Old_UnitsConversion.metricUnits = False
+            Try
+                Using d As New dlgAnnualFlywheelResults()
+                    d.Show()
+                    d.btnUpdate.PerformClick()
+                    Assert.Equal("6.3", d.txtFlywheelVarDB.Text)
+                    Dim fuel As Object = GetType(dlgAnnualFlywheelResults).GetProperty("ChartAnnFuel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+                    fuel.BackColor = Color.Lime
+                    d.GraphTabs.SelectedTab = d.TabFuel
+                    Dim shown As Bitmap = Nothing
+                    Dim closer As New Timer With {.Interval = 100, .Enabled = True}
+                    AddHandler closer.Tick, Sub()
+                                                Dim image = Application.OpenForms.OfType(Of dlgImage)().FirstOrDefault()
+                                                If image Is Nothing OrElse Not image.Visible Then Return
+                                                closer.Stop()
+                                                shown = image.TakeBitmap
+                                                image.Close()
+                                            End Sub
+                    d.btnImageForm.PerformClick()
+                    Assert.Equal(Color.Lime.ToArgb(), shown.GetPixel(2, 2).ToArgb())
+                End Using
+            Finally
+                Old_UnitsConversion.metricUnits = True
+            End Try
+        End Sub
     End Class
 End Namespace
