@@ -169,11 +169,8 @@ Public Class dlgSuggestRegulator
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        Dim _reserValue As Double
-
-        ' If the selected value does not parse, _reserValue stays 0.
-        Double.TryParse(cmbRegulator.SelectedValue.ToString(), _reserValue)
-        currentRegulator = _reserValue
+        ' The rows are filled in step with uniques, so the chosen row's entry is the regulator.
+        currentRegulator = uniques.Item(cmbRegulator.SelectedIndex)
         ' The form is hidden rather than closed, so the caller can still read currentRegulator
         ' afterwards.
         Me.Hide()

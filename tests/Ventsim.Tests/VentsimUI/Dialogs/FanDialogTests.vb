@@ -6,7 +6,7 @@ Namespace Dialogs
     Public Class FanDialogTests
 
         ' With a regulator of specific orifice area in the project, the list shows each unique
-        ' number with its resistance, and OK reads back the selected resistance.
+        ' number with its resistance, and OK keeps the chosen unique number.
         <Fact>
         Public Sub SuggestRegulatorListsUniquesWithTheirResistances()
             SimData.Regulators(vSimConst.ITEM_NONE).orifice_area = "2.5"
@@ -20,8 +20,9 @@ Namespace Dialogs
                 Assert.Equal(2, d.cmbRegulator.Items.Count)
                 Assert.Equal("7.0", d.cmbRegulator.Text)
                 Assert.Equal(3.0, Double.Parse(d.cmbRegulator.SelectedValue))
+                d.cmbRegulator.SelectedIndex = 1
                 d.OK_Button.PerformClick()
-                Assert.Equal(3, d.currentRegulator)
+                Assert.Equal(9, d.currentRegulator)
             End Using
         End Sub
 
