@@ -11,14 +11,14 @@ Public Class UserTimeControl
     Private latestM As Single
     Private latestH As Single
 
+    ' The total in seconds rounds to the nearest Integer, halves to even: 2.5 gives 2.
     Public Event TimeChanged(ByVal totalTime As Integer)
 
-    Public Property TotalTime() As Integer
+    Public Property TotalTime() As Single
         Get
-            ' Single rounds to the nearest Integer, halves to even: 2.5 gives 2.
-            Return timeSeconds
+            Return timeHours * 3600 + timeMinutes * 60 + timeSeconds
         End Get
-        Set(seconds As Integer)
+        Set(seconds As Single)
             timeSeconds = seconds
         End Set
     End Property

@@ -34,6 +34,17 @@ Namespace Ventsim.Dialogs
             End Using
         End Sub
 
+        ' The total counts the hours and minutes boxes too: 1 h 2 min 90.5 s is 3810.5 s.
+        <Fact>
+        Public Sub TimeControlTotalCountsHoursAndMinutes()
+            Using t As New Global.VentsimUI.UserTimeControl()
+                t.TextBoxH1.Text = "1"
+                t.TextBoxM1.Text = "2"
+                t.TextBoxS1.Text = "90.5"
+                Assert.Equal(3810.5F, t.TotalTime)
+            End Using
+        End Sub
+
         ' Choosing linear resistance enables its box and disables the fixed one, and back.
         <Fact>
         Public Sub SurveyDiffOptionsSwitchTheResistanceBoxes()
