@@ -4,8 +4,8 @@
 ''' </summary>
 Partial Public Class frmMainForm
 
-    ''' <summary>The mine the live view runs; Nothing until one is loaded.</summary>
-    Public Property CurMine As LiveMine Implements IMainForm.CurMine
+    ''' <summary>The mine the live view runs.</summary>
+    Public Property CurMine As New LiveMine Implements IMainForm.CurMine
 
     ''' <summary>Plays the live view's alarm sound.</summary>
     Public ReadOnly Property myPlayer1 As New System.Media.SoundPlayer Implements IMainForm.myPlayer1

@@ -10,8 +10,8 @@ Public Class dlgLiveView
 
 
     Private Sub dlgLiveView_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        Dim path As String = Application.StartupPath + "\images\"
-        Me.pictOnOff.Image = Image.FromFile(path + "circomp1.bmp")
+        Dim path As String = IO.Path.Combine(Application.StartupPath, "images")
+        Me.pictOnOff.Image = Image.FromFile(IO.Path.Combine(path, "circomp1.bmp"))
 
     End Sub
 

@@ -21,32 +21,28 @@ Namespace Ventsim.MainWindow
             End Function
         End Class
 
-        ' While the view is active a step shows the mine's clock as hours, minutes and seconds on
-        ' green; closing saves the refresh interval and is cancelled, so the view stays for reuse.
+        ' While the view is active its Step button steps the main window's own mine and shows its
+        ' clock as hours, minutes and seconds on green; closing saves the refresh interval and is
+        ' cancelled, so the view stays for reuse.
         <Fact>
         Public Sub StepShowsTheClockAndClosingSavesTheInterval()
             ' A new main window is the one the view reads (gFrmMain).
-            Dim main As New frmMainForm()
-            Dim mine As New LiveMine With {.Running = True}
+            Dim mine As LiveMine = New frmMainForm().CurMine
+            mine.Running = True
             mine.manager.CurrentTime = 3724
-            main.CurMine = mine
-            Try
-                Using f As New LiveView()
-                    f.RaiseActivated()
-                    mine.SimStep(1)
-                    Assert.Equal("LV 01:02:05", f.txtStatus.Text)
-                    Assert.Equal(Color.Green, f.txtStatus.BackColor)
-                    f.nmGraphicsUpdate.Value = 7
-                    Assert.True(f.RaiseClosing())
-                    Assert.False(f.IsDisposed)
-                    Assert.Equal("7", GetSettingString("GraphicsUpdate", ""))
-                    ' Closed, the view no longer follows the mine.
-                    mine.SimStep(100)
-                    Assert.Equal("LV 01:02:05", f.txtStatus.Text)
-                End Using
-            Finally
-                main.CurMine = Nothing
-            End Try
+            Using f As New LiveView()
+                f.RaiseActivated()
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.btnStep, {EventArgs.Empty})
+                Assert.Equal("LV 01:02:05", f.txtStatus.Text)
+                Assert.Equal(Color.Green, f.txtStatus.BackColor)
+                f.nmGraphicsUpdate.Value = 7
+                Assert.True(f.RaiseClosing())
+                Assert.False(f.IsDisposed)
+                Assert.Equal("7", GetSettingString("GraphicsUpdate", ""))
+                ' Closed, the view no longer follows the mine.
+                mine.SimStep(100)
+                Assert.Equal("LV 01:02:05", f.txtStatus.Text)
+            End Using
         End Sub
 
     End Class
