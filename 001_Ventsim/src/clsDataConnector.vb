@@ -15,7 +15,8 @@ Public Class clsDataConnector
     ''' </summary>
     Private Shared decoderFallback As New System.Text.DecoderExceptionFallback
 
-    ' The source's own name, and the table name the dialogs type in.
+    ' The source's own name, typed in the dialogs' Name box; it also names the table read.
+    ' tableName was added for the same value and is no longer read or written.
     Public name As String = ""
     Public tableName As String = ""
 
@@ -141,7 +142,7 @@ Public Class clsDataConnector
     End Function
 
     Private Function FillCSV(ByVal filename As String) As DataTable
-        Dim dt As New DataTable(tableName)
+        Dim dt As New DataTable(name)
         Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(filename, scriptEncoding)
             parser.SetDelimiters(",")
             Dim first As Boolean = True

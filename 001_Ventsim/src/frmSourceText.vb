@@ -22,7 +22,7 @@ Public Class frmSourceText
             _dataConnector.scriptGrid = dataContainer.grid
         End If
 
-        _dataConnector.tableName = txtName.Text
+        _dataConnector.name = txtName.Text
         ' Carriage returns become the two characters backslash and n, so "a" & Chr(13) & "b" is
         ' stored as "a\nb".
         _dataConnector.scriptTextFileName = txt_TextFileName.Text.Replace(Chr(13), "\n")

@@ -17,6 +17,10 @@ Namespace Ventsim
                 dlg.chkFirstRow.Checked = True
                 dlg.txt_TextFileName.Text = path
                 dlg.SaveData()
+                ' OK keeps the typed name: no "Need to name" message, no Source_Text_1.
+                Assert.Equal("Fans", dlg.CurrentDataConnector.name)
+                dlg.BtnOK.PerformClick()
+                Assert.Equal("Fans", dlg.CurrentDataConnector.name)
                 Assert.Equal(0, dlg.CurrentDataConnector.TestConnection())
                 Dim dt As DataTable = dlg.CurrentDataConnector.GetDataRaw()
                 Assert.Equal({"Date", "Fan", "Pressure"}, dt.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray())
