@@ -16,13 +16,6 @@ Public Class ClsRefugeUserInput
     Private Shared logger As Logger = LogManager.GetCurrentClassLogger()
 
     Private myparent As frmRefugeMF
-    Public Sub New()
-        ' Question numbering starts from 1. The fifteen section builders below define 54 questions
-        ' under 15 titles.
-        questionindexcount = 1
-
-    End Sub
-
     'NOTES: to determine ID, take the questionindexcount and add 1 for every title. For every question add 1, to questionindexcount, then add this value to questionindexcount. Therefore, if we have a maximum of 23 questions then, 23*1 + number of titles + 1 from the initial value
     'KEY TO UNDERSTANDING this code: Every new title that is introduced does not affect the ID of a question. The ID represent the question number. So if we have a title added, then there must be an ID for the title but not an ID for each question. To get around this we increment the ID by just one and not addthis by the total number of questions.
     Structure Questions
@@ -48,648 +41,682 @@ Public Class ClsRefugeUserInput
         Dim questions As List(Of Questions)
     End Structure
 
-    ''' <summary>
-    ''' Two questions. The first takes whatever the helper gives with no arguments, but it still
-    ''' counts as an entry in this section.
-    ''' </summary>
-    Function populate_Capacity() As Sections
+    'Capacity
+    Public Function populate_Capacity() As Sections
+        ' Each populate_ function returns a new section whose questions carry only their fixed
+        ' Index, unique from 1 to 48 across all sections. Description stays Nothing and Result 0
+        ' until a file is loaded. count and BasicID stay local.
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "Capacity"
+        primesection.questions = New List(Of Questions)
 
-        Dim Section1 As Sections
-
-        Section1.Title = "Capacity"
-        Section1.questions = New List(Of Questions)
-
-        Section1.questions.Add(populate_question_helper)
-
-
-        ' The literal 2 is also passed for Number of Main Scrubbers; the other questions use named
-        ' unit constants.
-        Section1.questions.Add(populate_question_helper(
-              "Maximum Number of Occupants",
-              2))
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 1
 
 
-        Return Section1
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 1
 
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 2
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+        Return primesection
     End Function
 
-    ''' <summary>
-    ''' Length, width and height, all in XlftM.
-    ''' </summary>
-    Function populate_Main_Shelter_Room_Dimensions() As Sections
+    Public Function populate_Main_Shelter_Room_Dimensions() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim BasicID As Integer = 2
 
-        Dim Section2 As Sections
-
-        Section2.Title = "Main Shelter Room Dimensions"
-        Section2.questions = New List(Of Questions)
+        primesection.Title = "Main_Shelter_Room_Dimensions"
+        primesection.questions = New List(Of Questions)
 
 
-        Section2.questions.Add(populate_question_helper(
-                               "Main Shelter Room Length",
-                               XlftM))
+        Dim count = 0
 
 
-        Section2.questions.Add(populate_question_helper(
-                         "Main Shelter Room Width",
-                          XlftM))
+        '--------------------------------------------------------------------
 
-        Section2.questions.Add(populate_question_helper(
-            "Main Shelter Room Height",
-            XlftM))
+        'Main Shelter Room Width
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 3
 
-        Return Section2
+        primesection.questions.Add(questionprime)
+        count += 1
+
+
+        '----------------------------------------------------------
+
+        'Main Shelter Room Length
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 4
+
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        '----------------------------------------------------------
+
+        'Main Shelter Room Height
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 5
+
+        ' Return back to the function
+        primesection.questions.Add(questionprime)
+        count += 1
+        Return primesection
+
 
     End Function
+    Public Function populate_Utility_Purging_Main_Scrubber_Room_Dimensions() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "Utility_Purging_Main_Scrubber_Room_Dimensions"
+        primesection.questions = New List(Of Questions)
 
-    ''' <summary>
-    ''' The same three dimensions for the utility room. Its height label marks it as the input to
-    ''' the CO2 absorbed calculation.
-    ''' </summary>
-    Function populate_Utility_Purging_Main_Scrubber_Room_Dimensions() As Sections
 
-        Dim Section3 As Sections
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 3
 
-        Section3.Title = "Utility/Purging/Main Scrubber Room Dimensions"
-        Section3.questions = New List(Of Questions)
+        'Utility/Purging/Main Scrubber Room Width
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 6
 
-        Section3.questions.Add(populate_question_helper("Average Utility/Purging/Main Scrubber Room Length",
-            XlftM))
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
 
-        Section3.questions.Add(populate_question_helper("Average Utility/Purging/Main Scrubber Room Width",
-            XlftM))
 
-        Section3.questions.Add(populate_question_helper(
-            "Average Utility/Purging/Main Scrubber Room Height (for CO2 Absorbed Calculation)",
-            XlftM))
+        'Utility/Purging/Main Scrubber Room Length
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 7
 
-        Return Section3
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Utility/Purging/Main Scrubber Room Height
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 8
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        Return primesection
+    End Function
+    Public Function populate_Connection_between_Utility_Purging_Main_Scrubber_Room_and_Main_Shelter_Room() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "Connection_between_Utility/Purging/Main_Scrubber_Room_and_Main_Shelter_Room"
+        primesection.questions = New List(Of Questions)
+
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 4
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+
+
+        'Locked Door Thickness
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 9
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'RA Outer Air Purging Entrance Opening Area
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 10
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'RA Outer Air Purging Exit Opening Area
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 11
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        Return primesection
 
     End Function
+    Public Function populate_Main_Scrubber_Data() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "Main_Scrubber_Data"
+        primesection.questions = New List(Of Questions)
 
-    ''' <summary>
-    ''' Opening height and width, then wall thickness, all in XlftM.
-    ''' </summary>
-    Function populate_Connection_between_Utility_Purging_Main_Scrubber_Room_and_Main_Shelter_Room() As Sections
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 5
 
-        Dim Section4 As Sections
+        'Main Scrubber Collection Efficiency at Design Flowrate
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 12
 
-        Section4.Title = "Connection between Utility/Purging/Main Scrubber Room and Main Shelter Room"
-        Section4.questions = New List(Of Questions)
-
-        Section4.questions.Add(populate_question_helper("Exposed door/Opening/Airlock height",
-            XlftM))
-
-        Section4.questions.Add(populate_question_helper("Exposed door/Opening/Airlock width",
-            XlftM))
-
-        Section4.questions.Add(populate_question_helper("Wall Thickness",
-            XlftM))
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
 
 
-        Return Section4
+        'Nominal and/or Design Main Scrubber System Static Pressure (Pa)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 13
 
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Nominal and/or Design Main Scrubber System Fan Flowrate (m3/s)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 14
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Main Scrubber Collection Efficiency at Highest Flowrate
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 15
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Main Scrubber system Static Pressure at Highest Flowrate (Pa)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 16
+
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Highest Flowrate across the Main Scrubber Room (m3/s)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 17
+
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Main Scrubber Collection Efficiency at Lowest Flowrate
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 18
+
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Main Scrubber System Static Pressure at Lowest Flowrate (Pa)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 19
+
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Lowest Flowrate across the Main Scrubber Room (m3/s)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 20
+
+        primesection.questions.Add(questionprime)
+        count += 1
+        Return primesection
+    End Function
+    Public Function populate_General_Human_Scrubber_Equipment_Data() As Sections
+        'General Human/Scrubber Equipment Data
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "General_Human/Scrubber_Equipment_Data"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 6
+
+
+        'Main Scrubber Equipment Surface Multiplier
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 21
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Main Scrubber Equipment Heat Dissipation Multiplier
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 22
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Main Scrubber Equipment Moisture Dissipation Multiplier
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 23
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        Return primesection
+
+    End Function
+    Public Function Populate_Initial_Conditions_Inside_the_RA() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "Initial_Conditions_Inside_the_RA"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 7
+
+
+        'Initial Ambient Temperature (C)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 24
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Initial Ambient Pressure (kPa)(Velocity)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 25
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Initial Average relative humidity (%)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 26
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        Return primesection
+    End Function
+    Public Function Populate_Initial_Conditions_Outside_the_RA() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "Initial_Conditions_Outside_the_RA"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 8
+
+
+        'Initial Ambient Temperature (C)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 27
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Initial Ambient Pressure (kPa)(Velocity)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 28
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Initial Average relative humidity (%)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 29
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        Return primesection
+    End Function
+    Public Function Populate_Data_for_Outside_Environment() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "Data_for_Outside_Environment"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 9
+
+
+        'Thermal Resistance of Outside Air Heat Transfer (m2.K / W)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 30
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Specific heat of outside air (kJ / kg.K)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 31
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Outside Heat generated by people (W)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 32
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Outside Heat generated by equipment (W)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 33
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Outside Heat generated by electronic equipment (W)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 34
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Moisture generated by people (kg moisture / hr person)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 35
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Outside Moisture generated by equipment (kg moisture)  
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 36
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+        Return primesection
+    End Function
+    Public Function Populate_RA_Side_Wall_Thermal_RA_Insulation() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "RA_Side_Wall_Thermal_RA_Insulation"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 10
+
+        'Total RA side wall surface (m2)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 37
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 38
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 39
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        Return primesection
+    End Function
+
+    Public Function Populate_RA_Roof_Thermal_Insulation() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "RA_Roof_Thermal_Insulation"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 11
+
+
+        'Total RA Roof surface (m2)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 40
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        Return primesection
+    End Function
+
+    Public Function Populate_RA_Floor_Thermal_Insulation() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "RA_Floor_Thermal_Insulation"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 12
+
+
+        'Total RA Floor area (m2)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 41
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Total RA Floor surface that is in contact with outside air (m2)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 42
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        Return primesection
+    End Function
+
+    Public Function Populate_RA_Floor_Thermal_Insulation_Under_Occupants() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "RA_Floor_Thermal_Insulation_Under_Occupants"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 13
+
+
+        'Personal Insulation Thermal Resistance (m2.K / W)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 43
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Total RA Floor area covered by personal insulation (%)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 44
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        Return primesection
+    End Function
+
+    Public Function Populate_Thermal_Personal_Insulation_under_Occupants() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "Thermal_Personal_Insulation_under_Occupants"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 14
+
+
+        'Personal Insulation Thermal Resistance (m2.K / W)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 45
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Total personal insulation area under an occupant (m2)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 46
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+        Return primesection
+    End Function
+
+    Public Function Populate_Miscellaneous_Data() As Sections
+        Dim primesection As New ClsRefugeUserInput.Sections
+        primesection.Title = "Miscellaneous_Data"
+        primesection.questions = New List(Of Questions)
+
+
+        Dim questionprime As Questions 'declare temp variable for the structure 
+        Dim count As Integer = 0
+        Dim BasicID As Integer = 15
+
+        'Personal Insulation Heat Production (W/person)
+        questionprime = New Questions
+        questionprime.Index = 47
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+
+        'Personal Insulation Moisture Production  (kg moisture/hr.person)
+        'make questionprime
+        questionprime = New Questions
+        questionprime.Index = 48
+
+
+        'add the question to the structure
+        primesection.questions.Add(questionprime)
+        count += 1
+        Return primesection
     End Function
 
 
-    ''' <summary>
-    ''' The flowrate uses XflowM; the scrubber count uses the same literal 2 as the occupant count.
-    ''' </summary>
-    Function populate_Main_Scrubber_Data() As Sections
-        Dim Section5 As Sections
-        Section5.Title = "Main Scrubber Data"
-        Section5.questions = New List(Of Questions)
-
-        Section5.questions.Add(populate_question_helper("Main Scubber flowrate at steady state",
-            XflowM))
-        Section5.questions.Add(populate_question_helper("Number of Main Scrubbers",
-            2))
-
-        Return Section5
-    End Function
-
-    ''' <summary>
-    ''' Seven questions: scrubber moisture capacity, then per-occupant heat, CO2 and O2, the
-    ''' unitless coefficients b and a, and sweating surface area.
-    ''' </summary>
-    Function populate_General_Human_Scrubber_Equipment_Data() As Sections
-
-        Dim Section6 As Sections
-
-        Section6.Title = "General Human Scrubber Equipment Data"
-        Section6.questions = New List(Of Questions)
-
-        Section6.questions.Add(populate_question_helper("Total moisture carrying capacity of Main Scrubbers",
-            XhumiditycapM))
-
-        Section6.questions.Add(
-            populate_question_helper("Heat Generated by an Average Occupant",
-                XheatperpersonM))
-
-        Section6.questions.Add(
-            populate_question_helper("CO2 Generated by an average Occupant excreting through respiratory system",
-                XCO2PersonM))
-
-
-        Section6.questions.Add(populate_question_helper("Average Occupant O2 Consumption",
-            XO2Person))
-
-        Section6.questions.Add(
-            populate_question_helper(
-                "Radiative Heat Loss parameter for Average Occupant, sensible heat (b). Constant heat input into shelter determined by convective heat input into shelter.",
-                Xunityless))
-
-        Section6.questions.Add(
-            populate_question_helper(
-                "Heat Transfer Coefficient ratio (a). Convective part of heat loss proportional to difference between temperature of shelter and occupants.",
-                Xunityless))
-
-        Section6.questions.Add(
-            populate_question_helper("Occupant's Surface Area Sweating",
-                XSquareMetre))
-
-
-        Return Section6
-
-    End Function
-
-    ''' <summary>
-    ''' Concentrations and humidity here use Xunityless; only the temperature carries a unit.
-    ''' </summary>
-    Function Populate_Initial_Conditions_Inside_the_RA() As Sections
-
-        Dim Section7 As Sections
-
-        Section7.Title = "Initial Conditions Inside the RA "
-        Section7.questions = New List(Of Questions)
-
-
-        Section7.questions.Add(
-            populate_question_helper(
-                "Initial Maximum CO2 Concentration",
-                Xunityless))
-
-        ' The doubled quote marks put literal quotes around :off: in the label.
-        Section7.questions.Add(
-            populate_question_helper(
-                "Initial CO2 Concentration (only used if the main scrubbers are "":off:"")",
-                Xunityless))
-
-
-        Section7.questions.Add(populate_question_helper("Initial Temperature",
-            XdegC))
-
-        Section7.questions.Add(
-            populate_question_helper("Initial Relative Humidity",
-                Xunityless))
-
-
-        Section7.questions.Add(
-            populate_question_helper("Initial O2 concentration",
-                Xunityless))
-
-
-        Return Section7
-
-    End Function
-
-    ''' <summary>
-    ''' Outside temperature, humidity and methane concentration; only the temperature carries a
-    ''' unit.
-    ''' </summary>
-    Function Populate_Initial_Conditions_Outside_the_RA() As Sections
-
-        Dim Section8 As Sections
-
-        Section8.Title = "Initial Conditions Outside the RA "
-        Section8.questions = New List(Of Questions)
-
-        Section8.questions.Add(
-            populate_question_helper(
-                "Outside Air Temperature",
-                XdegC))
-
-
-        Section8.questions.Add(
-            populate_question_helper("Relative Humidity Outside of the RA",
-                Xunityless))
-
-        Section8.questions.Add(
-            populate_question_helper("Methane concentration Outside of the RA",
-                Xunityless))
-
-
-        Return Section8
-
-    End Function
-
-
-    ''' <summary>
-    ''' Duct resistivity, emissivity and two temperatures.
-    ''' </summary>
-    Function Populate_Data_for_Outside_Environment() As Sections
-
-        Dim Section9 As Sections
-
-        Section9.Title = "Data for Outside Environment "
-        Section9.questions = New List(Of Questions)
-
-        Section9.questions.Add(
-            populate_question_helper("Thermal Resistivity of Ventilation Air Duct",
-                XResistivityRaw))
-
-
-        Section9.questions.Add(
-            populate_question_helper("effective emmissivity of the mining area",
-                Xunityless))
-
-        Section9.questions.Add(
-            populate_question_helper("Surface Temperature of Host Rock or Back of Airway (CO2 Residence Time)",
-                XdegC))
-
-        Section9.questions.Add(
-            populate_question_helper("Water temperature storage (if immersed)",
-                XdegC))
-
-
-        Return Section9
-
-    End Function
-
-    ''' <summary>
-    ''' Conductivity, thickness and heat capacity per volume, in that order. The roof, floor and
-    ''' under-occupant sections repeat these units.
-    ''' </summary>
-    Function Populate_RA_Side_Wall_Thermal_RA_Insulation() As Sections
-
-        Dim Section10 As Sections
-
-        Section10.Title = "RA Side Wall Thermal RA Insulation "
-        Section10.questions = New List(Of Questions)
-
-        Section10.questions.Add(
-            populate_question_helper("RA Side wall equivalent insulation thermal conductivity",
-                XwPerMK))
-
-        Section10.questions.Add(
-            populate_question_helper("Thickness of Equivalent RA Side Insulation",
-                XlftM))
-
-        Section10.questions.Add(
-            populate_question_helper("RA Side Insulation Heat Capacity Per Volume",
-                XenergyDensity))
-
-        Return Section10
-
-    End Function
-
-    ''' <summary>
-    ''' The same three questions and units as the side wall section.
-    ''' </summary>
-    Function Populate_RA_Roof_Thermal_Insulation() As Sections
-
-        Dim Section11 As Sections
-
-        Section11.Title = "RA Roof Thermal Insulation "
-        Section11.questions = New List(Of Questions)
-
-        Section11.questions.Add(
-            populate_question_helper("Thermal Conductivity of RA Roof Insulation",
-                XwPerMK))
-
-        Section11.questions.Add(
-            populate_question_helper("Thickness of RA Roof Insulation",
-                XlftM))
-
-        Section11.questions.Add(
-            populate_question_helper("Heat Capacity per unit volume of RA Roof Insulation",
-                XenergyDensity))
-
-        Return Section11
-
-    End Function
-
-
-    ''' <summary>
-    ''' The same three questions and units as the side wall section.
-    ''' </summary>
-    Function Populate_RA_Floor_Thermal_Insulation() As Sections
-
-        Dim Section12 As Sections
-
-        Section12.Title = "RA Floor Thermal Insulation "
-        Section12.questions = New List(Of Questions)
-
-        Section12.questions.Add(
-            populate_question_helper("Thermal Conductivity of RA Floor Insulation",
-                XwPerMK))
-
-        Section12.questions.Add(
-            populate_question_helper(
-                "Thickness of RA Floor Insulation",
-                XlftM))
-
-        Section12.questions.Add(
-            populate_question_helper("Heat Capacity Per Volume of RA Floor Insulation",
-                XenergyDensity))
-
-        Return Section12
-
-    End Function
-
-
-    ''' <summary>
-    ''' The same pattern again, for the floor directly beneath the occupants.
-    ''' </summary>
-    Function Populate_RA_Floor_Thermal_Insulation_Under_Occupants() As Sections
-
-        Dim Section13 As Sections
-
-        Section13.Title = "RA Floor Thermal Insulation under the Occupants "
-        Section13.questions = New List(Of Questions)
-
-        Section13.questions.Add(
-            populate_question_helper(
-                "Thermal Conductivity of RA Floor Insulation under Occupants",
-                XwPerMK))
-
-        Section13.questions.Add(
-            populate_question_helper(
-                "Thickness of RA Floor Insulation under Occupants",
-                XlftM))
-
-        Section13.questions.Add(
-            populate_question_helper(
-                "Heat Capacity Per Volume of RA Floor Insulation under Occupants (typically 10 times the capacity of concrete)",
-                XenergyDensity))
-
-        Return Section13
-
-    End Function
-
-    Function Populate_Thermal_Personal_Insulation_under_Occupants() As Sections
-
-        Dim Section14 As Sections
-        Section14.Title = "Thermal Personal Insulation under Occupants (beds inside RA)"
-        Section14.questions = New List(Of Questions)
-
-        Section14.questions.Add(
-            populate_question_helper(
-                "Thermal Resistance of Temporary Personal Insulation (beds covering the occupantsunder the occupants)",
-                XresistanceM))
-
-        ' XEnergyDensity differs from XenergyDensity only in case, which Visual Basic ignores, so
-        ' both name the same member.
-        Section14.questions.Add(
-            populate_question_helper("clothing weight per area",
-                XEnergyDensity))
-
-        Return Section14
-    End Function
-
-    ''' <summary>
-    ''' Eight questions, the largest section: flows, a ppm concentration and several coefficients
-    ''' for immersed scrubbers.
-    ''' </summary>
-    Function Populate_Miscellaneous_Data() As Sections
-
-        Dim Section15 As Sections
-        Section15.Title = "Miscellaneous Data"
-        Section15.questions = New List(Of Questions)
-
-
-        Section15.questions.Add(
-            populate_question_helper("Screw Pump Flowrate (gallon/min)",
-                XflowM))
-
-
-        Section15.questions.Add(
-            populate_question_helper("Net Vent Flow through Utility/Purging/Main Scrubber Room",
-                Xfc))
-
-        Section15.questions.Add(
-            populate_question_helper(
-                "CO2 Concentration in Utility/Purging/Main Scrubber Room at the inflow to the system",
-                Xppm))
-
-        Section15.questions.Add(
-            populate_question_helper(
-                "Volume of Soda lime used per mass of water vapor absorbed (swimmers float on water for the Main Scrubbers) This is NOT carbon dioxide absorbed, but water vapor absorbed",
-                XDensity))
-
-        Section15.questions.Add(
-            populate_question_helper(
-                "Thermal Energy required to evaporate Water for 100% RH Mixture Ratio (for use with immersed scrubbers)",
-                XenergyDensity))
-
-        Section15.questions.Add(
-            populate_question_helper(
-                "Mixture Ratio, 100% RH (for use with immersed scrubbers)",
-                Xunityless))
-
-        Section15.questions.Add(
-            populate_question_helper(
-                "base temperature for CDD Calculation",
-                XdegC))
-
-        Section15.questions.Add(
-            populate_question_helper(
-                "Volume Flow Rate of CO2 by Average Occupant at Standard Temperature and Pressure",
-                XcfmPerPerson))
-
-
-        Return Section15
-
-    End Function
-
-
-    ''' <summary>
-    ''' The order of these Add calls is a contract. typerefuge1 reads sections by position, for
-    ''' example Item(1) for the main shelter room, so moving a section changes what the view reads.
-    ''' </summary>
     Public Sub populateStructrueInit()
-
-        InitSectionslist = New List(Of Sections)
-        InitSectionslist.Add(populate_Capacity())
-        InitSectionslist.Add(populate_Main_Shelter_Room_Dimensions())
-        InitSectionslist.Add(populate_Utility_Purging_Main_Scrubber_Room_Dimensions())
-        InitSectionslist.Add(populate_Connection_between_Utility_Purging_Main_Scrubber_Room_and_Main_Shelter_Room())
-        InitSectionslist.Add(populate_Main_Scrubber_Data())
-        InitSectionslist.Add(populate_General_Human_Scrubber_Equipment_Data())
-        InitSectionslist.Add(Populate_Initial_Conditions_Inside_the_RA())
-        InitSectionslist.Add(Populate_Initial_Conditions_Outside_the_RA())
-        InitSectionslist.Add(Populate_Data_for_Outside_Environment())
-        InitSectionslist.Add(Populate_RA_Side_Wall_Thermal_RA_Insulation())
-        InitSectionslist.Add(Populate_RA_Roof_Thermal_Insulation())
-        InitSectionslist.Add(Populate_RA_Floor_Thermal_Insulation())
-        InitSectionslist.Add(Populate_RA_Floor_Thermal_Insulation_Under_Occupants())
-        InitSectionslist.Add(Populate_Thermal_Personal_Insulation_under_Occupants())
-        InitSectionslist.Add(Populate_Miscellaneous_Data())
 
     End Sub
 
     Public Function FileExportMultiflexComma() As String
-        ' This passes vbTab, so the output is tab-separated, which is also the only separator the
-        ' loader splits on.
-        Return FileExportMultiflux(vbTab)
+
     End Function
-    Public Function FileExportMultiflux(sep As String) As String
-        Dim sb As New System.Text.StringBuilder
+    ''' <summary>
+    ''' Exports information to Multiflux by Arranging information in a commma separated values to be loaded by excel
+    ''' sets values that have been loaded and generates a multiflux document for export.
+    ''' </summary>
+    ''' <returns></returns>
+    ''' <remarks></remarks>
+    Function FileExportMultiflux(sep As String) As String
 
-        ' The first line holds the version, e.g. "Version<tab>Version 2"; the loader does not
-        ' check it.
-        sb.AppendLine("Version" + sep + "Version 2")
-
-
-        For i = 0 To InitSectionslist.Count - 1 Step 1
-            For j = 0 To InitSectionslist(i).questions.Count - 1
-                ' The title line is written before every question, not once per section. A section
-                ' with three questions gets three identical header lines, and a section with no
-                ' questions writes nothing.
-                sb.AppendLine(InitSectionslist(i).Title + sep + "Section")
-                ' Result is formatted by & with the current culture. An unanswered room width is
-                ' written as "3<tab><tab>0". A Description containing a tab would shift the fields
-                ' on reload.
-                sb.AppendLine(InitSectionslist(i).questions(j).Index & sep & InitSectionslist(i).questions(j).Description & sep & InitSectionslist(i).questions(j).Result)
-
-
-            Next
-
-        Next
-
-        Return sb.ToString
     End Function
 
     Public Function FileLoadMultiFlux(ByRef sr As StreamReader, sep As String) As Boolean
 
-        Dim l As String
-        Dim lst() As String
-        ' The first line read must already be a header. If the caller has not consumed the version
-        ' line, it becomes a section titled "Version".
-        l = sr.ReadLine() 'expect to be section
-
-
-        Dim count As Integer
-        Dim linesplit() As String
-        Dim Section1 As Sections
-        Dim question1 As Questions
-
-        Dim SectionList As List(Of Sections)
-        'register all questions
-        SectionList = New List(Of Sections)
-
-        Dim storedcount As Integer = 1
-        Dim storedline As String
-
-FileLoadMultiFluxLast:
-        'assume that the correct version types and correct
-        'START PROCESSING A SECTION-----------------------------------------------------------------------
-START:  'assume that a line exists as previously confirmed.
-        'verify if section
-        'start a section.
-        lst = l.Split(vbTab)
-
-        ' A line counts as a section header only when it contains a tab; its first field becomes
-        ' the title and the rest is ignored. Splitting always uses vbTab, so the sep argument has
-        ' no effect on loading.
-        If lst.Count > 1 Then
-
-
-            count = 0
-            ' Reset for each section because question lines are matched by their position counted
-            ' from 0. The field is public and keeps the last section's line count after loading.
-            questionindexcount = 0
-            Section1 = New Sections
-            Section1.Title = lst(0)
-            Section1.questions = New List(Of Questions)
-
-            'REGISTER ALL QUESTIONS
-            'add all answers
-
-            l = sr.ReadLine()
-
-            'FIND EACH ANSWER AND STORE
-STARTINSIDE:
-            ' `l = Nothing` on a String is also True for an empty string, so a blank line ends the
-            ' load just as the end of the stream does. The open section is kept, and the reader is
-            ' closed only on this path.
-            If l = Nothing Then
-                sr.Close()
-                'add last section
-                SectionList.Add(Section1)
-                GoTo ENDA
-            Else
-                'loop through each question in each section and add non question answers
-                linesplit = l.Split(vbTab)
-                ' Every line containing a tab is taken as a question line here, including a
-                ' repeated header such as "Capacity<tab>Section". Only a tabless line or the end
-                ' of data closes the section.
-                If linesplit.Count > 1 Then
-
-                    'line must be answer and not a question. startprocess a question
-                    question1 = New Questions
-
-                    ' IsNumeric is checked first so the string-to-number comparison below cannot
-                    ' throw on text. The first field must equal the line's 0-based position within
-                    ' the current section.
-                    If IsNumeric(linesplit(0)) Then
-                        If linesplit(0) = questionindexcount Then
-
-                            question1.Index = questionindexcount
-                            question1.Description = linesplit(1)
-                            ' A matching line needs a third field that converts to Double, or this
-                            ' assignment throws.
-                            question1.Result = linesplit(2)
-
-
-                        Else
-                            'order may be different
-                        End If
-                    Else
-                        'they are not following the provided format
-                    End If
-
-                    ' The question is added even when the index did not match, as a default value
-                    ' with Index 0 and Result 0. The list therefore keeps one entry per question
-                    ' line.
-                    Section1.questions.Add(question1)
-
-                    ' autoincrement the important value 
-                    questionindexcount = questionindexcount + 1
-                    l = sr.ReadLine()
-                    GoTo STARTINSIDE
-
-                Else
-                    'line is a section
-                    'end section above
-                    'begin new section
-                    SectionList.Add(Section1)
-                    If storedcount = 0 Then GoTo ENDA
-                    l = storedline
-                    storedcount = 0
-                    GoTo START
-
-                End If
-            End If
-        Else
-            ' A tabless line where a header is expected is remembered in storedline and skipped,
-            ' and reading continues with the next line.
-            storedline = l
-            l = sr.ReadLine
-            storedcount = 1
-            GoTo FileLoadMultiFluxLast
-        End If
-
-ENDA:
-
-        ' The whole list is replaced by what the file held, in file order. Sections missing from
-        ' the file are gone. typerefuge1 reads Item(1), Item(3) and Item(5) by position, so it
-        ' gets whatever landed there, or throws if the list is shorter.
-        InitSectionslist = SectionList
-
-        ' Always True; a malformed stream shows up as an exception, not as False.
         Return True
-
-
     End Function
 
     Public Function FileRevertCancel(ByRef sr As StringReader, count As Integer) As Boolean
@@ -703,7 +730,27 @@ ENDA:
     End Function
 
 
+    ''' <summary>
+    ''' Only a block tagged "RefugePositionTemplate" is added; any other tag adds nothing and still
+    ''' returns True.
+    ''' </summary>
     Public Function FileLoadTemplateOK(ByRef sr As StringReader, count As Integer, Sep As String) As Boolean
+        'VsVersion has already been read once and at this point skipped by find template
+        Dim VsVersion As VsFileReader = New VsFileReader(sr, Sep)
+        Dim SaveTemplateSTruct As New SaveLoadClassRefuge.SaveTemplateStructure
+        If VsVersion.VersionNumber = "RefugePositionTemplate" Then
+            ' TemplateName is always this fixed tag, so it cannot tell templates apart.
+            SaveTemplateSTruct.TemplateName = VsVersion.VersionNumber
+            ' The blocks are read in this order with these end tags: static variables, then the
+            ' scrubber table, then the other table.
+            SaveTemplateSTruct.StaticVars = VsVersion.LoadVariablesEndTag("EndTempLight")
+            SaveTemplateSTruct.tablestructScrub = VsVersion.LoadStructureList(Of SaveLoadClassRefuge.SaveTemplateTableStructureScrubber)("EndTableScrubber")
+            SaveTemplateSTruct.tablestruct = VsVersion.LoadStructureList(Of SaveLoadClassRefuge.SaveTemplateTableStructure)("EndTable")
+
+            ' Each call appends, so loading the same template twice leaves two entries.
+            saveloadcls.SaveTemplateStructureList.Add(SaveTemplateSTruct)
+        End If
+
         Return True
 
     End Function

@@ -72,659 +72,464 @@ Public Class ClsRefugeUserInput
     Public questionindexcount As Integer
     Public SaveLoad As SaveLoadClassRefuge.SaveLoadStructure
 
-    'Capacity
-    Public Function populate_Capacity() As Sections
-        ' Each populate_ function returns a new section whose questions carry only their fixed
-        ' Index, unique from 1 to 48 across all sections. Description stays Nothing and Result 0
-        ' until a file is loaded. count and BasicID stay local.
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "Capacity"
-        primesection.questions = New List(Of Questions)
+    Public Sub New()
+        ' Question numbering starts from 1. The fifteen section builders below define 54 questions
+        ' under 15 titles.
+        questionindexcount = 1
 
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 1
+    End Sub
 
+    ''' <summary>
+    ''' Two questions. The first takes whatever the helper gives with no arguments, but it still
+    ''' counts as an entry in this section.
+    ''' </summary>
+    Function populate_Capacity() As Sections
 
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 1
+        Dim Section1 As Sections
 
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
+        Section1.Title = "Capacity"
+        Section1.questions = New List(Of Questions)
 
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 2
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-        Return primesection
-    End Function
-
-    Public Function populate_Main_Shelter_Room_Dimensions() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim BasicID As Integer = 2
-
-        primesection.Title = "Main_Shelter_Room_Dimensions"
-        primesection.questions = New List(Of Questions)
+        Section1.questions.Add(populate_question_helper)
 
 
-        Dim count = 0
+        ' The literal 2 is also passed for Number of Main Scrubbers; the other questions use named
+        ' unit constants.
+        Section1.questions.Add(populate_question_helper(
+              "Maximum Number of Occupants",
+              2))
 
 
-        '--------------------------------------------------------------------
-
-        'Main Shelter Room Width
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 3
-
-        primesection.questions.Add(questionprime)
-        count += 1
-
-
-        '----------------------------------------------------------
-
-        'Main Shelter Room Length
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 4
-
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        '----------------------------------------------------------
-
-        'Main Shelter Room Height
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 5
-
-        ' Return back to the function
-        primesection.questions.Add(questionprime)
-        count += 1
-        Return primesection
-
+        Return Section1
 
     End Function
-    Public Function populate_Utility_Purging_Main_Scrubber_Room_Dimensions() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "Utility_Purging_Main_Scrubber_Room_Dimensions"
-        primesection.questions = New List(Of Questions)
+
+    ''' <summary>
+    ''' Length, width and height, all in XlftM.
+    ''' </summary>
+    Function populate_Main_Shelter_Room_Dimensions() As Sections
+
+        Dim Section2 As Sections
+
+        Section2.Title = "Main Shelter Room Dimensions"
+        Section2.questions = New List(Of Questions)
 
 
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 3
-
-        'Utility/Purging/Main Scrubber Room Width
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 6
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
+        Section2.questions.Add(populate_question_helper(
+                               "Main Shelter Room Length",
+                               XlftM))
 
 
-        'Utility/Purging/Main Scrubber Room Length
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 7
+        Section2.questions.Add(populate_question_helper(
+                         "Main Shelter Room Width",
+                          XlftM))
 
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
+        Section2.questions.Add(populate_question_helper(
+            "Main Shelter Room Height",
+            XlftM))
 
-        'Utility/Purging/Main Scrubber Room Height
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 8
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        Return primesection
-    End Function
-    Public Function populate_Connection_between_Utility_Purging_Main_Scrubber_Room_and_Main_Shelter_Room() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "Connection_between_Utility/Purging/Main_Scrubber_Room_and_Main_Shelter_Room"
-        primesection.questions = New List(Of Questions)
-
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 4
-
-
-        Dim questionprime As Questions 'declare temp variable for the structure 
-
-
-        'Locked Door Thickness
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 9
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'RA Outer Air Purging Entrance Opening Area
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 10
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'RA Outer Air Purging Exit Opening Area
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 11
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        Return primesection
+        Return Section2
 
     End Function
-    Public Function populate_Main_Scrubber_Data() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "Main_Scrubber_Data"
-        primesection.questions = New List(Of Questions)
 
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 5
+    ''' <summary>
+    ''' The same three dimensions for the utility room. Its height label marks it as the input to
+    ''' the CO2 absorbed calculation.
+    ''' </summary>
+    Function populate_Utility_Purging_Main_Scrubber_Room_Dimensions() As Sections
 
-        'Main Scrubber Collection Efficiency at Design Flowrate
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 12
+        Dim Section3 As Sections
 
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
+        Section3.Title = "Utility/Purging/Main Scrubber Room Dimensions"
+        Section3.questions = New List(Of Questions)
 
+        Section3.questions.Add(populate_question_helper("Average Utility/Purging/Main Scrubber Room Length",
+            XlftM))
 
-        'Nominal and/or Design Main Scrubber System Static Pressure (Pa)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 13
+        Section3.questions.Add(populate_question_helper("Average Utility/Purging/Main Scrubber Room Width",
+            XlftM))
 
+        Section3.questions.Add(populate_question_helper(
+            "Average Utility/Purging/Main Scrubber Room Height (for CO2 Absorbed Calculation)",
+            XlftM))
 
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Nominal and/or Design Main Scrubber System Fan Flowrate (m3/s)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 14
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Main Scrubber Collection Efficiency at Highest Flowrate
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 15
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Main Scrubber system Static Pressure at Highest Flowrate (Pa)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 16
-
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Highest Flowrate across the Main Scrubber Room (m3/s)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 17
-
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Main Scrubber Collection Efficiency at Lowest Flowrate
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 18
-
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Main Scrubber System Static Pressure at Lowest Flowrate (Pa)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 19
-
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Lowest Flowrate across the Main Scrubber Room (m3/s)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 20
-
-        primesection.questions.Add(questionprime)
-        count += 1
-        Return primesection
-    End Function
-    Public Function populate_General_Human_Scrubber_Equipment_Data() As Sections
-        'General Human/Scrubber Equipment Data
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "General_Human/Scrubber_Equipment_Data"
-        primesection.questions = New List(Of Questions)
-
-
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 6
-
-
-        'Main Scrubber Equipment Surface Multiplier
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 21
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Main Scrubber Equipment Heat Dissipation Multiplier
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 22
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Main Scrubber Equipment Moisture Dissipation Multiplier
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 23
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        Return primesection
+        Return Section3
 
     End Function
-    Public Function Populate_Initial_Conditions_Inside_the_RA() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "Initial_Conditions_Inside_the_RA"
-        primesection.questions = New List(Of Questions)
+
+    ''' <summary>
+    ''' Opening height and width, then wall thickness, all in XlftM.
+    ''' </summary>
+    Function populate_Connection_between_Utility_Purging_Main_Scrubber_Room_and_Main_Shelter_Room() As Sections
+
+        Dim Section4 As Sections
+
+        Section4.Title = "Connection between Utility/Purging/Main Scrubber Room and Main Shelter Room"
+        Section4.questions = New List(Of Questions)
+
+        Section4.questions.Add(populate_question_helper("Exposed door/Opening/Airlock height",
+            XlftM))
+
+        Section4.questions.Add(populate_question_helper("Exposed door/Opening/Airlock width",
+            XlftM))
+
+        Section4.questions.Add(populate_question_helper("Wall Thickness",
+            XlftM))
 
 
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 7
+        Return Section4
 
-
-        'Initial Ambient Temperature (C)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 24
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Initial Ambient Pressure (kPa)(Velocity)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 25
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Initial Average relative humidity (%)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 26
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        Return primesection
-    End Function
-    Public Function Populate_Initial_Conditions_Outside_the_RA() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "Initial_Conditions_Outside_the_RA"
-        primesection.questions = New List(Of Questions)
-
-
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 8
-
-
-        'Initial Ambient Temperature (C)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 27
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Initial Ambient Pressure (kPa)(Velocity)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 28
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Initial Average relative humidity (%)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 29
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        Return primesection
-    End Function
-    Public Function Populate_Data_for_Outside_Environment() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "Data_for_Outside_Environment"
-        primesection.questions = New List(Of Questions)
-
-
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 9
-
-
-        'Thermal Resistance of Outside Air Heat Transfer (m2.K / W)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 30
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Specific heat of outside air (kJ / kg.K)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 31
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Outside Heat generated by people (W)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 32
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Outside Heat generated by equipment (W)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 33
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Outside Heat generated by electronic equipment (W)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 34
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Moisture generated by people (kg moisture / hr person)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 35
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Outside Moisture generated by equipment (kg moisture)  
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 36
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-        Return primesection
-    End Function
-    Public Function Populate_RA_Side_Wall_Thermal_RA_Insulation() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "RA_Side_Wall_Thermal_RA_Insulation"
-        primesection.questions = New List(Of Questions)
-
-
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 10
-
-        'Total RA side wall surface (m2)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 37
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 38
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 39
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        Return primesection
     End Function
 
-    Public Function Populate_RA_Roof_Thermal_Insulation() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "RA_Roof_Thermal_Insulation"
-        primesection.questions = New List(Of Questions)
 
+    ''' <summary>
+    ''' The flowrate uses XflowM; the scrubber count uses the same literal 2 as the occupant count.
+    ''' </summary>
+    Function populate_Main_Scrubber_Data() As Sections
+        Dim Section5 As Sections
+        Section5.Title = "Main Scrubber Data"
+        Section5.questions = New List(Of Questions)
 
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 11
+        Section5.questions.Add(populate_question_helper("Main Scubber flowrate at steady state",
+            XflowM))
+        Section5.questions.Add(populate_question_helper("Number of Main Scrubbers",
+            2))
 
-
-        'Total RA Roof surface (m2)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 40
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        Return primesection
+        Return Section5
     End Function
 
-    Public Function Populate_RA_Floor_Thermal_Insulation() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "RA_Floor_Thermal_Insulation"
-        primesection.questions = New List(Of Questions)
+    ''' <summary>
+    ''' Seven questions: scrubber moisture capacity, then per-occupant heat, CO2 and O2, the
+    ''' unitless coefficients b and a, and sweating surface area.
+    ''' </summary>
+    Function populate_General_Human_Scrubber_Equipment_Data() As Sections
+
+        Dim Section6 As Sections
+
+        Section6.Title = "General Human Scrubber Equipment Data"
+        Section6.questions = New List(Of Questions)
+
+        Section6.questions.Add(populate_question_helper("Total moisture carrying capacity of Main Scrubbers",
+            XhumiditycapM))
+
+        Section6.questions.Add(
+            populate_question_helper("Heat Generated by an Average Occupant",
+                XheatperpersonM))
+
+        Section6.questions.Add(
+            populate_question_helper("CO2 Generated by an average Occupant excreting through respiratory system",
+                XCO2PersonM))
 
 
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 12
+        Section6.questions.Add(populate_question_helper("Average Occupant O2 Consumption",
+            XO2Person))
+
+        Section6.questions.Add(
+            populate_question_helper(
+                "Radiative Heat Loss parameter for Average Occupant, sensible heat (b). Constant heat input into shelter determined by convective heat input into shelter.",
+                Xunityless))
+
+        Section6.questions.Add(
+            populate_question_helper(
+                "Heat Transfer Coefficient ratio (a). Convective part of heat loss proportional to difference between temperature of shelter and occupants.",
+                Xunityless))
+
+        Section6.questions.Add(
+            populate_question_helper("Occupant's Surface Area Sweating",
+                XSquareMetre))
 
 
-        'Total RA Floor area (m2)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 41
+        Return Section6
 
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Total RA Floor surface that is in contact with outside air (m2)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 42
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        Return primesection
     End Function
 
-    Public Function Populate_RA_Floor_Thermal_Insulation_Under_Occupants() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "RA_Floor_Thermal_Insulation_Under_Occupants"
-        primesection.questions = New List(Of Questions)
+    ''' <summary>
+    ''' Concentrations and humidity here use Xunityless; only the temperature carries a unit.
+    ''' </summary>
+    Function Populate_Initial_Conditions_Inside_the_RA() As Sections
+
+        Dim Section7 As Sections
+
+        Section7.Title = "Initial Conditions Inside the RA "
+        Section7.questions = New List(Of Questions)
 
 
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 13
+        Section7.questions.Add(
+            populate_question_helper(
+                "Initial Maximum CO2 Concentration",
+                Xunityless))
+
+        ' The doubled quote marks put literal quotes around :off: in the label.
+        Section7.questions.Add(
+            populate_question_helper(
+                "Initial CO2 Concentration (only used if the main scrubbers are "":off:"")",
+                Xunityless))
 
 
-        'Personal Insulation Thermal Resistance (m2.K / W)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 43
+        Section7.questions.Add(populate_question_helper("Initial Temperature",
+            XdegC))
+
+        Section7.questions.Add(
+            populate_question_helper("Initial Relative Humidity",
+                Xunityless))
 
 
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Total RA Floor area covered by personal insulation (%)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 44
+        Section7.questions.Add(
+            populate_question_helper("Initial O2 concentration",
+                Xunityless))
 
 
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
+        Return Section7
 
-        Return primesection
     End Function
 
-    Public Function Populate_Thermal_Personal_Insulation_under_Occupants() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "Thermal_Personal_Insulation_under_Occupants"
-        primesection.questions = New List(Of Questions)
+    ''' <summary>
+    ''' Outside temperature, humidity and methane concentration; only the temperature carries a
+    ''' unit.
+    ''' </summary>
+    Function Populate_Initial_Conditions_Outside_the_RA() As Sections
+
+        Dim Section8 As Sections
+
+        Section8.Title = "Initial Conditions Outside the RA "
+        Section8.questions = New List(Of Questions)
+
+        Section8.questions.Add(
+            populate_question_helper(
+                "Outside Air Temperature",
+                XdegC))
 
 
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 14
+        Section8.questions.Add(
+            populate_question_helper("Relative Humidity Outside of the RA",
+                Xunityless))
+
+        Section8.questions.Add(
+            populate_question_helper("Methane concentration Outside of the RA",
+                Xunityless))
 
 
-        'Personal Insulation Thermal Resistance (m2.K / W)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 45
+        Return Section8
 
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Total personal insulation area under an occupant (m2)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 46
-
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-        Return primesection
     End Function
 
-    Public Function Populate_Miscellaneous_Data() As Sections
-        Dim primesection As New ClsRefugeUserInput.Sections
-        primesection.Title = "Miscellaneous_Data"
-        primesection.questions = New List(Of Questions)
+
+    ''' <summary>
+    ''' Duct resistivity, emissivity and two temperatures.
+    ''' </summary>
+    Function Populate_Data_for_Outside_Environment() As Sections
+
+        Dim Section9 As Sections
+
+        Section9.Title = "Data for Outside Environment "
+        Section9.questions = New List(Of Questions)
+
+        Section9.questions.Add(
+            populate_question_helper("Thermal Resistivity of Ventilation Air Duct",
+                XResistivityRaw))
 
 
-        Dim questionprime As Questions 'declare temp variable for the structure 
-        Dim count As Integer = 0
-        Dim BasicID As Integer = 15
+        Section9.questions.Add(
+            populate_question_helper("effective emmissivity of the mining area",
+                Xunityless))
 
-        'Personal Insulation Heat Production (W/person)
-        questionprime = New Questions
-        questionprime.Index = 47
+        Section9.questions.Add(
+            populate_question_helper("Surface Temperature of Host Rock or Back of Airway (CO2 Residence Time)",
+                XdegC))
 
-
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-
-        'Personal Insulation Moisture Production  (kg moisture/hr.person)
-        'make questionprime
-        questionprime = New Questions
-        questionprime.Index = 48
+        Section9.questions.Add(
+            populate_question_helper("Water temperature storage (if immersed)",
+                XdegC))
 
 
-        'add the question to the structure
-        primesection.questions.Add(questionprime)
-        count += 1
-        Return primesection
+        Return Section9
+
+    End Function
+
+    ''' <summary>
+    ''' Conductivity, thickness and heat capacity per volume, in that order. The roof, floor and
+    ''' under-occupant sections repeat these units.
+    ''' </summary>
+    Function Populate_RA_Side_Wall_Thermal_RA_Insulation() As Sections
+
+        Dim Section10 As Sections
+
+        Section10.Title = "RA Side Wall Thermal RA Insulation "
+        Section10.questions = New List(Of Questions)
+
+        Section10.questions.Add(
+            populate_question_helper("RA Side wall equivalent insulation thermal conductivity",
+                XwPerMK))
+
+        Section10.questions.Add(
+            populate_question_helper("Thickness of Equivalent RA Side Insulation",
+                XlftM))
+
+        Section10.questions.Add(
+            populate_question_helper("RA Side Insulation Heat Capacity Per Volume",
+                XenergyDensity))
+
+        Return Section10
+
+    End Function
+
+    ''' <summary>
+    ''' The same three questions and units as the side wall section.
+    ''' </summary>
+    Function Populate_RA_Roof_Thermal_Insulation() As Sections
+
+        Dim Section11 As Sections
+
+        Section11.Title = "RA Roof Thermal Insulation "
+        Section11.questions = New List(Of Questions)
+
+        Section11.questions.Add(
+            populate_question_helper("Thermal Conductivity of RA Roof Insulation",
+                XwPerMK))
+
+        Section11.questions.Add(
+            populate_question_helper("Thickness of RA Roof Insulation",
+                XlftM))
+
+        Section11.questions.Add(
+            populate_question_helper("Heat Capacity per unit volume of RA Roof Insulation",
+                XenergyDensity))
+
+        Return Section11
+
+    End Function
+
+
+    ''' <summary>
+    ''' The same three questions and units as the side wall section.
+    ''' </summary>
+    Function Populate_RA_Floor_Thermal_Insulation() As Sections
+
+        Dim Section12 As Sections
+
+        Section12.Title = "RA Floor Thermal Insulation "
+        Section12.questions = New List(Of Questions)
+
+        Section12.questions.Add(
+            populate_question_helper("Thermal Conductivity of RA Floor Insulation",
+                XwPerMK))
+
+        Section12.questions.Add(
+            populate_question_helper(
+                "Thickness of RA Floor Insulation",
+                XlftM))
+
+        Section12.questions.Add(
+            populate_question_helper("Heat Capacity Per Volume of RA Floor Insulation",
+                XenergyDensity))
+
+        Return Section12
+
+    End Function
+
+
+    ''' <summary>
+    ''' The same pattern again, for the floor directly beneath the occupants.
+    ''' </summary>
+    Function Populate_RA_Floor_Thermal_Insulation_Under_Occupants() As Sections
+
+        Dim Section13 As Sections
+
+        Section13.Title = "RA Floor Thermal Insulation under the Occupants "
+        Section13.questions = New List(Of Questions)
+
+        Section13.questions.Add(
+            populate_question_helper(
+                "Thermal Conductivity of RA Floor Insulation under Occupants",
+                XwPerMK))
+
+        Section13.questions.Add(
+            populate_question_helper(
+                "Thickness of RA Floor Insulation under Occupants",
+                XlftM))
+
+        Section13.questions.Add(
+            populate_question_helper(
+                "Heat Capacity Per Volume of RA Floor Insulation under Occupants (typically 10 times the capacity of concrete)",
+                XenergyDensity))
+
+        Return Section13
+
+    End Function
+
+    Function Populate_Thermal_Personal_Insulation_under_Occupants() As Sections
+
+        Dim Section14 As Sections
+        Section14.Title = "Thermal Personal Insulation under Occupants (beds inside RA)"
+        Section14.questions = New List(Of Questions)
+
+        Section14.questions.Add(
+            populate_question_helper(
+                "Thermal Resistance of Temporary Personal Insulation (beds covering the occupantsunder the occupants)",
+                XresistanceM))
+
+        ' XEnergyDensity differs from XenergyDensity only in case, which Visual Basic ignores, so
+        ' both name the same member.
+        Section14.questions.Add(
+            populate_question_helper("clothing weight per area",
+                XEnergyDensity))
+
+        Return Section14
+    End Function
+
+    ''' <summary>
+    ''' Eight questions, the largest section: flows, a ppm concentration and several coefficients
+    ''' for immersed scrubbers.
+    ''' </summary>
+    Function Populate_Miscellaneous_Data() As Sections
+
+        Dim Section15 As Sections
+        Section15.Title = "Miscellaneous Data"
+        Section15.questions = New List(Of Questions)
+
+
+        Section15.questions.Add(
+            populate_question_helper("Screw Pump Flowrate (gallon/min)",
+                XflowM))
+
+
+        Section15.questions.Add(
+            populate_question_helper("Net Vent Flow through Utility/Purging/Main Scrubber Room",
+                Xfc))
+
+        Section15.questions.Add(
+            populate_question_helper(
+                "CO2 Concentration in Utility/Purging/Main Scrubber Room at the inflow to the system",
+                Xppm))
+
+        Section15.questions.Add(
+            populate_question_helper(
+                "Volume of Soda lime used per mass of water vapor absorbed (swimmers float on water for the Main Scrubbers) This is NOT carbon dioxide absorbed, but water vapor absorbed",
+                XDensity))
+
+        Section15.questions.Add(
+            populate_question_helper(
+                "Thermal Energy required to evaporate Water for 100% RH Mixture Ratio (for use with immersed scrubbers)",
+                XenergyDensity))
+
+        Section15.questions.Add(
+            populate_question_helper(
+                "Mixture Ratio, 100% RH (for use with immersed scrubbers)",
+                Xunityless))
+
+        Section15.questions.Add(
+            populate_question_helper(
+                "base temperature for CDD Calculation",
+                XdegC))
+
+        Section15.questions.Add(
+            populate_question_helper(
+                "Volume Flow Rate of CO2 by Average Occupant at Standard Temperature and Pressure",
+                XcfmPerPerson))
+
+
+        Return Section15
+
     End Function
     'This Sections variable is what should be widely used to create report.
     Public InitSectionslist As List(Of Sections)
@@ -929,27 +734,7 @@ ENDA:
     Public Function FileLoadTemplate(ByRef sr As StringReader, count As Integer) As Boolean
         Return True
     End Function
-    ''' <summary>
-    ''' Only a block tagged "RefugePositionTemplate" is added; any other tag adds nothing and still
-    ''' returns True.
-    ''' </summary>
     Public Function FileLoadTemplateOK(ByRef sr As StringReader, count As Integer, Sep As String) As Boolean
-        'VsVersion has already been read once and at this point skipped by find template
-        Dim VsVersion As VsFileReader = New VsFileReader(sr, Sep)
-        Dim SaveTemplateSTruct As New SaveLoadClassRefuge.SaveTemplateStructure
-        If VsVersion.VersionNumber = "RefugePositionTemplate" Then
-            ' TemplateName is always this fixed tag, so it cannot tell templates apart.
-            SaveTemplateSTruct.TemplateName = VsVersion.VersionNumber
-            ' The blocks are read in this order with these end tags: static variables, then the
-            ' scrubber table, then the other table.
-            SaveTemplateSTruct.StaticVars = VsVersion.LoadVariablesEndTag("EndTempLight")
-            SaveTemplateSTruct.tablestructScrub = VsVersion.LoadStructureList(Of SaveLoadClassRefuge.SaveTemplateTableStructureScrubber)("EndTableScrubber")
-            SaveTemplateSTruct.tablestruct = VsVersion.LoadStructureList(Of SaveLoadClassRefuge.SaveTemplateTableStructure)("EndTable")
-
-            ' Each call appends, so loading the same template twice leaves two entries.
-            saveloadcls.SaveTemplateStructureList.Add(SaveTemplateSTruct)
-        End If
-
         Return True
 
     End Function
