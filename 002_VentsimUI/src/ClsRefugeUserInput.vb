@@ -573,11 +573,9 @@ Public Class ClsRefugeUserInput
 
 
         For i = 0 To InitSectionslist.Count - 1 Step 1
+            ' The title line is written once per section, before its questions.
+            sb.AppendLine(InitSectionslist(i).Title + sep + "Section")
             For j = 0 To InitSectionslist(i).questions.Count - 1
-                ' The title line is written before every question, not once per section. A section
-                ' with three questions gets three identical header lines, and a section with no
-                ' questions writes nothing.
-                sb.AppendLine(InitSectionslist(i).Title + sep + "Section")
                 ' Result is formatted by & with the current culture. An unanswered room width is
                 ' written as "3<tab><tab>0". A Description containing a tab would shift the fields
                 ' on reload.
@@ -651,10 +649,9 @@ STARTINSIDE:
             Else
                 'loop through each question in each section and add non question answers
                 linesplit = l.Split(vbTab)
-                ' Every line containing a tab is taken as a question line here, including a
-                ' repeated header such as "Capacity<tab>Section". Only a tabless line or the end
-                ' of data closes the section.
-                If linesplit.Count > 1 Then
+                ' A line of three tab-separated fields is a question line. A header such as
+                ' "Capacity<tab>Section", a tabless line or the end of data closes the section.
+                If linesplit.Count > 2 Then
 
                     'line must be answer and not a question. startprocess a question
                     question1 = New Questions
@@ -694,9 +691,6 @@ STARTINSIDE:
                     'end section above
                     'begin new section
                     SectionList.Add(Section1)
-                    If storedcount = 0 Then GoTo ENDA
-                    l = storedline
-                    storedcount = 0
                     GoTo START
 
                 End If

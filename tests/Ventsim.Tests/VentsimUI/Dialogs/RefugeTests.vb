@@ -18,8 +18,9 @@ Namespace Dialogs
             Assert.Equal({3, 4, 5}, shelter.questions.Select(Function(q) q.Index))
         End Sub
 
-        ' The export writes the version, then a header line and a tab-separated line per question;
-        ' the loader reads a section header and its questions, numbered from 0, up to the end.
+        ' The export writes the version, then each section's header line once and a tab-separated
+        ' line per question, which loads back (past the version line) as the same 15 sections and
+        ' 54 questions; the loader numbers a section's questions from 0.
         <Fact>
         Public Sub ExportWritesQuestionLinesAndLoaderReadsASection()
             Dim input As New ClsRefugeUserInput()
@@ -29,8 +30,14 @@ Namespace Dialogs
             input.InitSectionslist(1).questions(0) = q
             Dim lines = input.FileExportMultiflexComma().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
             Assert.Equal("Version" & vbTab & "Version 2", lines(0))
-            Assert.Equal({"Main Shelter Room Dimensions" & vbTab & "Section", "3" & vbTab & "Main Shelter Room Length" & vbTab & "12.5"}, lines.Skip(5).Take(2))
+            Assert.Equal({"Main Shelter Room Dimensions" & vbTab & "Section", "3" & vbTab & "Main Shelter Room Length" & vbTab & "12.5"}, lines.Skip(4).Take(2))
             Dim back As New ClsRefugeUserInput()
+            Using sr As New StreamReader(New MemoryStream(System.Text.Encoding.UTF8.GetBytes(input.FileExportMultiflexComma())))
+                sr.ReadLine()
+                Assert.True(back.FileLoadMultiFlux(sr, vbTab))
+            End Using
+            Assert.Equal(input.InitSectionslist.Select(Function(x) x.Title), back.InitSectionslist.Select(Function(x) x.Title))
+            Assert.Equal(54, back.InitSectionslist.Sum(Function(x) x.questions.Count))
             Dim file = "Capacity" & vbTab & "Section" & vbLf & "0" & vbTab & "Occupants" & vbTab & "20" & vbLf & "1" & vbTab & "Scrubbers" & vbTab & "2" & vbLf
             Using sr As New StreamReader(New MemoryStream(System.Text.Encoding.UTF8.GetBytes(file)))
                 Assert.True(back.FileLoadMultiFlux(sr, vbTab))
