@@ -1,52 +1,83 @@
 Imports System.IO
-Imports NLog
-
-
+Imports System.IO.StringReader
 ''' <summary>
-''' This list defines the questions, the title, their summary
-''' the answers and the format of the answers.
+''' All fields are held as strings; this class does no numeric conversion.
 ''' </summary>
-Public Class ClsRefugeUserInput
+Public Class SaveLoadClassRefuge
+    Public Structure SaveLoadStructure
+        Dim Save As String
+        Dim Load As String
+    End Structure
+
     ''' <summary>
-    ''' One entry per section; each section carries its own questions in the order they were added.
+    ''' Both lists are created here so callers can Add at once.
     ''' </summary>
-    Public InitSectionslist As List(Of Sections)
+    Public Sub New()
+        Saveloadstruct = New List(Of SaveLoadStructure)
+        SaveTemplateStructureList = New List(Of SaveTemplateStructure)
+
+    End Sub
+    ''' <summary>
+    ''' A template holds a block of static variables and two Xpos/Ypos tables, the second for
+    ''' scrubbers.
+    ''' </summary>
+    Public Structure SaveTemplateStructure
+        Dim TemplateName As String
+        Dim StaticVars As String
+        Dim tablestruct As List(Of SaveTemplateTableStructure)
+        Dim tablestructScrub As List(Of SaveTemplateTableStructureScrubber)
+    End Structure
+    Public Saveloadstruct As List(Of SaveLoadStructure)
+
+    Public SaveTemplateStructureList As List(Of SaveTemplateStructure)
+    Public Structure SaveTemplateTableStructure
+        Dim Index As String
+        Dim Xpos As String
+        Dim Ypos As String
+        Dim SurfaceMultiplier As String
+        Dim HeatDissipationMultiplier As String
+        Dim MoistureDissipationMultiplier As String
+    End Structure
+
+    Public Structure SaveTemplateTableStructureScrubber
+        Dim IndexScrubber As String
+        Dim XposScrubber As String
+        Dim YposScrubber As String
+        Dim SurfaceMultiplier As String
+    End Structure
+    Public SaveTempStructure As SaveTemplateStructure
+End Class
+
+
+Public Class ClsRefugeUserInput
+
+    ''' <summary>
+    ''' Questions and Sections are structures, so an element read from a List is a copy. To change a
+    ''' Result, modify a local copy and assign it back to the list slot. Copies of a Sections still
+    ''' share one questions list.
+    ''' </summary>
+    Public Structure Questions
+        'From the developers point of view every section must have a number which can not change
+        'so that the question can be found during loading and saving.
+        Public Index As Integer
+        Public Description As String
+        Public Result As Double
+    End Structure
+    Public Structure Sections
+        'Sections
+        Public Title As String  '- needs to be localized
+        Public questions As List(Of Questions)
+    End Structure
+
     Public questionindexcount As Integer
     Public SaveLoad As SaveLoadClassRefuge.SaveLoadStructure
-    Private Shared logger As Logger = LogManager.GetCurrentClassLogger()
 
-    Private myparent As frmRefugeMF
     Public Sub New()
         ' Question numbering starts from 1. The fifteen section builders below define 54 questions
         ' under 15 titles.
         questionindexcount = 1
 
     End Sub
-
-    'NOTES: to determine ID, take the questionindexcount and add 1 for every title. For every question add 1, to questionindexcount, then add this value to questionindexcount. Therefore, if we have a maximum of 23 questions then, 23*1 + number of titles + 1 from the initial value
-    'KEY TO UNDERSTANDING this code: Every new title that is introduced does not affect the ID of a question. The ID represent the question number. So if we have a title added, then there must be an ID for the title but not an ID for each question. To get around this we increment the ID by just one and not addthis by the total number of questions.
-    Structure Questions
-        ''' <summary>
-        ''' This will be automatically incremented
-        ''' </summary>
-        ''' <remarks></remarks>
-        Dim Index As Integer
-
-        Dim Description As String
-        ''' <summary>
-        ''' Answers are held as Double, counts included.
-        ''' </summary>
-        Dim Result As Double
-    End Structure
-
-    ''' <summary>
-    ''' A section title with its questions; the list keeps insertion order, which is the order of
-    ''' the calls below.
-    ''' </summary>
-    Structure Sections
-        Dim Title As String
-        Dim questions As List(Of Questions)
-    End Structure
 
     ''' <summary>
     ''' Two questions. The first takes whatever the helper gives with no arguments, but it still
@@ -500,7 +531,8 @@ Public Class ClsRefugeUserInput
         Return Section15
 
     End Function
-
+    'This Sections variable is what should be widely used to create report.
+    Public InitSectionslist As List(Of Sections)
 
     ''' <summary>
     ''' The order of these Add calls is a contract. typerefuge1 reads sections by position, for
@@ -541,11 +573,9 @@ Public Class ClsRefugeUserInput
 
 
         For i = 0 To InitSectionslist.Count - 1 Step 1
+            ' The title line is written once per section, before its questions.
+            sb.AppendLine(InitSectionslist(i).Title + sep + "Section")
             For j = 0 To InitSectionslist(i).questions.Count - 1
-                ' The title line is written before every question, not once per section. A section
-                ' with three questions gets three identical header lines, and a section with no
-                ' questions writes nothing.
-                sb.AppendLine(InitSectionslist(i).Title + sep + "Section")
                 ' Result is formatted by & with the current culture. An unanswered room width is
                 ' written as "3<tab><tab>0". A Description containing a tab would shift the fields
                 ' on reload.
@@ -558,7 +588,6 @@ Public Class ClsRefugeUserInput
 
         Return sb.ToString
     End Function
-
     Public Function FileLoadMultiFlux(ByRef sr As StreamReader, sep As String) As Boolean
 
         Dim l As String
@@ -620,10 +649,9 @@ STARTINSIDE:
             Else
                 'loop through each question in each section and add non question answers
                 linesplit = l.Split(vbTab)
-                ' Every line containing a tab is taken as a question line here, including a
-                ' repeated header such as "Capacity<tab>Section". Only a tabless line or the end
-                ' of data closes the section.
-                If linesplit.Count > 1 Then
+                ' A line of three tab-separated fields is a question line. A header such as
+                ' "Capacity<tab>Section", a tabless line or the end of data closes the section.
+                If linesplit.Count > 2 Then
 
                     'line must be answer and not a question. startprocess a question
                     question1 = New Questions
@@ -663,9 +691,6 @@ STARTINSIDE:
                     'end section above
                     'begin new section
                     SectionList.Add(Section1)
-                    If storedcount = 0 Then GoTo ENDA
-                    l = storedline
-                    storedcount = 0
                     GoTo START
 
                 End If
@@ -691,20 +716,23 @@ ENDA:
 
 
     End Function
-
+    ''' <summary>
+    ''' Reads nothing from sr and always returns True, as does FileLoadTemplate.
+    ''' </summary>
     Public Function FileRevertCancel(ByRef sr As StringReader, count As Integer) As Boolean
-
         Return True
     End Function
+
+#Region "Load Template Data"
 
     Public Function FileLoadTemplate(ByRef sr As StringReader, count As Integer) As Boolean
-
         Return True
     End Function
-
-
     Public Function FileLoadTemplateOK(ByRef sr As StringReader, count As Integer, Sep As String) As Boolean
         Return True
 
     End Function
+
+#End Region
+
 End Class
