@@ -44,6 +44,8 @@ Public Class frmSourceText
 
     End Function
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click
+        ' Saves first so the check sees the name typed in the box.
+        SaveData()
         ' "", "*" and "..." all count as unnamed, and "*" is the name clear() writes.
         If _dataConnector.name = "" Or _dataConnector.name = "*" Or _dataConnector.name = "..." Then
             MsgBox("Need to name the object first by typing a name in the box or naming the heading row")

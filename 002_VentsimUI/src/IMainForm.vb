@@ -46,7 +46,7 @@ Public Interface IMainForm
     Sub CalculateEnvironmentValues()
 
     ''' <summary>
-    ''' The live view's running mine (Nothing until one is loaded), the display locks taken around
+    ''' The live view's running mine, the display locks taken around
     ''' it and the sound player, which dlgLiveView reads.
     ''' </summary>
     Property CurMine As LiveMine

@@ -16,9 +16,7 @@ Namespace Ventsim
                 dlg.txtName.Text = "Fans"
                 dlg.chkFirstRow.Checked = True
                 dlg.txt_TextFileName.Text = path
-                dlg.SaveData()
                 ' OK keeps the typed name: no "Need to name" message, no Source_Text_1.
-                Assert.Equal("Fans", dlg.CurrentDataConnector.name)
                 dlg.BtnOK.PerformClick()
                 Assert.Equal("Fans", dlg.CurrentDataConnector.name)
                 Assert.Equal(0, dlg.CurrentDataConnector.TestConnection())
