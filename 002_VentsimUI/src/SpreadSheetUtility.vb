@@ -60,7 +60,8 @@ Partial Public Class SpreadSheetUtility
 
 
             'Insert Rows here
-            Dim IndexAirwayItemsList()() As Integer
+            ' Starts empty, so with no scenario holding a selected airway the table has no rows.
+            Dim IndexAirwayItemsList()() As Integer = {}
             Dim IndexAirwayItems() As Integer
             Dim IndexAirwayNumbers() As Integer
             ' A scenario is listed only if it has airways and at least one selected airway belongs

@@ -28,6 +28,26 @@ Namespace Ventsim.Joins
             End Try
         End Sub
 
+        ' With the model the program starts with, the sheet opens empty, and a second sheet on the
+        ' same view has the same columns as the first.
+        <Fact>
+        Public Sub SpreadsheetOpensEmptyTwiceWithItsColumns()
+            TheApp = New VentsimApplication()
+            Try
+                Using form As frmMainForm = Global.Ventsim.My.MyProject.Forms.frmMainForm
+                    form.Show()
+                    form.SpreadsheetToolStripMenuItem.PerformClick()
+                    form.SpreadsheetToolStripMenuItem.PerformClick()
+                    Dim sheets = form.OwnedForms.OfType(Of Spreadsheet)().ToList()
+                    Dim tables = sheets.Select(Function(s) DirectCast(s.Controls.Find("gridControl", True).Single(), DevExpress.XtraGrid.GridControl).DataSource)
+                    Assert.Equal({"0 rows 3 columns", "0 rows 3 columns"}, tables.Select(Function(t) $"{t.Rows.Count} rows {t.Columns.Count} columns"))
+                    sheets.ForEach(Sub(s) s.Close())
+                End Using
+            Finally
+                TheApp = New VentsimApplication()
+            End Try
+        End Sub
+
     End Class
 
 End Namespace
