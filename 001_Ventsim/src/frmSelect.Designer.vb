@@ -36,7 +36,6 @@ Partial Class frmSelect
         Me.TreeView.Name = "TreeView"
         Me.TreeView.ShowLines = False
         Me.TreeView.Size = New System.Drawing.Size(295, 370)
-        Me.TreeView.Sorted = True
         Me.TreeView.TabIndex = 13
         '
         'vsbLevels

@@ -80,6 +80,28 @@ Public Class frmSelect
     Public showCopyPaste As Boolean
     Public treeCollapseStatus() As Boolean
     ''' <summary>
+    ''' Builds the tree the window addresses: under the root, a group for each member of enum t in
+    ''' its order; under Node and Airway, a group for each member of enum c up to level. The
+    ''' model's levels are the level group's children (the model holds no air types here). Then
+    ''' the names and the saved check states are read into it.
+    ''' </summary>
+    Private Sub frmSelect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim root As TreeNode = TreeView.Nodes.Add(Me.Text)
+        For Each group As String In [Enum].GetNames(GetType(t))
+            root.Nodes.Add(group, group)
+        Next
+        For Each n As TreeNode In {root.Nodes(t.Node), root.Nodes(t.Airway)}
+            For Each group As c In {c.ROOT, c.airType, c.level}
+                n.Nodes.Add(group.ToString, group.ToString)
+            Next
+            For i As Integer = 0 To MapWin.ModelFile.Levels.Length - 1
+                n.Nodes(c.level).Nodes.Add(New TreeNodeEx(MapWin.ModelFile.Levels(i).name, MapWin.ModelFile.Levels(i).name, i + 1))
+            Next
+        Next
+        setNames()
+        LoadTreeData()
+    End Sub
+    ''' <summary>
     ''' Copies saved check states into the tree; each group's own state is read from Values(0),
     ''' where SaveTreeData writes it. For Node and Airway, a child with UIndex k under
     ''' airType is stored at airType * maxLevels + k, and under level at level * maxLevels + k. For
