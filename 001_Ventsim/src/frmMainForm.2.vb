@@ -616,6 +616,7 @@ Partial Public Class frmMainForm
     Private Sub VMSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VMSToolStripMenuItem.Click
         Using dialog As New frmVMS()
             dialog.ShowDialog(Me)
+            If dialog.LoadError IsNot Nothing Then logException(dialog.LoadError, True)
         End Using
     End Sub
 

@@ -14,8 +14,9 @@ Public Class VentSimModel
     Public Shared NumberOfNodes As Integer
 
     ''' <summary>
-    ''' The file the model was read from.
+    ''' The model's file: the one it was read from, or the name Levels' Save gave it; "" while it
+    ''' has none.
     ''' </summary>
-    Public Property Path As String
+    Public Property Path As String = ""
 
 End Class

@@ -55,7 +55,15 @@ End Namespace
 
 ''' <summary>The open model file and the objects it holds.</summary>
 Public Class ModelDatabase
-    Public Property FullName As String = ""
+    ''' <summary>The open model's file (TheApp.CurrentModel.Path).</summary>
+    Public Property FullName As String
+        Get
+            Return TheApp.CurrentModel.Path
+        End Get
+        Set(value As String)
+            TheApp.CurrentModel.Path = value
+        End Set
+    End Property
     Public ReadOnly Property Objects As New List(Of VentsimObjects.VentsimObject)
 End Class
 
@@ -143,7 +151,7 @@ Partial Class frmVMS
     ''' controls that lie within the radius of each event.
     ''' </summary>
     Public Sub UpdateVMSModel()
-        Dim FileName As String = VentsimMine.ManagerName.ConvertNameFromFullName(ThisContext.Database.FullName)
+        Dim FileName As String = VentsimMine.ManagerName.ConvertNameFromFullName(TheApp.CurrentModel.Path)
         UpdateModelControls(GetFilteredData(FileName, CStr(cmbViewRegion.SelectedItem), datePick.Value), CSng(nmRadius.Value))
     End Sub
 

@@ -68,7 +68,7 @@ Public Class frmVMS
     ''' </summary>
     Public Sub LoadVMSResistances()
         Dim fullFileName As String
-        fullFileName = ThisContext.Database.FullName
+        fullFileName = TheApp.CurrentModel.Path
 
         Dim FileName As String = VentsimMine.ManagerName.ConvertNameFromFullName(fullFileName)
 
@@ -80,30 +80,39 @@ Public Class frmVMS
 
     End Sub
 
+    ''' <summary>What ended the form's load, for its opener to log; Nothing when it loaded.</summary>
+    Public LoadError As Exception
+
     Private Sub frmVMS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim fullFileName As String
-        fullFileName = ThisContext.Database.FullName
+        fullFileName = TheApp.CurrentModel.Path
 
         Dim FileName As String = VentsimMine.ManagerName.ConvertNameFromFullName(fullFileName)
 
         'add selection region to  viewlist
-        Dim FilterRegionList As System.Array = GetRegionList(FileName)
-        For Each itmRegionList In FilterRegionList
-            cmbViewRegion.Items.Add(itmRegionList)
-        Next
+        Try
+            Dim FilterRegionList As System.Array = GetRegionList(FileName)
+            For Each itmRegionList In FilterRegionList
+                cmbViewRegion.Items.Add(itmRegionList)
+            Next
+        Catch ex As Exception
+            ' No table for the model (a model with no name asks for the table ""): the form closes.
+            LoadError = ex
+            Close()
+        End Try
 
     End Sub
 
 
     Public Sub UpdateDataSource()
         Dim fullFileName As String
-        fullFileName = ThisContext.Database.FullName
+        fullFileName = TheApp.CurrentModel.Path
 
         Dim FileName As String = VentsimMine.ManagerName.ConvertNameFromFullName(fullFileName)
 
         ' With no region selected, CStr yields Nothing, which GetFilteredData binds as an empty
         ' string.
-        DataGridView1.DataSource = GetFilteredData(FileName, CStr(cmbViewRegion.SelectedItem), datePick.Value)
+        DataGridView1.DataSource = GetFilteredData(FileName, CStr(cmbViewRegion.SelectedItem), datePick.Value).Tables(0)
 
     End Sub
 
@@ -382,7 +391,7 @@ Public Class frmVMS
     ''' Fills the box with the open model's name; the file dialog is not used here.
     ''' </summary>
     Private Sub btnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
-        Dim fullFileName As String = ThisContext.Database.FullName
+        Dim fullFileName As String = TheApp.CurrentModel.Path
         Dim FileName As String = ManagerName.ConvertNameFromFullName(fullFileName)
         txtVMSFile.Text = FileName
 

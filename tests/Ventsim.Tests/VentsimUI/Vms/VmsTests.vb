@@ -40,7 +40,7 @@ Namespace Vms
         <Fact>
         Public Sub VmsReadsRegionsAndEventsAndUpdatesTheModelControls()
             MakeModelTables()
-            ThisContext.Database.FullName = "/mines/" & Model & ".vsm"
+            TheApp.CurrentModel.Path = "/mines/" & Model & ".vsm"
             ThisContext.Database.Objects.Clear()
             Dim door As New VentsimObjects.Control With {.LocalID = 7, .X = 10.5, .Y = 20, .Z = 30, .ClassName = "X"}
             Dim farDoor As New VentsimObjects.Control With {.LocalID = 8, .X = 500, .ClassName = "X"}
@@ -63,15 +63,29 @@ Namespace Vms
                 f.btnFind.PerformClick()
                 Assert.Equal(Model, f.txtVMSFile.Text)
                 f.BtnUpdateGrid.PerformClick()
-                Dim rows = DirectCast(f.DataGridView1.DataSource, DataSet).Tables(0).Rows
-                Assert.Equal(1, rows.Count)
-                Assert.Equal("door opened", rows(0)("EventDescription"))
+                Assert.Equal(2, f.DataGridView1.Rows.Count) ' the filtered row and the new row
+                Assert.Equal("door opened", f.DataGridView1.Rows(0).Cells("EventDescription").Value)
 
                 f.nmRadius.Value = 2
                 f.UpdateModel.PerformClick()
                 Assert.True(door.Data.BlockedStatus)
                 Assert.False(farDoor.Data.BlockedStatus)
                 Assert.Equal({7, 8}, ThisContext.Selection.Select(Function(o) o.LocalID))
+            End Using
+        End Sub
+
+        ' Tools > VMS with the model the program starts with (no name, so no table): the form
+        ' closes, the error is logged and the main window stays.
+        <Fact>
+        Public Sub VmsMenuWithTheStartingModelLogsTheError()
+            TheApp.CurrentModel.Path = ""
+            Dim log As String = Global.Ventsim.ErrorLogFile()
+            Dim logLength As Long = If(IO.File.Exists(log), New IO.FileInfo(log).Length, 0)
+            Using main As New Global.Ventsim.frmMainForm()
+                main.Show()
+                main.VMSToolStripMenuItem.PerformClick()
+                Assert.Contains("Incorrect table name ''", IO.File.ReadAllText(log).Substring(CInt(logLength)))
+                Assert.True(main.Visible)
             End Using
         End Sub
 
