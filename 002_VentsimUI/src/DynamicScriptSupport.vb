@@ -1,10 +1,21 @@
 Imports System.IO
 Imports QualaTro
 
-''' <summary>The open project: its full path and its file name.</summary>
+''' <summary>The open project: the open model's file (TheApp.CurrentModel.Path) and its file name.</summary>
 Partial Public Class VentsimVisual
-    Public Shared Property ProjectPath As String = ""
-    Public Shared Property ProjectFileName As String = ""
+    Public Shared Property ProjectPath As String
+        Get
+            Return TheApp.CurrentModel.Path
+        End Get
+        Set(value As String)
+            TheApp.CurrentModel.Path = value
+        End Set
+    End Property
+    Public Shared ReadOnly Property ProjectFileName As String
+        Get
+            Return Path.GetFileName(TheApp.CurrentModel.Path)
+        End Get
+    End Property
 End Class
 
 ''' <summary>What the dynamic script dialog calls the files it picks.</summary>
@@ -24,9 +35,9 @@ Public Class SensorDataHandler
     Public ReadOnly Property DataClass As New SensorDataClass
 End Class
 
-''' <summary>The sensors read into the project.</summary>
+''' <summary>The project's sensors: the loggers the model holds (gLoggersInVentsim).</summary>
 Public Class ProjectSensors
-    Public ReadOnly Property mySensors As New List(Of TypeVentsimSensor)
+    Public ReadOnly Property mySensors As List(Of TypeVentsimSensor) = gLoggersInVentsim
 
     ''' <summary>True when the list holds sensors and each has a name of its own.</summary>
     Public Function isValid() As Boolean
@@ -37,8 +48,8 @@ End Class
 
 Public Module DynamicScriptSupport
     Public ReadOnly Property dataHandler As New SensorDataHandler
-    ''' <summary>The project's sensors; Nothing until sensor data is read in.</summary>
-    Public Property sensorList As ProjectSensors
+    ''' <summary>The project's sensors: the model's.</summary>
+    Public Property sensorList As New ProjectSensors
     ''' <summary>The dynamic script made last; Nothing until one is made.</summary>
     Public Property rootLevelDynamicClass As DynamicScript.clsDynamicScriptV3
 End Module

@@ -14,7 +14,7 @@ Public Class dlgDynamicScript
                 .CheckFileExists = True,
                 .CheckPathExists = True,
                 .DefaultExt = "csv",
-                .InitialDirectory = VB.Left(VentsimVisual.ProjectPath, VentsimVisual.ProjectPath.Length - VentsimVisual.ProjectFileName.Length),
+                .InitialDirectory = VB.Left(TheApp.CurrentModel.Path, TheApp.CurrentModel.Path.Length - VentsimVisual.ProjectFileName.Length),
                 .ValidateNames = True,
                 .Filter = aliasNameSingular & " names (" + ".csv" + ")|*" + ".csv",
                 .Multiselect = False
@@ -57,7 +57,7 @@ Public Class dlgDynamicScript
         Try
             ' Each Create replaces the previous script object, and its active sensor list with
             ' it.
-            rootLevelDynamicClass = New DynamicScript.clsDynamicScriptV3(VentsimVisual.ProjectPath, VentsimVisual.ProjectFileName)
+            rootLevelDynamicClass = New DynamicScript.clsDynamicScriptV3(TheApp.CurrentModel.Path, VentsimVisual.ProjectFileName)
             rootLevelDynamicClass.CreateDynamicScript()
             UpdateSimFlags()
         Catch ex As Exception

@@ -3,7 +3,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Vms
-    ''' <summary>J27: the dynamic script dialog makes the script from the project's CSV and runs it.</summary>
+    ''' <summary>J27: the dynamic script dialog makes the script from the CSV beside the model and runs it on the model's sensors.</summary>
     Public Class DynamicScriptTests
 
         ' Steps at 0 and 10 minutes, read every 5 minutes with interpolation: S1 goes 10, 15, 20;
@@ -13,12 +13,11 @@ Namespace Vms
             Dim folder = Path.Combine(Path.GetTempPath(), "vms002-script")
             Directory.CreateDirectory(folder)
             File.WriteAllLines(Path.Combine(folder, "mine.csv"), {"Time,Sensor,Value", "Simulate,Airflow,Heat", "0,S1,10", "10,S1,20", "0,S2,5"})
-            VentsimVisual.ProjectPath = Path.Combine(folder, "mine.vsm")
-            VentsimVisual.ProjectFileName = "mine.vsm"
+            TheApp.CurrentModel.Path = Path.Combine(folder, "mine.vsm")
             Dim s1 As New Global.QualaTro.TypeVentsimSensor With {.Name = "S1"}
             Dim s2 As New Global.QualaTro.TypeVentsimSensor With {.Name = "S2"}
-            sensorList = New ProjectSensors()
-            sensorList.mySensors.AddRange({s1, s2})
+            gLoggersInVentsim.Clear()
+            gLoggersInVentsim.AddRange({s1, s2})
 
             Using d As New dlgDynamicScript()
                 d.Show()
