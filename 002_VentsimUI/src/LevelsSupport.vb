@@ -13,7 +13,15 @@ End Enum
 ''' The model's file: its name and the levels it holds.
 ''' </summary>
 Public Class ModelFile
-    Public FileName As String
+    ''' <summary>The open model's file (TheApp.CurrentModel.Path).</summary>
+    Public Property FileName As String
+        Get
+            Return TheApp.CurrentModel.Path
+        End Get
+        Set(value As String)
+            TheApp.CurrentModel.Path = value
+        End Set
+    End Property
     Public Levels As Level() = {}
 
     ''' <summary>Writes the model's levels to its file.</summary>
@@ -47,13 +55,15 @@ Partial Public Class frmLevels
         Return levels.ToArray()
     End Function
 
-    ''' <summary>Shows the working levels; each grid column shows the table column of its own name.</summary>
+    ''' <summary>
+    ''' Shows the working levels, a grid row per table row. The rows are added, not bound: bound to the
+    ''' table, Mono's grid adds a row typed in its new row twice.
+    ''' </summary>
     Private Sub BindData()
-        Datagrid.AutoGenerateColumns = False
-        For Each column As DataGridViewColumn In Datagrid.Columns
-            column.DataPropertyName = column.Name
+        Datagrid.Rows.Clear()
+        For Each row As DataRow In CreateDataTable(m_Levels).Rows
+            Datagrid.Rows.Add(row.ItemArray)
         Next
-        Datagrid.DataSource = CreateDataTable(m_Levels)
     End Sub
 
     ''' <summary>One row per level, numbered from 1 in order.</summary>
@@ -86,13 +96,15 @@ Partial Public Class frmLevels
     ''' <summary>Takes the names and reduced levels typed in the grid into the working levels.</summary>
     Private Sub ValidateLevels()
         Datagrid.EndEdit()
-        Dim dt As DataTable = TryCast(Datagrid.DataSource, DataTable)
-        If dt Is Nothing Then Return
-        For i As Integer = 0 To Math.Min(dt.Rows.Count, m_Levels.Length) - 1
-            Dim row As DataRow = dt.Rows(i)
-            m_Levels(i).name = If(row.IsNull("levelName"), "", CStr(row("levelName")))
-            If Not row.IsNull("RangeMinimum") Then m_Levels(i).minRL = CSng(row("RangeMinimum"))
-            If Not row.IsNull("RangeMaximum") Then m_Levels(i).maxRL = CSng(row("RangeMaximum"))
+        Dim rows As DataGridViewRow() = Datagrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToArray()
+        ' Rows typed in the grid's new row become levels after the working ones.
+        If rows.Length > m_Levels.Length Then ReDim Preserve m_Levels(rows.Length - 1)
+        Dim value As Single
+        For i As Integer = 0 To Math.Min(rows.Length, m_Levels.Length) - 1
+            Dim row As DataGridViewRow = rows(i)
+            m_Levels(i).name = Convert.ToString(row.Cells("levelName").Value)
+            If Single.TryParse(Convert.ToString(row.Cells("RangeMinimum").Value), value) Then m_Levels(i).minRL = value
+            If Single.TryParse(Convert.ToString(row.Cells("RangeMaximum").Value), value) Then m_Levels(i).maxRL = value
         Next
     End Sub
 
@@ -100,7 +112,7 @@ Partial Public Class frmLevels
     Private Function SaveFile() As Boolean
         Using dialog As New SaveFileDialog()
             If dialog.ShowDialog(Me) <> DialogResult.OK Then Return False
-            MapWin.ModelFile.FileName = dialog.FileName
+            TheApp.CurrentModel.Path = dialog.FileName
             MapWin.OpenMode = OpenModeConstant.eOpenModel
             Return True
         End Using

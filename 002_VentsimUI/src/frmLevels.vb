@@ -72,9 +72,12 @@ Public Class frmLevels
     End Sub
 
     Private Sub InsertLevel(sender As Object, e As EventArgs) Handles InsertLevelToolStripMenuItem.Click, InsertLevelToolStripMenuItem1.Click
-        ' Inserts a copy of the level at the first selected cell's row.
-        m_Levels = InsertLevels(m_Levels, m_Levels(Datagrid.SelectedCells(0).RowIndex), Datagrid.SelectedCells(0).RowIndex)
-        Datagrid.DataSource = CreateDataTable(m_Levels)
+        ' Inserts a copy of the level at the first selected cell's row; with no level selected
+        ' (none, or the new row), a new level after the last.
+        ValidateLevels()
+        Dim index As Integer = If(Datagrid.SelectedCells.Count > 0, Datagrid.SelectedCells(0).RowIndex, m_Levels.Length)
+        m_Levels = InsertLevels(m_Levels, If(index < m_Levels.Length, m_Levels(index), New Level), index)
+        BindData()
         m_Modified = True
     End Sub
 
@@ -83,7 +86,7 @@ Public Class frmLevels
 
         For Each r In Me.Datagrid.SelectedRows
             m_Levels = DeleteLevelByIndex(r.Index, m_Levels)
-            Datagrid.DataSource = CreateDataTable(m_Levels)
+            BindData()
             m_Modified = True
         Next
     End Sub

@@ -51,6 +51,32 @@ Namespace Dialogs
             IO.File.Delete(file)
         End Sub
 
+        ' From a model with no levels: names typed in the grid's new row become levels, Insert
+        ' with no row selected adds one after them, and Save writes all three to the model's file.
+        <Fact>
+        Public Sub TypedLevelsAndInsertWithNoSelectionAreSaved()
+            Dim file As String = IO.Path.GetTempFileName()
+            MapWin = New ModelWindow With {.OpenMode = OpenModeConstant.eOpenModel}
+            TheApp.CurrentModel.Path = file
+            Using f As New frmLevels()
+                f.Show()
+                For Each name In {"North", "South"}
+                    f.Datagrid.EndEdit()
+                    f.Datagrid.CurrentCell = f.Datagrid.Rows(f.Datagrid.NewRowIndex).Cells("levelName")
+                    f.Datagrid.BeginEdit(True)
+                    f.Datagrid.EditingControl.Text = name
+                Next
+                f.Datagrid.ClearSelection()
+                f.InsertLevelToolStripMenuItem.PerformClick()
+                f.SaveToolStripMenuItem.PerformClick()
+            End Using
+            Using stream As IO.FileStream = IO.File.OpenRead(file)
+                Dim saved = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(stream), Level())
+                Assert.Equal({"North", "South", ""}, saved.Select(Function(l) l.name))
+            End Using
+            IO.File.Delete(file)
+        End Sub
+
         ' Undo goes back to the levels the model holds.
         <Fact>
         Public Sub UndoGoesBackToTheModelsLevels()
