@@ -104,11 +104,19 @@ Public Class frmDefaults
 
     Private Sub PropertyGrid_PropertyValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.PropertyValueChangedEventArgs) Handles PropertyGrid.PropertyValueChanged
 
-        ' Assumes the edited value sits two grid levels below the object to hand over and three
-        ' below a property whose first attribute has a public field named tag. Any other layout
-        ' fails here with a null reference or a conversion error.
-        Dim obj As Object = e.ChangedItem.Parent.Parent.Value
-        Dim tag As Integer = e.ChangedItem.Parent.Parent.Parent.PropertyDescriptor.Attributes.Item(0).GetType.GetField("tag").GetValue(e.ChangedItem.Parent.Parent.Parent.PropertyDescriptor.Attributes.Item(0))
+        ' The object to hand over is the group row holding the edited value. The tag comes from
+        ' the first row above it whose first attribute has a public field named tag; category rows
+        ' (no property) stand between the groups and the root, and with no such row tag stays 0.
+        Dim obj As Object = e.ChangedItem.Parent.Value
+        Dim tag As Integer = 0
+        Dim row As GridItem = e.ChangedItem.Parent
+        Do While row IsNot Nothing AndAlso tag = 0
+            If row.PropertyDescriptor IsNot Nothing AndAlso row.PropertyDescriptor.Attributes.Count > 0 Then
+                Dim first As Attribute = row.PropertyDescriptor.Attributes.Item(0)
+                If first.GetType.GetField("tag") IsNot Nothing Then tag = first.GetType.GetField("tag").GetValue(first)
+            End If
+            row = row.Parent
+        Loop
 
         ' A tag of 0 means the edit needs no message, so nothing is processed.
         If tag <> 0 Then  'message collector

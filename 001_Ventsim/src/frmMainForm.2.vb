@@ -517,8 +517,11 @@ Partial Public Class frmMainForm
         If cmbStage.SelectedIndex > 0 Then cmbStage.SelectedIndex -= 1
     End Sub
 
+    ''' <summary>
+    ''' Recalculates the surface barometric pressure from the environment's elevation and lapse rate.
+    ''' </summary>
     Public Sub CalculateEnvironmentValues() Implements IMainForm.CalculateEnvironmentValues
-
+        gSimEnvironment.SetbaseBarometrickPa()
     End Sub
 
     ''' <summary>

@@ -353,7 +353,7 @@ Public Class clsSimEnvironment
             Return gSimEnvironment.elevationAboveSealevel
         End Get
         Set(ByVal Value As String)
-            gSimEnvironment.SetbaseBarometrickPa()
+            elevationAboveSealevel = Value
         End Set
     End Property
 

@@ -35,6 +35,26 @@ Namespace Settings
             editor.Dispose()
         End Sub
 
+        ' J40, J13: Edit > Options, elevation 1200 set on its grid row as typing does: stored, the
+        ' program stays up and the surface pressure is recalculated.
+        <Fact>
+        Public Sub ElevationEditRecalculatesThePressure()
+            Using main As New frmMainForm()
+                main.Show()
+                main.OptionsToolStripMenuItem.PerformClick()
+                Dim editor = Application.OpenForms.OfType(Of frmDefaults)().Single()
+                Dim root As GridItem = editor.PropertyGrid.SelectedGridItem
+                While root.Parent IsNot Nothing
+                    root = root.Parent
+                End While
+                Dim row = Rows(root).First(Function(r) r.Label = "SurfaceElevationSeaLevel")
+                row.GetType().GetMethod("SetValue").Invoke(row, New Object() {"1200", Nothing})
+                Assert.Equal(87.716, VentsimUI.gSimEnvironment.baseBarometrickPa, 3)
+                VentsimUI.gSimEnvironment.RESET()
+                editor.Close()
+            End Using
+        End Sub
+
         Private Shared Iterator Function Rows(item As GridItem) As IEnumerable(Of GridItem)
             For Each child As GridItem In item.GridItems
                 Yield child
