@@ -17,8 +17,32 @@ Public Class CustomPrintPreviewDialog
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Previews parentForm as it shows on screen, drawn as one page scaled into the margins.
+    ''' </summary>
     Public Sub New(parentForm As Control)
         InitializeComponent()
+        Dim page As New PrintDocument()
+        AddHandler page.PrintPage, Sub(sender, e)
+                                       Using image As New Bitmap(parentForm.ClientSize.Width, parentForm.ClientSize.Height)
+                                           DrawWithChildren(parentForm, image, Point.Empty)
+                                           Dim scale As Single = Math.Min(e.MarginBounds.Width / image.Width, e.MarginBounds.Height / image.Height)
+                                           e.Graphics.DrawImage(image, e.MarginBounds.X, e.MarginBounds.Y, image.Width * scale, image.Height * scale)
+                                       End Using
+                                   End Sub
+        Document = page
+    End Sub
+
+    ''' <summary>
+    ''' Draws control at origin on image, then its visible children over it, back to front (Mono's
+    ''' DrawToBitmap draws the control alone).
+    ''' </summary>
+    Private Shared Sub DrawWithChildren(control As Control, image As Bitmap, origin As Point)
+        control.DrawToBitmap(image, New Rectangle(origin, control.Size))
+        For index As Integer = control.Controls.Count - 1 To 0 Step -1
+            Dim child As Control = control.Controls(index)
+            If child.Visible Then DrawWithChildren(child, image, origin + New Size(child.Location))
+        Next
     End Sub
 
     Protected Overrides Sub OnFormClosing(ByVal e As System.Windows.Forms.FormClosingEventArgs)
@@ -29,8 +53,9 @@ Public Class CustomPrintPreviewDialog
     End Sub
 
     Protected Overrides Sub OnShown(ByVal e As EventArgs)
-        ' First render once the window is visible.
+        ' First render once the window is visible; the render counts the pages the label shows.
         _preview.InvalidatePreview()
+        _lblPageCount.Text = "of " & _preview.PageCount
     End Sub
 
     Private _document As PrintDocument

@@ -26,6 +26,23 @@ Namespace Ventsim.MainWindow
             End Using
         End Sub
 
+        ' J31: File > Print previews the window drawn as one page; the modal preview is read and
+        ' closed from the message loop it runs.
+        <Fact>
+        Public Sub PrintPreviewsTheWindowAsOnePage()
+            Using main As New frmMainForm()
+                main.Show()
+                Dim pageBox As String = Nothing
+                main.BeginInvoke(Sub()
+                                     Dim preview = Application.OpenForms.OfType(Of VentsimUI.CustomPrintPreviewDialog)().Single()
+                                     pageBox = preview.Controls.OfType(Of ToolStrip)().Single().Items.OfType(Of ToolStripLabel)().Single().Text
+                                     preview.Close()
+                                 End Sub)
+                main.menuPrint.PerformClick()
+                Assert.Equal("of 1", pageBox)
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
