@@ -608,6 +608,10 @@ Public Class ClsRefugeUserInput
 
         Dim storedcount As Integer = 1
         Dim storedline As String
+        ' Question lines are matched by their number, counted from 1 across the sections as the
+        ' section builders and the export number them. The field is public and keeps the next
+        ' number after loading.
+        questionindexcount = 1
 
 FileLoadMultiFluxLast:
         'assume that the correct version types and correct
@@ -624,9 +628,6 @@ START:  'assume that a line exists as previously confirmed.
 
 
             count = 0
-            ' Reset for each section because question lines are matched by their position counted
-            ' from 0. The field is public and keeps the last section's line count after loading.
-            questionindexcount = 0
             Section1 = New Sections
             Section1.Title = lst(0)
             Section1.questions = New List(Of Questions)
@@ -657,8 +658,7 @@ STARTINSIDE:
                     question1 = New Questions
 
                     ' IsNumeric is checked first so the string-to-number comparison below cannot
-                    ' throw on text. The first field must equal the line's 0-based position within
-                    ' the current section.
+                    ' throw on text. The first field must equal the question's number.
                     If IsNumeric(linesplit(0)) Then
                         If linesplit(0) = questionindexcount Then
 

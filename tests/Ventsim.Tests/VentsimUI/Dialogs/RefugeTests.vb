@@ -20,7 +20,7 @@ Namespace Dialogs
 
         ' The export writes the version, then each section's header line once and a tab-separated
         ' line per question, which loads back (past the version line) as the same 15 sections and
-        ' 54 questions; the loader numbers a section's questions from 0.
+        ' 54 questions with their descriptions and answers.
         <Fact>
         Public Sub ExportWritesQuestionLinesAndLoaderReadsASection()
             Dim input As New ClsRefugeUserInput()
@@ -38,12 +38,7 @@ Namespace Dialogs
             End Using
             Assert.Equal(input.InitSectionslist.Select(Function(x) x.Title), back.InitSectionslist.Select(Function(x) x.Title))
             Assert.Equal(54, back.InitSectionslist.Sum(Function(x) x.questions.Count))
-            Dim file = "Capacity" & vbTab & "Section" & vbLf & "0" & vbTab & "Occupants" & vbTab & "20" & vbLf & "1" & vbTab & "Scrubbers" & vbTab & "2" & vbLf
-            Using sr As New StreamReader(New MemoryStream(System.Text.Encoding.UTF8.GetBytes(file)))
-                Assert.True(back.FileLoadMultiFlux(sr, vbTab))
-            End Using
-            Assert.Equal("Capacity", back.InitSectionslist.Single().Title)
-            Assert.Equal({20.0, 2.0}, back.InitSectionslist(0).questions.Select(Function(x) x.Result))
+            Assert.Equal(input.InitSectionslist.SelectMany(Function(x) x.questions), back.InitSectionslist.SelectMany(Function(x) x.questions))
         End Sub
 
         ' Three of the rows are held back for the ellipse: height 300 with 13 rows gives 30.
