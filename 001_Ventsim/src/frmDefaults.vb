@@ -113,7 +113,8 @@ Public Class frmDefaults
         Do While row IsNot Nothing AndAlso tag = 0
             If row.PropertyDescriptor IsNot Nothing AndAlso row.PropertyDescriptor.Attributes.Count > 0 Then
                 Dim first As Attribute = row.PropertyDescriptor.Attributes.Item(0)
-                If first.GetType.GetField("tag") IsNot Nothing Then tag = first.GetType.GetField("tag").GetValue(first)
+                Dim tagField = first.GetType.GetField("tag")
+                If tagField IsNot Nothing Then tag = tagField.GetValue(first)
             End If
             row = row.Parent
         Loop

@@ -606,8 +606,6 @@ Public Class ClsRefugeUserInput
         'register all questions
         SectionList = New List(Of Sections)
 
-        Dim storedcount As Integer = 1
-        Dim storedline As String
         ' Question lines are matched by their number, counted from 1 across the sections as the
         ' section builders and the export number them. The field is public and keeps the next
         ' number after loading.
@@ -696,11 +694,9 @@ STARTINSIDE:
                 End If
             End If
         Else
-            ' A tabless line where a header is expected is remembered in storedline and skipped,
-            ' and reading continues with the next line.
-            storedline = l
+            ' A tabless line where a header is expected is skipped, and reading continues with the
+            ' next line.
             l = sr.ReadLine
-            storedcount = 1
             GoTo FileLoadMultiFluxLast
         End If
 
