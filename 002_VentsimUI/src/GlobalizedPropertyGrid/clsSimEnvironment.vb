@@ -365,7 +365,7 @@ Public Class clsSimEnvironment
             Return gSimEnvironment.LapseRate
         End Get
         Set(ByVal Value As String)
-
+            gSimEnvironment.LapseRate = Value
             gSimEnvironment.SetbaseBarometrickPa()
         End Set
     End Property

@@ -24,7 +24,8 @@ Public Class TypeUserMessage
 End Class
 
 ''' <summary>
-''' The messages for the user that the settings pages raise: each is logged and kept in Messages.
+''' The messages for the user that the settings pages raise: each is logged and kept in Messages,
+''' and those marked showUser are shown to the user in a message box.
 ''' </summary>
 Public NotInheritable Class cmnDB
 
@@ -38,6 +39,7 @@ Public NotInheritable Class cmnDB
             Messages.Add(item)
         End SyncLock
         log.Info(text)
+        If showUser Then MessageBox.Show(text)
     End Sub
 
 End Class

@@ -40,7 +40,7 @@ Namespace UI
         Public Sub NegativeElevationIsRefused()
             gSimEnvironment.elevationAboveSealevel = 120
             Dim page As New clsSimEnvironment
-            page.elevationAboveSealevel = -5
+            ShownMessages(Sub() page.elevationAboveSealevel = -5)
             Assert.Equal(120.0, page.elevationAboveSealevel)
             Assert.Contains(cmnDB.Messages, Function(m) m.Text.Contains(">= 0"))
         End Sub
@@ -52,7 +52,7 @@ Namespace UI
         Public Sub SurfacePressureTakesOnlyAPositiveNumber(entry As String, stored As Single)
             gSimEnvironment.srfcAtmosphericPressure = 101.3
             Dim page As New clsSimEnvironment
-            page.SurfacePressureBarometric = entry
+            ShownMessages(Sub() page.SurfacePressureBarometric = entry)
             Assert.Equal(stored, gSimEnvironment.srfcAtmosphericPressure)
         End Sub
 
