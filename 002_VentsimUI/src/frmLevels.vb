@@ -34,16 +34,16 @@ Public Class frmLevels
 
     Private Sub PasteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PasteToolStripMenuItem.Click, PasteToolStripMenuItem1.Click
         Dim data As DataObject = Clipboard.GetDataObject()
-        ' Anything on the clipboard other than a Level array gives Nothing here, and the paste is
-        ' skipped.
-        Dim levelData() As Level = CType(data.GetData(GetType(Level())), Level())
+        ' An empty clipboard (Nothing under Mono), or anything on it other than a Level array,
+        ' gives Nothing here, and the paste is skipped.
+        Dim levelData() As Level = CType(data?.GetData(GetType(Level())), Level())
         If levelData Is Nothing Then Exit Sub
 
         ' Paste levels here
         For Each pastedLevel In levelData
-            ' Every pasted level goes in at the index of the first selected row, so at least one
-            ' row must be selected.
-            m_Levels = InsertLevels(m_Levels, pastedLevel, Datagrid.SelectedRows(0).Index)
+            ' Every pasted level goes in at the index of the first selected row; with no row
+            ' selected, after the last level, as Insert does.
+            m_Levels = InsertLevels(m_Levels, pastedLevel, If(Datagrid.SelectedRows.Count > 0, Datagrid.SelectedRows(0).Index, m_Levels.Length))
         Next
         BindData()
         m_Modified = True

@@ -1,0 +1,28 @@
+Imports Xunit
+Imports VentsimUI
+Imports VentsimObjects
+
+Namespace Dialogs
+    ''' <summary>J25: the level editor's Paste with nothing to paste or nowhere chosen.</summary>
+    Public Class LevelsPasteTests
+
+        ' With the clipboard empty, Paste does nothing; with a level copied and no row selected,
+        ' Paste adds it after the last.
+        <Fact>
+        Public Sub PasteWithEmptyClipboardOrNoSelection()
+            MapWin = New ModelWindow
+            MapWin.ModelFile.Levels = {New Level With {.name = "A"}, New Level With {.name = "B"}}
+            Using f As New frmLevels()
+                f.Show()
+                Clipboard.Clear()
+                f.PasteToolStripMenuItem.PerformClick()
+                f.Datagrid.ClearSelection()
+                f.Datagrid.Rows(0).Selected = True
+                f.CopyToolStripMenuItem.PerformClick()
+                f.Datagrid.ClearSelection()
+                f.PasteToolStripMenuItem.PerformClick()
+                Assert.Equal({"A", "B", "A"}, f.Datagrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("levelName").Value)))
+            End Using
+        End Sub
+    End Class
+End Namespace
