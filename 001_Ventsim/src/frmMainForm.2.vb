@@ -566,10 +566,13 @@ Partial Public Class frmMainForm
         fileNote.Show(Me)
     End Sub
 
+    ' One Select window floats beside the main window; closed (Alt+F4), it is disposed, and the
+    ' menu makes a new one.
+    Private selectWindow As frmSelect
+
     Private Sub SelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectToolStripMenuItem.Click
-        Using dialog As New frmSelect()
-            dialog.ShowDialog(Me)
-        End Using
+        If selectWindow Is Nothing OrElse selectWindow.IsDisposed Then selectWindow = New frmSelect()
+        selectWindow.Show(Me)
     End Sub
 
     Private Sub AdvancedSelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AdvancedSelectToolStripMenuItem.Click

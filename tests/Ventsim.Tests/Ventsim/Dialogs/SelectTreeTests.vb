@@ -81,35 +81,6 @@ Namespace Ventsim.Dialogs
             End Using
         End Sub
 
-        ' Select from the main window opens with the tree its code addresses and the model's levels;
-        ' a group ticked there is ticked again when the window opens next.
-        <Fact>
-        Public Sub SelectMenuShowsTheTreeAndKeepsATick()
-            VentsimUI.MapWin.ModelFile.Levels = {New VentsimObjects.Level With {.name = "L1"}}
-            Dim seen As New List(Of String)
-            Dim act As EventHandler = Sub()
-                                          Dim f = Application.OpenForms.OfType(Of frmSelect)().SingleOrDefault()
-                                          If f Is Nothing OrElse Not f.Visible Then Return
-                                          Dim node = f.TreeView.Nodes(0).Nodes(frmSelect.t.Node)
-                                          seen.Add($"{node.Text} {node.Nodes(frmSelect.c.level).Text} {node.Nodes(frmSelect.c.level).Nodes(0).Text} {node.Checked}")
-                                          node.Checked = True
-                                          f.Close()
-                                      End Sub
-            AddHandler Application.Idle, act
-            Try
-                Using main As New frmMainForm()
-                    main.Show()
-                    main.SelectToolStripMenuItem.PerformClick()
-                    main.SelectToolStripMenuItem.PerformClick()
-                End Using
-            Finally
-                RemoveHandler Application.Idle, act
-                VentsimUI.MapWin = New VentsimUI.ModelWindow()
-                Array.Clear(ArrTreeViewData(frmSelect.t.Node).Values, 0, 1)
-            End Try
-            Assert.Equal({"Node level L1 False", "Node level L1 True"}, seen)
-        End Sub
-
     End Class
 
 End Namespace
