@@ -35,10 +35,14 @@ Public Class CustomPrintPreviewDialog
 
     ''' <summary>
     ''' Draws control at origin on image, then its visible children over it, back to front (Mono's
-    ''' DrawToBitmap draws the control alone).
+    ''' DrawToBitmap draws the control alone). Each is drawn into a bitmap of its own, laid at its
+    ''' place: under Mono a tool strip drawn at a place other than (0,0) leaves no pixels there.
     ''' </summary>
     Private Shared Sub DrawWithChildren(control As Control, image As Bitmap, origin As Point)
-        control.DrawToBitmap(image, New Rectangle(origin, control.Size))
+        Using own As New Bitmap(control.Width, control.Height), canvas As Graphics = Graphics.FromImage(image)
+            control.DrawToBitmap(own, New Rectangle(Point.Empty, control.Size))
+            canvas.DrawImageUnscaled(own, origin)
+        End Using
         For index As Integer = control.Controls.Count - 1 To 0 Step -1
             Dim child As Control = control.Controls(index)
             If child.Visible Then DrawWithChildren(child, image, origin + New Size(child.Location))
@@ -91,6 +95,7 @@ Public Class CustomPrintPreviewDialog
         ' The dialog is created once and reused afterwards. The preview is redrawn only on OK,
         ' because printer settings may have changed.
         If WinPrintDialog Is Nothing Then WinPrintDialog = New PrintPreviewDialog(ThisDrawing.DrawingControl)
+        WinPrintDialog.Document = _preview.Document
 
         If WinPrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             _preview.InvalidatePreview()

@@ -57,11 +57,13 @@ Public Class PrintDrawing
 End Class
 
 ''' <summary>
-''' The print dialog the preview's Print button opens, owned by the drawing's control.
+''' The print dialog the preview's Print button opens, owned by the drawing's control; OK prints
+''' Document on the printer and copies chosen.
 ''' </summary>
 Public Class PrintPreviewDialog
     Private ReadOnly owner As Control
     Public ReadOnly PrinterSettings As New PrinterSettings
+    Public Document As PrintDocument
 
     Public Sub New(owner As Control)
         Me.owner = owner
@@ -69,8 +71,14 @@ Public Class PrintPreviewDialog
 
     Public Function ShowDialog() As DialogResult
         Using dialog As New PrintDialog With {.PrinterSettings = PrinterSettings, .UseEXDialog = True}
-            Return dialog.ShowDialog(owner)
+            ShowDialog = dialog.ShowDialog(owner)
         End Using
+        If ShowDialog = DialogResult.OK Then
+            ' Mono's preview leaves its own controller on the document, which prints to the preview.
+            Document.PrinterSettings = PrinterSettings
+            Document.PrintController = New StandardPrintController()
+            Document.Print()
+        End If
     End Function
 End Class
 
