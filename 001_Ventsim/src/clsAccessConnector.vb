@@ -1,7 +1,7 @@
 ''' <summary>
-''' Stands in for the MSAccess connector: an Access database (OleDb with the Jet/ACE provider) cannot be
-''' opened where the program runs without that provider, so this connector lists no tables and its
-''' connection test always reports that no table could be opened.
+''' The connector frmSourceAccess creates: it reads the sheets of an Excel workbook (.xls, .xlsx) through
+''' clsExcelLoader. An Access database (.accdb) needs the Jet/ACE provider, which Mono lacks; it does not
+''' open as a workbook, so it lists no tables and the connection test reports that no table could be opened.
 ''' </summary>
 Public Class clsAccessConnector
     Inherits clsDataConnector
@@ -11,10 +11,25 @@ Public Class clsAccessConnector
     End Sub
 
     ''' <summary>
-    ''' Always 1 (no table): the database is never opened.
+    ''' The sheet names of the workbook at MSAccessFilePath; Nothing when it cannot be opened as a workbook.
+    ''' </summary>
+    Public Overrides ReadOnly Property MSAccessTables As ArrayList
+        Get
+            Try
+                Return New ArrayList(New clsExcelLoader().GetTables(MSAccessFilePath))
+            Catch ex As Exception
+                Return Nothing
+            End Try
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' 0 when the workbook opens and MSAccessTable is one of its sheets, 1 (no table) otherwise.
     ''' </summary>
     Public Overrides Function TestConnection() As Integer
-        Return 1
+        Dim tables As ArrayList = MSAccessTables
+        If tables Is Nothing OrElse Not tables.Contains(MSAccessTable) Then Return 1
+        Return 0
     End Function
 
 End Class

@@ -16,9 +16,7 @@ Public Class clsDataConnector
     Private Shared decoderFallback As New System.Text.DecoderExceptionFallback
 
     ' The source's own name, typed in the dialogs' Name box; it also names the table read.
-    ' tableName was added for the same value and is no longer read or written.
     Public name As String = ""
-    Public tableName As String = ""
 
     ' Text (script) source settings written by frmSourceText.
     Public scriptGrid As DataTable

@@ -54,8 +54,14 @@ Public Class clsExcelLoader
 
     End Sub
 
+    ''' <summary>
+    ''' The sheet names of the .xls or .xlsx workbook at path, in workbook order.
+    ''' </summary>
     Public Function GetTables(ByVal path As String) As String()
-        Return Nothing
+        Using fs = File.OpenRead(path)
+            excelFile = NPOI.SS.UserModel.WorkbookFactory.Create(fs)
+        End Using
+        Return Enumerable.Range(0, excelFile.NumberOfSheets).Select(Function(i) excelFile.GetSheetName(i)).ToArray()
     End Function
 
     ''' <summary>

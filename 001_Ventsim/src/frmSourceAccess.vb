@@ -98,7 +98,7 @@ Public Class frmSourceAccess
 
       ' Clearing the list drops the current selection, so it is stored on the connector before the
       ' reload.
-      Me.msource_AccessData.MSAccessTable = Me.cmbAccessTables.SelectedItem
+      Me.msource_AccessData.MSAccessTable = Me.cmbAccessTables.Text
 
       Me.cmbAccessTables.Items.Clear()
 
