@@ -54,11 +54,11 @@ Public Class frmLevels
     End Sub
 
     Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click, CopyToolStripMenuItem1.Click
+        ' Typed rows become levels first, as Save and Insert do, so each selected row has its level.
+        ValidateLevels()
         ' Put all selected rows into an array of levels
         Dim LevelsToCopy(Datagrid.SelectedRows.Count - 1) As Level
         For i As Integer = 0 To Datagrid.SelectedRows.Count - 1
-            ' Selected row indices can be used directly as array indices only while the grid's
-            ' rows match m_Levels.
             LevelsToCopy(i) = m_Levels(Datagrid.SelectedRows(i).Index)
         Next
 
