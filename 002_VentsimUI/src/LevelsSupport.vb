@@ -57,9 +57,12 @@ Partial Public Class frmLevels
 
     ''' <summary>
     ''' Shows the working levels, a grid row per table row. The rows are added, not bound: bound to the
-    ''' table, Mono's grid adds a row typed in its new row twice.
+    ''' table, Mono's grid adds a row typed in its new row twice. An open edit is cancelled and the current
+    ''' cell let go first: Mono's grid keeps both on the cleared rows and throws on the next cell move.
     ''' </summary>
     Private Sub BindData()
+        Datagrid.CancelEdit()
+        Datagrid.CurrentCell = Nothing
         Datagrid.Rows.Clear()
         For Each row As DataRow In CreateDataTable(m_Levels).Rows
             Datagrid.Rows.Add(row.ItemArray)

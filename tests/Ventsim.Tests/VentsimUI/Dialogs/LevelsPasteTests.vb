@@ -25,5 +25,26 @@ Namespace Dialogs
                 Assert.Equal({"A", "B", "C", "C"}, f.Datagrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("levelName").Value)))
             End Using
         End Sub
+        ' A reduced level left in edit as text that is no number, then Paste and a move to another
+        ' cell: the grid takes the move, and the level keeps its old value beside the pasted one.
+        <Fact>
+        Public Sub PasteOverAnEditThatIsNoNumber()
+            MapWin = New ModelWindow
+            MapWin.ModelFile.Levels = {New Level With {.name = "A", .minRL = 0}, New Level With {.name = "B", .minRL = 100}}
+            Using f As New frmLevels()
+                f.Show()
+                f.Datagrid.ClearSelection()
+                f.Datagrid.Rows(0).Selected = True
+                f.CopyToolStripMenuItem.PerformClick()
+                f.Datagrid.CurrentCell = f.Datagrid.Rows(1).Cells("RangeMinimum")
+                f.Datagrid.BeginEdit(True)
+                f.Datagrid.EditingControl.Text = "abc"
+                f.PasteToolStripMenuItem.PerformClick()
+                f.Datagrid.CurrentCell = f.Datagrid.Rows(2).Cells("levelName")
+                Application.DoEvents()
+                Assert.Equal({"A", "A", "B"}, f.Datagrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("levelName").Value)))
+                Assert.Equal(100.0F, CSng(f.Datagrid.Rows(2).Cells("RangeMinimum").Value))
+            End Using
+        End Sub
     End Class
 End Namespace
