@@ -59,10 +59,12 @@ Partial Public Class frmLevels
     ''' Shows the working levels, a grid row per table row. The rows are added, not bound: bound to the
     ''' table, Mono's grid adds a row typed in its new row twice. An open edit is cancelled and the current
     ''' cell let go first: Mono's grid keeps both on the cleared rows and throws on the next cell move.
+    ''' The grid then takes the focus the closed edit held, so it keeps the keyboard.
     ''' </summary>
     Private Sub BindData()
         Datagrid.CancelEdit()
         Datagrid.CurrentCell = Nothing
+        Datagrid.Focus()
         Datagrid.Rows.Clear()
         For Each row As DataRow In CreateDataTable(m_Levels).Rows
             Datagrid.Rows.Add(row.ItemArray)

@@ -25,8 +25,10 @@ Namespace Dialogs
                 Assert.Equal({"A", "B", "C", "C"}, f.Datagrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("levelName").Value)))
             End Using
         End Sub
+
         ' A reduced level left in edit as text that is no number, then Paste and a move to another
-        ' cell: the grid takes the move, and the level keeps its old value beside the pasted one.
+        ' cell: the grid takes the move and keeps the keyboard, and the level keeps its old value
+        ' beside the pasted one.
         <Fact>
         Public Sub PasteOverAnEditThatIsNoNumber()
             MapWin = New ModelWindow
@@ -42,6 +44,7 @@ Namespace Dialogs
                 f.PasteToolStripMenuItem.PerformClick()
                 f.Datagrid.CurrentCell = f.Datagrid.Rows(2).Cells("levelName")
                 Application.DoEvents()
+                Assert.True(f.Datagrid.Focused)
                 Assert.Equal({"A", "A", "B"}, f.Datagrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("levelName").Value)))
                 Assert.Equal(100.0F, CSng(f.Datagrid.Rows(2).Cells("RangeMinimum").Value))
             End Using
