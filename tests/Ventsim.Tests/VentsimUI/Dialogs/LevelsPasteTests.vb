@@ -22,7 +22,7 @@ Namespace Dialogs
                 f.CopyToolStripMenuItem.PerformClick()
                 f.Datagrid.ClearSelection()
                 f.PasteToolStripMenuItem.PerformClick()
-                Assert.Equal({"A", "B", "C", "C"}, f.Datagrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("levelName").Value)))
+                Assert.Equal({"A", "B", "C", "C"}, LevelsTests.Names(f))
             End Using
         End Sub
 
@@ -45,7 +45,7 @@ Namespace Dialogs
                 f.Datagrid.CurrentCell = f.Datagrid.Rows(2).Cells("levelName")
                 Application.DoEvents()
                 Assert.True(f.Datagrid.Focused)
-                Assert.Equal({"A", "A", "B"}, f.Datagrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("levelName").Value)))
+                Assert.Equal({"A", "A", "B"}, LevelsTests.Names(f))
                 Assert.Equal(100.0F, CSng(f.Datagrid.Rows(2).Cells("RangeMinimum").Value))
             End Using
         End Sub

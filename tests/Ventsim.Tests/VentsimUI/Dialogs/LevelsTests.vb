@@ -6,7 +6,7 @@ Namespace Dialogs
     ''' <summary>J25: the level editor's copy, paste, insert, delete and save.</summary>
     Public Class LevelsTests
 
-        Private Shared Function Names(f As frmLevels) As String()
+        Friend Shared Function Names(f As frmLevels) As String()
             Return f.Datagrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("levelName").Value)).ToArray()
         End Function
 
