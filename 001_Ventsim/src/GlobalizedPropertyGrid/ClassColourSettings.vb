@@ -23,7 +23,7 @@ Namespace GlobalizedPropertyGrid
         Public Property trials As Integer
 
         <Description("ConfidenceMaximumPerturbation")> _
-        <DefaultValue(0.3333)> _
+        <DefaultValue("0.3333")> _
         <Category("AirflowConfidence")> _
         Public Property maximumPerturbation As String
 
@@ -121,7 +121,7 @@ Namespace GlobalizedPropertyGrid
 
         <Description("DieselNO2NOxratio")> _
         <Category("Diesel")> _
-        <DefaultValue(5)> _
+        <DefaultValue("5")> _
         Public Property DieselNO2NOxratio As String
             Get
                 Return m_DieselNO2NOx
@@ -270,7 +270,7 @@ Namespace GlobalizedPropertyGrid
         <Category("Colours")> _
         Public Property SelectionColour() As Color
 
-        <DefaultValue(1R)> _
+        <DefaultValue(1.0F)> _
         <Description("Brightness")> _
         <Category("Colours")> _
         Public Property Brightness As Single
