@@ -17,7 +17,7 @@ Namespace GlobalizedPropertyGrid
         <CategoryAttribute("VentsimMain")>
         Public Property AutoBackup As Boolean
 
-        <DefaultValueAttribute(5),
+        <DefaultValueAttribute(5.0F),
          CategoryAttribute("VentsimMain"),
          DescriptionAttribute("AutoBackupTime")>
         Public Property AutoBackupTime As Single
