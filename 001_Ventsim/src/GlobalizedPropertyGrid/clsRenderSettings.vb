@@ -53,7 +53,7 @@ Namespace GlobalizedPropertyGrid
 
         <CategoryAttribute("Graphics"),
          DescriptionAttribute("TransparencyDimming"),
-         DefaultValueAttribute(0.15)>
+         DefaultValueAttribute(0.15F)>
         Public Property TransparencyDimming As Single
 
         <CategoryAttribute("Graphics"),
@@ -66,7 +66,7 @@ Namespace GlobalizedPropertyGrid
          TypeConverter(GetType(YesNoTypeConverter))>
         Public Property RotationInertia As Boolean
 
-        <DefaultValue(60), CategoryAttribute("Graphics"), DescriptionAttribute("RotationDampingAmount")>
+        <DefaultValue(60.0F), CategoryAttribute("Graphics"), DescriptionAttribute("RotationDampingAmount")>
         Public Property RotationDampingAmount As Single
 
         ''' <summary>
