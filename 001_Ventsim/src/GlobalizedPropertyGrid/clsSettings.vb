@@ -368,7 +368,7 @@ Public Property CostFanPower() As String
             End Set
         End Property
 
-        <DefaultValue(0.1)> <Description("MinePowerCost")> <CategoryAttribute("Power")> _
+        <DefaultValue("0.1")> <Description("MinePowerCost")> <CategoryAttribute("Power")> _
         Public Property MinePowerCost() As String
             Get
                 Return Nothing
