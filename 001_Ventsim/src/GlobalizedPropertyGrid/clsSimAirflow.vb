@@ -15,12 +15,12 @@ Namespace GlobalizedPropertyGrid
         ''' not parse as numbers.
         ''' </summary>
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(5000),
+         DefaultValueAttribute("5000"),
          DescriptionAttribute("maximumVelocityPressure")>
         Public Property maximumVelocityPressure As String
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(0.01),
+         DefaultValueAttribute(0.01F),
          DescriptionAttribute("fuseTolerance")>
         Public Property fuseTolerance As Single
 
