@@ -80,7 +80,19 @@ Public Class SelectDevice
         End If
         FilterInProgress = True
         For Each li As ListViewItem In ListView1.Items
-            If CheckFilter(li.Text) Then
+            Dim sd As SmartDevice = DirectCast(li.Tag, SmartDevice)
+            Dim _nme As String = sd.Name.Trim
+            If Not String.IsNullOrWhiteSpace(sd.comment) Then
+                _nme &= "_" & sd.comment.Trim()
+            Else
+                _nme &= "_" & sd.Index
+            End If
+            If CheckFilter(_nme) Then
+                If sd.used = False Then
+                    li.ForeColor = Color.DarkGreen
+                Else
+                    li.ForeColor = Color.DarkRed
+                End If
                 ' PopDevice holds an entry in orgState for every listed item's text.
                 li.Checked = orgState(li.Text)
             Else
