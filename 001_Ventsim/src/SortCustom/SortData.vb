@@ -55,12 +55,14 @@ Namespace SortCustom
             ' Compares just the end time. 
             '------------------------------------------------------------
             '----for a particular selection set
+            If x.dateEnd > y.dateEnd Then Return 1
+            If x.dateEnd < y.dateEnd Then Return -1
             If x.dateStartDynamics > y.dateEnd Then Return 0
-            ' Entries whose date ranges do not overlap (one starts after the other ends) compare
-            ' equal, so only overlapping entries reach the end-date test below.
+            ' Only entries with equal end dates reach the checks below, so each of them
+            ' compares equal and the order stays by dateEnd.
             If x.dateEnd < y.dateStartDynamics Then Return 0
-            ' If either entry has PlankDim, PlankFS or PlankRamp set, the pair compares equal and
-            ' gets no end-date order.
+            ' If either entry has PlankDim, PlankFS or PlankRamp set, the pair (with equal end
+            ' dates) compares equal.
             If x.PlankDim Then Return 0
             If x.PlankFS Then Return 0
             If y.PlankDim Then Return 0
