@@ -9,23 +9,22 @@ Imports SlimDX
 Public Class SortVector3HiLow
     ''' <summary>
     ''' Lowest Z comes first. Equal Z then goes highest Northing (Y) first, then highest Easting
-    ''' (X). Each difference passes through CInt, which rounds half to even, so gaps of 0.5 or less
-    ''' compare as equal. A gap beyond the Int32 range throws OverflowException.
+    ''' (X).
     ''' </summary>
     Public Function Compare(ByVal x As SlimDX.Vector3, ByVal y As SlimDX.Vector3) As Integer
-        ' This is an exact float test. Z of 10.3 and 10.1 skip this branch yet return CInt(-0.2) =
-        ' 0, so they tie without the Y and X checks.
+        ' This is an exact float test. Z of 10.3 and 10.1 skip this branch and are ordered by
+        ' CompareTo, so any Z gap orders the points.
         If x.Z = y.Z Then
             'else sort in Z thrn Y then X (Northing, Easting)
             If y.Y = x.Y Then
-                Return CInt(y.X - x.X)
+                Return y.X.CompareTo(x.X)
             Else
-                Return CInt(y.Y - x.Y)
+                Return y.Y.CompareTo(x.Y)
             End If
         Else
             'sort in Z so lower z's come first. This allows pushing the vector upwards along cns paths
             'when it gets to an intersection (High Z inter) it upramps by the difference in the hi z's
-            Return CInt(x.Z - y.Z)
+            Return x.Z.CompareTo(y.Z)
         End If
     End Function
 
@@ -58,7 +57,7 @@ Public Class SortLevels : Implements IComparer(Of levelType)
             Return CInt(y.FixedHeight - x.FixedHeight)
         Else
 
-            ' Any pair matching neither branch reaches End Function without a Return and yields 0,
+            ' Any pair matching none of the branches reaches End Function without a Return and yields 0,
             ' the Integer default, so it ties.
             If x.IsShaft = False And x.IsUnderCreekDiag = True Then
 
@@ -72,6 +71,8 @@ Public Class SortLevels : Implements IComparer(Of levelType)
                     Return 0
                 End If
 
+            ElseIf y.IsShaft = False And y.IsUnderCreekDiag = True And x.IsUnderCreekDiag = False Then
+                Return -1
             ElseIf x.isShaft = True Then
                 ' x lies wholly below y, so the positive gap puts x after y.
                 If x.maxRL < y.minRL Then
