@@ -90,6 +90,7 @@ Public Structure TypeFanDatabase
         ' reads 0 and loops over these arrays do nothing.
         ReDim quantityCleaned(-1)
         ReDim staticPressureCleaned(-1)
+        ReDim totalPressureCleaned(-1)
         ReDim totalEfficiencyCleaned(-1)
         ReDim absorbedPowerCleaned(-1)
         ReDim staticPressureDerive(-1)
