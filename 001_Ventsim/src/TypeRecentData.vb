@@ -18,7 +18,8 @@ Public Class TypeRecentData
     ''' </summary>
     Public Overrides Function Equals(obj As Object) As Boolean
 
-        Return True
+        Dim other As TypeRecentData = TryCast(obj, TypeRecentData)
+        Return other IsNot Nothing AndAlso other.colorItem = colorItem AndAlso other.textItem = textItem AndAlso other.linked = linked
 
     End Function
 
