@@ -101,7 +101,8 @@ Public Class dlgAdvancedSelect
     ''' SelectionTypeComboBox1 must already hold at least one item, or setting SelectedIndex to 0
     ''' throws.
     ''' </summary>
-    Private Sub dlgAdvancedSelect_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub dlgAdvancedSelect_Shown(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible Then Return
 
         SelectionTypeComboBox1.SelectedIndex = 0
 
