@@ -20,6 +20,8 @@ Public Class dlgCreateRoom
         ' The index is the combo position. The primary list has no "None" entry, so position 0 is
         ' the first layer that was added.
         offsetZ = PanelEastin_Simulation.LayerE2iArray(PrimaryLayerCombo.SelectedIndex)
+        PrimaryLayer = CUShort(offsetZ)
+        IOTypeUpdate()
     End Sub
 
     Private Sub PointsList_ColumnWidthChanging(sender As Object, e As ColumnWidthChangingEventArgs) Handles PointsList.ColumnWidthChanging
@@ -125,6 +127,7 @@ Public Class dlgCreateRoom
         End If
 
         If (RoomPoints IsNot Nothing) Then
+            Using labelFont As New Font("Garamond", 14, FontStyle.Bold)
             For index As Integer = 0 To RoomPoints.Count - 1 Step 1
                 Dim fromPoint As Point
                 Dim toPoint As Point
@@ -146,9 +149,10 @@ Public Class dlgCreateRoom
                            New Point(RoomBox.Location.X + toPoint.X, RoomBox.Location.Y + toPoint.Y))
 
                 ' The vertex label is its list index, which matches the row order in PointsList.
-                g.DrawString(index.ToString, New Font("Garamond", 14, FontStyle.Bold), Brushes.Blue,
+                g.DrawString(index.ToString, labelFont, Brushes.Blue,
                              New Point(RoomBox.Location.X + fromPoint.X, RoomBox.Location.Y + fromPoint.Y))
             Next
+            End Using
         End If
 
         If (PointsList.SelectedIndices.Count > 0) Then
