@@ -136,6 +136,7 @@ Partial Class dlgCustomMsgBox
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(707, 267)
         Me.ControlBox = False
+        Me.Controls.Add(Me.btnFarLeft)
         Me.Controls.Add(Me.LinkLabel2)
         Me.Controls.Add(Me.LinkLabel1)
         Me.Controls.Add(Me.PictureBox1)
