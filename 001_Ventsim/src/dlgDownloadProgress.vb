@@ -1,4 +1,5 @@
 Imports System.Net
+Imports System.Threading.Tasks
 
 ''' <summary>
 ''' TimeOpen is read in Load, so set it before showing the form.
@@ -37,14 +38,17 @@ Public Class dlgDownloadProgress
     '---------------------------------------------------------------------------------
     ' dlgDownloadProgress_Load
     '---------------------------------------------------------------------------------
-    Private Sub dlgDownloadProgress_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Async Sub dlgDownloadProgress_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         ' A zero or negative TimeOpen leaves the dialog open for the caller to close. A positive
         ' value waits and then closes it.
         If (Me.TimeOpen > 0) Then
-            ' Load runs before the form is first displayed, so this wait happens inside Load.
-            Call Wait(TimeOpen)
-            Me.Close()
+            ' Load runs before the form is first displayed, so the wait runs off the UI thread.
+            Dim openTime As Integer = TimeOpen
+            Await Task.Run(Sub() Wait(openTime))
+            If Not Me.IsDisposed Then
+                Me.Close()
+            End If
         End If
 
     End Sub
