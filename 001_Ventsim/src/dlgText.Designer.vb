@@ -622,7 +622,7 @@ Partial Class dlgText
         Me.AcceptButton = Me.OK_Button
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(509, 448)
+        Me.ClientSize = New System.Drawing.Size(584, 448)
         Me.Controls.Add(Me.chkFixLocation)
         Me.Controls.Add(Me.TxtY)
         Me.Controls.Add(Me.LblPos)
