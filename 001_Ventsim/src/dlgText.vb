@@ -112,15 +112,16 @@ Public Class dlgText
     Public Sub ResetControlColourFlag(ByVal page As System.Windows.Forms.Control)
         For Each c As System.Windows.Forms.Control In page.Controls
             Dim ct As String = CStr(c.Tag)
+            Dim flagInText As Boolean = (ct = "")
             If ct = "" Then ct = CStr(c.Text)
             Dim val As Integer
             If Integer.TryParse(ct, val) Then
                 If val = 1 OrElse val = 2 Then
                     c.BackColor = dataUnChanged
                     c.Tag = "0"
-                    ' Text is overwritten with "0" whenever it is non-empty, even when the flag
-                    ' was found in Tag.
-                    If c.Text IsNot Nothing AndAlso c.Text <> "" Then c.Text = "0"
+                    ' Text is overwritten with "0" only when it is non-empty and the flag
+                    ' was read from Text.
+                    If flagInText AndAlso c.Text IsNot Nothing AndAlso c.Text <> "" Then c.Text = "0"
                 End If
             End If
             ' Recursion runs for every child, flagged or not, so controls nested inside panels are
