@@ -11,7 +11,7 @@ Public NotInheritable Class frmAboutBox
         LabelProductName.Text = "Ventsim Mine Ventilation Simulation for " & My.Application.Info.Version.Major & " (R" &
                                 My.Application.Info.Version.Revision & ")"
         LabelVersion.Text = "Version " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." &
-                            My.Application.Info.Version.Build & My.Application.Info.Version.Revision
+                            My.Application.Info.Version.Build & "." & My.Application.Info.Version.Revision
         ' Only demo mode sets VersionType, so in a registered copy that label stays as designed.
         If LicenseRes.DemoMode = True Then
             VersionType.Text = "This is a demonstration version, Please Register"
