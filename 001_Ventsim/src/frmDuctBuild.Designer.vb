@@ -309,7 +309,7 @@ Partial Class frmDuctBuild
         'frmDuctBuild
         '
         Me.AcceptButton = Me.btnOK
-        Me.CancelButton = Nothing
+        Me.CancelButton = Me.btnCancel
         Me.ClientSize = New System.Drawing.Size(214, 405)
         Me.Controls.Add(Me.CmbRTypeDuct)
         Me.Controls.Add(Me.btnSim)
