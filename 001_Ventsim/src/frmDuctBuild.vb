@@ -27,15 +27,18 @@ Public Class frmDuctBuild
             Else
                 If e.CloseReason = CloseReason.None Then Exit Sub
 
-                zSavedOffSetX = saveOffset.X
-                zSavedOffSetY = saveOffset.Y
-                zSavedOffSetZ = saveOffset.Z
-                zSavedInterval = saveinterval
-                zSavedSize = saveSize
-                zSavedLeakage = saveLeakFact
-                zSavedFriction = saveDuctFrict
-                zSaveLayType = saveR
-                zSaveDFrictionidx = saveFrictionIdx
+                saveOffset.X = zSavedOffSetX
+                saveOffset.Y = zSavedOffSetY
+                saveOffset.Z = zSavedOffSetZ
+                saveinterval = zSavedInterval
+                saveSize = zSavedSize
+                saveLeakFact = zSavedLeakage
+                saveDuctFrict = zSavedFriction
+                saveR = zSaveLayType
+                saveFrictionIdx = zSaveDFrictionidx
+                ' The boxes show the restored values again, so checking them as the dialog
+                ' closes keeps those values.
+                ShowData()
 
                 ControlForm.model.SetReDraw()
 
@@ -48,18 +51,23 @@ Public Class frmDuctBuild
         Else
 
             ' Any other result, such as None, only takes the snapshot and does not redraw.
-            zSavedOffSetX = saveOffset.X
-            zSavedOffSetY = saveOffset.Y
-            zSavedOffSetZ = saveOffset.Z
-            zSavedInterval = saveinterval
-            zSavedSize = saveSize
-            zSavedLeakage = saveLeakFact
-            zSavedFriction = saveDuctFrict
-            zSaveLayType = saveR
-            zSaveDFrictionidx = saveFrictionIdx
+            SaveSnapshot()
 
         End If
 
+    End Sub
+
+    ''' <summary>Keeps the saved duct settings, which Cancel puts back.</summary>
+    Private Sub SaveSnapshot()
+        zSavedOffSetX = saveOffset.X
+        zSavedOffSetY = saveOffset.Y
+        zSavedOffSetZ = saveOffset.Z
+        zSavedInterval = saveinterval
+        zSavedSize = saveSize
+        zSavedLeakage = saveLeakFact
+        zSavedFriction = saveDuctFrict
+        zSaveLayType = saveR
+        zSaveDFrictionidx = saveFrictionIdx
     End Sub
 
     ''' <summary>
@@ -223,7 +231,7 @@ Public Class frmDuctBuild
             Case 1
 
                 saveR = 2
-                saveSize = 0.102
+                saveSize = 0.1
 
             Case 2
 
@@ -254,7 +262,7 @@ Public Class frmDuctBuild
             Case 5 'Lightweight Duct
 
                 saveR = 4
-                saveSize = 0.30
+                saveSize = 0.305
 
             Case 6 ' Collapsible Duct
 
@@ -271,17 +279,15 @@ Public Class frmDuctBuild
 
     Public Sub ShowData()
 
+        ' The settings the dialog opens with are what Cancel restores.
+        SaveSnapshot()
+
         Call SetFrictionFactors()
-
-        lblDiameter.Text = saveSize.ToString("F2")
-
-        txtSize.Text = saveSize.ToString("F2")
-        txtSize.Text = CheckTextSize(txtSize.Text)
 
         CmbKTypeDuct.Text = saveDuctFrictList
         ' Setting SelectedIndex here fires CmbRTypeDuct_SelectedIndexChanged when the index
         ' changes, and that handler rewrites saveSize. The diameter and size boxes are filled
-        ' above, so they show the size from before this call.
+        ' below, so they show the size the handler leaves.
         Select Case saveR
             Case 2
                 CmbRTypeDuct.SelectedIndex = 1
@@ -298,6 +304,12 @@ Public Class frmDuctBuild
             Case Else
                 CmbRTypeDuct.SelectedIndex = 0
         End Select
+
+        lblDiameter.Text = saveSize.ToString("F2")
+
+        txtSize.Text = saveSize.ToString("F2")
+        txtSize.Text = CheckTextSize(txtSize.Text)
+
         txtLeakageFactor.Text = saveLeakFact.ToString("F2")
         txtLeakageFactor.Text = CheckTextMult(txtLeakageFactor.Text)
 
