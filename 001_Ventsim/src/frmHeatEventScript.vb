@@ -163,16 +163,16 @@ Public Class frmHeatEventScript
 
             'Add Start Time
             addTime = HeatData.StartTime
-            ' Day is the whole number of 2880 blocks in the start time, e.g. 3000 gives day 1.
-            ' Math.Truncate rounds toward zero, so start times from -2879 to 2879 all give day 0.
-            dr.Item("Start Day") = Math.Truncate(addTime / 2880)
+            ' Day is the whole number of 86400-second days in the start time, e.g. 90000 gives day 1.
+            ' Math.Truncate rounds toward zero, so start times from -86399 to 86399 all give day 0.
+            dr.Item("Start Day") = Math.Truncate(addTime / 86400)
             dr.Item("Start Time") = FormatTimeString(addTime)
 
             ' The stored duration is converted first, and the end time and minutes both use the
             ' converted value.
             Dim duration As Integer = GetSimDuration(HeatData.Duration)
             'Add End Time
-            dr.Item("End Day") = Math.Truncate((addTime + duration) / 2880)
+            dr.Item("End Day") = Math.Truncate((addTime + duration) / 86400)
             addTime = addTime + duration
             dr.Item("End Time") = FormatTimeString(addTime)
 
