@@ -370,6 +370,10 @@ Partial Public Class frmMainForm
         ' This path rebuilds only the explorer. The edit window is closed and is not shown again
         ' here.
         EditFormToolWindow.CloseDynamic()
+        If ModelExplorerFormToolWindow IsNot Nothing Then
+            ModelExplorerFormToolWindow.Close()
+            ModelExplorerFormToolWindow.Dispose()
+        End If
         ModelExplorerFormToolWindow = Nothing
         ' A fresh explorer replaces the old instance, and the WithEvents field carries its
         ' handlers over to the new window.
