@@ -132,7 +132,7 @@ Partial Class frmReferenceManager
         '
         'btnOk
         '
-        Me.btnOk.Location = New System.Drawing.Point(269, 328)
+        Me.btnOk.Location = New System.Drawing.Point(10, 328)
         Me.btnOk.Name = "btnOk"
         Me.btnOk.Size = New System.Drawing.Size(275, 23)
         Me.btnOk.TabIndex = 15
@@ -307,7 +307,7 @@ Partial Class frmReferenceManager
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(294, 324)
+        Me.ClientSize = New System.Drawing.Size(294, 357)
         Me.Controls.Add(Me.SplitContainer1)
         Me.Controls.Add(Me.btnOk)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
