@@ -39,8 +39,8 @@ Public Class frmSensorEdit
         ' only then.
         chkAlarmHigh.Checked = Not a.Alarm_High Is Nothing
         chkAlarmLow.Checked = Not a.Alarm_Low Is Nothing
-        If chkAlarmLow.Checked Then txtAlarmLow.Text = NumberToString(a.Alarm_Low)
-        If chkAlarmHigh.Checked Then txtAlarmHigh.Text = NumberToString(a.Alarm_High)
+        If chkAlarmLow.Checked Then txtAlarmLow.Text = NumberToString(a.Alarm_Low) Else txtAlarmLow.Text = ""
+        If chkAlarmHigh.Checked Then txtAlarmHigh.Text = NumberToString(a.Alarm_High) Else txtAlarmHigh.Text = ""
         chkSimulate.Checked = a.SimulateInFuture
         txtDefault.Text = a.Default_Reading.ValueAsString
         ' Index 0 means metric and any other index means imperial; UpdateDisplayInSelectedItem
@@ -67,11 +67,10 @@ Public Class frmSensorEdit
     End Sub
 
     ''' <summary>
-    ''' The form is hidden before the question. Yes saves the edits into _SelectedItem, No drops
-    ''' them and Cancel stops the close.
+    ''' The form is hidden after the question unless the close is stopped. Yes saves the edits into
+    ''' _SelectedItem, No drops them and Cancel stops the close.
     ''' </summary>
     Private Sub frmSensorEdit_FormClosing(ByVal sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Me.Hide()
         If ChangeMade Then
             Dim result As MsgBoxResult = AskSaveChanges()
             Select Case result
@@ -82,6 +81,7 @@ Public Class frmSensorEdit
                     e.Cancel = True
             End Select
         End If
+        If Not e.Cancel Then Me.Hide()
     End Sub
 
     Private Function AskSaveChanges() As MsgBoxResult
@@ -131,7 +131,7 @@ Public Class frmSensorEdit
 
     Private Sub cmbMetricImperial_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbMetricImperial.SelectedIndexChanged
         REM updates cmbUnitType with the correct SI unit. when the user toggles between metric and imperial
-        cmbUnitType.Text = UnitTypeAsUnitString(SelectedItem.Default_Reading.UnitsOfMeasurement)
+        cmbUnitType.Text = UnitTypeAsUnitString(If(cmbMetricImperial.SelectedIndex = 0, UnitsOfMeasurement.Metric, UnitsOfMeasurement.Imperial))
     End Sub
 
     Private Sub cmbEquipType_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbEquipType.SelectedIndexChanged
