@@ -112,6 +112,8 @@ Public Class frmSourceAccess
 
       End If
 
+      Me.cmbAccessTables.SelectedIndex = Me.cmbAccessTables.Items.IndexOf(Me.msource_AccessData.MSAccessTable)
+
       If Me.cmbAccessTables.SelectedIndex = -1 Then
          Me.cmbAccessTables.SelectedText = ""
       End If
