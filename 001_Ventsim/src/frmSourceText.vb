@@ -6,7 +6,7 @@ Public Class frmSourceText
         Dim x As frmFindMine
         x = New frmFindMine
         x.init()
-        If x.ShowDialog() Then
+        If x.ShowDialog() = Windows.Forms.DialogResult.OK Then
             txt_TextFileName.Text = x.txtFileName.Text
             SaveData()
         End If
