@@ -167,7 +167,7 @@ Partial Class frmSurveyDiff
         '
         Me.optLinearR.AutoSize = True
         Me.optLinearR.Checked = True
-        Me.optLinearR.Location = New System.Drawing.Point(14, 138)
+        Me.optLinearR.Location = New System.Drawing.Point(14, 14)
         Me.optLinearR.Name = "optLinearR"
         Me.optLinearR.Size = New System.Drawing.Size(56, 17)
         Me.optLinearR.TabIndex = 8
@@ -177,7 +177,7 @@ Partial Class frmSurveyDiff
         'optFixedR
         '
         Me.optFixedR.AutoSize = True
-        Me.optFixedR.Location = New System.Drawing.Point(76, 138)
+        Me.optFixedR.Location = New System.Drawing.Point(76, 14)
         Me.optFixedR.Name = "optFixedR"
         Me.optFixedR.Size = New System.Drawing.Size(50, 17)
         Me.optFixedR.TabIndex = 9
