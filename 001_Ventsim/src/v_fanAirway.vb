@@ -124,7 +124,7 @@ Imports QualaTro
         For Each field In fields
             Dim value1 = field.GetValue(c)
             Dim value2 = field.GetValue(d)
-            If value1 Is GetType(String) Then
+            If TypeOf value1 Is String Then
                 If CompareStrings(value1, value2, False) <> 0 Then
                     Return False
                 End If
