@@ -29,6 +29,9 @@ Public Class AddDefinedMibeviaFan
     Private ReadOnly _productCodes As String()
     Private ReadOnly _productRanges As String()
 
+    Private Shared ReadOnly _boldCellFont As New Font("Tahoma", 10, FontStyle.Bold)
+    Private Shared ReadOnly _regularCellFont As New Font("Tahoma", 10, FontStyle.Regular)
+
     Public Sub New(region As String)
 
         ' This call is required.
@@ -156,24 +159,24 @@ Public Class AddDefinedMibeviaFan
         Select Case e.Column.FieldName
             Case "Model"
                 If Not IsNumeric(node.GetValue("Model")) Then
-                    e.Appearance.Font = New Font("Tahoma", 10, FontStyle.Bold)
+                    e.Appearance.Font = _boldCellFont
                 Else
                     ' Resetting to normal font if not bold
-                    e.Appearance.Font = New Font("Tahoma", 10, FontStyle.Regular)
+                    e.Appearance.Font = _regularCellFont
                 End If
             Case "DuctSize"
                 If Not IsNumeric(node.GetValue("DuctSize")) Then
-                    e.Appearance.Font = New Font("Tahoma", 10, FontStyle.Bold)
+                    e.Appearance.Font = _boldCellFont
                 Else
                     ' Resetting to normal font if not bold
-                    e.Appearance.Font = New Font("Tahoma", 10, FontStyle.Regular)
+                    e.Appearance.Font = _regularCellFont
                 End If
             Case "Wheel"
                 If Not IsNumeric(node.GetValue("Wheel")) Then
-                    e.Appearance.Font = New Font("Tahoma", 10, FontStyle.Bold)
+                    e.Appearance.Font = _boldCellFont
                 Else
                     ' Resetting to normal font if not bold
-                    e.Appearance.Font = New Font("Tahoma", 10, FontStyle.Regular)
+                    e.Appearance.Font = _regularCellFont
                 End If
         End Select
     End Sub
