@@ -76,7 +76,7 @@ Module AirwayInsHelper
 
         ' every airway has four more icons, two at each end point
         airwayIco = CreateAirwayIcon(airway, level + 1, propLine.PointAt(0), areaRatio)
-        bspace.Add(airwayIco)
+        If airwayIco IsNot Nothing Then bspace.Add(airwayIco)
 
         ' If the far-end icon can't be made, the method stops before adding the level + 2 icons.
         airwayIco = CreateAirwayIcon(airway, level + 1, propLine.PointAt(1), areaRatio)
@@ -87,11 +87,11 @@ Module AirwayInsHelper
         bspace.Add(airwayIco)
 
         airwayIco = CreateAirwayIcon(airway, level + 2, propLine.PointAt(0), areaRatio)
-        bspace.Add(airwayIco)
+        If airwayIco IsNot Nothing Then bspace.Add(airwayIco)
 
 
         airwayIco = CreateAirwayIcon(airway, level + 2, propLine.PointAt(1), areaRatio)
-        bspace.Add(airwayIco)
+        If airwayIco IsNot Nothing Then bspace.Add(airwayIco)
     End Sub
 
     Private Function CreateAirwayIcon(airway As VentsimObjects.Airway, ByVal level As Integer, point As QualaTro.vectordbl3, areaRatio As Double) As ExportIconObject
