@@ -163,7 +163,7 @@ Public Class ApiFanImportUtility
         End If
 
         ' Check for min/max input values
-        If fp.volume_m3ps < 0 Then fp.volume_m3ps = 0
+        If fp.volume_m3ps < 0 AndAlso (fan.fanData.faninlet Is Nothing OrElse fan.fanData.faninlet.isInlet) Then fp.volume_m3ps = 0
         If fp.pressure_kPa < 0 Then fp.pressure_kPa = 0
 
 
