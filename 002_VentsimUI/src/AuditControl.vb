@@ -28,6 +28,7 @@ Public Class AuditControl
 
             Me.lblQuestion.Text = _auditQuestion.Question
             Me.tbxDescription.Text = _auditQuestion.Description
+            Me.rtbComment.Text = _auditQuestion.Comment
 
 
             _changeUI = False
@@ -207,7 +208,6 @@ Public Class AuditControl
 
     Private Sub tbxDescription_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs) Handles tbxDescription.PreviewKeyDown
 
-        MessageBox.Show("Key down")
 
     End Sub
 
