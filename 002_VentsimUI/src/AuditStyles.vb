@@ -37,7 +37,7 @@ Public Class AuditStyles
             Case "Heading 1"
                 lbl = lblComment
             Case "Heading 2"
-                lbl = lblComment
+                lbl = lblTitle
             Case Else
                 lbl = lblTitle
         End Select
@@ -64,7 +64,7 @@ Public Class AuditStyles
             Case "Heading 1"
                 cbe = cbeIndentType
             Case "Heading 2"
-                cbe = cbeLineSpacingType
+                cbe = cbeAlignment
             Case Else
                 cbe = cbeAlignment
         End Select
@@ -74,7 +74,7 @@ Public Class AuditStyles
         Styles(key).AuditSample = lbl
 
 
-        If setCombos Then cbe.Text = ParseLine(Styles(key).CurrentAlignmentType.ToString)
+        If setCombos Then cbe.Text = ParseLine(If(key = "Heading 1", Styles(key).CurrentIndentationType.ToString, Styles(key).CurrentAlignmentType.ToString))
         cbeLineSpacingType.Text = ParseLine(Styles(key).CurrentLineSpacingType.ToString)
     End Sub
     Private Sub RadioGroup1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioGroup1.SelectedIndexChanged
