@@ -68,16 +68,15 @@ Public Class ComboListItem
 
   Public Function CompareTo(obj As Object) As Integer Implements IComparable.CompareTo
     Dim item As ComboListItem = CType(obj, ComboListItem)
-    ' CInt rounds to the nearest even integer, so values 1.2 and 0.8 compare equal, and 2.5 rounds
-    ' to 2 while 3.5 rounds to 4. A Value outside the Integer range throws OverflowException.
-    Dim temp As Integer = CInt(_value).CompareTo(CInt(item.Value))
+    ' Values are compared as Single, so fractional differences such as 1.2 and 0.8 keep their order.
+    Dim temp As Integer = _value.CompareTo(item.Value)
     Return temp
   End Function
 
   Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
     Dim item1 As ComboListItem = CType(x, ComboListItem)
     Dim item2 As ComboListItem = CType(y, ComboListItem)
-    Dim temp As Integer = CInt(item1.Value).CompareTo(CInt(item2.Value))
+    Dim temp As Integer = item1.Value.CompareTo(item2.Value)
     Return temp
   End Function
 #End Region
