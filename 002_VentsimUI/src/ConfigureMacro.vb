@@ -67,6 +67,7 @@ Public Class ConfigureMacro
     Private Sub ConfigureMacro_Shown(a As Object, b As EventArgs) Handles Me.Shown
         ' Runs once the form is first displayed; a False result closes the dialog before either
         ' button can be used.
+        ConnetMacros1.Macro = Me.SelectedMacro
         Dim result As Boolean = ConnetMacros1.ConfigureMacro()
         If Not result Then Me.Close()
 
