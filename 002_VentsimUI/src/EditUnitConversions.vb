@@ -86,6 +86,10 @@ Public Class EditUnitConversions
     ''' value, and e.ThrowException stays False.
     ''' </summary>
     Private Sub DataGrid_Conversions_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGrid_Conversions.DataError
+        If e.Exception IsNot Nothing Then
+            logfile.Warn("Invalid value in row " & e.RowIndex & ", column " & e.ColumnIndex & ": " & e.Exception.Message)
+            MessageBox.Show(e.Exception.Message, "Invalid Value", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End If
         Exit Sub
 
     End Sub
