@@ -58,7 +58,7 @@ Partial Class FanEditControl
         Me.SplitContainerControl2.Horizontal = False
         Me.SplitContainerControl2.Location = New System.Drawing.Point(0, 0)
         Me.SplitContainerControl2.Name = "SplitContainerControl2"
-
+        Me.SplitContainerControl2.Panel1.Controls.Add(Me.LayoutControl1)
         Me.SplitContainerControl2.Panel2.Controls.Add(Me.Panel2)
         Me.SplitContainerControl2.Size = New System.Drawing.Size(1326, 615)
         Me.SplitContainerControl2.SplitterPosition = 94
