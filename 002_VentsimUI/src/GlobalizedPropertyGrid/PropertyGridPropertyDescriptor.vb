@@ -208,13 +208,14 @@ Public Class PropertyGridPropertyDescriptor
 	End Sub
 
 	''' <summary>
-	''' Only OriginalValue receives the list. HighlightValue above has already run MarkNotDirty, so
-	''' the next MarkNotDirty replaces it with CurrentValue's list.
+	''' Both OriginalValue and CurrentValue receive the list, after HighlightValue above has already
+	''' run MarkNotDirty.
 	''' </summary>
 	Public Sub InitialiseCollection(selectedIndex As Integer, list As List(Of ComboListItem))
 		HighlightValue(Highlighted.None)
 
 		Me.OriginalValue.CollectionBackingList = list
+		Me.CurrentValue.CollectionBackingList = list
 
 		Me.OriginalValue.CollectionSelectedIndex = selectedIndex
 		Me.CurrentValue.CollectionSelectedIndex = selectedIndex
@@ -289,11 +290,12 @@ Public Class PropertyGridPropertyDescriptor
 	End Sub
 
 	''' <summary>
-	''' Unlike SaveSingle, this leaves MarkNotDirty uncalled, so IsDirty still compares the earlier
-	''' original Setting against the new one.
+	''' Unlike SaveSingle, this leaves MarkNotDirty uncalled and sets the original Setting directly,
+	''' so IsDirty compares the new value on both sides.
 	''' </summary>
 	Public Sub SaveBool(ByRef setting As Boolean)
 		Me.OriginalValue.DisplayValue = setting
+		Me.OriginalValue.Setting = setting
 		Me.CurrentValue.Setting = setting
 	End Sub
 
@@ -338,7 +340,7 @@ Public Class PropertyGridPropertyDescriptor
 		Me.OriginalValue.Setting = GetCollectionIndex(Me.OriginalValue.CollectionBackingList, setting).ValueOrDefault
 		Me.OriginalValue.CollectionSelectedIndex = setting
 
-		Me.CurrentValue.DisplayValue = GetCollectionIndex(Me.CurrentValue.CollectionBackingList, setting).ValueOrDefault
+		Me.CurrentValue.Setting = GetCollectionIndex(Me.CurrentValue.CollectionBackingList, setting).ValueOrDefault
 		HighlightValue(Highlighted.None)
 	End Sub
 
