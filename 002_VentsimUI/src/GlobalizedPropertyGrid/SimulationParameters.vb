@@ -358,7 +358,7 @@ Namespace GlobalizedPropertyGrid
         <Category("ThermalFlywheel")>
         <TypeConverter(GetType(YesNoTypeConverter))>
         <DefaultValue(True)>
-        Public Property SaveFlywheelDataToFile As Boolean
+        Public Property SaveFlywheelDataToFile As Boolean = True
 
     End Class
 
