@@ -289,7 +289,7 @@ Namespace GlobalizedPropertyGrid
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property CoordinateCentreElevation() As String
 
-        <System.ComponentModel.DefaultValue(False)>
+        <System.ComponentModel.DefaultValue("0")>
         <System.ComponentModel.Description("CoordinateRangeEasting")>
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property CoordinateRangeEasting() As String
