@@ -234,7 +234,7 @@ Namespace GlobalizedPropertyGrid
         ''' The grid compares the current value with DefaultValue to decide whether to show it in
         ''' bold and to enable Reset. Each Category string puts these properties under one heading.
         ''' </summary>
-        <Description("CycleTime"), DefaultValueAttribute(24), Category("ThermalFlywheel")>
+        <Description("CycleTime"), DefaultValueAttribute(24.0F), Category("ThermalFlywheel")>
         Public Property CycleTime() As Single
         Public Function flyDBMin() As Single
 
@@ -256,19 +256,19 @@ Namespace GlobalizedPropertyGrid
         ''' The DefaultValue attributes in this class feed the same bold and Reset handling in the
         ''' grid. The Description text appears in the grid's help pane when the row is selected.
         ''' </summary>
-        <Category("ThermalFlywheel"), Description("AutoVariance"), DefaultValue(10)>
+        <Category("ThermalFlywheel"), Description("AutoVariance"), DefaultValue("10")>
         Public Property AutoVariance() As String
 
-        <DefaultValue(0), Description("DryBulbMinimum"), Category("ThermalFlywheel")>
+        <DefaultValue("0"), Description("DryBulbMinimum"), Category("ThermalFlywheel")>
         Public Property DryBulbMinimum() As String
 
-        <Description("WetBulbMinimum"), Category("ThermalFlywheel"), DefaultValue(0)>
+        <Description("WetBulbMinimum"), Category("ThermalFlywheel"), DefaultValue("0")>
         Public Property WetBulbMinimum() As String
 
-        <Description("DryBulbMaximum"), Category("ThermalFlywheel"), DefaultValue(0)>
+        <Description("DryBulbMaximum"), Category("ThermalFlywheel"), DefaultValue("0")>
         Public Property DryBulbMaximum() As String
 
-        <Category("ThermalFlywheel"), DefaultValue(0), Description("WetBulbMaximum")>
+        <Category("ThermalFlywheel"), DefaultValue("0"), Description("WetBulbMaximum")>
         Public Property WetBulbMaximum() As String
 
         ''' <summary>
@@ -291,13 +291,13 @@ Namespace GlobalizedPropertyGrid
         ''' Every property in this class shares the "Methane" category, so the grid lists them
         ''' together under one heading.
         ''' </summary>
-        <Category("Methane"), Description("BaselineCO2eEmissions"), DefaultValue(100000)>
+        <Category("Methane"), Description("BaselineCO2eEmissions"), DefaultValue(100000.0F)>
         Public Property BaselineCO2eEmissions() As Single
 
-        <Description("CO2ePricePerTonExceedance"), Category("Methane"), DefaultValue(35)>
+        <Description("CO2ePricePerTonExceedance"), Category("Methane"), DefaultValue("35")>
         Public Property CO2ePricePerTonExceedance() As String
 
-        <DefaultValue(28), Category("Methane"), Description("CO2eToCH4Ratio")>
+        <DefaultValue(28.0F), Category("Methane"), Description("CO2eToCH4Ratio")>
         Public Property CO2eToCH4Ratio() As Single
 
         <DefaultValue(70), Description("RegenerativeThermalOxidizerEfficiency"), Category("Methane")>
@@ -307,26 +307,26 @@ Namespace GlobalizedPropertyGrid
         ''' The default oxidizer window runs from 0.3 to 1.25. The minimum and maximum are stored as
         ''' two separate String properties.
         ''' </summary>
-        <Category("Methane"), DefaultValue(0.3), Description("RegenerativeThermalOxidizerMinimumCH4Concentration")>
+        <Category("Methane"), DefaultValue("0.3"), Description("RegenerativeThermalOxidizerMinimumCH4Concentration")>
         Public Property RegenerativeThermalOxidizerMinimumCH4Concentration() As String
 
-        <Description("RegenerativeThermalOxidizerMaximumCH4Concentration"), Category("Methane"), DefaultValue(1.25)>
+        <Description("RegenerativeThermalOxidizerMaximumCH4Concentration"), Category("Methane"), DefaultValue("1.25")>
         Public Property RegenerativeThermalOxidizerMaximumCH4Concentration() As String
 
-        <DefaultValue(95), Category("Methane"), Description("FlaringEfficiency")>
+        <DefaultValue("95"), Category("Methane"), Description("FlaringEfficiency")>
         Public Property FlaringEfficiency() As String
 
         ''' <summary>
         ''' The default flaring window runs from 15 to 100, and it is likewise held in two separate
         ''' String properties.
         ''' </summary>
-        <DefaultValue(15), Category("Methane"), Description("FlaringMinimumCH4Concentration")>
+        <DefaultValue("15"), Category("Methane"), Description("FlaringMinimumCH4Concentration")>
         Public Property FlaringMinimumCH4Concentration() As String
 
-        <Category("Methane"), DefaultValue(100), Description("FlaringMaximumCH4Concentration")>
+        <Category("Methane"), DefaultValue("100"), Description("FlaringMaximumCH4Concentration")>
         Public Property FlaringMaximumCH4Concentration() As String
 
-        <Category("Methane"), DefaultValue(95), Description("StorageEfficiency")>
+        <Category("Methane"), DefaultValue("95"), Description("StorageEfficiency")>
         Public Property StorageEfficiency() As String
 
     End Class
