@@ -24,7 +24,7 @@ Namespace GlobalizedPropertyGrid
 
         <Category("VentsimMain"),
          Description("Backup Frequency (minutes) - default backup every 5 minutes"),
-         DefaultValue(5)>
+         DefaultValue(5.0F)>
         Public Property AutoBackupTime As Single
 
         ''' <summary>
