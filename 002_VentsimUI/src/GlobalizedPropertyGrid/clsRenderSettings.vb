@@ -41,10 +41,10 @@ Namespace GlobalizedPropertyGrid
         <Category("Graphics"), Description("ShowThickLines"), TypeConverter(GetType(YesNoTypeConverter)), DefaultValue(False)>
         Public Property ShowThickLines As Boolean
 
-        <Category("Graphics"), Description("TransparencyDimming"), DefaultValue(0.15)>
+        <Category("Graphics"), Description("TransparencyDimming"), DefaultValue(0.15F)>
         Public Property TransparencyDimming As Single
 
-        <Category("Graphics"), Description("ClipElevationDistance"), DefaultValue(20)>
+        <Category("Graphics"), Description("ClipElevationDistance"), DefaultValue(20.0F)>
         Public Property ClipElevationDistance As Single
 
         <Category("Graphics"), Description("BackFaceCulling"), TypeConverter(GetType(YesNoTypeConverter)), DefaultValue(False)>
@@ -55,7 +55,7 @@ Namespace GlobalizedPropertyGrid
         ''' <summary>
         ''' No range is enforced here; any Single the grid accepts is kept.
         ''' </summary>
-        <Category("Graphics"), Description("RotationDampingAmount"), DefaultValue(60)>
+        <Category("Graphics"), Description("RotationDampingAmount"), DefaultValue(60.0F)>
         Public Property RotationDampingAmount As Single
 
         ''' <summary>
@@ -67,14 +67,14 @@ Namespace GlobalizedPropertyGrid
         <Description("ShowOrientationArrows"), TypeConverter(GetType(YesNoTypeConverter)), DefaultValue(True)>
         Public Property ShowOrientationArrows As Boolean
 
-        <Description("DirectLightingBrightness"), DefaultValue(8)>
+        <Description("DirectLightingBrightness"), DefaultValue(8.0F)>
         Public Property DirectLightingBrightness As Single
-        <Description("AngledLightingBrightness"), DefaultValue(0)>
+        <Description("AngledLightingBrightness"), DefaultValue(0.0F)>
         Public Property AngledLightingBrightness As Single
-        <Description("AngledLightingAngle"), DefaultValue(30)>
+        <Description("AngledLightingAngle"), DefaultValue(30.0F)>
         Public Property AngledLightingAngle As Single
 
-        <Category("Rendering"), Description("TexturedAirwaysBaseScalingValue"), DefaultValue(80)>
+        <Category("Rendering"), Description("TexturedAirwaysBaseScalingValue"), DefaultValue(80.0F)>
         Public Property TexturedAirwaysBaseScalingValue As Single
         <Category("Rendering"), Description("TexturedAirwaysEnabled"), TypeConverter(GetType(YesNoTypeConverter)), DefaultValue(True)>
         Public Property TexturedAirwaysEnabled As Boolean
