@@ -31,7 +31,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("Dynamic")>
-        <DefaultValue(1)>
+        <DefaultValue("1")>
         <Description("DynamicSimInterval")>
         Public Property DynamicSimInterval As String
             Get
@@ -71,7 +71,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("Dynamic")>
-        <DefaultValue(0.01)>
+        <DefaultValue("0.01")>
         <Description("DynamicAirAllowableError")>
         Public Property DynamicAirAllowableError As String
             Get
@@ -116,7 +116,7 @@ Namespace GlobalizedPropertyGrid
 
         <Category("Dynamic")>
         <Description("RunInitialGasSimulation")>
-        <DefaultValue(False)>
+        <DefaultValue(True)>
         <TypeConverter(GetType(YesNoTypeConverter))>
         Public Property RunInitialGasSimulation As Boolean
             Get
