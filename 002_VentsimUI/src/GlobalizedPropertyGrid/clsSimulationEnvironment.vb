@@ -514,13 +514,14 @@ Public Class clsSimRadon
 	Public Property RadonDCF As Single
 		Get
 			' Returns 0 when no environment data is loaded, so the grid can still draw the row.
-			' The setter below has no such check and writes straight through to EnvirData.
+			' The setter below skips the write in that case and otherwise writes straight through to EnvirData.
 			If GStudy.EnvirData Is Nothing Then
 				Return 0
 			End If
 			Return GStudy.EnvirData.RadonDCF
 		End Get
 		Set(value As Single)
+			If GStudy.EnvirData Is Nothing Then Exit Property
 			If value = -5 Then HandleRadonDcfReset()
 			GStudy.EnvirData.RadonDCF = value
 		End Set
