@@ -74,8 +74,6 @@ Public Class MacroStatus
                 Else
                     MacroGrid.Rows.Item(i).Cells(8).Value = "Error"
                 End If
-            Else
-                MacroGrid.Rows.Item(i).Cells(8).Value = "Completed"
             End If
         Next
     End Sub
