@@ -253,7 +253,7 @@ Partial Class NoteComparison
         '
         'chkAbsoluteForDP
         '
-        Me.chkAbsoluteForDP.Location = New System.Drawing.Point(16, 159)
+        Me.chkAbsoluteForDP.Location = New System.Drawing.Point(15, 215)
         Me.chkAbsoluteForDP.Name = "chkAbsoluteForDP"
         Me.chkAbsoluteForDP.Properties.Caption = "Asolute Value for Differential Pressures"
         Me.chkAbsoluteForDP.Size = New System.Drawing.Size(190, 20)
