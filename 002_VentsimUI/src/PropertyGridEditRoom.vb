@@ -12,6 +12,7 @@ Public Class PropertyGridEditRoom
         Dim editor As RoomInfoEditControl = New RoomInfoEditControl()
 
         TabPage1.Controls.Add(editor)
+        editor.UpdateControl(room.CurrentDataIndex())
 
         ' Add any initialization after the InitializeComponent() call.
 
