@@ -78,6 +78,8 @@ Partial Class SlowSolveForm
         Me.colStatus.FieldName = "Status"
         Me.colStatus.Name = "colStatus"
         Me.colStatus.OptionsColumn.ReadOnly = True
+        Me.colStatus.Visible = True
+        Me.colStatus.VisibleIndex = 1
         '
         'SlowSolveForm
         '
