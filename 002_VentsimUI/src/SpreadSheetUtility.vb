@@ -180,7 +180,7 @@ Partial Public Class SpreadSheetUtility
 
 
             'Insert Rows here
-            Dim IndexAirwayItemsList()() As Integer
+            Dim IndexAirwayItemsList()() As Integer = {}
             Dim IndexAirwayItems() As Integer
             Dim IndexAirwayNumbers() As Integer
             For Each theArgumentPolyline As clivgparams In mvarCollectgIt
