@@ -16,14 +16,15 @@ Imports RAPlotDLL
 Imports NLog
 Imports RecommendFan
 Imports System.Threading
+Imports System.Linq
 
 Public Class Spreadsheet
 
 #Region "Private Variables"
 
     ''' <summary>
-    ''' Holds row handles from gridView.GetSelectedRows, which GetLastSelectedAirways later adds to
-    ''' the model selection as they are. Only a non-empty selection replaces it, so clearing the
+    ''' Holds the RaKey values of the rows selected in gridView, which GetLastSelectedAirways later
+    ''' adds to the model selection. Only a non-empty selection replaces it, so clearing the
     ''' grid selection keeps the previous one.
     ''' </summary>
     Private lastSelectionSpot() As Int32
@@ -66,7 +67,9 @@ Public Class Spreadsheet
     End Sub
 
     Private Sub Spreadsheet_Form_Closing(sender As Object, e As FormClosedEventArgs)
-        TheApp.CurrentModel.SelectedAirways.Clear()
+        If TheApp.CurrentModel IsNot Nothing Then
+            TheApp.CurrentModel.SelectedAirways.Clear()
+        End If
 
         TheApp.Tools.SetToolBoxUnchecked()
     End Sub
@@ -222,6 +225,16 @@ Public Class Spreadsheet
             ' Now that the spreadsheet is defined, turn off updates.
             SS.EndUpdate()
 
+            ' Expand the master rows that were recorded as expanded
+            If expandedRows IsNot Nothing Then
+                For x As Integer = 0 To Me.gridView.RowCount - 1
+                    Dim handle As Integer = Me.gridView.GetVisibleRowHandle(x)
+                    If handle >= 0 AndAlso expandedRows.Contains(CStr(Me.gridView.GetRowCellValue(handle, "Name"))) Then
+                        Me.gridView.SetMasterRowExpanded(handle, True)
+                    End If
+                Next
+            End If
+
         End SyncLock
 
     End Sub
@@ -250,7 +263,7 @@ Public Class Spreadsheet
 
             ' Set the last selection spot to any selected airways
             If selectedRows IsNot Nothing AndAlso selectedRows.Length > 0 Then
-                Me.lastSelectionSpot = selectedRows
+                Me.lastSelectionSpot = selectedRows.Where(Function(h) h >= 0).Select(Function(h) CInt(gridView.GetRowCellValue(h, "RaKey"))).ToArray()
             End If
 
             SS.EndUpdate()
@@ -351,7 +364,11 @@ Public Class Spreadsheet
 
         ' Set the last selection spot to any selected airways
         If selectedRows IsNot Nothing AndAlso selectedRows.Length > 0 Then
-            Me.lastSelectionSpot = selectedRows
+            Me.lastSelectionSpot = selectedRows.Where(Function(h) h >= 0).Select(Function(h) CInt(gridView.GetRowCellValue(h, "RaKey"))).ToArray()
+        End If
+
+        If TheApp.SpreadSheet.ActiveView.ExpandedRows IsNot Nothing Then
+            TheApp.SpreadSheet.ActiveView.ExpandedRows.Clear()
         End If
 
         ' Get the last exanded rows and put names of these in list
@@ -365,10 +382,9 @@ Public Class Spreadsheet
 
             ' Save the rows that are expanded for the next time the spreadsheet is opened
             If TheApp.SpreadSheet.ActiveView.ExpandedRows Is Nothing Then
-                ' Created on the first expanded row only, so with no expanded rows the list keeps
-                ' its previous value, possibly Nothing. Rows are recorded by their Name cell
-                ' rather than by handle, and names are appended to whatever the list already
-                ' holds.
+                ' Created on the first expanded row only, so with no expanded rows the list is
+                ' left empty or Nothing. Rows are recorded by their Name cell rather than by
+                ' handle, and the list is emptied before the names are recorded.
                 TheApp.SpreadSheet.ActiveView.ExpandedRows = New List(Of String)()
             End If
 

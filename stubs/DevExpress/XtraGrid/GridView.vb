@@ -289,6 +289,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return XtraGrid.GridControl.InvalidRowHandle
         End Function
 
+        ''' <summary>This view has no detail views, so no master row is expanded.</summary>
+        Public Sub SetMasterRowExpanded(rowHandle As Integer, expand As Boolean)
+        End Sub
+
         ''' <summary>The view groups no rows, so there is no group row to expand.</summary>
         Public Sub ExpandAllGroups()
         End Sub
