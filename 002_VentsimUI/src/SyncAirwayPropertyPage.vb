@@ -539,7 +539,7 @@ Public Class SyncAirwayPropertyPage
         PLoss
         R
         Stage1 = 100
-        Stage32 = 132
+        Stage32 = 131
     End Enum
 
 End Class
