@@ -28,10 +28,10 @@ Public Class TextAndImageColumn
       Return _image
     End Get
     Set(ByVal Value As Image)
-      ' The size is cached here. Assigning Nothing over an existing image throws on Value.Size.
+      ' The size is cached here. Assigning Nothing caches an empty size.
       If Not Value Is _image Then
         _image = Value
-        _imageSize = Value.Size
+        _imageSize = If(Value Is Nothing, Size.Empty, Value.Size)
       End If
     End Set
   End Property
