@@ -13,10 +13,10 @@ Public Class ToolStripEx
     Public Property ClickThrough() As Boolean
         Get
 
-            Return M_DeactivateCauseActivate
+            Return m_ClickThrough
         End Get
         Set(ByVal Value As Boolean)
-
+            m_ClickThrough = Value
         End Set
     End Property
 
