@@ -11,10 +11,12 @@ Partial Public Class clsSound
 			Dim descr As New SharpDX.DirectSound.SoundBufferDescription()
 			descr.Flags = SharpDX.DirectSound.BufferFlags.ControlVolume
 
-			descr.BufferBytes = soundfile.Length
+			Dim wave As New SharpDX.Multimedia.SoundStream(soundfile)
+			descr.Format = wave.Format
+			descr.BufferBytes = CInt(wave.Length)
 
-			Dim data(CInt(soundfile.Length) - 1) As Byte
-			soundfile.Read(data, 0, data.Length)
+			Dim data(CInt(wave.Length) - 1) As Byte
+			wave.Read(data, 0, data.Length)
 
 			buffer = New SharpDX.DirectSound.SecondarySoundBuffer(device, descr)
 			buffer.Write(data, 0, SharpDX.DirectSound.LockFlags.None)

@@ -24,6 +24,7 @@ Namespace SharpDX.DirectSound
     Public Class SoundBufferDescription
         Public Property Flags As BufferFlags
         Public Property BufferBytes As Integer
+        Public Property Format As SharpDX.Multimedia.WaveFormat
     End Class
 
     ''' <summary>A buffer of the size its description gives, holding what was written to it.</summary>
