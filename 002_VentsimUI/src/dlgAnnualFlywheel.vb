@@ -12,6 +12,7 @@ Public Class dlgAnnualFlywheel
 
     Public Sub updateProgressBar()
         If Me.Visible = False Then
+            Cancel_Button.Enabled = True
             Me.Visible = True
         End If
     End Sub
