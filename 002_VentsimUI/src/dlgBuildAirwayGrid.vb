@@ -62,7 +62,7 @@ Public Class dlgBuildAirwayGrid
                               ByVal decimalPlaces As Single)
 
         nmBox.DecimalPlaces = decimalPlaces
-        nmBox.Minimum = 0
+        nmBox.Minimum = min
         nmBox.Maximum = max
         ' Value is set last, after DecimalPlaces and the range, so the start value is checked
         ' against the new limits.
@@ -114,9 +114,9 @@ Public Class dlgBuildAirwayGrid
     End Sub
 
     ''' <summary>
-    ''' A change to any of the four grid values refreshes the total width.
+    ''' A change to any of the five grid values refreshes the total width.
     ''' </summary>
-    Private Sub CheckBuildEnablement(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nmWidthLeft.ValueChanged, nmWidthRight.ValueChanged, nmPillarWidth.ValueChanged, nmLength.ValueChanged
+    Private Sub CheckBuildEnablement(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nmWidthLeft.ValueChanged, nmWidthRight.ValueChanged, nmPillarWidth.ValueChanged, nmLength.ValueChanged, nmLayers.ValueChanged
 
         UpdateWidth()
 
