@@ -163,14 +163,14 @@ Partial Class dlgCustomMsgBox
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(587, 285)
         Me.ControlBox = False
-        Me.Controls.Add(Me.btnFarLeft)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnFarLeft, 0, 0)
         Me.Controls.Add(Me.LinkLabel2)
         Me.Controls.Add(Me.LinkLabel1)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.msgText)
-        Me.Controls.Add(Me.btnLeft)
-        Me.Controls.Add(Me.btnRight)
-        Me.Controls.Add(Me.btnMid)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnLeft, 3, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnRight, 2, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnMid, 1, 0)
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.ForeColor = System.Drawing.Color.Black
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
