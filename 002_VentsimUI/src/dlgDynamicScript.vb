@@ -102,8 +102,11 @@ Public Class dlgDynamicScript
                     sensorList.isValid()
 
                     btnRun.Text = "Kill Run"
-                    rootLevelDynamicClass.RunSim()
-                    btnRun.Text = "Run"
+                    Try
+                        rootLevelDynamicClass.RunSim()
+                    Finally
+                        btnRun.Text = "Run"
+                    End Try
 
                 Else
                     ' This only raises a flag; the caption goes back to "Run" once RunSim
@@ -186,7 +189,7 @@ Public Class dlgDynamicScript
 
                 ' TrueForAll returns True on an empty list, so nothing is reported when no
                 ' sensors were active yet. Contains compares each sensor with Equals.
-                If rootLevelDynamicClass.activeSensors.TrueForAll(Function(x) sensorList.mySensors.Contains(x)) = False Then
+                If Not rootLevelDynamicClass Is Nothing AndAlso rootLevelDynamicClass.activeSensors.TrueForAll(Function(x) sensorList.mySensors.Contains(x)) = False Then
                     MsgBox("Previously used sensors not in this new sensor list.  Must regenerate the dynamic script.")
                 End If
 
@@ -197,7 +200,9 @@ Public Class dlgDynamicScript
             ' Show does not wait for the dialog to close, so the next line takes
             ' sensorList.mySensors as it is now, not after the user's edits.
             dlgSensorList.Show()
-            rootLevelDynamicClass.setActiveSensors = sensorList.mySensors
+            If Not rootLevelDynamicClass Is Nothing AndAlso Not sensorList Is Nothing Then
+                rootLevelDynamicClass.setActiveSensors = sensorList.mySensors
+            End If
         Catch ex As Exception
             logger.Error(ex)
             MsgBox(ex.ToString)
