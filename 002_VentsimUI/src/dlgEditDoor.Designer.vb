@@ -175,7 +175,7 @@ Partial Class dlgEditDoor
         Me.PosInput.Location = New System.Drawing.Point(638, 55)
         Me.PosInput.Margin = New System.Windows.Forms.Padding(4)
         Me.PosInput.Maximum = New Decimal(New Integer() {99999, 0, 0, 131072})
-        Me.PosInput.Minimum = New Decimal(New Integer() {-100010, 0, 0, 65536})
+        Me.PosInput.Minimum = New Decimal(New Integer() {100010, 0, 0, -2147418112})
         Me.PosInput.Name = "PosInput"
         Me.PosInput.Size = New System.Drawing.Size(110, 22)
         Me.PosInput.TabIndex = 17
