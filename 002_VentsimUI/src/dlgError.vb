@@ -21,10 +21,12 @@ Public Class dlgError
 #Region "Form Load and Unload"
 
     Private Sub dlgError_Closing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing is turned into hiding, so the same instance and its tree stay available to show
+        ' A close by the user is turned into hiding, so the same instance and its tree stay available to show
         ' again.
-        e.Cancel = True
-        Me.Hide()
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
     Private Sub ErrorDialog_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
@@ -98,7 +100,7 @@ Public Class dlgError
         Dim visibleErrors As List(Of ErrorOrWarningRecord) = (From a In errors Order By a.Hidden, a.RecordID Where Not a.Hidden Select a).Take(visiblecount).ToList()
 
         PopulateErrorList(visibleErrors, 0, progressDlg.currentValue)
-        Dim allErrors As List(Of ErrorOrWarningRecord) = (From a In errors Order By a.Hidden Select a).ToList()
+        Dim allErrors As List(Of ErrorOrWarningRecord) = (From a In errors Order By a.Hidden, a.RecordID Select a).ToList()
 
         ' The second pass skips the first visiblecount entries, which works because False sorts
         ' before True and unhidden records lead the list. With 1200 unhidden and 300 hidden
@@ -166,7 +168,7 @@ Public Class dlgError
         For Each checkedError In checkedErrorsAndWarnings
             ' Each checked entry is found by a linear search, so the cost grows with checked
             ' entries times nodes. Entries no longer in the tree are skipped.
-            Dim node = errorList.GetNodeList().FirstOrDefault(Function(n) CType(n.GetValue(5), Integer) = checkedError.Item1 AndAlso CType(n.GetValue(6), Integer) = checkedError.Item2)
+            Dim node = errorList.GetNodeList().FirstOrDefault(Function(n) n.ParentNode IsNot Nothing AndAlso CType(n.GetValue(5), Integer) = checkedError.Item1 AndAlso CType(n.GetValue(6), Integer) = checkedError.Item2)
             If node IsNot Nothing Then
                 CheckNode(node)
             End If
@@ -384,6 +386,7 @@ Public Class dlgError
         ' of the gradient.
         colors(0) = CType(arg1(0), Color)
         radGradient.SurroundColors = colors
+        radGradient.Dispose()
 
     End Sub
 
