@@ -63,7 +63,9 @@ Public Class dlgEscapeRoutes
             Me.ChartInfo_TWA8Hours.Text = path.MinutesOverTWA8Hour
 
         Else
+            Me.ChartInfo_DestinationName.Text = ""
             Me.ChartInfo_PathNumber.Text = "N/A"
+            Me.ChartInfo_TWA8Hours.Text = ""
 
             Me.ChartInfo_TotalDistance.Text = ""
             Me.ChartInfo_TotalTime.Text = ""
