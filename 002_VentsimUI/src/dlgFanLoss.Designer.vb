@@ -424,7 +424,7 @@ Partial Class dlgFanLoss
         Me.AcceptButton = Me.btnOK
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.CancelButton = Me.btnCancel
-        Me.ClientSize = New System.Drawing.Size(498, 239)
+        Me.ClientSize = New System.Drawing.Size(619, 305)
         Me.Controls.Add(Me.TableLayoutPanel2)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label21)
