@@ -15,6 +15,9 @@ Public Class dlgFileNote
 
         Me.textBox.WordWrap = True
         Me.textBox.Text = messageToShow
+        If titleToShow IsNot Nothing Then
+            Me.Text = titleToShow
+        End If
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
