@@ -26,6 +26,7 @@ Partial Class dlgNote
         Me.OK_Button = New System.Windows.Forms.Button()
         Me.btnCancel = New System.Windows.Forms.Button()
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
+        Me.RichTextBox = New System.Windows.Forms.RichTextBox()
         Me.TableLayoutPanel1.SuspendLayout()
         CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SplitContainer1.SuspendLayout()
@@ -74,6 +75,14 @@ Partial Class dlgNote
         Me.SplitContainer1.Margin = New System.Windows.Forms.Padding(0)
         Me.SplitContainer1.Name = "SplitContainer1"
         Me.SplitContainer1.Orientation = System.Windows.Forms.Orientation.Horizontal
+        Me.SplitContainer1.Panel1.Controls.Add(Me.RichTextBox)
+        Me.SplitContainer1.Size = New System.Drawing.Size(564, 330)
+        '
+        'RichTextBox
+        '
+        Me.RichTextBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RichTextBox.Name = "RichTextBox"
+        Me.RichTextBox.TabIndex = 0
         '
         'dlgNote
         '
