@@ -54,10 +54,12 @@ Public Class dlgScaleManager
     End Sub
 
     Private Sub dlgScaleManager_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing is cancelled and the form only hidden, so the same instance and its slider
-        ' positions survive between showings.
-        e.Cancel = True
-        Me.Hide()
+        ' When the user closes the form, closing is cancelled and the form only hidden, so the same
+        ' instance and its slider positions survive between showings.
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
     Private Sub TrackBarGraphSize_Scroll(sender As Object, e As EventArgs) Handles TrackBarGraphSize.Scroll
