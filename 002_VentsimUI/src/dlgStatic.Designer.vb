@@ -237,7 +237,7 @@ Partial Class dlgStatic
         Me.GroupBox3.Controls.Add(Me.txt_ScriptName)
         Me.GroupBox3.Controls.Add(Me.BtnCancel)
         Me.GroupBox3.Controls.Add(Me.BtnOK)
-        Me.GroupBox3.Location = New System.Drawing.Point(8, 547)
+        Me.GroupBox3.Location = New System.Drawing.Point(8, 408)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(571, 94)
         Me.GroupBox3.TabIndex = 85
@@ -525,16 +525,11 @@ Partial Class dlgStatic
         '
         Me.ClientSize = New System.Drawing.Size(584, 528)
         Me.Controls.Add(Me.GroupBox4)
-        Me.Controls.Add(Me.checkRun)
-        Me.Controls.Add(Me.listOutput)
-        Me.Controls.Add(Me.lblScriptLabel)
-        Me.Controls.Add(Me.lblStaticScriptDisplay)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.chkSimDust)
         Me.Controls.Add(Me.chkSimHeat)
         Me.Controls.Add(Me.chkSimGases)
         Me.Controls.Add(Me.chkSimDPM)
-        Me.Controls.Add(Me.HRA1)
         Me.Controls.Add(Me.chkSimContaminants)
         Me.Controls.Add(Me.chkSimAirflow)
         Me.Controls.Add(Me.GroupBox2)
