@@ -165,7 +165,7 @@ Partial Class dlgSurveyDiff
         '
         Me.optLinearR.AutoSize = True
         Me.optLinearR.Checked = True
-        Me.optLinearR.Location = New System.Drawing.Point(6, 157)
+        Me.optLinearR.Location = New System.Drawing.Point(6, 8)
         Me.optLinearR.Name = "optLinearR"
         Me.optLinearR.Size = New System.Drawing.Size(116, 17)
         Me.optLinearR.TabIndex = 11
@@ -176,7 +176,7 @@ Partial Class dlgSurveyDiff
         'optFixedR
         '
         Me.optFixedR.AutoSize = True
-        Me.optFixedR.Location = New System.Drawing.Point(129, 157)
+        Me.optFixedR.Location = New System.Drawing.Point(129, 8)
         Me.optFixedR.Name = "optFixedR"
         Me.optFixedR.Size = New System.Drawing.Size(104, 17)
         Me.optFixedR.TabIndex = 12
