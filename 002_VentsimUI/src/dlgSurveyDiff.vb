@@ -18,15 +18,23 @@ Public Class dlgSurveyDiff
         'check to see if the user has ented in enough information
         Try
             If optFixedR.Checked Then
-                ' TryParse's result is ignored, so empty or non-numeric text stores 0. Only the
+                ' Empty or non-numeric text is reported and the dialog stays open. Only the
                 ' fixed value is read; the linear values keep what they held before.
-                Single.TryParse(txtFixed.Text, Me.resistanceFixed)
+                If Not Single.TryParse(txtFixed.Text, Me.resistanceFixed) Then
+                    System.Windows.Forms.MessageBox.Show("Please enter a numeric value for the fixed resistance.")
+                    Me.DialogResult = System.Windows.Forms.DialogResult.None
+                    Exit Sub
+                End If
 
             Else
-                Single.TryParse(txtAirflow.Text, Me.airflow)
-                Single.TryParse(txtLength.Text, Me.length)
-                Single.TryParse(txtPressure.Text, Me.pressure)
-                Single.TryParse(txtResistanceLinear.Text, Me.resistanceLinear)
+                If Not (Single.TryParse(txtAirflow.Text, Me.airflow) AndAlso _
+                        Single.TryParse(txtLength.Text, Me.length) AndAlso _
+                        Single.TryParse(txtPressure.Text, Me.pressure) AndAlso _
+                        Single.TryParse(txtResistanceLinear.Text, Me.resistanceLinear)) Then
+                    System.Windows.Forms.MessageBox.Show("Please enter numeric values for airflow, length, pressure and linear resistance.")
+                    Me.DialogResult = System.Windows.Forms.DialogResult.None
+                    Exit Sub
+                End If
 
             End If
         Catch ex As System.Exception
