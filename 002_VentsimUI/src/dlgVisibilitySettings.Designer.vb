@@ -64,7 +64,7 @@ Partial Class dlgVisibilitySettings
         '
         Me.LimitListBox.CheckOnClick = True
         Me.LimitListBox.FormattingEnabled = True
-        Me.LimitListBox.Location = New System.Drawing.Point(412, 77)
+        Me.LimitListBox.Location = New System.Drawing.Point(452, 50)
         Me.LimitListBox.Name = "LimitListBox"
         Me.LimitListBox.Size = New System.Drawing.Size(38, 89)
         Me.LimitListBox.TabIndex = 9
@@ -73,7 +73,7 @@ Partial Class dlgVisibilitySettings
         '
         Me.ABCListBox.CheckOnClick = True
         Me.ABCListBox.FormattingEnabled = True
-        Me.ABCListBox.Location = New System.Drawing.Point(412, 104)
+        Me.ABCListBox.Location = New System.Drawing.Point(492, 50)
         Me.ABCListBox.Name = "ABCListBox"
         Me.ABCListBox.Size = New System.Drawing.Size(38, 89)
         Me.ABCListBox.TabIndex = 9
