@@ -221,7 +221,7 @@ Partial Public NotInheritable Class frmAboutBox
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(644, 225)
+        Me.ClientSize = New System.Drawing.Size(644, 548)
         Me.Controls.Add(Me.valvatecLogo)
         Me.Controls.Add(Me.lblEducationUseOnly)
         Me.Controls.Add(Me.PictureBox3)
