@@ -36,8 +36,8 @@ Public Class frmImport
         nmScale.Value = dxfImporter.Scaleom.Factor
         Dim mymetric As Boolean = (dxfImporter.Scaleom.Units = Workspace.ScaleUnits.Metres)
 
-        rbMetric.Checked = True
-        rbImperial.Checked = False
+        rbMetric.Checked = mymetric
+        rbImperial.Checked = Not mymetric
 
         Label4.Visible = True
         TxtZOffset.Visible = True
