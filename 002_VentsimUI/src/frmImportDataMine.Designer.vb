@@ -148,8 +148,8 @@ Partial Class frmImportDataMine
         'SplitContainer2.Panel2
         '
         Me.SplitContainer2.Panel2.Controls.Add(Me.TableLayoutPanel2)
-        Me.SplitContainer2.Size = New System.Drawing.Size(517, 238)
-        Me.SplitContainer2.SplitterDistance = 117
+        Me.SplitContainer2.Size = New System.Drawing.Size(517, 301)
+        Me.SplitContainer2.SplitterDistance = 180
         Me.SplitContainer2.TabIndex = 15
         '
         'grpCoord
@@ -167,7 +167,7 @@ Partial Class frmImportDataMine
         Me.grpCoord.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grpCoord.Location = New System.Drawing.Point(0, 0)
         Me.grpCoord.Name = "grpCoord"
-        Me.grpCoord.Size = New System.Drawing.Size(517, 117)
+        Me.grpCoord.Size = New System.Drawing.Size(517, 180)
         Me.grpCoord.TabIndex = 0
         Me.grpCoord.TabStop = False
         Me.grpCoord.Text = "2. Coord System"
@@ -278,7 +278,7 @@ Partial Class frmImportDataMine
         Me.TableLayoutPanel2.Controls.Add(Me.nmRotate, 0, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.lblRotate, 2, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.nmScale, 0, 0)
-        Me.TableLayoutPanel2.Controls.Add(Me.chkSwap, 2, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.chkSwap, 2, 2)
         Me.TableLayoutPanel2.Controls.Add(Me.lblScale, 2, 0)
         Me.TableLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel2.Location = New System.Drawing.Point(0, 0)
@@ -294,7 +294,7 @@ Partial Class frmImportDataMine
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(517, 238)
+        Me.ClientSize = New System.Drawing.Size(517, 301)
         Me.Controls.Add(Me.SplitContainer2)
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.MaximizeBox = False
