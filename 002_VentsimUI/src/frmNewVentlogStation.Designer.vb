@@ -198,7 +198,7 @@ Partial Class frmNewVentlogStation
         'cmdCANCEL
         '
         Me.cmdCANCEL.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.cmdCANCEL.Location = New System.Drawing.Point(269, 223)
+        Me.cmdCANCEL.Location = New System.Drawing.Point(269, 338)
         Me.cmdCANCEL.Name = "cmdCANCEL"
         Me.cmdCANCEL.Size = New System.Drawing.Size(82, 29)
         Me.cmdCANCEL.TabIndex = 16
@@ -207,7 +207,7 @@ Partial Class frmNewVentlogStation
         'cmdOK
         '
         Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.cmdOK.Location = New System.Drawing.Point(159, 223)
+        Me.cmdOK.Location = New System.Drawing.Point(159, 338)
         Me.cmdOK.Name = "cmdOK"
         Me.cmdOK.Size = New System.Drawing.Size(83, 29)
         Me.cmdOK.TabIndex = 15
@@ -304,7 +304,7 @@ Partial Class frmNewVentlogStation
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(377, 359)
+        Me.ClientSize = New System.Drawing.Size(377, 380)
         Me.Controls.Add(Me.RecordedByCombo)
         Me.Controls.Add(Me.TempVal)
         Me.Controls.Add(Me.Label7)
