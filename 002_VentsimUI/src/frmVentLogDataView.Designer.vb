@@ -5,7 +5,13 @@ Partial Class frmVentLogDataView
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
     End Sub
 
     'Required by the Windows Form Designer
@@ -115,35 +121,35 @@ Partial Class frmVentLogDataView
         '
         'DataGridViewTextBoxColumn3
         '
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Item_Name"
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "RecordedBy"
         Me.DataGridViewTextBoxColumn3.HeaderText = "Recorded By"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
         Me.DataGridViewTextBoxColumn3.ReadOnly = True
         '
         'DataGridViewTextBoxColumn4
         '
-        Me.DataGridViewTextBoxColumn4.DataPropertyName = "Item_Name"
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "TimeStamp"
         Me.DataGridViewTextBoxColumn4.HeaderText = "Date/Time"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
         Me.DataGridViewTextBoxColumn4.ReadOnly = True
         '
         'DataGridViewTextBoxColumn5
         '
-        Me.DataGridViewTextBoxColumn5.DataPropertyName = "Item_Name"
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "IdIndex2"
         Me.DataGridViewTextBoxColumn5.HeaderText = "Record Type"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         Me.DataGridViewTextBoxColumn5.ReadOnly = True
         '
         'DataGridViewTextBoxColumn6
         '
-        Me.DataGridViewTextBoxColumn6.DataPropertyName = "Item_Name"
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "Value"
         Me.DataGridViewTextBoxColumn6.HeaderText = "Value"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         Me.DataGridViewTextBoxColumn6.ReadOnly = True
         '
         'DataGridViewTextBoxColumn7
         '
-        Me.DataGridViewTextBoxColumn7.DataPropertyName = "Item_Name"
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "Comments"
         Me.DataGridViewTextBoxColumn7.HeaderText = "Comment"
         Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
         Me.DataGridViewTextBoxColumn7.ReadOnly = True
