@@ -31,6 +31,7 @@ Public Structure TransformedColoredTextured
     Public Property Y As Single
     Public Property Z As Single
     Public Property Rhw As Single
+    Public Property Color As Integer
     Public Property Tu As Single
     Public Property Tv As Single
     ''' <summary>
@@ -42,6 +43,7 @@ Public Structure TransformedColoredTextured
         Y = _position.Y
         Z = _position.Z
         Rhw = _position.W
+        Color = _color
         Tu = _texturePoint.X
         Tv = _texturePoint.Y
     End Sub
@@ -54,6 +56,7 @@ Public Structure TransformedColored
     Public Property Y As Single
     Public Property Z As Single
     Public Property Rhw As Single
+    Public Property Color As Integer
     ''' <summary>
     ''' Position W is not used. Rhw is always 1, so no perspective weighting applies to these
     ''' vertices.
@@ -63,6 +66,7 @@ Public Structure TransformedColored
         Y = _position.Y
         Z = _position.Z
         Rhw = 1.0F
+        Color = _color
     End Sub
 End Structure
 End Namespace
