@@ -602,10 +602,10 @@ Namespace SortCustom
         Implements IComparer(Of vectordbl2)
         Public Function Compare(ByVal x As vectordbl2, ByVal y As vectordbl2) As Integer Implements IComparer(Of vectordbl2).Compare
 
-            If x.Y > -y.Y Then
+            If x.Y > y.Y Then
                 Return 1
             Else
-                If y.Y > -x.Y Then
+                If y.Y > x.Y Then
                     Return -1
                 Else
                     Return 0
@@ -617,10 +617,10 @@ Namespace SortCustom
     Public Class SortVectorDBL3_References
         Implements IComparer(Of vectordbl3)
         Public Function Compare(ByVal x As vectordbl3, ByVal y As vectordbl3) As Integer Implements IComparer(Of vectordbl3).Compare
-            If x.Y > -y.Y Then
+            If x.Y > y.Y Then
                 Return 1
             Else
-                If y.Y > -x.Y Then
+                If y.Y > x.Y Then
                     Return -1
                 Else
                     Return 0
