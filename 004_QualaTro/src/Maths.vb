@@ -317,7 +317,7 @@ Public Class Maths
 
 		waterVapor = CalcWS(wetBulbTemp, p)
 
-		air = (9 / 2) * (((1 / wetBulbTemp) - (1 / dryBulbTemp)) / 1.8 - CalcEnthalpy2(wetBulbTemp) / 2501000)
+		air = (9 / 2) * ((If(wetBulbTemp = dryBulbTemp, 0, (1 / wetBulbTemp) - (1 / dryBulbTemp))) / 1.8 - CalcEnthalpy2(wetBulbTemp) / 2501000)
 		waterLiquid = 0
 
 		If (absoluteSX = True) Then
