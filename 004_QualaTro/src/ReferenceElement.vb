@@ -54,7 +54,7 @@ Public Class ReferenceElement
     ''' </summary>
     Public Sub SetAllStages(ByRef result() As Integer)
         For i = 0 To 63
-            result(i) = If(_stage = 0, 1, If(IsInStage(i), [Global].STAGE_COMPLETE, [Global].STAGE_INCOMPLETE))
+            result(i) = If(_stage = 0, 1, If(IsInStage(i + 1), [Global].STAGE_COMPLETE, [Global].STAGE_INCOMPLETE))
         Next
     End Sub
     ''' <summary>
