@@ -26,9 +26,9 @@ Public Structure TypeSensorLocation
             Return _xCoord
         End Get
         Set(value As Double)
-            ' A NaN X breaks into the debugger through Stop and is then still stored. Y and Z are
+            ' A NaN X breaks into an attached debugger through Stop and is then still stored. Y and Z are
             ' plain fields with no such check.
-            If Double.IsNaN(value) Then
+            If Double.IsNaN(value) AndAlso System.Diagnostics.Debugger.IsAttached Then
                 Stop
             End If
             _xCoord = value
