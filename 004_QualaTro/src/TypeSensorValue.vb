@@ -96,12 +96,12 @@ Public Class TypeSensorValue
     Public ReadOnly Property preciseFormat(extraPrecision As Integer) As String
         Get
             ' InStr is 1-based, so placement is the length of the text up to and including the
-            ' first character after the first dot. That text is kept and extraPrecision + 1 is
-            ' appended: "0.00" with extraPrecision 1 gives "0.0" & "2" = "0.02".
+            ' first dot. extraPrecision zeros are inserted right after that dot and the rest of the
+            ' format is kept: "0.00" with extraPrecision 1 gives "0." & "0" & "00" = "0.000".
             If InStr(format, ".") > 0 Then
                 Dim placement As Integer
-                placement = InStr(format, ".") + 1
-                Return format.Substring(0, placement) & (extraPrecision + 1)
+                placement = InStr(format, ".")
+                Return format.Substring(0, placement) & New String("0"c, extraPrecision) & format.Substring(placement)
             Else
                 ' A format without a dot throws here. A Nothing format also throws, because InStr
                 ' returns 0 for it.
