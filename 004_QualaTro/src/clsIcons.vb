@@ -33,12 +33,14 @@ Public Class clsIcons
         icons(index).texturesReversed = Nothing
     End Sub
     Public Sub ResetTextures(clearOnlyCustomIcons As Boolean)
-        ' Indexes at or above the limit are left untouched: 99 with the flag set, otherwise 999.
+        ' With the flag set, indexes below 99 are left untouched; otherwise indexes at or above 999.
         Dim atLimit As Integer = 999
         If clearOnlyCustomIcons Then atLimit = 99
 
         For i = 0 To icons.Count - 1
-            If i >= atLimit Then Exit For 'Icons already reset after custom standard icons
+            If icons(i) Is Nothing Then Continue For
+            If clearOnlyCustomIcons AndAlso i < atLimit Then Continue For
+            If Not clearOnlyCustomIcons AndAlso i >= atLimit Then Exit For 'Icons already reset after custom standard icons
             ResetImageTexture(i)
             ResetFridgeTexture(i)
         Next
@@ -63,11 +65,11 @@ Public Class clsIcons
         icons(index).textures?.Dispose()
         icons(index).texturesReversed?.Dispose()
         icons(index).textures = GraphicsRoutines.SetTextureListFromFileArray(name, images, index, g.device, toons, forwardImageIndexes)
-        icons(index).texturesReversed = GraphicsRoutines.SetTextureListFromFileArray(name, images, index, g.device, toons, forwardImageIndexes)
+        icons(index).texturesReversed = GraphicsRoutines.SetTextureListFromFileArray(name, images, index, g.device, toons, Enumerable.Reverse(forwardImageIndexes).ToArray())
     End Sub
     ''' <summary>
-    ''' Returns a new bitmap for the first icon with this name, or Nothing if no icon matches. Empty
-    ''' slots are skipped.
+    ''' Returns a new bitmap for the first icon with this name, or Nothing if no icon matches or it
+    ''' has no textures. Empty slots are skipped.
     ''' </summary>
     Public Function GetImage(name As String, presetType As Integer) As Image
         For i = 0 To icons.Count - 1
@@ -75,8 +77,8 @@ Public Class clsIcons
             If icons(i).name = name Then
                 Dim _image As Image
                 If icons(i).textures.Count = 0 Then
-                    'Is a single image
-                    _image = New Bitmap(icons(i).textures.Item(icons(i).GetForwardImageIndexes(0)))
+                    'No frames to copy
+                    _image = Nothing
                 Else
                     'Is an animation - must be still
                     _image = New Bitmap(icons(i).textures.Item(icons(i).GetForwardImageIndexes(0)))
@@ -92,8 +94,8 @@ Public Class clsIcons
         If index < 0 Then Return Nothing
 
         If icons(index).textures.Count = 0 Then
-            'Is a single image
-            Return New Bitmap(icons(index).textures.Item(icons(index).GetForwardImageIndexes(0)))
+            'No frames to copy
+            Return Nothing
         Else
             'Is an animation - must be still
             Return New Bitmap(icons(index).textures.Item(icons(index).GetForwardImageIndexes(0)))
