@@ -305,16 +305,16 @@ Public Class TypeTextItem
         Next
     End Sub
     Public Sub RemoveGuid(ByVal guid As Guid)
-        ' This needs AddGuid or AddGuids to have run first, because the dictionary is only created
-        ' there. ClearGuids alone does not create it.
-        If _linkedAirway.ContainsKey(guid) Then _linkedAirway.Remove(guid)
+        ' The dictionary is only created by AddGuid or AddGuids; before that there is nothing to
+        ' remove. ClearGuids alone does not create it.
+        If _linkedAirway IsNot Nothing AndAlso _linkedAirway.ContainsKey(guid) Then _linkedAirway.Remove(guid)
     End Sub
     Public Sub ClearGuids()
         If _linkedAirway IsNot Nothing Then _linkedAirway.Clear()
     End Sub
     Public Function IsIncluded(ByVal guid As Guid) As Boolean
-        ' Same precondition as RemoveGuid: the dictionary must already exist.
-        Return _linkedAirway.ContainsKey(guid)
+        ' Returns False while the dictionary does not exist yet.
+        Return _linkedAirway IsNot Nothing AndAlso _linkedAirway.ContainsKey(guid)
     End Function
 
     Private _dynamicMessage As String
@@ -462,9 +462,8 @@ Public Class TypeTextItem
                 .front = Me.front
                 .fixScreenLocation = Me.fixScreenLocation
                 .screenPortion = Me.screenPortion
-                ' This assigns the same dictionary instance, so edits through the clone also
-                ' change this item.
-                .dynamicValuesForSaving = Me.dynamicValuesForSaving
+                ' The dictionary is copied, so edits through the clone do not change this item.
+                If Me.dynamicValuesForSaving IsNot Nothing Then .dynamicValuesForSaving = New Dictionary(Of String, String)(Me.dynamicValuesForSaving)
                 .firstLine = Me.firstLine
             Else
                 .front = True
