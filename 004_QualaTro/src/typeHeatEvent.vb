@@ -111,10 +111,10 @@ Imports System.Windows.Forms
     ''' overload. It must stay paired with &lt;&gt;.
     ''' </summary>
     Public Shared Operator =(ByVal c As typeHeatEvent, ByVal d As typeHeatEvent) As Boolean
-        Return True
+        Return c.Equals(d)
     End Operator
 
     Public Shared Operator <>(ByVal c As typeHeatEvent, ByVal d As typeHeatEvent) As Boolean
-        Return True
+        Return Not c.Equals(d)
     End Operator
 End Structure
