@@ -131,12 +131,12 @@ Public Structure v_RegulatorAirway
         ' 12.5", and the Height type adds "  fk".
         If type = eVSMFileSave_RegulatorAirways.Height Then
             'UK adds fk attribute as 3rd entry, not required for converted files but nice to have
-            Return String.Concat("  ", type, "  ", Me.TargetFlowRate, "  fk")
+            Return String.Concat("  ", type, "  ", Me.TargetFlowRate.ToString(System.Globalization.CultureInfo.InvariantCulture), "  fk")
 
         Else
-            ' The number is formatted with ToString, so the decimal separator follows the current
-            ' culture.
-            Return String.Concat("  ", type, "  ", Me.TargetFlowRate)
+            ' The number is formatted with the invariant culture, so the decimal separator is always
+            ' a point.
+            Return String.Concat("  ", type, "  ", Me.TargetFlowRate.ToString(System.Globalization.CultureInfo.InvariantCulture))
         End If
 
 
