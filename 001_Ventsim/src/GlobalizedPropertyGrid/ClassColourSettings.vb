@@ -44,27 +44,27 @@ Namespace GlobalizedPropertyGrid
 
         <Description("STEL")> _
         <Category("EscapeRouteDefaults")> _
-        <DefaultValue(200)> _
+        <DefaultValue(200.0F)> _
         Public Property STEL As Single
 
         <Description("TWA")> _
         <Category("EscapeRouteDefaults")> _
-        <DefaultValue(35)> _
+        <DefaultValue(35.0F)> _
         Public Property TWA As Single
 
         <Description("SmokeFactor")> _
         <Category("EscapeRouteDefaults")> _
-        <DefaultValue(1.4)> _
+        <DefaultValue(1.4F)> _
         Public Property SmokeFactor As Single
 
         <Description("ClimbRate")> _
         <Category("EscapeRouteDefaults")> _
-        <DefaultValue(350)> _
+        <DefaultValue(350.0F)> _
         Public Property ClimbRate As Single
 
         <Category("EscapeRouteDefaults")> _
         <Description("WalkRate")> _
-        <DefaultValue(3500)> _
+        <DefaultValue(3500.0F)> _
         Public Property WalkRate As Single
     End Class
     <TypeConverter(GetType(ConnectStringPropertiesConverter))> _
@@ -102,7 +102,7 @@ Namespace GlobalizedPropertyGrid
 
         <Description("DecayDPMHalfLifeSec")> _
         <Category("Diesel")> _
-        <DefaultValue(0)> _
+        <DefaultValue(0.0F)> _
         Public Property DecayDPMHalfLifeSec As Single
 
         ''' <summary>
@@ -136,7 +136,7 @@ Namespace GlobalizedPropertyGrid
         Private m_DieselParticleEmmisions As String
         <Category("Diesel")> _
         <Description("DieselParticleEmmisions")> _
-        <DefaultValue(0.1)> _
+        <DefaultValue("0.1")> _
         Public Property DieselParticleEmmisions As String
             Get
                 Return m_DieselParticleEmmisions
@@ -149,7 +149,7 @@ Namespace GlobalizedPropertyGrid
 #Region "CO"
         <Description("DieselCOYield")> _
         <Category("Diesel")> _
-        <DefaultValue(0.1)> _
+        <DefaultValue("0.1")> _
         Public Property DieselCOYield As String
 
 #End Region
@@ -158,14 +158,14 @@ Namespace GlobalizedPropertyGrid
 
         <Category("Diesel")> _
         <Description("DieselCO2Yield")> _
-        <DefaultValue(0.1)> _
+        <DefaultValue("0.1")> _
         Public Property DieselCO2Yield As String
 
 #End Region
 
         <Category("Diesel")> _
         <Description("DieselNOxYield")> _
-        <DefaultValue(0.1)> _
+        <DefaultValue("0.1")> _
         Public Property DieselNOxYield As String
 
 #End Region
@@ -300,7 +300,7 @@ Namespace GlobalizedPropertyGrid
 
 
         ' Mouse and Snap Settings
-        <DefaultValue(10)> _
+        <DefaultValue(10.0F)> _
         <Description("SnapTolerance")> _
         <Category("Controls")> _
         Public Property SnapTolerance() As Single
@@ -316,10 +316,10 @@ Namespace GlobalizedPropertyGrid
         ' Zoom Options
         <Description("MinZoomDistance")> _
         <Category("Controls")> _
-        <DefaultValue(10)> _
+        <DefaultValue(10.0F)> _
         Public Property MinZoomDistance() As Single
 
-        <DefaultValue(10)> _
+        <DefaultValue(10.0F)> _
         <Description("ZoomSteps")> _
         <Category("Controls")> _
         Public Property ZoomSteps() As Single
