@@ -30,7 +30,7 @@ Namespace GlobalizedPropertyGrid
 
 
         <Category("Icons")> <Description("CustomResistanceDisplayThreshhold")>
-        <[DefaultValue](0)> Public Property CustomResistanceDisplayThreshhold() As String
+        <[DefaultValue]("0")> Public Property CustomResistanceDisplayThreshhold() As String
             Get
                 Return Nothing
             End Get
@@ -39,7 +39,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("Icons")> <Description("CustomResistanceValue")>
-        <[DefaultValue](0)> Public Property CustomResistanceValue() As Single
+        <[DefaultValue](0.0F)> Public Property CustomResistanceValue() As Single
             Get
                 Return 0
             End Get
@@ -103,7 +103,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("Dust")> <Description("DynamicDiffusion")>
-        <[DefaultValue](0)> Public Property DynamicDiffusion() As String
+        <[DefaultValue]("0")> Public Property DynamicDiffusion() As String
             Get
                 Return Nothing
             End Get
@@ -129,7 +129,7 @@ Namespace GlobalizedPropertyGrid
         Inherits GlobalizedObject
 
         <Category("Fire")> <Description("EquivalenceRatioShift")>
-        <[DefaultValue](1)> Public Property EquivalenceRatioShift() As Single
+        <[DefaultValue](1.0F)> Public Property EquivalenceRatioShift() As Single
             Get
                 Return 0
             End Get
@@ -138,7 +138,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("Fire")> <Description("ResidualHeat")>
-        <[DefaultValue](1)> Public Property ResidualHeat() As String
+        <[DefaultValue]("1")> Public Property ResidualHeat() As String
             Get
                 Return Nothing
             End Get
@@ -147,7 +147,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("Fire")> <Description("rollBackSplit")>
-        <[DefaultValue](1)> Public Property rollBackSplit() As String
+        <[DefaultValue]("1")> Public Property rollBackSplit() As String
             Get
                 Return Nothing
             End Get
@@ -156,7 +156,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("Fire")> <Description("fireCombustionEfficiency")>
-        <[DefaultValue](1)> Public Property fireCombustionEfficiency() As String
+        <[DefaultValue]("1")> Public Property fireCombustionEfficiency() As String
             Get
                 Return Nothing
             End Get
@@ -168,7 +168,7 @@ Namespace GlobalizedPropertyGrid
         ''' The default upper oxygen limit of 0.15 sits above the 0.05 default of LimitLowerO2.
         ''' </summary>
         <Category("Fire")> <Description("LimitUpperO2")>
-        <[DefaultValue](0.15)> Public Property LimitUpperO2() As String
+        <[DefaultValue]("0.15")> Public Property LimitUpperO2() As String
             Get
                 Return Nothing
             End Get
@@ -177,7 +177,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("Fire")> <Description("LimitLowerO2")>
-        <[DefaultValue](0.05)> Public Property LimitLowerO2() As String
+        <[DefaultValue]("0.05")> Public Property LimitLowerO2() As String
             Get
                 Return Nothing
             End Get
@@ -186,12 +186,8 @@ Namespace GlobalizedPropertyGrid
         End Property
 
 
-        ''' <summary>
-        ''' CSng picks the Single overload of DefaultValueAttribute, so the stored default is a
-        ''' Single 0.1 rather than a Double.
-        ''' </summary>
         <Category("Fire")> <Description("SkinThickness")>
-        <[DefaultValue](CSng(0.1))> Public Property SkinThickness() As String
+        <[DefaultValue]("0.1")> Public Property SkinThickness() As String
             Get
                 Return Nothing
             End Get
@@ -199,11 +195,8 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
 
-        ''' <summary>
-        ''' CSng makes the stored default a Single 60 rather than an Integer.
-        ''' </summary>
         <Category("Fire")> <Description("AbsorbtivityAge")>
-        <[DefaultValue](CSng(60))> Public Property AbsorbtivityAge() As String
+        <[DefaultValue]("60")> Public Property AbsorbtivityAge() As String
             Get
                 Return Nothing
             End Get
@@ -245,7 +238,7 @@ Namespace GlobalizedPropertyGrid
         Inherits GlobalizedObject
 
         <Category("AirwayDefaults")> <Description("AirTypeDefault")>
-        <[DefaultValue](0)> Public Property AirTypeDefault() As Short
+        <[DefaultValue](0S)> Public Property AirTypeDefault() As Short
             Get
                 Return 0
             End Get
@@ -254,7 +247,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("AirwayDefaults")> <Description("PrimaryDefaultLayer")>
-        <[DefaultValue](0)> Public Property PrimaryDefaultLayer() As Short
+        <[DefaultValue](0S)> Public Property PrimaryDefaultLayer() As Short
             Get
                 Return 0
             End Get
@@ -263,7 +256,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("AirwayDefaults")> <Description("SecondaryDefaultLayer")>
-        <[DefaultValue](0)> Public Property SecondaryDefaultLayer() As Short
+        <[DefaultValue](0S)> Public Property SecondaryDefaultLayer() As Short
             Get
                 Return 0
             End Get
@@ -273,7 +266,7 @@ Namespace GlobalizedPropertyGrid
 
 
         <Category("AirwayDefaults")> <Description("FanFixTotalEfficiency")>
-        <[DefaultValue](0)> Public Property FanFixTotalEfficiency() As Single
+        <[DefaultValue](0.0F)> Public Property FanFixTotalEfficiency() As Single
             Get
                 Return 0
             End Get
@@ -282,7 +275,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("AirwayDefaults")> <Description("FanMotorEfficiency")>
-        <[DefaultValue](0)> Public Property FanMotorEfficiency() As Single
+        <[DefaultValue](0.0F)> Public Property FanMotorEfficiency() As Single
             Get
                 Return 0
             End Get
@@ -291,7 +284,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("AirwayDefaults")> <Description("FanRecommendationFactor")>
-        <[DefaultValue](0)> Public Property FanRecommendationFactor() As Single
+        <[DefaultValue](0.0F)> Public Property FanRecommendationFactor() As Single
             Get
                 Return 0
             End Get
@@ -300,7 +293,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("AirwayDefaults")> <Description("FrictionFactorType")>
-        <[DefaultValue](0)> Public Property FrictionFactorType() As Short
+        <[DefaultValue](0S)> Public Property FrictionFactorType() As Short
             Get
                 Return 0
             End Get
@@ -310,7 +303,7 @@ Namespace GlobalizedPropertyGrid
 
 
         <Category("AirwayDefaults")> <Description("FrictionFactorDefault")>
-        <[DefaultValue](0)> Public Property FrictionFactorDefault() As String
+        <[DefaultValue]("0")> Public Property FrictionFactorDefault() As String
             Get
                 Return Nothing
             End Get
@@ -319,7 +312,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("AirwayDefaults")> <Description("FrictionFactorDefaultShaft")>
-        <[DefaultValue](0)> Public Property FrictionFactorDefaultShaft() As String
+        <[DefaultValue]("0")> Public Property FrictionFactorDefaultShaft() As String
             Get
                 Return Nothing
             End Get
@@ -332,7 +325,7 @@ Namespace GlobalizedPropertyGrid
         ''' from this 5 by 5 section, so change them together.
         ''' </summary>
         <Category("AirwayDefaults")> <Description("SizeAirwayWidth")>
-        <[DefaultValue](5)> Public Property SizeAirwayWidth() As String
+        <[DefaultValue]("5")> Public Property SizeAirwayWidth() As String
             Get
                 Return Nothing
             End Get
@@ -341,7 +334,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("AirwayDefaults")> <Description("SizeAirwayHeight")>
-        <[DefaultValue](5)> Public Property SizeAirwayHeight() As String
+        <[DefaultValue]("5")> Public Property SizeAirwayHeight() As String
             Get
                 Return Nothing
             End Get
@@ -353,7 +346,7 @@ Namespace GlobalizedPropertyGrid
         ''' The diameter default of 5 matches the default width and height.
         ''' </summary>
         <Category("AirwayDefaults")> <Description("SizeDiameter")>
-        <[DefaultValue](5)> Public Property SizeDiameter() As String
+        <[DefaultValue]("5")> Public Property SizeDiameter() As String
             Get
                 Return Nothing
             End Get
@@ -365,7 +358,7 @@ Namespace GlobalizedPropertyGrid
         ''' 25 is the area of the default section: 5 × 5.
         ''' </summary>
         <Category("AirwayDefaults")> <Description("SizeAirwayArea")>
-        <[DefaultValue](25)> Public Property SizeAirwayArea() As String
+        <[DefaultValue]("25")> Public Property SizeAirwayArea() As String
             Get
                 Return Nothing
             End Get
@@ -377,7 +370,7 @@ Namespace GlobalizedPropertyGrid
         ''' 20 is the perimeter of the default 5 by 5 section: 2 × (5 + 5).
         ''' </summary>
         <Category("AirwayDefaults")> <Description("SizeAirwayPerimeter")>
-        <[DefaultValue](20)> Public Property SizeAirwayPerimeter() As String
+        <[DefaultValue]("20")> Public Property SizeAirwayPerimeter() As String
             Get
                 Return Nothing
             End Get
@@ -422,7 +415,7 @@ Namespace GlobalizedPropertyGrid
         ''' ModelCoordinates group even though it belongs to the same object.
         ''' </summary>
         <Category("Graphics")> <Description("LevelRange")>
-        <[DefaultValue](10)> Public Property LevelRange() As String
+        <[DefaultValue]("10")> Public Property LevelRange() As String
             Get
                 Return Nothing
             End Get
@@ -435,7 +428,7 @@ Namespace GlobalizedPropertyGrid
         ''' YesNoTypeConverter shows the Boolean as a yes/no choice in the grid.
         ''' </summary>
         <Category("ModelCoordinates")> <Description("AutoGrid")>
-        <[DefaultValue](0)> <TypeConverter(GetType(YesNoTypeConverter))> Public Property AutoGrid() As Boolean
+        <[DefaultValue](False)> <TypeConverter(GetType(YesNoTypeConverter))> Public Property AutoGrid() As Boolean
             Get
                 Return True
             End Get
@@ -445,7 +438,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("ModelCoordinates")> <Description("CoordinateCentreEasting")>
-        <[DefaultValue](0)> Public Property CoordinateCentreEasting() As String
+        <[DefaultValue]("0")> Public Property CoordinateCentreEasting() As String
             Get
                 Return Nothing
             End Get
@@ -455,7 +448,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("ModelCoordinates")> <Description("CoordinateCentreNorthing")>
-        <[DefaultValue](0)> Public Property CoordinateCentreNorthing() As String
+        <[DefaultValue]("0")> Public Property CoordinateCentreNorthing() As String
             Get
                 Return Nothing
             End Get
@@ -465,7 +458,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("ModelCoordinates")> <Description("CoordinateCentreElevation")>
-        <[DefaultValue](0)> Public Property CoordinateCentreElevation() As String
+        <[DefaultValue]("0")> Public Property CoordinateCentreElevation() As String
             Get
                 Return Nothing
             End Get
@@ -475,7 +468,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("ModelCoordinates")> <Description("CoordinateRangeElevation")>
-        <[DefaultValue](0)> Public Property CoordinateRangeElevation() As String
+        <[DefaultValue]("0")> Public Property CoordinateRangeElevation() As String
             Get
                 Return Nothing
             End Get
@@ -485,7 +478,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("ModelCoordinates")> <Description("CoordinateRangeNorthing")>
-        <[DefaultValue](0)> Public Property CoordinateRangeNorthing() As String
+        <[DefaultValue]("0")> Public Property CoordinateRangeNorthing() As String
             Get
                 Return Nothing
             End Get
@@ -495,7 +488,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Category("ModelCoordinates")> <Description("CoordinateRangeEasting")>
-        <[DefaultValue](False)> Public Property CoordinateRangeEasting() As String
+        <[DefaultValue]("0")> Public Property CoordinateRangeEasting() As String
             Get
                 Return Nothing
             End Get
@@ -558,7 +551,7 @@ Namespace GlobalizedPropertyGrid
         ''' The grid spacing default of 10 matches the LevelRange default.
         ''' </summary>
         <Category("ModelCoordinates")> <Description("SpacingGrid")>
-        <[DefaultValue](10)> Public Property SpacingGrid() As String
+        <[DefaultValue]("10")> Public Property SpacingGrid() As String
             Get
                 Return Nothing
             End Get
