@@ -16,7 +16,7 @@ Namespace GlobalizedPropertyGrid
         Inherits GlobalizedObject
 
         <Description("ScaleAirway")> _
-       <DefaultValue(1)> _
+       <DefaultValue(1.0F)> _
        <CategoryAttribute("Size")> _
         Public Property ScaleAirway() As Single
             Get
@@ -27,7 +27,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
 
-        <DefaultValue(10)> _
+        <DefaultValue(10.0F)> _
         <Description("ConvertContourTolerance")> _
         <CategoryAttribute("Size")> _
         Public Property ConvertContourTolerance() As Single
@@ -40,7 +40,7 @@ Namespace GlobalizedPropertyGrid
 
         End Property
 
-        <DefaultValue(12)> <CategoryAttribute("Size")> <Description("SizeDataText")> _
+        <DefaultValue(12.0F)> <CategoryAttribute("Size")> <Description("SizeDataText")> _
         Public Property SizeDataText() As Single
             Get
                 Return 0
@@ -50,7 +50,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
 
-        <DefaultValue(12)> <CategoryAttribute("Size")> <Description("SizeNodeText")> _
+        <DefaultValue(12.0F)> <CategoryAttribute("Size")> <Description("SizeNodeText")> _
     Public Property SizeNodeText() As Single
             Get
                 Return 0
@@ -60,7 +60,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
 
-        <DefaultValue(12)> <Description("CursorScaleSize")> <CategoryAttribute("Size")> _
+        <DefaultValue(12.0F)> <Description("CursorScaleSize")> <CategoryAttribute("Size")> _
    Public Property CursorScaleSize() As Single
             Get
                 Return 0
@@ -71,7 +71,7 @@ Namespace GlobalizedPropertyGrid
 
         End Property
 
-        <DefaultValue(12)> <Description("ViewScale")> <CategoryAttribute("Size")> _
+        <DefaultValue(12.0F)> <Description("ViewScale")> <CategoryAttribute("Size")> _
    Public Property ViewScale() As Single
             Get
                 Return 0
@@ -82,7 +82,7 @@ Namespace GlobalizedPropertyGrid
 
         End Property
 
-        <DefaultValue(12)> <Description("SizeAirwayText")> <CategoryAttribute("Size")> _
+        <DefaultValue(12.0F)> <Description("SizeAirwayText")> <CategoryAttribute("Size")> _
     Public Property SizeAirwayText() As Single
             Get
                 Return 0
@@ -92,7 +92,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
 
-        <DefaultValue(12)> <CategoryAttribute("Size")> <Description("SizeGridSectionText")> _
+        <DefaultValue(12.0F)> <CategoryAttribute("Size")> <Description("SizeGridSectionText")> _
     Public Property SizeGridSectionText() As Single
             Get
                 Return 0
@@ -102,7 +102,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
 
-        <DefaultValue(10)> <CategoryAttribute("Size")> <Description("SizeNodes")> _
+        <DefaultValue(10.0F)> <CategoryAttribute("Size")> <Description("SizeNodes")> _
    Public Property SizeNodes() As Single
             Get
                 Return 0
@@ -123,7 +123,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
 
-        <Description("SizeIcons")> <CategoryAttribute("Size")> <DefaultValue(10)> _
+        <Description("SizeIcons")> <CategoryAttribute("Size")> <DefaultValue(10.0F)> _
    Public Property SizeIcons() As Single
             Get
                 Return 0
@@ -134,7 +134,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
 
-        <DefaultValue(10)> <CategoryAttribute("Size")> <Description("SizeArrows")> _
+        <DefaultValue(10.0F)> <CategoryAttribute("Size")> <Description("SizeArrows")> _
    Public Property SizeArrows() As Single
             Get
                 Return 0
@@ -146,7 +146,7 @@ Namespace GlobalizedPropertyGrid
         End Property
 
         <Description("BoxedTextSizeFactor")> _
-        <DefaultValue(1)> _
+        <DefaultValue(1.0F)> _
         <CategoryAttribute("Size")> _
         Public Property BoxedTextSizeFactor() As Single
             Get
@@ -244,7 +244,7 @@ Namespace GlobalizedPropertyGrid
         ''' TextInFront is a Single amount with default 5, not a Yes/No switch like the properties
         ''' around it.
         ''' </summary>
-        <DefaultValue(5)> _
+        <DefaultValue(5.0F)> _
         <CategoryAttribute("Text")> _
         <Description("TextInFront")> _
          Public Property TextInFront() As Single
@@ -332,7 +332,7 @@ Namespace GlobalizedPropertyGrid
     Public Class clsSimPower
         Inherits GlobalizedObject
 
-        <DefaultValue(0)> _
+        <DefaultValue("0")> _
 <CategoryAttribute("Power")> _
 <Description("CostFanPower")> _
 Public Property CostFanPower() As String
@@ -345,7 +345,7 @@ Public Property CostFanPower() As String
         End Property
 
         <Description("NPVRate")> _
-    <DefaultValue(0)> _
+    <DefaultValue(0.0F)> _
      <CategoryAttribute("Power")> _
     Public Property NPVRate() As Single
             Get
@@ -356,7 +356,7 @@ Public Property CostFanPower() As String
             End Set
         End Property
 
-        <DefaultValue(0)> _
+        <DefaultValue(0.0F)> _
          <CategoryAttribute("Power")> _
            <Description("MineLife")> _
             Public Property MineLife() As Single
