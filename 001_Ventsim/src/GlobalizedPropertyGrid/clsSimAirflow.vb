@@ -41,7 +41,7 @@ Namespace GlobalizedPropertyGrid
         Public Property velocityPressures As QualaTro.typeVP
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(0),
+         DefaultValueAttribute(0.0F),
          DescriptionAttribute("fanloss")>
         Public Property fanloss As Single
 
@@ -66,17 +66,17 @@ Namespace GlobalizedPropertyGrid
         ''' this property.
         ''' </summary>
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(50),
+         DefaultValueAttribute("50"),
          DescriptionAttribute("ConvergenceLimit")>
         Public Property ConvergenceLimit As String
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(7),
+         DefaultValueAttribute("7"),
          DescriptionAttribute("WaterSuspensionLowerLimit")>
         Public Property WaterSuspensionLowerLimit As String
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(7),
+         DefaultValueAttribute("7"),
          DescriptionAttribute("WaterSuspensionUpperLimit")>
         Public Property WaterSuspensionUpperLimit As String
 
@@ -88,7 +88,7 @@ Namespace GlobalizedPropertyGrid
         Public Property WaterSuspensionChecking As Boolean
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(100),
+         DefaultValueAttribute("100"),
          DescriptionAttribute("WaterSuspensionLength")>
         Public Property WaterSuspensionLength As String
 
@@ -103,27 +103,27 @@ Namespace GlobalizedPropertyGrid
         Public Property ViewAllWarnings As Boolean
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(0.001),
+         DefaultValueAttribute("0.001"),
          DescriptionAttribute("AllowableError")>
         Public Property AllowableError As String
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(70000),
+         DefaultValueAttribute("70000"),
          DescriptionAttribute("MaximumSimulationPressure")>
         Public Property MaximumSimulationPressure As String
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(0.1),
+         DefaultValueAttribute("0.1"),
          DescriptionAttribute("ZeroFlowLimit")>
         Public Property ZeroFlowLimit As String
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(0.5),
+         DefaultValueAttribute(0.5F),
          DescriptionAttribute("FanReversePFactor")>
         Public Property FanReversePFactor As Single
 
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(0.5),
+         DefaultValueAttribute(0.5F),
          DescriptionAttribute("FanReverseQFactor")>
         Public Property FanReverseQFactor As Single
 
@@ -164,7 +164,7 @@ Namespace GlobalizedPropertyGrid
         ''' The literal 0.0000001 is 1E-07, far below AllowableError's 0.001 default.
         ''' </summary>
         <CategoryAttribute("Airflow"),
-         DefaultValueAttribute(0.0000001),
+         DefaultValueAttribute("0.0000001"),
          DescriptionAttribute("MatrixSolverrQTolerance")>
         Public Property MatrixSolverrQTolerance As String
 
