@@ -18,7 +18,7 @@ Public Class clsSimEnvironment
     <Browsable(False)>
     <Category("Environment")>
     <Description("baseBarometrickPa")>
-    <DefaultValue(0)>
+    <DefaultValue(0.0)>
     Public Property baseBarometrickPa As Double
         Get
             ' Returning Nothing from a Double getter gives 0.0, not a null, so callers always
@@ -35,7 +35,7 @@ Public Class clsSimEnvironment
     <Browsable(False)>
     <Category("Environment")>
     <Description("elevationAboveSealevel")>
-    <DefaultValue(0)>
+    <DefaultValue(0.0)>
     Public Property elevationAboveSealevel As Double
         Get
             Return Nothing
@@ -58,7 +58,7 @@ Public Class clsSimEnvironment
     ''' </summary>
     <Category("Environment")>
     <Description("CurrentYear")>
-    <DefaultValue(0)>
+    <DefaultValue(0.0F)>
     Public Property CurrentYear As Single
         Get
             Return Nothing
@@ -73,7 +73,7 @@ Public Class clsSimEnvironment
     ''' </summary>
     <Category("Environment")>
     <Description("GeothermalGradientDefault")>
-    <DefaultValue(20)>
+    <DefaultValue("20")>
     Public Property GeothermalGradientDefault As String
         Get
             Return Nothing
@@ -100,7 +100,7 @@ Public Class clsSimEnvironment
     End Property
     <Category("Environment")>
     <Description("WetnessFractionDefault")>
-    <DefaultValue(0.1)>
+    <DefaultValue(0.1F)>
     Public Property WetnessFractionDefault As Single
         Get
             Return Nothing
