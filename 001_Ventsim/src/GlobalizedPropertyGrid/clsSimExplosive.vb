@@ -13,7 +13,7 @@ Public Class clsSimExplosive
 
     <Category("SimulationContaminants")>
     <Description("ContaminantYieldRatio")>
-    <DefaultValue(0.015)>
+    <DefaultValue(0.015F)>
     Public Property ContaminantYieldRatio As Single
         Get
             Return Nothing
@@ -24,7 +24,7 @@ Public Class clsSimExplosive
 
     <Category("SimulationContaminants")>
     <Description("ContaminantDensity")>
-    <DefaultValue(1.2)>
+    <DefaultValue("1.2")>
     Public Property ContaminantDensity As String
         Get
             Return Nothing
