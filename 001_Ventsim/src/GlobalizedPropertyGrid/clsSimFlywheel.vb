@@ -28,27 +28,27 @@ Namespace GlobalizedPropertyGrid
             Return SummerWB() + Single.Parse(AutoVariance)
         End Function
 
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("CycleTime"), System.ComponentModel.DefaultValue(24)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("CycleTime"), System.ComponentModel.DefaultValue(24.0F)>
         Public Property CycleTime() As Single
 
 
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("AutoVariance"), System.ComponentModel.DefaultValue(10)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("AutoVariance"), System.ComponentModel.DefaultValue("10")>
         Public Property AutoVariance() As String
 
         ''' <summary>
         ''' These four stored limits are never read by flyDBMin, flyWBMin, flyDBMax or flyWBMax,
         ''' which derive their limits only from the seasonal values and AutoVariance.
         ''' </summary>
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("DryBulbMinimum"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("DryBulbMinimum"), System.ComponentModel.DefaultValue("0")>
         Public Property DryBulbMinimum() As String
 
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("WetBulbMinimum"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("WetBulbMinimum"), System.ComponentModel.DefaultValue("0")>
         Public Property WetBulbMinimum() As String
 
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("DryBulbMaximum"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("DryBulbMaximum"), System.ComponentModel.DefaultValue("0")>
         Public Property DryBulbMaximum() As String
 
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("WetBulbMaximum"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("WetBulbMaximum"), System.ComponentModel.DefaultValue("0")>
         Public Property WetBulbMaximum() As String
 
 
@@ -78,13 +78,13 @@ Namespace GlobalizedPropertyGrid
             Return Single.Parse(SummerWetBulb)
         End Function
 
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("WinterDryBulb"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("WinterDryBulb"), System.ComponentModel.DefaultValue("0")>
         Public Property WinterDryBulb() As String
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("WinterWetBulb"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("WinterWetBulb"), System.ComponentModel.DefaultValue("0")>
         Public Property WinterWetBulb() As String
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("SummerDryBulb"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("SummerDryBulb"), System.ComponentModel.DefaultValue("0")>
         Public Property SummerDryBulb() As String
-        <System.ComponentModel.Category("ThermalFlywheel"), Description("SummerWetBulb"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("ThermalFlywheel"), Description("SummerWetBulb"), System.ComponentModel.DefaultValue("0")>
         Public Property SummerWetBulb() As String
     End Class
 End Namespace
