@@ -29,7 +29,7 @@ Public Class clsSimGas
     ''' </summary>
     <Category("Gas")>
     <Description("DynamicDiffusion")>
-    <DefaultValue(0)>
+    <DefaultValue("0")>
     Public Property DynamicDiffusion As String
         Get
             Return Nothing
