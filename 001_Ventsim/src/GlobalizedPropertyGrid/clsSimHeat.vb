@@ -17,7 +17,7 @@ Public Class clsSimHeat
     ''' </summary>
     <Category("SimulationEnvironment")>
     <Description("HeatTransferFactor")>
-    <DefaultValue(0.5)>
+    <DefaultValue(0.5F)>
     Public Property HeatTransferFactor As Single
         Get
             ' Nothing returned as a Single comes back as 0.
@@ -41,7 +41,7 @@ Public Class clsSimHeat
 
     <Category("SimulationHeat")>
     <Description("DieselLoadFactor")>
-    <DefaultValue(1)>
+    <DefaultValue(1.0F)>
     Public Property DieselLoadFactor As Single
         Get
             Return Nothing
@@ -80,7 +80,7 @@ Public Class clsSimHeat
 
     <Category("SimulationHeat")>
     <Description("RefrigerationCOP")>
-    <DefaultValue(4)>
+    <DefaultValue(4.0F)>
     Public Property RefrigerationCOP As Single
         Get
             Return Nothing
