@@ -32,7 +32,7 @@ Public Class clsSimRadon
     ''' </summary>
     <Category("Radon")>
     <Description("AllowableError")>
-    <DefaultValue(0.003)>
+    <DefaultValue("0.003")>
     Public Property AllowableError As String
         Get
             Return Nothing
