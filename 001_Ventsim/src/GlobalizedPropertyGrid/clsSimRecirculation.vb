@@ -31,7 +31,7 @@ Public Class clsSimRecirculation
     ''' </summary>
     <Category("SimulationAirflow")>
     <Description("RecirculationLimitVolume")>
-    <DefaultValue(1)>
+    <DefaultValue("1")>
     Public Property RecirculationLimitVolume As String
         Get
             Return Nothing
