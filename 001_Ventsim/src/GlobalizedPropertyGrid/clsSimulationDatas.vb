@@ -17,26 +17,26 @@ Namespace GlobalizedPropertyGrid
         ''' DecayContaminantHalfLifeSec starts at 0 and DynamicContaminantThreshHold starts at 0,
         ''' not 1, until something assigns them.
         ''' </summary>
-        <System.ComponentModel.Category("Contaminant"), Description("DecayContaminantHalfLifeSec"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("Contaminant"), Description("DecayContaminantHalfLifeSec"), System.ComponentModel.DefaultValue(0.0F)>
         Public Property DecayContaminantHalfLifeSec() As Single
-        <System.ComponentModel.Category("Contaminant"), Description("DynamicDiffusion"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("Contaminant"), Description("DynamicDiffusion"), System.ComponentModel.DefaultValue("0")>
         Public Property DynamicDiffusion() As String
 
-        <System.ComponentModel.Category("Contaminant"), Description("ContaminantAmount"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("Contaminant"), Description("ContaminantAmount"), System.ComponentModel.DefaultValue("0")>
         Public Property ContaminantAmount() As String
 
-        <System.ComponentModel.Category("Contaminant"), Description("ContaminantUnit"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("Contaminant"), Description("ContaminantUnit"), System.ComponentModel.DefaultValue("0")>
         Property ContaminantUnit() As String
 
 
-        <System.ComponentModel.Category("Contaminant"), Description("DynamicContaminantThreshHold"), System.ComponentModel.DefaultValue(1)>
+        <System.ComponentModel.Category("Contaminant"), Description("DynamicContaminantThreshHold"), System.ComponentModel.DefaultValue(1.0F)>
         Public Property DynamicContaminantThreshHold() As Single
 
         ''' <summary>
         ''' The attribute argument must be a constant, so the expression is folded to 3600 (1 × 60 ×
         ''' 60).
         ''' </summary>
-        <System.ComponentModel.Category("Contaminant"), Description("DynamicDispersionTime"), System.ComponentModel.DefaultValue(1 * 60 * 60)>
+        <System.ComponentModel.Category("Contaminant"), Description("DynamicDispersionTime"), System.ComponentModel.DefaultValue(1.0F * 60 * 60)>
         Public Property DynamicDispersionTime() As Single
 
 
@@ -54,17 +54,17 @@ Namespace GlobalizedPropertyGrid
         ''' <summary>
         ''' The costs are held as text, and this class never parses or checks them.
         ''' </summary>
-        <System.ComponentModel.Category("Mining"), Description("CostPerAreaHoriz"), System.ComponentModel.DefaultValue(130)>
+        <System.ComponentModel.Category("Mining"), Description("CostPerAreaHoriz"), System.ComponentModel.DefaultValue("130")>
         Public Property CostPerAreaHoriz() As String
-        <System.ComponentModel.Category("Mining"), Description("CostPerMetreHoriz"), System.ComponentModel.DefaultValue(800)>
+        <System.ComponentModel.Category("Mining"), Description("CostPerMetreHoriz"), System.ComponentModel.DefaultValue("800")>
         Public Property CostPerMetreHoriz() As String
-        <System.ComponentModel.Category("Mining"), Description("CostPerAreaVert"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("Mining"), Description("CostPerAreaVert"), System.ComponentModel.DefaultValue("0")>
         Public Property CostPerAreaVert() As String
-        <System.ComponentModel.Category("Mining"), Description("CostPerMetreVert"), System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.Category("Mining"), Description("CostPerMetreVert"), System.ComponentModel.DefaultValue("0")>
         Public Property CostPerMetreVert() As String
-        <System.ComponentModel.Category("Mining"), Description("CostPerAreaShaft"), System.ComponentModel.DefaultValue(250)>
+        <System.ComponentModel.Category("Mining"), Description("CostPerAreaShaft"), System.ComponentModel.DefaultValue("250")>
         Public Property CostPerAreaShaft() As String
-        <System.ComponentModel.Category("Mining"), Description("CostPerMetreShaft"), System.ComponentModel.DefaultValue(1600)>
+        <System.ComponentModel.Category("Mining"), Description("CostPerMetreShaft"), System.ComponentModel.DefaultValue("1600")>
         Public Property CostPerMetreShaft() As String
 
         <Description("RESETME"), System.ComponentModel.DefaultValue(False), TypeConverter(GetType(YesNoTypeConverter))>
@@ -85,7 +85,7 @@ Namespace GlobalizedPropertyGrid
         Inherits GlobalizedObject
 
 
-        <System.ComponentModel.Category("Dynamic"), Description("DynamicSimInterval"), System.ComponentModel.DefaultValue(1)>
+        <System.ComponentModel.Category("Dynamic"), Description("DynamicSimInterval"), System.ComponentModel.DefaultValue("1")>
         Public Property DynamicSimInterval() As String
 
 
