@@ -30,11 +30,11 @@ Public Class SortVector3HiLow
 
 End Class
 ''' <summary>
-''' Highest Easting (X) first, with the same CInt rounding.
+''' Highest Easting (X) first.
 ''' </summary>
 Public Class SortVector3EW
     Public Function Compare(ByVal x As SlimDX.Vector3, ByVal y As SlimDX.Vector3) As Integer
-        Return CInt(y.X - x.X)
+        Return y.X.CompareTo(x.X)
     End Function
 End Class
 ''' <summary>
@@ -42,7 +42,7 @@ End Class
 ''' </summary>
 Public Class SortVector4HiLo
     Public Function Compare(ByVal x As Vector4, ByVal y As Vector4) As Integer
-        Return CInt(y.X - x.X)
+        Return y.X.CompareTo(x.X)
     End Function
 End Class
 ''' <summary>
@@ -54,7 +54,7 @@ Public Class SortLevels : Implements IComparer(Of levelType)
     Public Function Compare(ByVal x As levelType, ByVal y As levelType) As Integer Implements IComparer(Of levelType).Compare
 
         If Not x.FixedHeight = y.FixedHeight Then
-            Return CInt(y.FixedHeight - x.FixedHeight)
+            Return y.FixedHeight.CompareTo(x.FixedHeight)
         Else
 
             ' Any pair matching none of the branches reaches End Function without a Return and yields 0,
@@ -64,9 +64,9 @@ Public Class SortLevels : Implements IComparer(Of levelType)
                 If y.IsUndercreekDiag = False Then
                     Return 1
                 ElseIf x.MinimumAzimuth > y.MinimumAzimuth Then
-                    Return CInt(y.MinimumAzimuth - x.MinimumAzimuth)
+                    Return y.MinimumAzimuth.CompareTo(x.MinimumAzimuth)
                 ElseIf x.MinimumAzimuth < y.MinimumAzimuth Then
-                    Return CInt(y.MinimumAzimuth - x.MinimumAzimuth)
+                    Return y.MinimumAzimuth.CompareTo(x.MinimumAzimuth)
                 Else
                     Return 0
                 End If
@@ -76,9 +76,9 @@ Public Class SortLevels : Implements IComparer(Of levelType)
             ElseIf x.isShaft = True Then
                 ' x lies wholly below y, so the positive gap puts x after y.
                 If x.maxRL < y.minRL Then
-                    Return CInt(y.minRL - x.maxRL)
+                    Return y.minRL.CompareTo(x.maxRL)
                 ElseIf y.maxRL < x.minRL Then
-                    Return CInt(y.maxRL - x.minRL)
+                    Return y.maxRL.CompareTo(x.minRL)
                 Else
                     Return 0
                 End If
@@ -105,6 +105,6 @@ Public Class SortComboPairByValue : Implements IComparer(Of TypeComboPair)
 End Class
 Public Class SortComboPairByData : Implements IComparer(Of TypeComboPair)
     Public Function Compare(ByVal x As TypeComboPair, ByVal y As TypeComboPair) As Integer Implements IComparer(Of TypeComboPair).Compare
-        Return CInt(x.Data - y.Data)
+        Return x.Data.CompareTo(y.Data)
     End Function
 End Class
