@@ -8,7 +8,7 @@ Namespace Core
     Public Class SortDataTests
 
         <Fact>
-        Public Sub TimeQueuesOrderOnlyOverlappingUnflaggedEntriesByEnd()
+        Public Sub TimeQueuesOrderByEnd()
             Dim q = Function(s As Date, e As Date) New typeDynamicQueue With {.dateStartDynamics = s, .dateEnd = e}
             Dim a = q(#1/1/2020#, #1/10/2020#)
             Dim b = q(#1/5/2020#, #1/20/2020#)
@@ -16,10 +16,10 @@ Namespace Core
             Dim c As New S.SortTimeQueue
             Assert.Equal(-1, c.Compare(a, b))
             Assert.Equal(1, c.Compare(b, a))
-            Assert.Equal(0, c.Compare(later, a))
-            Assert.Equal(0, c.Compare(a, later))
+            Assert.Equal(1, c.Compare(later, a))
+            Assert.Equal(-1, c.Compare(a, later))
             b.PlankRamp = True
-            Assert.Equal(0, c.Compare(a, b))
+            Assert.Equal(-1, c.Compare(a, b))
         End Sub
 
         <Fact>
