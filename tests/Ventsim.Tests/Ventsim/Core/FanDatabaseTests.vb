@@ -42,5 +42,15 @@ Namespace Core
             Dim cleaned = fan.ReturnCleanedPoints(fan.quantity, New Single() {5, 6, -999999})
             Assert.Equal(New PointF() {New PointF(1, 5)}, cleaned)
         End Sub
+
+        <Fact>
+        Public Sub ClearEmptiesEveryCleanedCurve()
+            Dim fan = ThreePointFan()
+            fan.totalPressure = New Single() {100, 80, 50}
+            fan.RestructureRawData()
+            fan.clear()
+            Assert.Empty(fan.totalPressureCleaned)
+            Assert.Empty(fan.totalPressureDerive)
+        End Sub
     End Class
 End Namespace

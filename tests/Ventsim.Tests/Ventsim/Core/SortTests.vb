@@ -65,5 +65,16 @@ Namespace Core
             Assert.Equal(1, s.Compare(l({0, 0, 0, 9}), l({0, 0, 0, 4})))
             Assert.Equal(0, s.Compare(l({1, 2, 3, 4}), l({1, 2, 3, 4})))
         End Sub
+
+        <Fact>
+        Public Sub SmallGapsStillOrderVectorsAndLevels()
+            Dim pts = New List(Of SharpDX.Vector3) From {New SharpDX.Vector3(0, 0, 1.3F), New SharpDX.Vector3(0, 0, 1.1F), New SharpDX.Vector3(0, 0.2F, 1.1F)}
+            pts.Sort(AddressOf New SortVector3HiLow().Compare)
+            Assert.Equal({New SharpDX.Vector3(0, 0.2F, 1.1F), New SharpDX.Vector3(0, 0, 1.1F), New SharpDX.Vector3(0, 0, 1.3F)}, pts)
+            Dim s As New SortLevels
+            Assert.True(s.Compare(New levelType With {.FixedHeight = 1.2F}, New levelType With {.FixedHeight = 1.4F}) > 0)
+            Dim diag As New levelType With {.IsUnderCreekDiag = True}
+            Assert.Equal(-1, s.Compare(New levelType, diag))
+        End Sub
     End Class
 End Namespace

@@ -57,6 +57,20 @@ Namespace Ventsim.Dialogs
             End Using
         End Sub
 
+        ' Closed (only hidden) and shown again, the dialog starts over at the first selection type.
+        <Fact>
+        Public Sub ShownAgainStartsAtTheFirstSelectionType()
+            Using f As New dlgAdvancedSelect()
+                f.InitLists()
+                f.Show()
+                f.SelectionTypeComboBox1.SelectedIndex = 2
+                f.Close()
+                Assert.False(f.Visible)
+                f.Show()
+                Assert.Equal(0, f.SelectionTypeComboBox1.SelectedIndex)
+            End Using
+        End Sub
+
     End Class
 
 End Namespace

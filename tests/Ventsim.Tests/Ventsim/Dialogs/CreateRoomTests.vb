@@ -68,6 +68,25 @@ Namespace Ventsim.Dialogs
             End Using
         End Sub
 
+        ' Picking another primary layer makes it the room's layer.
+        <Fact>
+        Public Sub PickedPrimaryLayerBecomesTheRoomsLayer()
+            Dim layers = Global.Ventsim.PanelMain_Instance.LayersList
+            layers.Add(1, New Global.Ventsim.RoomLayer With {.DepthLower = 0, .DepthUpper = 10, .LayerE2i = 4})
+            layers.Add(2, New Global.Ventsim.RoomLayer With {.DepthLower = 10, .DepthUpper = 20, .LayerE2i = 9})
+            Try
+                Using f As New Global.Ventsim.dlgCreateRoom()
+                    f.RoomPoints = New List(Of PointF)
+                    f.PrimaryLayer = 4
+                    f.Show()
+                    f.PrimaryLayerCombo.SelectedIndex = 1
+                    Assert.Equal(9US, f.PrimaryLayer)
+                End Using
+            Finally
+                layers.Clear()
+            End Try
+        End Sub
+
     End Class
 
 End Namespace

@@ -32,6 +32,25 @@ Namespace Ventsim.Dialogs
             End Using
         End Sub
 
+        ' The filter tests the same name key as the list fill (name and comment, or name and
+        ' index), and clearing it gives the greyed devices their colours back.
+        <Fact>
+        Public Sub FilterKeepsToTheNameKeyAndClearingRestoresColours()
+            Dim devices = mIsMain.mObjectManager.ObjectList("smartdevice")
+            devices.Clear()
+            devices.Add(New SmartDevice With {.Name = "Fan", .Index = 1})
+            devices.Add(New SmartDevice With {.Name = "Door", .Index = 2, .used = True})
+            Using f As New SelectDevice()
+                f.Show()
+                f.rbAll.AutoSize = Not f.rbAll.AutoSize
+                f.txtFilter.Text = "2"
+                Assert.Equal(Color.LightGray, f.ListView1.Items(0).ForeColor)
+                Assert.Equal(Color.DarkRed, f.ListView1.Items(1).ForeColor)
+                f.txtFilter.Text = ""
+                Assert.Equal(Color.DarkGreen, f.ListView1.Items(0).ForeColor)
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
