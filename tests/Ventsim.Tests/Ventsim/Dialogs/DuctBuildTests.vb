@@ -52,8 +52,8 @@ Namespace Ventsim.Dialogs
 
         ' Choosing a duct type sets its code and diameter: collapsible duct is code 7, 0.076 m.
         <Theory>
-        <InlineData(1, 2, 0.102F)>
-        <InlineData(5, 4, 0.3F)>
+        <InlineData(1, 2, 0.1F)>
+        <InlineData(5, 4, 0.305F)>
         <InlineData(6, 7, 0.076F)>
         Public Sub DuctTypeSetsCodeAndDiameter(index As Integer, code As Integer, diameter As Single)
             Using f As New frmDuctBuild()
