@@ -63,6 +63,38 @@ Namespace Ventsim.Dialogs
             End Using
         End Sub
 
+        ' A saved collapsible duct with an older size shows the size its type gives.
+        <Fact>
+        Public Sub ShownSizeIsTheDuctTypeSize()
+            Using f As New frmDuctBuild()
+                SaveDuct(12.5)
+                DuctBuild.saveR = 7
+                f.Show()
+                f.ShowData()
+                Assert.Equal("0.08", f.lblDiameter.Text)
+                Assert.Equal("0.08", f.txtSize.Text)
+            End Using
+        End Sub
+
+        ' Cancel puts back the duct the dialog opened with.
+        <Fact>
+        Public Sub CancelRestoresTheSavedDuct()
+            Using f As New frmDuctBuild()
+                SaveDuct(12.5)
+                f.Show()
+                f.ShowData()
+                f.CmbRTypeDuct.SelectedIndex = 6
+                f.txtLeakageFactor.Text = "0.9"
+                DuctBuild.saveLeakFact = 0.9
+                f.btnCancel.PerformClick()
+                Assert.Equal(4, DuctBuild.saveR)
+                Assert.Equal(0.305F, DuctBuild.saveSize, 3)
+                Assert.Equal(0.25F, DuctBuild.saveLeakFact)
+                Assert.Equal(12.5F, DuctBuild.saveinterval)
+                Assert.Equal(-2.0F, DuctBuild.saveOffset.Y)
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
