@@ -31,6 +31,40 @@ Namespace Ventsim.MainWindow
             End Using
         End Sub
 
+        Private Shared Function Sensor(low As Single?) As Global.QualaTro.TypeVentsimSensor
+            Dim s As New Global.QualaTro.TypeVentsimSensor With {.ID = 3, .SensorName = "Shaft", .Alarm_Low = low}
+            s.Default_Reading.Units.MetricSymbol = "m/s"
+            s.Default_Reading.Units.ImperialSymbol = "fpm"
+            Return s
+        End Function
+
+        ' A sensor with no low alarm shows an empty limit, not the one of the sensor shown before;
+        ' choosing imperial shows the imperial unit.
+        <Fact>
+        Public Sub NextSensorAndUnitSystemShowTheirOwnText()
+            Using f As New frmSensorEdit()
+                f.SelectedItem = Sensor(2.5F)
+                f.SelectedItem = Sensor(Nothing)
+                Assert.Equal("", f.txtAlarmLow.Text)
+                Assert.Equal("m/s", f.cmbUnitType.Text)
+                f.cmbMetricImperial.SelectedIndex = 1
+                Assert.Equal("fpm", f.cmbUnitType.Text)
+            End Using
+        End Sub
+
+        ' Cancelling the save question keeps the editor open and in view.
+        <Fact>
+        Public Sub CancelledCloseKeepsTheEditorShown()
+            Using f As New frmSensorEdit()
+                f.SelectedItem = Sensor(Nothing)
+                f.Show()
+                f.ChangeMade = True
+                Assert.Equal({"Do you wish to save?"}, ShownMessages(Sub() f.Close()))
+                Assert.True(f.Visible)
+                Assert.False(f.IsDisposed)
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
