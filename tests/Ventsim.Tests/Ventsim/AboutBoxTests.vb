@@ -14,6 +14,15 @@ Namespace Ventsim
             End Using
         End Sub
 
+        ' The version reads as its four dotted parts.
+        <Fact>
+        Public Sub AboutBoxShowsTheDottedVersion()
+            Using about As New frmAboutBox()
+                about.Show()
+                Assert.Equal("Version " & GetType(frmAboutBox).Assembly.GetName().Version.ToString(), about.LabelVersion.Text)
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
