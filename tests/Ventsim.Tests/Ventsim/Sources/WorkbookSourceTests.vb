@@ -42,6 +42,28 @@ Namespace Ventsim
             File.Delete(path)
         End Sub
 
+        ' Reloading the sheet list keeps the chosen sheet, so saving the dialog keeps it too.
+        <Fact>
+        Public Sub ReloadedSheetListKeepsTheChosenSheet()
+            Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "src023_reload.xlsx")
+            Dim wb As New XSSFWorkbook()
+            wb.CreateSheet("Readings")
+            wb.CreateSheet("Stations")
+            Using fs = File.Create(path) : wb.Write(fs) : End Using
+            Using dlg As New frmSourceAccess()
+                dlg.Show()
+                dlg.txt_ExcelFileName.Text = path
+                dlg.SaveData()
+                dlg.btnAccessTables.PerformClick()
+                dlg.cmbAccessTables.SelectedItem = "Stations"
+                dlg.btnAccessTables.PerformClick()
+                Assert.Equal("Stations", dlg.cmbAccessTables.Text)
+                dlg.SaveData()
+                Assert.True(Connected(dlg))
+            End Using
+            File.Delete(path)
+        End Sub
+
     End Class
 
 End Namespace
