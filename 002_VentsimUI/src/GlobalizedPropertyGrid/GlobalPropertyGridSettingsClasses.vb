@@ -17,7 +17,7 @@ Namespace GlobalizedPropertyGrid
     <Category("AirflowConfidence")>
     Public Property trials As Integer
 
-    <DefaultValue(0.3333)>
+    <DefaultValue("0.3333")>
     <Category("AirflowConfidence")>
     <Description("ConfidenceMaximumPerturbation")>
     Public Property maximumPerturbation As String
@@ -32,39 +32,39 @@ Namespace GlobalizedPropertyGrid
     <Category("EscapeRoutes")>
     Public Property SearchIterations As Integer
 
-    <DefaultValue(200)>
+    <DefaultValue(200.0F)>
     <Category("EscapeRoutes")>
     <Description("STEL")>
     Public Property STEL As Single
 
     <Category("EscapeRoutes")>
     <Description("TWA")>
-    <DefaultValue(35)>
+    <DefaultValue(35.0F)>
     Public Property TWA As Single
 
     <Category("EscapeRoutes")>
     <Description("SmokeFactor")>
-    <DefaultValue(1.4)>
+    <DefaultValue(1.4F)>
     Public Property SmokeFactor As Single
 
     <Description("ClimbRate")>
     <Category("EscapeRoutes")>
-    <DefaultValue(350)>
+    <DefaultValue(350.0F)>
     Public Property ClimbRate As Single
 
     <Description("WalkRate")>
     <Category("EscapeRoutes")>
-    <DefaultValue(3500)>
+    <DefaultValue(3500.0F)>
     Public Property WalkRate As Single
 
     <Category("EscapeRoutes")>
     <Description("WeightFactorForPreferredEscapeRoutes")>
-    <DefaultValue(200)>
+    <DefaultValue(200.0F)>
     Public Property WeightFactorForPreferredEscapeRoutes As Single
 
     <Category("EscapeRoutes")>
     <Description("MaxDistanceEscapeRouteSearch")>
-    <DefaultValue(2000)>
+    <DefaultValue(2000.0F)>
     Public Property MaxDistanceEscapeRouteSearch As Single
 
     <DefaultValue(False)>
@@ -72,7 +72,7 @@ Namespace GlobalizedPropertyGrid
     <Description("UseRussianStandard")>
     Public Property UseRussianStandard As Boolean
 
-    <DefaultValue(500)>
+    <DefaultValue(500.0F)>
     <Description("RefugeBayCoverageDistance")>
     <Category("EscapeRoutes")>
     Public Property RefugeBayCoverageDistance As Single
@@ -165,7 +165,7 @@ Namespace GlobalizedPropertyGrid
 
     <Description("DecayDPMHalfLifeSec")>
     <Category("Diesel")>
-    <DefaultValue(0)>
+    <DefaultValue(0.0F)>
     Public Property DecayDPMHalfLifeSec As Single
 
     ''' <summary>
@@ -179,32 +179,32 @@ Namespace GlobalizedPropertyGrid
 
     <Category("Diesel")>
     <Description("DieselNO2NOxratio")>
-    <DefaultValue(5)>
+    <DefaultValue("5")>
     Public Property DieselNO2NOxratio As String
     <Category("Diesel")>
-    <DefaultValue(0.1)>
+    <DefaultValue("0.1")>
     <Description("DieselParticleEmmisions")>
     Public Property DieselParticleEmmisions As String
 
 
     <Description("DieselCOYield")>
-    <DefaultValue(0.1)>
+    <DefaultValue("0.1")>
     <Category("Diesel")>
     Public Property DieselCOYield As String
     <Description("DieselO2Consumed")>
     <Category("Diesel")>
-    <DefaultValue(780)>
+    <DefaultValue("780")>
     Public Property DieselO2Consumed As String
-    <DefaultValue(0.1)>
+    <DefaultValue("0.1")>
     <Category("Diesel")>
     <Description("DieselCO2Yield")>
     Public Property DieselCO2Yield As String
     <Category("Diesel")>
     <Description("DieselNOxYield")>
-    <DefaultValue(0.1)>
+    <DefaultValue("0.1")>
     Public Property DieselNOxYield As String
     <Description("DieselFlowRequirement")>
-    <DefaultValue(0.06)>
+    <DefaultValue("0.06")>
     <Category("Diesel")>
     Public Property DieselFlowRequirement As String
     <TypeConverter(GetType(YesNoTypeConverter))>
