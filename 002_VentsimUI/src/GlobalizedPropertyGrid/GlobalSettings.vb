@@ -11,7 +11,7 @@ Namespace GlobalizedPropertyGrid
 Public Class clsSizeSettings
     Inherits GlobalizedObject
     <Category("Size")>
-    <DefaultValue(1)>
+    <DefaultValue(1.0F)>
     <Description("ScaleAirway")>
     Public Property ScaleAirway As [Single]
         Get
@@ -23,7 +23,7 @@ Public Class clsSizeSettings
         End Set
     End Property
     <Category("Size")>
-    <DefaultValue(10)>
+    <DefaultValue(10.0F)>
     <Description("ConvertContourTolerance")>
     Public Property ConvertContourTolerance As [Single]
         Get
@@ -36,7 +36,7 @@ Public Class clsSizeSettings
 
 
     <Category("Size")>
-    <DefaultValue(12)>
+    <DefaultValue(12.0F)>
     <Description("SizeDataText")>
     Public Property SizeDataText As [Single]
         Get
@@ -47,7 +47,7 @@ Public Class clsSizeSettings
         End Set
     End Property
     <Category("Size")>
-    <DefaultValue(12)>
+    <DefaultValue(12.0F)>
     <Description("SizeNodeText")>
     Public Property SizeNodeText As [Single]
         Get
@@ -58,7 +58,7 @@ Public Class clsSizeSettings
         End Set
     End Property
     <Category("Size")>
-    <DefaultValue(12)>
+    <DefaultValue(12.0F)>
     <Description("CursorScaleSize")>
     Public Property CursorScaleSize As [Single]
         Get
@@ -82,7 +82,7 @@ Public Class clsSizeSettings
     End Property
 
     <Category("Size")>
-    <DefaultValue(12)>
+    <DefaultValue(12.0F)>
     <Description("SizeAirwayText")>
     Public Property SizeAirwayText As [Single]
         Get
@@ -93,7 +93,7 @@ Public Class clsSizeSettings
         End Set
     End Property
     <Category("Size")>
-    <DefaultValue(12)>
+    <DefaultValue(12.0F)>
     <Description("SizeGridSectionText")>
     Public Property SizeGridSectionText As [Single]
         Get
@@ -104,7 +104,7 @@ Public Class clsSizeSettings
         End Set
     End Property
     <Category("Size")>
-    <DefaultValue(10)>
+    <DefaultValue(10.0F)>
     <Description("SizeNodes")>
     Public Property SizeNodes As [Single]
         Get
@@ -128,7 +128,7 @@ Public Class clsSizeSettings
         End Set
     End Property
     <Category("Size")>
-    <DefaultValue(10)>
+    <DefaultValue(10.0F)>
     <Description("SizeIcons")>
     Public Property SizeIcons As [Single]
         Get
@@ -139,7 +139,7 @@ Public Class clsSizeSettings
         End Set
     End Property
     <Category("Size")>
-    <DefaultValue(20)>
+    <DefaultValue(20.0F)>
     <Description("MaximumSizeIcons")>
     Public Property MaximumSizeIcons As [Single]
         Get
@@ -152,7 +152,7 @@ Public Class clsSizeSettings
         End Set
     End Property
     <Category("Size")>
-    <DefaultValue(10)>
+    <DefaultValue(10.0F)>
     <Description("SizeArrows")>
     Public Property SizeArrows As [Single]
         Get
@@ -163,7 +163,7 @@ Public Class clsSizeSettings
         End Set
     End Property
     <Category("Size")>
-    <DefaultValue(1)>
+    <DefaultValue(1.0F)>
     <Description("BoxedTextSizeFactor")>
     Public Property BoxedTextSizeFactor As [Single]
         Get
@@ -311,7 +311,7 @@ Public Class clsTextSettings
 
     End Sub
     <Category("Text")>
-    <DefaultValue(5)>
+    <DefaultValue(5.0F)>
     <Description("TextInFront")>
     Public Property TextInFront As [Single]
         Get
@@ -477,7 +477,7 @@ Public Class clsSimPower
 
     <Description("CostFanPower")>
     <Category("Power")>
-    <DefaultValue(0)>
+    <DefaultValue("0")>
     Public Property CostFanPower As String
         Get
             Return CStg("CostFanPower")
@@ -489,7 +489,7 @@ Public Class clsSimPower
 
     <Description("NPVRate")>
     <Category("Power")>
-    <DefaultValue(0)>
+    <DefaultValue(0.0F)>
     Public Property NPVRate As [Single]
         Get
             ' Stored text that cannot convert to Single throws InvalidCastException when the grid
@@ -503,7 +503,7 @@ Public Class clsSimPower
     <Description("MineLife")>
     <Category("Power")>
     <Browsable(True)>
-    <DefaultValue(0)>
+    <DefaultValue(0.0F)>
     Public Property MineLife As [Single]
         Get
             Return CStg("MineLife")
@@ -514,7 +514,7 @@ Public Class clsSimPower
     End Property
     <Category("Power")>
     <Browsable(True)>
-    <DefaultValue(0)>
+    <DefaultValue(0.0F)>
     <Description("LifeOfSystem")>
     Public Property LifeOfSystem As [Single]
         Get
@@ -526,7 +526,7 @@ Public Class clsSimPower
     End Property
     <Description("MinePowerCost")>
     <Category("Power")>
-    <DefaultValue(0.1)>
+    <DefaultValue("0.1")>
     Public Property MinePowerCost As String
         Get
             Return CStg("MinePowerCost")
@@ -537,7 +537,7 @@ Public Class clsSimPower
     End Property
     <Description("ElectricalPowerCarbonIntensity")>
     <Category("Power")>
-    <DefaultValue(531)>
+    <DefaultValue("531")>
     Public Property ElectricalPowerCarbonIntensity As String
         Get
             Return CStg("ElectricalPowerCarbonIntensity")
@@ -547,7 +547,7 @@ Public Class clsSimPower
         End Set
     End Property
     <Category("Power")>
-    <DefaultValue(0.8)>
+    <DefaultValue("0.8")>
     <Description("BatteryChargingEfficiency")>
     Public Property BatteryChargingEfficiency As String
         Get
