@@ -19,10 +19,10 @@ Namespace GlobalizedPropertyGrid
         ''' </summary>
         <Description("maximumVelocityPressure")>
         <Category("Airflow")>
-        <DefaultValue(5000)>
+        <DefaultValue("5000")>
         Public Property maximumVelocityPressure As String
 
-        <DefaultValue(0.01)>
+        <DefaultValue(0.01F)>
         <Description("fuseTolerance")>
         <Category("Airflow")>
         Public Property fuseTolerance As Single
@@ -56,7 +56,7 @@ Namespace GlobalizedPropertyGrid
 
         <Category("Airflow")>
         <Description("fanloss")>
-        <DefaultValue(0)>
+        <DefaultValue(0.0F)>
         Public Property fanloss As Single
 
         <DefaultValue(True)>
@@ -82,17 +82,17 @@ Namespace GlobalizedPropertyGrid
 
         <Category("Airflow")>
         <Description("ConvergenceLimit")>
-        <DefaultValue(50)>
+        <DefaultValue("50")>
         Public Property ConvergenceLimit As String
 
         <Category("Airflow")>
         <Description("WaterSuspensionLowerLimit")>
-        <DefaultValue(7)>
+        <DefaultValue("7")>
         Public Property WaterSuspensionLowerLimit As String
 
         <Category("Airflow")>
         <Description("WaterSuspensionUpperLimit")>
-        <DefaultValue(7)>
+        <DefaultValue("7")>
         Public Property WaterSuspensionUpperLimit As String
 
         <Category("Airflow")>
@@ -116,33 +116,33 @@ Namespace GlobalizedPropertyGrid
 
         <Category("Airflow")>
         <Description("WaterSuspensionLength")>
-        <DefaultValue(100)>
+        <DefaultValue("100")>
         Public Property WaterSuspensionLength As String
 
         <Category("Airflow")>
         <Description("AllowableError")>
-        <DefaultValue(0.001)>
+        <DefaultValue("0.001")>
         Public Property AllowableError As String
 
         <Category("Airflow")>
         <Description("MaximumSimulationPressure")>
-        <DefaultValue(70000)>
+        <DefaultValue("70000")>
         Public Property MaximumSimulationPressure As String
 
 
         <Description("ZeroFlowLimit")>
         <Category("Airflow")>
-        <DefaultValue(0.1)>
+        <DefaultValue("0.1")>
         Public Property ZeroFlowLimit As String
 
         <Category("Airflow")>
         <Description("FanReversePFactor")>
-        <DefaultValue(0.5)>
+        <DefaultValue(0.5F)>
         Public Property FanReversePFactor As Single
 
         <Description("FanReverseQFactor")>
         <Category("Airflow")>
-        <DefaultValue(0.5)>
+        <DefaultValue(0.5F)>
         Public Property FanReverseQFactor As Single
 
         <Description("AutoSimulation")>
@@ -180,7 +180,7 @@ Namespace GlobalizedPropertyGrid
         ''' </summary>
         <Description("MatrixSolverrQTolerance")>
         <Category("Airflow")>
-        <DefaultValue(0.0000001)>
+        <DefaultValue("0.0000001")>
         Public Property MatrixSolverrQTolerance As String
 
         <Description("AdjDensPresetR")>
@@ -234,12 +234,12 @@ Namespace GlobalizedPropertyGrid
 
         <Description("AutoRegulatorFlowRateAccuracy")>
         <Category("Airflow")>
-        <DefaultValue(2)>
+        <DefaultValue("2")>
         Public Property AutoRegulatorFlowRateAccuracy As String
 
         <Description("AutoRegulatorFlowRateMinimumAbsoluteTolerance")>
         <Category("Airflow")>
-        <DefaultValue(0.2)>
+        <DefaultValue("0.2")>
         Public Property AutoRegulatorFlowRateMinimumAbsoluteTolerance As String
 
         ''' <summary>
@@ -271,27 +271,27 @@ Namespace GlobalizedPropertyGrid
         ''' </summary>
         <Description("DecayContaminantHalfLifeSec")>
         <Category("Contaminant")>
-        <DefaultValue(0)>
+        <DefaultValue(0.0F)>
         Public Property DecayContaminantHalfLifeSec As Single
 
         <Category("Contaminant")>
         <Description("DynamicDiffusion")>
-        <DefaultValue(0)>
+        <DefaultValue("0")>
         Public Property DynamicDiffusion As String
 
         <Description("ContaminantAmount")>
         <Category("Contaminant")>
-        <DefaultValue(0)>
+        <DefaultValue("0")>
         Public Property ContaminantAmount As String
 
         <Category("Contaminant")>
         <Description("ContaminantUnit")>
-        <DefaultValue(0)>
+        <DefaultValue("0")>
         Public Property ContaminantUnit As String
 
         <Description("DynamicDispersionTime")>
         <Category("Contaminant")>
-        <DefaultValue(3600)>
+        <DefaultValue(3600.0F)>
         Public Property DynamicDispersionTime As Single
 
         ''' <summary>
@@ -333,23 +333,23 @@ Namespace GlobalizedPropertyGrid
         ''' <summary>
         ''' The four bulb temperatures are held as text with a default of 0. No unit is fixed here.
         ''' </summary>
-        <DefaultValue(0)>
+        <DefaultValue("0")>
         <Category("ThermalFlywheel")>
         <Description("WinterDryBulb")>
         Public Property WinterDryBulb As String
 
 
         <Category("ThermalFlywheel")>
-        <DefaultValue(0)>
+        <DefaultValue("0")>
         <Description("WinterWetBulb")>
         Public Property WinterWetBulb As String
 
         <Description("SummerDryBulb")>
-        <DefaultValue(0)>
+        <DefaultValue("0")>
         <Category("ThermalFlywheel")>
         Public Property SummerDryBulb As String
 
-        <DefaultValue(0)>
+        <DefaultValue("0")>
         <Description("SummerWetBulb")>
         <Category("ThermalFlywheel")>
         Public Property SummerWetBulb As String
