@@ -81,7 +81,7 @@ Namespace GlobalizedPropertyGrid
 
         <System.ComponentModel.Description("Brightness")>
         <System.ComponentModel.Category("Colours")>
-        <System.ComponentModel.DefaultValue(1.0)>
+        <System.ComponentModel.DefaultValue(1.0F)>
         Public Property Brightness() As Single
 
         <System.ComponentModel.Description("PrintWhiteBackground")>
@@ -127,7 +127,7 @@ Namespace GlobalizedPropertyGrid
         Inherits GlobalizedObject
 
         <System.ComponentModel.Description("SnapTolerance")>
-        <System.ComponentModel.DefaultValue(10)>
+        <System.ComponentModel.DefaultValue(10.0F)>
         <System.ComponentModel.Category("Controls")>
         Public Property SnapTolerance() As Single
 
@@ -146,12 +146,12 @@ Namespace GlobalizedPropertyGrid
 
 
         <System.ComponentModel.Description("MinZoomDistance")>
-        <System.ComponentModel.DefaultValue(10)>
+        <System.ComponentModel.DefaultValue(10.0F)>
         <System.ComponentModel.Category("Controls")>
         Public Property MinZoomDistance() As Single
 
         <System.ComponentModel.Description("ZoomSteps")>
-        <System.ComponentModel.DefaultValue(10)>
+        <System.ComponentModel.DefaultValue(10.0F)>
         <System.ComponentModel.Category("Controls")>
         Public Property ZoomSteps() As Single
 
@@ -179,7 +179,7 @@ Namespace GlobalizedPropertyGrid
         ''' With no access modifier, this class property is Public, the same as its neighbours.
         ''' </summary>
         <Browsable(True)>
-        <DefaultValue(5)>
+        <DefaultValue(5.0F)>
         <System.ComponentModel.Description("HVACDuctDrawAngleSnapTolerance")>
         <System.ComponentModel.Category("Controls")>
         Property HVACDuctDrawAngleSnapTolerance() As Single
@@ -227,7 +227,7 @@ Namespace GlobalizedPropertyGrid
         ''' </summary>
         <Category("Graphics")>
         <System.ComponentModel.Description("LevelRange")>
-        <System.ComponentModel.DefaultValue(10)>
+        <System.ComponentModel.DefaultValue("10")>
         Property LevelRange As String
 
         ''' <summary>
@@ -263,28 +263,28 @@ Namespace GlobalizedPropertyGrid
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property GridNorthDirection() As Direction
 
-        <System.ComponentModel.DefaultValue(10)>
+        <System.ComponentModel.DefaultValue("10")>
         <System.ComponentModel.Description("SpacingGrid")>
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property SpacingGrid As String
 
         <System.ComponentModel.TypeConverter(GetType(YesNoTypeConverter))>
-        <System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.DefaultValue(False)>
         <System.ComponentModel.Description("AutoGrid")>
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property AutoGrid As Boolean
 
-        <System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.DefaultValue("0")>
         <System.ComponentModel.Description("CoordinateCentreEasting")>
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property CoordinateCentreEasting() As String
 
-        <System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.DefaultValue("0")>
         <System.ComponentModel.Description("CoordinateCentreNorthing")>
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property CoordinateCentreNorthing() As String
 
-        <System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.DefaultValue("0")>
         <System.ComponentModel.Description("CoordinateCentreElevation")>
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property CoordinateCentreElevation() As String
@@ -294,12 +294,12 @@ Namespace GlobalizedPropertyGrid
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property CoordinateRangeEasting() As String
 
-        <System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.DefaultValue("0")>
         <System.ComponentModel.Description("CoordinateRangeNorthing")>
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property CoordinateRangeNorthing() As String
 
-        <System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.DefaultValue("0")>
         <System.ComponentModel.Description("CoordinateRangeElevation")>
         <System.ComponentModel.Category("ModelCoordinates")>
         Public Property CoordinateRangeElevation() As String
