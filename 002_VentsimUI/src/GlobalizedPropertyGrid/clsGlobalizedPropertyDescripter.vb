@@ -300,7 +300,7 @@ Namespace GlobalizedPropertyGrid
         <DefaultValue(28.0F), Category("Methane"), Description("CO2eToCH4Ratio")>
         Public Property CO2eToCH4Ratio() As Single
 
-        <DefaultValue(70), Description("RegenerativeThermalOxidizerEfficiency"), Category("Methane")>
+        <DefaultValue("70"), Description("RegenerativeThermalOxidizerEfficiency"), Category("Methane")>
         Public Property RegenerativeThermalOxidizerEfficiency() As String
 
         ''' <summary>
