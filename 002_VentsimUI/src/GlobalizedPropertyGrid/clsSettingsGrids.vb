@@ -11,7 +11,7 @@ Namespace GlobalizedPropertyGrid
         ''' command, which value counts as unchanged. Every backing field in this region starts at
         ''' its type's zero, False or Nothing until something assigns it.
         ''' </summary>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("AirTypeDefault")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0S), System.ComponentModel.Description("AirTypeDefault")>
         Public Property AirTypeDefault As Short
             Get
                 Return mvarAirTypeDefault
@@ -21,7 +21,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         Private mvarPrimaryDefaultLayer As Short
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("PrimaryDefaultLayer")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0S), System.ComponentModel.Description("PrimaryDefaultLayer")>
         Public Property PrimaryDefaultLayer As Short
             Get
                 Return mvarPrimaryDefaultLayer
@@ -31,7 +31,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         Private mvarSecondaryDefaultLayer As Short
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("SecondaryDefaultLayer")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0S), System.ComponentModel.Description("SecondaryDefaultLayer")>
         Public Property SecondaryDefaultLayer As Short
             Get
                 Return mvarSecondaryDefaultLayer
@@ -45,7 +45,7 @@ Namespace GlobalizedPropertyGrid
         ''' Any Single is accepted here, including negative values, because the setter does no range
         ''' check.
         ''' </summary>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("FanFixTotalEfficiency")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0.0F), System.ComponentModel.Description("FanFixTotalEfficiency")>
         Public Property FanFixTotalEfficiency As Single
             Get
                 Return mvarFanFixTotalEfficiency
@@ -55,7 +55,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         Private mvarFanMotorEfficiency As Single
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("FanMotorEfficiency")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0.0F), System.ComponentModel.Description("FanMotorEfficiency")>
         Public Property FanMotorEfficiency As Single
             Get
                 Return mvarFanMotorEfficiency
@@ -81,7 +81,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         Private mvarFanRecommendationFactor As Single
-        <System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("FanRecommendationFactor"), System.ComponentModel.Category("AirwayDefaults")>
+        <System.ComponentModel.DefaultValue(0.0F), System.ComponentModel.Description("FanRecommendationFactor"), System.ComponentModel.Category("AirwayDefaults")>
         Public Property FanRecommendationFactor As Single
             Get
                 Return mvarFanRecommendationFactor
@@ -92,7 +92,7 @@ Namespace GlobalizedPropertyGrid
         End Property
         Private mvarFrictionFactorType As Short
         <System.ComponentModel.Browsable(True)>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("FrictionFactorType")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0S), System.ComponentModel.Description("FrictionFactorType")>
         Public Property FrictionFactorType As Short
             Get
                 Return mvarFrictionFactorType
@@ -108,7 +108,7 @@ Namespace GlobalizedPropertyGrid
         ''' </summary>
         Private mvarFrictionFactorDefault As String
         <System.ComponentModel.Browsable(True)>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("FrictionFactorDefault")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("0"), System.ComponentModel.Description("FrictionFactorDefault")>
         Public Property FrictionFactorDefault As String
             Get
                 Return mvarFrictionFactorDefault
@@ -119,7 +119,7 @@ Namespace GlobalizedPropertyGrid
         End Property
         Private mvarRoughnessDefault As String
         <System.ComponentModel.Browsable(True)>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("RoughnessDefault")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("0"), System.ComponentModel.Description("RoughnessDefault")>
         Public Property RoughnessDefault As String
             Get
                 Return mvarRoughnessDefault
@@ -130,7 +130,7 @@ Namespace GlobalizedPropertyGrid
         End Property
         Private mvarRoughnessType As Short
         <System.ComponentModel.Browsable(True)>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("RoughnessType")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0S), System.ComponentModel.Description("RoughnessType")>
         Public Property RoughnessType As Short
             Get
                 Return mvarRoughnessType
@@ -145,7 +145,7 @@ Namespace GlobalizedPropertyGrid
         ''' </summary>
         Private mvarFrictionFactorDefaultShaft As String
         <System.ComponentModel.Browsable(True)>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("FrictionFactorDefaultShaft")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("0"), System.ComponentModel.Description("FrictionFactorDefaultShaft")>
         Public Property FrictionFactorDefaultShaft As String
             Get
                 Return mvarFrictionFactorDefaultShaft
@@ -156,7 +156,7 @@ Namespace GlobalizedPropertyGrid
         End Property
         Private mvarRoughnessDefaultShaft As String
         <System.ComponentModel.Browsable(True)>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("RoughnessDefaultShaft")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("0"), System.ComponentModel.Description("RoughnessDefaultShaft")>
         Public Property RoughnessDefaultShaft As String
             Get
                 Return mvarRoughnessDefaultShaft
@@ -170,7 +170,7 @@ Namespace GlobalizedPropertyGrid
         ''' Sizes are kept as text. The setter stores exactly what was entered, with no parsing or
         ''' range check, so code reading these values must cope with empty or non-numeric text.
         ''' </summary>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(5), System.ComponentModel.Description("SizeAirwayWidth")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("5"), System.ComponentModel.Description("SizeAirwayWidth")>
         Public Property SizeAirwayWidth As String
             Get
                 Return mvarSizeAirwayWidth
@@ -180,7 +180,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         Private mvarSizeAirwayHeight As String
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(5), System.ComponentModel.Description("SizeAirwayHeight")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("5"), System.ComponentModel.Description("SizeAirwayHeight")>
         Public Property SizeAirwayHeight As String
             Get
                 Return mvarSizeAirwayHeight
@@ -190,7 +190,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         Private mvarSizeDiameter As String
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(5), System.ComponentModel.Description("SizeDiameter")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("5"), System.ComponentModel.Description("SizeDiameter")>
         Public Property SizeDiameter As String
             Get
                 Return mvarSizeDiameter
@@ -205,7 +205,7 @@ Namespace GlobalizedPropertyGrid
         ''' defaults: area 25 is 5 x 5 and perimeter 20 is 2 x (5 + 5). If one of these four
         ''' defaults changes, change the others with it so they still describe the same airway.
         ''' </summary>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(25), System.ComponentModel.Description("SizeAirwayArea")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("25"), System.ComponentModel.Description("SizeAirwayArea")>
         Public Property SizeAirwayArea As String
             Get
                 Return mvarSizeAirwayArea
@@ -215,7 +215,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         Private mvarSizeAirwayPerimeter As String
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(20), System.ComponentModel.Description("SizeAirwayPerimeter")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("20"), System.ComponentModel.Description("SizeAirwayPerimeter")>
         Public Property SizeAirwayPerimeter As String
             Get
                 Return mvarSizeAirwayPerimeter
@@ -229,7 +229,7 @@ Namespace GlobalizedPropertyGrid
         ''' The field starts at 0, not at the grid default of 500. A new instance therefore shows
         ''' this value as changed until it is assigned.
         ''' </summary>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(500), System.ComponentModel.Description("MaximumAllowableFixedLength")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(500.0F), System.ComponentModel.Description("MaximumAllowableFixedLength")>
         Public Property MaximumAllowableFixedLength As Single
             Get
                 Return mvarMaximumAllowableFixedLength
@@ -257,7 +257,7 @@ Namespace GlobalizedPropertyGrid
         ''' </summary>
         ''' <returns></returns>
         <System.ComponentModel.Category("AirwayDefaults")>
-        <System.ComponentModel.DefaultValue(0.5)>
+        <System.ComponentModel.DefaultValue("0.5")>
         <System.ComponentModel.Description("RoomDuctOffset")>
         <System.ComponentModel.Browsable(True)>
         Public Property HVACAutoDuctOffset() As String
@@ -271,7 +271,7 @@ Namespace GlobalizedPropertyGrid
 
         Private mvarWallLengthSnap As String
         <System.ComponentModel.Category("AirwayDefaults")>
-        <System.ComponentModel.DefaultValue(0.01)>
+        <System.ComponentModel.DefaultValue("0.01")>
         <System.ComponentModel.Description("WallLengthSnap")>
         <System.ComponentModel.Browsable(True)>
         Public Property WallLengthSnap() As String
@@ -288,7 +288,7 @@ Namespace GlobalizedPropertyGrid
         ''' The decimal places setting is stored as text like the snap value above. Nothing here
         ''' ties the number of places to the precision of WallLengthSnap.
         ''' </summary>
-        <System.ComponentModel.DefaultValue(2)>
+        <System.ComponentModel.DefaultValue("2")>
         <System.ComponentModel.Description("WallLengthDecimalPlaces")>
         <System.ComponentModel.Category("AirwayDefaults")>
         <System.ComponentModel.Browsable(True)>
@@ -333,7 +333,7 @@ Namespace GlobalizedPropertyGrid
         ''' This percentage is held as text with no range check, so values below zero or above 100
         ''' are stored as entered.
         ''' </summary>
-        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue(5), System.ComponentModel.Description("MaxAllowableDensityVariationPercentage")>
+        <System.ComponentModel.Category("AirwayDefaults"), System.ComponentModel.DefaultValue("5"), System.ComponentModel.Description("MaxAllowableDensityVariationPercentage")>
         Public Property MaxAllowableDensityVariationPercentage As String
             Get
                 Return mvarMaxAllowableDensityVariationPercentage
@@ -354,7 +354,7 @@ Namespace GlobalizedPropertyGrid
         Public Property DustDensity() As String
 
         <System.ComponentModel.Category("Dust")>
-        <System.ComponentModel.DefaultValue(0)>
+        <System.ComponentModel.DefaultValue("0")>
         <System.ComponentModel.Description("DynamicDiffusion")>
         Public Property DynamicDiffusion() As String
 
@@ -369,29 +369,29 @@ Namespace GlobalizedPropertyGrid
     Public Class clsFire : Inherits GlobalizedObject
 
         <System.ComponentModel.Category("Fire")>
-        <System.ComponentModel.DefaultValue(1)>
+        <System.ComponentModel.DefaultValue(1.0F)>
         <System.ComponentModel.Description("EquivalenceRatioShift")>
         Public Property EquivalenceRatioShift As Single
 
         <System.ComponentModel.Category("Fire")>
-        <System.ComponentModel.DefaultValue(1)>
+        <System.ComponentModel.DefaultValue("1")>
         <System.ComponentModel.Description("ResidualHeat")>
         Public Property ResidualHeat() As String
 
         <System.ComponentModel.Description("CriticalVelocityFireHRR")>
         <System.ComponentModel.Category("Fire")>
-        <System.ComponentModel.DefaultValue(5000)>
+        <System.ComponentModel.DefaultValue("5000")>
         <System.ComponentModel.Browsable(True)>
         Public Property CriticalVelocityFireHRR() As String
 
         <System.ComponentModel.Category("Fire")>
-        <System.ComponentModel.DefaultValue(1)>
+        <System.ComponentModel.DefaultValue("1")>
         <System.ComponentModel.Description("rollBackSplit")>
         <System.ComponentModel.Browsable(True)>
         Public Property rollBackSplit() As String
 
         <System.ComponentModel.Category("Fire")>
-        <System.ComponentModel.DefaultValue(1)>
+        <System.ComponentModel.DefaultValue("1")>
         <System.ComponentModel.Description("fireCombustionEfficiency")>
         Public Property fireCombustionEfficiency() As String
 
@@ -402,22 +402,22 @@ Namespace GlobalizedPropertyGrid
         ''' </summary>
         <System.ComponentModel.Description("LimitUpperO2")>
         <System.ComponentModel.Category("Fire")>
-        <System.ComponentModel.DefaultValue(0.15)>
+        <System.ComponentModel.DefaultValue("0.15")>
         Public Property LimitUpperO2() As String
 
         <System.ComponentModel.Description("LimitLowerO2")>
         <System.ComponentModel.Category("Fire")>
-        <System.ComponentModel.DefaultValue(0.05)>
+        <System.ComponentModel.DefaultValue("0.05")>
         Public Property LimitLowerO2() As String
 
         <System.ComponentModel.Description("SkinThickness")>
         <System.ComponentModel.Browsable(True)>
         <System.ComponentModel.Category("Fire")>
-        <System.ComponentModel.DefaultValue(0.1F)>
+        <System.ComponentModel.DefaultValue("0.1")>
         Public Property SkinThickness() As String
 
         <System.ComponentModel.Category("Fire")>
-        <System.ComponentModel.DefaultValue(60.0F)>
+        <System.ComponentModel.DefaultValue("60")>
         <System.ComponentModel.Browsable(True)>
         <System.ComponentModel.Description("AbsorbtivityAge")>
         Public Property AbsorbtivityAge() As String
