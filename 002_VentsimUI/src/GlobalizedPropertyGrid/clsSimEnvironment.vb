@@ -21,7 +21,7 @@ Public Class clsSimEnvironment
     ''' recalculation.
     ''' </summary>
     <System.ComponentModel.Browsable(False),
-     System.ComponentModel.DefaultValue(0),
+     System.ComponentModel.DefaultValue(0.0),
      System.ComponentModel.Category("Environment"),
      System.ComponentModel.Description("baseBarometrickPa")>
     Public Property baseBarometrickPa() As Double
@@ -37,7 +37,7 @@ Public Class clsSimEnvironment
     End Property
 
     <System.ComponentModel.Browsable(False),
-     System.ComponentModel.DefaultValue(0),
+     System.ComponentModel.DefaultValue(0.0),
      System.ComponentModel.Category("Environment"),
      System.ComponentModel.Description("elevationAboveSealevel")>
     Public Property elevationAboveSealevel() As Double
@@ -71,7 +71,7 @@ Public Class clsSimEnvironment
 #End Region
 
     <System.ComponentModel.Browsable(True),
-     System.ComponentModel.DefaultValue(0),
+     System.ComponentModel.DefaultValue(0.0F),
      System.ComponentModel.Category("Environment"),
      System.ComponentModel.Description("CurrentYear")>
     Public Property CurrentYear() As Single
@@ -102,7 +102,7 @@ Public Class clsSimEnvironment
 
     <System.ComponentModel.Description("GeothermalGradientDefault"),
      System.ComponentModel.Browsable(True),
-     System.ComponentModel.DefaultValue(20),
+     System.ComponentModel.DefaultValue("20"),
      System.ComponentModel.Category("Environment")>
     Public Property GeothermalGradientDefault() As String
         Get
@@ -138,7 +138,7 @@ Public Class clsSimEnvironment
 #End Region
 
     <System.ComponentModel.Browsable(True),
-     System.ComponentModel.DefaultValue(0.1),
+     System.ComponentModel.DefaultValue(0.1F),
      System.ComponentModel.Description("WetnessFractionDefault"),
      System.ComponentModel.Category("Environment")>
     Public Property WetnessFractionDefault() As Single
@@ -314,7 +314,7 @@ Public Class clsSimEnvironment
     End Property
 
     <System.ComponentModel.Category("Environment"),
-     System.ComponentModel.DefaultValue(39.7),
+     System.ComponentModel.DefaultValue("39.7"),
      System.ComponentModel.Description("SurfaceRelativeHumidity")>
     Public Property SurfaceRelativeHumidity() As String
         Get
