@@ -33,7 +33,7 @@ Public Class clsSimGas
 
     <System.ComponentModel.Category("Gas"),
      System.ComponentModel.Description("DynamicDiffusion"),
-     System.ComponentModel.DefaultValue(0)>
+     System.ComponentModel.DefaultValue("0")>
     Public Property DynamicDiffusion() As String
         Get
             Return gSimEnvironment.gasDiffusion
