@@ -17,7 +17,7 @@ Namespace GlobalizedPropertyGrid
         End Sub
         <Category("Mining")>
         <Description("CostPerAreaHoriz")>
-        <DefaultValue(130)>
+        <DefaultValue("130")>
         <Browsable(True)>
         Public Property CostPerAreaHoriz As String
             Get
@@ -31,7 +31,7 @@ Namespace GlobalizedPropertyGrid
         <Browsable(True)>
         <Category("Mining")>
         <Description("CostPerMetreHoriz")>
-        <DefaultValue(800)>
+        <DefaultValue("800")>
         Public Property CostPerMetreHoriz As String
             Get
                 Return App_Globals.AppGlobal.GetSetting("CostPerMetreHoriz", "800")
@@ -40,7 +40,7 @@ Namespace GlobalizedPropertyGrid
                 App_Globals.AppGlobal.SaveSetting("CostPerMetreHoriz", value)
             End Set
         End Property
-        <DefaultValue(0)>
+        <DefaultValue("0")>
         <Browsable(True)>
         <Category("Mining")>
         <Description("CostPerAreaVert")>
@@ -55,7 +55,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         <Description("CostPerMetreVert")>
-        <DefaultValue(0)>
+        <DefaultValue("0")>
         <Browsable(True)>
         <Category("Mining")>
         Public Property CostPerMetreVert As String
@@ -67,7 +67,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         <Category("Mining")>
-        <DefaultValue(250)>
+        <DefaultValue("250")>
         <Description("CostPerAreaShaft")>
         <Browsable(True)>
         Public Property CostPerAreaShaft As String
@@ -80,7 +80,7 @@ Namespace GlobalizedPropertyGrid
             End Set
         End Property
         <Category("Mining")>
-        <DefaultValue(1600)>
+        <DefaultValue("1600")>
         <Browsable(True)>
         <Description("CostPerMetreShaft")>
         Public Property CostPerMetreShaft As String
