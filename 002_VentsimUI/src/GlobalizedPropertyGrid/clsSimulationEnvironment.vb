@@ -16,7 +16,7 @@ Public Class clsSimHeat
 	''' Grouped under SimulationEnvironment rather than SimulationHeat, so the grid shows it apart
 	''' from the other heat options.
 	''' </summary>
-	<CategoryAttribute("SimulationEnvironment"), DefaultValue(0.5)>
+	<CategoryAttribute("SimulationEnvironment"), DefaultValue(0.5F)>
 	<Description("HeatTransferFactor")>
 	Public Property HeatTransferFactor As Single
 		Get
@@ -41,7 +41,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(1)>
+	<DefaultValue(1.0F)>
 	<Description("DieselLoadFactor")>
 	<Browsable(True)>
 	Public Property DieselLoadFactor As Single
@@ -79,7 +79,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(4)>
+	<DefaultValue(4.0F)>
 	<Description("RefrigerationCOP")>
 	Public Property RefrigerationCOP As Single
 		Get
@@ -200,7 +200,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(1)>
+	<DefaultValue("1")>
 	<Description("AirToAirHeaterTolerance")>
 	Public Property AirToAirHeaterTolerance As String
 		Get
@@ -331,7 +331,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(0.55)>
+	<DefaultValue(0.55F)>
 	<Description("ClothingThermalResistance")>
 	Public Property ClothingThermalResistance As Single
 		Get
@@ -343,7 +343,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(0.45)>
+	<DefaultValue(0.45F)>
 	<Description("ClothingVaporPermeationEfficiency")>
 	Public Property ClothingVaporPermeationEfficiency As Single
 		Get
@@ -357,7 +357,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(37.6)>
+	<DefaultValue(37.6F)>
 	<Description("TWLCoreTemperatureMinimum")>
 	Public Property TWLCoreTemperatureMinimum As Single
 		Get
@@ -369,7 +369,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(39.5)>
+	<DefaultValue(39.5F)>
 	<Description("TWLCoreTemperatureMaximum")>
 	Public Property TWLCoreTemperatureMaximum As Single
 		Get
@@ -431,7 +431,7 @@ Public Class clsSimRadon
 		End Set
 	End Property
 
-	<DefaultValue(0.003), Description("AllowableError"), Category("Radon")>
+	<DefaultValue("0.003"), Description("AllowableError"), Category("Radon")>
 	Public Property AllowableError As String
 		Get
 			Return GStudy.EnvirData.DCF_errorN
@@ -452,7 +452,7 @@ Public Class clsSimRadon
 		End Set
 	End Property
 
-	<DefaultValue(0.0), Category("Radon"), Description("SetEquilibriumFactor")>
+	<DefaultValue("0"), Category("Radon"), Description("SetEquilibriumFactor")>
 	Public Property SetEquilibriumFactor As String
 		Get
 			' Stored on the study itself rather than on EnvirData.
@@ -555,7 +555,7 @@ Public Class clsSimRecirculation
 		End Set
 	End Property
 
-	<Category("SimulationAirflow"), DefaultValue(1), Description("RecirculationLimitVolume")>
+	<Category("SimulationAirflow"), DefaultValue("1"), Description("RecirculationLimitVolume")>
 	Public Property RecirculationLimitVolume As String
 		Get
 			If mStudy Is Nothing Then Return Nothing
