@@ -71,11 +71,11 @@ Namespace UI
         End Sub
 
         <Fact>
-        Public Sub ComboListItemsSortByRoundedValue()
+        Public Sub ComboListItemsSortByValue()
             Dim items As New List(Of ComboListItem) From {New ComboListItem(3, "c", 0), New ComboListItem(1.2, "a", 1), New ComboListItem(2, "b", 2)}
             items.Sort()
             Assert.Equal({"a", "b", "c"}, items.Select(Function(i) i.Name).ToArray())
-            Assert.Equal(0, items(0).Compare(New ComboListItem(0.8, "x", 3), items(0)))
+            Assert.Equal(-1, items(0).Compare(New ComboListItem(0.8, "x", 3), items(0)))
         End Sub
 
         <Fact>
