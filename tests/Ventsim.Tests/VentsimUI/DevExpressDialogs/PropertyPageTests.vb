@@ -28,7 +28,7 @@ Namespace UI.DevExpressDialogs
             Dim pd = Descriptor()
             Dim items As New List(Of ComboListItem) From {New ComboListItem("Intake", 0), New ComboListItem("Return", 1)}
             pd.InitialiseCollection(1, items)
-            Assert.Null(pd.GetSelectedItem())
+            Assert.Equal("Return", pd.GetSelectedItem())
             pd.UpdateCollection(items, 1)
             Assert.Equal("Return", pd.GetSelectedItem())
             pd.UpdateCollection(items)
