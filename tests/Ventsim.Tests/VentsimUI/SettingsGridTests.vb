@@ -94,5 +94,33 @@ Namespace UI
             Assert.Equal(10!, SysSet.Controls.SnapTolerance)
         End Sub
 
+        ' Reset puts back the declared default, and the grid then shows the row as unchanged.
+        <Theory>
+        <InlineData(GetType(clsRenderSettings), "TransparencyDimming", 0.15F)>
+        <InlineData(GetType(clsMainSettings), "AutoBackupTime", 5.0F)>
+        <InlineData(GetType(clsSimVentilationAirMethane), "FlaringEfficiency", "95")>
+        <InlineData(GetType(clsCoordinates), "CoordinateRangeEasting", "0")>
+        <InlineData(GetType(clsEscapeRouteSettings), "SmokeFactor", 1.4F)>
+        Public Sub ResetGivesTheDefaultTheGridShowsAsUnchanged(pageType As Type, name As String, expected As Object)
+            Dim page = Activator.CreateInstance(pageType)
+            Dim pd = TypeDescriptor.GetProperties(page)(name)
+            pd.ResetValue(page)
+            Assert.Equal(expected, pd.GetValue(page))
+            Assert.False(pd.ShouldSerializeValue(page))
+        End Sub
+
+        <Fact>
+        Public Sub RadonDcfEditWithoutEnvironmentDataIsLeftOut()
+            Dim saved = GStudy.EnvirData
+            GStudy.EnvirData = Nothing
+            Try
+                Dim page As New clsSimRadon
+                page.RadonDCF = 12
+                Assert.Equal(0!, page.RadonDCF)
+            Finally
+                GStudy.EnvirData = saved
+            End Try
+        End Sub
+
     End Class
 End Namespace
