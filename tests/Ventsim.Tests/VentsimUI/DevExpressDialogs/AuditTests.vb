@@ -64,5 +64,15 @@ Namespace UI.DevExpressDialogs
             Assert.Equal({120.0F, 120.0F, 120.0F, 120.0F}, {margins.Top, margins.Bottom, margins.Left, margins.Right})
         End Sub
 
+        <Fact>
+        Public Sub QuestionPageShowsTheCommentOfEachQuestionGiven()
+            Dim first As New AuditQuestion With {.title = "Fans", .Question = "Fan curves?", .Comment = "old"}
+            Dim second As New AuditQuestion With {.title = "Airways", .Question = "Sizes checked?", .Comment = "checked"}
+            Using page As New AuditControl(first, New List(Of String) From {"Fans", "Airways"})
+                page.Question = second
+                Assert.Equal("checked", page.rtbComment.Text)
+            End Using
+        End Sub
+
     End Class
 End Namespace
