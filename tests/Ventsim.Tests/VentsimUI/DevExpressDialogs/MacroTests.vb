@@ -65,5 +65,17 @@ Namespace UI.DevExpressDialogs
             End Using
         End Sub
 
+        <Fact>
+        Public Sub ConfigureMacroConfiguresTheMacroItIsGiven()
+            Dim macro As New ConnectMacro With {.DevicesAndCommands = New List(Of List(Of ConnectCmd))}
+            Using form As New ConfigureMacro() With {.Macro = macro}
+                form.ConnetMacros1.AddNew = False
+                form.Show()
+                Application.DoEvents()
+                Assert.True(form.Visible)
+                Assert.Same(macro, form.ConnetMacros1.Macro)
+            End Using
+        End Sub
+
     End Class
 End Namespace
