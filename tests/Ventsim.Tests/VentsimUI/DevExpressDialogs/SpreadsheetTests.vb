@@ -111,5 +111,34 @@ Namespace UI.DevExpressDialogs
             End Using
         End Sub
 
+        ' The selection kept when the state is saved is that of the rows' airways, not of the row
+        ' positions: rows 2 and 3 hold airways 4 and 5.
+        <Fact>
+        Public Sub SavedSelectionGivesBackTheSelectedRowsAirways()
+            For Each airway In TheApp.CurrentModel.Scenarios.SelectMany(Function(sc) sc.collectAirwayObjects)
+                airway.Value("RaKey") = airway.Key
+            Next
+            Using form As New Spreadsheet
+                form.BuildSpreadSheet(Columns("RaKey", "Name"), "")
+                Dim grid = DirectCast(form.Controls.Find("gridControl", True).Single(), DevExpress.XtraGrid.GridControl)
+                grid.ClearSelection()
+                grid.Rows(1).Selected = True
+                grid.Rows(2).Selected = True
+                form.SaveStateSpreadsheet()
+                form.GetLastSelectedAirways()
+            End Using
+            Assert.Equal({4, 5}, TheApp.CurrentModel.SelectedAirways)
+        End Sub
+
+        <Fact>
+        Public Sub ClosingWithNoModelOpenClosesTheWindow()
+            Using form As New Spreadsheet
+                form.Show()
+                TheApp.CurrentModel = Nothing
+                form.Close()
+                Assert.True(form.IsDisposed)
+            End Using
+        End Sub
+
     End Class
 End Namespace
