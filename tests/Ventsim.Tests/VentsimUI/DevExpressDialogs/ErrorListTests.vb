@@ -84,5 +84,49 @@ Namespace UI.DevExpressDialogs
             End Using
         End Sub
 
+        ' More than 1000 unhidden records, stored from the highest RecordID down, are each listed
+        ' once.
+        <Fact>
+        Public Sub ManyUnhiddenRecordsAreEachListedOnce()
+            Using dlg As New dlgError
+                For id = 1002 To 1 Step -1
+                    dlg.errorList.AppendNode(Record(id, False, "orange", False, 5), Nothing)
+                Next
+
+                dlg.LoadErrorList()
+
+                Dim listed = dlg.errorList.GetNodeList().Where(Function(n) n.ParentNode IsNot Nothing).Select(Function(n) CInt(n.GetValue(6))).OrderBy(Function(id) id)
+                Assert.Equal(Enumerable.Range(1, 1002), listed)
+            End Using
+        End Sub
+
+        ' A kept check goes back on the record's row, not on the Visible row above it.
+        <Fact>
+        Public Sub CheckIsKeptOnTheRecordRow()
+            Using dlg As New dlgError
+                dlg.errorList.AppendNode(Record(1, True, "red", False, 5), Nothing).Checked = True
+
+                dlg.LoadErrorList()
+
+                Dim checkedNodes = dlg.errorList.GetNodeList().Where(Function(n) n.Checked).ToList()
+                Assert.Equal(1, checkedNodes.Count)
+                Assert.Equal(1, CInt(checkedNodes(0).GetValue(0)))
+                Assert.NotNull(checkedNodes(0).ParentNode)
+            End Using
+        End Sub
+
+        ' Shown over the main window as the Check menu shows it, the list does not stop that
+        ' window closing.
+        <Fact>
+        Public Sub OwnerWindowStillCloses()
+            Using owner As New System.Windows.Forms.Form, dlg As New dlgError
+                owner.Show()
+                dlg.Show(owner)
+                dlg.Show(owner)
+                owner.Close()
+                Assert.True(owner.IsDisposed)
+            End Using
+        End Sub
+
     End Class
 End Namespace
