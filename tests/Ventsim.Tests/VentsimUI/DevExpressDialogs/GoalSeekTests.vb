@@ -39,5 +39,17 @@ Namespace UI.DevExpressDialogs
             End Using
         End Sub
 
+        <Fact>
+        Public Sub SlowSolveGridShowsTheStatusColumnAfterTheCombination()
+            Dim data As New MultiGoalSeekData
+            data.AdjusterCombinations.Add(New AdjusterCombination With {.Adjusters = "Fan 2", .Status = "Best"})
+            Using form As New SlowSolveForm
+                form.PopulateGrid(data)
+                Dim status = form.GridViewTargetCombinations.Columns("Status")
+                Assert.True(status.Visible)
+                Assert.Equal(1, status.VisibleIndex)
+            End Using
+        End Sub
+
     End Class
 End Namespace
