@@ -27,5 +27,19 @@ Namespace Dialogs
                 Assert.Equal(5.0.ToString("N2"), d.txtTotalWidth.Text)
             End Using
         End Sub
+        ' The total width follows a change of the number of layers: 2 x 2 x 3 = 12.
+        <Fact>
+        Public Sub LayersChangeTheTotalWidth()
+            frmMain.AirwayBodies = New List(Of AirwayBody) From {
+                New AirwayBody With {.Name = "Pillar", .AirwayWidth = 5.5F, .AirwayHeight = 3.2F, .PillarToPillar = 2}}
+            Using d As New dlgBuildAirwayGrid(New PointThreeD(), 0, 0)
+                d.Show()
+                d.cmbPillarDefinition.SelectedIndex = 0
+                Assert.Equal(4.0.ToString("N2"), d.txtTotalWidth.Text)
+                d.nmLayers.Value = 3
+                Assert.Equal(12.0.ToString("N2"), d.txtTotalWidth.Text)
+            End Using
+        End Sub
+
     End Class
 End Namespace

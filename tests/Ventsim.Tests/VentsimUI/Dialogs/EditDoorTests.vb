@@ -27,5 +27,17 @@ Namespace Dialogs
                 Assert.Equal("1", d.txtMIN.Text)
             End Using
         End Sub
+        ' The position box takes positions from -10001 up to 999.99.
+        <Fact>
+        Public Sub PositionTakesValuesInItsRange()
+            Using d As New dlgEditDoor()
+                d.PosInput.Value = 12.5D
+                Assert.Equal(12.5D, d.PosInput.Value)
+                d.PosInput.Value = -40D
+                Assert.Equal(-40D, d.PosInput.Value)
+                Assert.Equal(999.99D, d.PosInput.Maximum)
+            End Using
+        End Sub
+
     End Class
 End Namespace

@@ -92,5 +92,18 @@ Namespace Dialogs
                 Old_UnitsConversion.metricUnits = True
             End Try
         End Sub
+        ' Shown again after the end, the progress can be cancelled again.
+        <Fact>
+        Public Sub FlywheelProgressShownAgainCanBeCancelled()
+            Using d As New dlgAnnualFlywheel()
+                d.Show()
+                d.closeEnd()
+                d.updateProgressBar()
+                Assert.True(d.Cancel_Button.Enabled)
+                d.Cancel_Button.PerformClick()
+                Assert.False(d.Visible)
+            End Using
+        End Sub
+
     End Class
 End Namespace
