@@ -37,5 +37,21 @@ Namespace Vms
             End Using
         End Sub
 
+        ' Before any script is made, Edit Sensors opens the list of the project's sensors.
+        <Fact>
+        Public Sub EditSensorsBeforeTheScriptIsMadeOpensTheSensorList()
+            gLoggersInVentsim.Clear()
+            gLoggersInVentsim.Add(New Global.QualaTro.TypeVentsimSensor With {.Name = "S1"})
+            rootLevelDynamicClass = Nothing
+            Using d As New dlgDynamicScript()
+                d.Show()
+                Dim shown = ShownMessages(Sub() d.btnEditSensors.PerformClick())
+                Dim lists = System.Windows.Forms.Application.OpenForms.OfType(Of dlgSensorList)().ToList()
+                lists.ForEach(Sub(f) f.Close())
+                Assert.Empty(shown)
+                Assert.Single(lists)
+            End Using
+        End Sub
+
     End Class
 End Namespace
