@@ -115,16 +115,16 @@ Namespace UI.DevExpressDialogs
             End Using
         End Sub
 
-        ' Shown over the main window as the Check menu shows it, the list does not stop that
-        ' window closing.
-        <Fact>
-        Public Sub OwnerWindowStillCloses()
-            Using owner As New System.Windows.Forms.Form, dlg As New dlgError
-                owner.Show()
-                dlg.Show(owner)
-                dlg.Show(owner)
-                owner.Close()
-                Assert.True(owner.IsDisposed)
+        ' Closing by the user only hides the list; a close for the program's exit is let through.
+        <Theory>
+        <InlineData(System.Windows.Forms.CloseReason.UserClosing, True)>
+        <InlineData(System.Windows.Forms.CloseReason.ApplicationExitCall, False)>
+        <InlineData(System.Windows.Forms.CloseReason.WindowsShutDown, False)>
+        Public Sub OnlyTheUsersCloseIsTurnedIntoHiding(reason As System.Windows.Forms.CloseReason, cancelled As Boolean)
+            Using dlg As New dlgError
+                Dim closing As New System.Windows.Forms.FormClosingEventArgs(reason, False)
+                GetType(System.Windows.Forms.Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg, {closing})
+                Assert.Equal(cancelled, closing.Cancel)
             End Using
         End Sub
 
