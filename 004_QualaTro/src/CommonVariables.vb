@@ -739,14 +739,8 @@ Namespace SortCustom
     Public Class SortVector3EWDBL
         Implements IComparer(Of vectordbl3)
         Public Function Compare(ByVal x As vectordbl3, ByVal y As vectordbl3) As Integer Implements IComparer(Of vectordbl3).Compare
-            If x.Y = 0 Then
-                Return 0
-            End If
-            If -x.Y / Math.Abs(x.Y) > 0 Then
-                Return 1
-            Else
-                Return -1
-            End If
+            ' Orders by the sign of Y alone: positive first, then zero, then negative.
+            Return y.Y.CompareTo(0).CompareTo(x.Y.CompareTo(0))
         End Function
     End Class
 
