@@ -133,5 +133,12 @@ Namespace QualaTro
             Assert.Equal(CalcRH(25, 30, 101325), air.rh, 9)
         End Sub
 
+
+        <Fact>
+        Public Sub FrozenAirKeepsItsMoisture()
+            Dim air = New Maths().PsycroGetTemps(-5, -2, 101325, 0, 0)
+            Assert.Equal(CalcWS(0, 101325), air.Xmoist, 9)
+        End Sub
+
     End Class
 End Namespace
