@@ -24,5 +24,18 @@ Namespace QualaTro
             list.Sort(New Global.QualaTro.SortByLineSegment())
             Assert.Equal({1.0F, 3.0F, 9.0F, 0.0F}, list.Select(Function(l) l.p0.X))
         End Sub
+
+        <Fact>
+        Public Sub VectorsSortByY()
+            Dim v2 = New List(Of Global.QualaTro.vectordbl2) From {New Global.QualaTro.vectordbl2(0, 3), New Global.QualaTro.vectordbl2(0, 1), New Global.QualaTro.vectordbl2(0, 4), New Global.QualaTro.vectordbl2(0, 2)}
+            v2.Sort(New Global.QualaTro.SortCustom.SortVectorDBL2())
+            Assert.Equal({1.0, 2.0, 3.0, 4.0}, v2.Select(Function(v) v.y))
+            Dim v3 = New List(Of Global.QualaTro.vectordbl3) From {New Global.QualaTro.vectordbl3(0, 3, 0), New Global.QualaTro.vectordbl3(0, 1, 0), New Global.QualaTro.vectordbl3(0, 4, 0), New Global.QualaTro.vectordbl3(0, 2, 0)}
+            v3.Sort(New Global.QualaTro.SortCustom.SortVectorDBL3_References())
+            Assert.Equal({1.0, 2.0, 3.0, 4.0}, v3.Select(Function(v) v.y))
+            Dim ew = New List(Of Global.QualaTro.vectordbl3) From {New Global.QualaTro.vectordbl3(0, -1, 0), New Global.QualaTro.vectordbl3(0, 2, 0), New Global.QualaTro.vectordbl3(0, 0, 0), New Global.QualaTro.vectordbl3(0, -3, 0), New Global.QualaTro.vectordbl3(0, 5, 0)}
+            ew.Sort(New Global.QualaTro.SortCustom.SortVector3EWDBL())
+            Assert.Equal({1, 1, 0, -1, -1}, ew.Select(Function(v) Math.Sign(v.y)))
+        End Sub
     End Class
 End Namespace
