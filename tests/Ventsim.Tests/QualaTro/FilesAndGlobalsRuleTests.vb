@@ -116,5 +116,44 @@ Namespace QualaTro
             Assert.Throws(Of ArgumentOutOfRangeException)(Sub() icons.AddPicture(file, "b"))
         End Sub
 
+
+        <Fact>
+        Public Sub IconResetSkipsEmptySlotsAndIconWithoutFramesGivesNoImage()
+            Dim icons As New clsIcons With {.icons = New List(Of IconPicture) From {New IconPicture With {.Name = "a", .textures = New IconFrameList}}}
+            Assert.Null(icons.GetImage("a", 0))
+            Assert.Null(icons.GetImage(0))
+            icons.Reset()
+            icons.ResetTextures(False)
+            Assert.Null(icons.icons(0).textures)
+        End Sub
+
+        <Fact>
+        Public Sub TextItemWithoutLinkedAirwaysIncludesNone()
+            Dim t As New TypeTextItem(0, 0, 1)
+            t.RemoveGuid(Guid.NewGuid())
+            Assert.False(t.IsIncluded(Guid.NewGuid()))
+        End Sub
+
+        <Fact>
+        Public Sub HeatEventsCompareByTheirFields()
+            Dim a As New typeHeatEvent With {.eventName = "Fire", .startTime = 60}
+            Dim b = a
+            Assert.True(a = b And Not a <> b)
+            b.startTime = 90
+            Assert.True(a <> b And Not a = b)
+        End Sub
+
+        <Fact>
+        Public Sub RegulatorSavesItsFlowWithAPointInAnyCulture()
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Try
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                Dim r As New Global.QualaTro.v_RegulatorAirway With {.type = eVSMFileSave_RegulatorAirways.Height, .TargetFlowRate = 12.5}
+                Assert.Equal("  3  12.5  fk", r.ToStringSave(0))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+        End Sub
+
     End Class
 End Namespace
