@@ -339,11 +339,11 @@ Public Class TypeTextItem
     Public Function AirwayGuids() As Guid()
         ' ToArray returns a new array, so later adds or removes do not change an array already
         ' returned.
-        Return _linkedAirway.Keys.ToArray
+        Return If(_linkedAirway Is Nothing, New Guid() {}, _linkedAirway.Keys.ToArray)
     End Function
 
     Public Function AirwayGuidList() As List(Of Guid)
-        Return _linkedAirway.Keys.ToList
+        Return If(_linkedAirway Is Nothing, New List(Of Guid), _linkedAirway.Keys.ToList)
     End Function
 #End Region
 
