@@ -132,6 +132,7 @@ Namespace QualaTro
             Dim t As New TypeTextItem(0, 0, 1)
             t.RemoveGuid(Guid.NewGuid())
             Assert.False(t.IsIncluded(Guid.NewGuid()))
+            Assert.Empty(t.AirwayGuids())
         End Sub
 
         <Fact>
