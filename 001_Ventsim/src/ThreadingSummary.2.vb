@@ -18,11 +18,11 @@ Public Class ResSort : Implements IComparer(Of meshStructure)
                 If y.fixedHeight = x.fixedHeight Then
                     Return y.index - x.index
                 Else
-                    Return CInt(y.fixedHeight - x.fixedHeight)
+                    Return y.fixedHeight.CompareTo(x.fixedHeight)
                 End If
             End If
         Else
-            Return CInt(y.assignedRes - x.assignedRes)
+            Return y.assignedRes.CompareTo(x.assignedRes)
         End If
     End Function
 End Class
@@ -31,11 +31,11 @@ End Class
 ''' </summary>
 Public Class TextSortHiLow : Implements IComparer(Of indexTextStructure)
     Public Function Compare(ByVal x As indexTextStructure, ByVal y As indexTextStructure) As Integer Implements IComparer(Of indexTextStructure).Compare
-        Return CInt(y.distFromCamera - x.distFromCamera)
+        Return y.distFromCamera.CompareTo(x.distFromCamera)
     End Function
 End Class
 Public Class TextSortLowHi : Implements IComparer(Of indexTextStructure)
     Public Function Compare(ByVal x As indexTextStructure, ByVal y As indexTextStructure) As Integer Implements IComparer(Of indexTextStructure).Compare
-        Return CInt(x.distFromCamera - y.distFromCamera)
+        Return x.distFromCamera.CompareTo(y.distFromCamera)
     End Function
 End Class
