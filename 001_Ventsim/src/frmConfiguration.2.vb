@@ -1,3 +1,0 @@
-Partial Class frmConfiguration
-
-End Class

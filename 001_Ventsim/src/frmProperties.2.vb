@@ -1,3 +1,0 @@
-Partial Public Class frmProperties
-
-End Class
