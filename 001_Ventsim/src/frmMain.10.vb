@@ -1,6 +1,0 @@
-Imports Ventsim.PublicEnums
-Imports SharpDX
-
-Partial Public Class frmMain
-
-End Class

@@ -1,6 +1,0 @@
-Imports ceometric
-Imports SharpDX
-
-Partial Public Class frmMain
-
-End Class

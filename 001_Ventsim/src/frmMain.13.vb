@@ -1,3 +1,0 @@
-Imports O2S.Components.PDFRender4NET
-Partial Public Class frmMain
-End Class

@@ -1,7 +1,0 @@
-Imports ceometric
-Imports SharpDX
-
-Partial Public Class frmMain
-
-
-End Class

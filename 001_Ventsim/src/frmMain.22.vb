@@ -1,4 +1,0 @@
-Imports SharpDX
-Partial Public Class frmMain
-
-End Class

@@ -1,3 +1,0 @@
-Imports Ventsim.PublicEnums
-Partial Public Class frmMain
-End Class

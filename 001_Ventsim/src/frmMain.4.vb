@@ -1,3 +1,0 @@
-Partial Class frmMain
-
-End Class
