@@ -1,6 +1,0 @@
-Imports System.Net.Sockets
-
-Partial Public Class frmMain
-
-
-End Class

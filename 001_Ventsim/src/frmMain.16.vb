@@ -1,7 +1,0 @@
-Imports ceometric
-Imports System.IO.Path
-Imports SharpDX
-
-Partial Public Class frmMain
-
-End Class

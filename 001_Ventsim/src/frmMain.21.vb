@@ -1,8 +1,0 @@
-Imports SharpDX
-
-Imports Ventsim.SortCustom
-Imports Ventsim.PublicEnums
-
-Partial Public Class frmMain
-
-End Class

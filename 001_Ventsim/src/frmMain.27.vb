@@ -1,7 +1,0 @@
-Imports ceometric
-Imports SharpDX
-Imports Ventsim.PublicEnums
-
-Partial Public Class frmMain
-
-End Class

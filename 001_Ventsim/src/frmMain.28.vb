@@ -1,5 +1,0 @@
-Imports Ventsim.PublicEnums
-
-Partial Class frmMain
-
-End Class
