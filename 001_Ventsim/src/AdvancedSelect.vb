@@ -1,5 +1,5 @@
 ''' <summary>
-''' What dlgAdvancedSelect needs around it (J42): the shared dialog key and closing handlers and
+''' What dlgAdvancedSelect needs around it: the shared dialog key and closing handlers and
 ''' the model view whose selection it clears.
 ''' </summary>
 Public Module CommonEvents

@@ -1,7 +1,7 @@
 Imports SharpDX
 
 ''' <summary>
-''' The duct build settings that frmDuctBuild shows, checks and saves (J41): the last duct type,
+''' The duct build settings that frmDuctBuild shows, checks and saves: the last duct type,
 ''' size, leakage, friction, path interval and offsets, kept between openings of the dialog.
 ''' </summary>
 Public Module DuctBuild

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The dynamic simulation's run options that dlgDynamicSim's check boxes set (J45): whether
+''' The dynamic simulation's run options that dlgDynamicSim's check boxes set: whether
 ''' airflow is recalculated constantly while gas and fans run in real time, and whether gas
 ''' diffusion is included.
 ''' </summary>

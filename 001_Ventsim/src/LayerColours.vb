@@ -1,5 +1,5 @@
 ''' <summary>
-''' The layers that frmLayerColor colours and switches on and off (J43), in three sets: main,
+''' The layers that frmLayerColor colours and switches on and off, in three sets: main,
 ''' height and surface layers, and the layer graph that repaints them.
 ''' </summary>
 Partial Public Class frmLayerColor

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The reference drawings of the scene that frmReferenceManager lists (J43): each has a name,
+''' The reference drawings of the scene that frmReferenceManager lists: each has a name,
 ''' an on/off state and a colour. The model's own graphics come first, at positions 0 to N;
 ''' the reference drawings follow them.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' What dlgCreateRoom needs around it (J44): the layers a room can sit on, the simulation it is
+''' What dlgCreateRoom needs around it: the layers a room can sit on, the simulation it is
 ''' merged into, and the drawing of the outline in the room box.
 ''' </summary>
 Public Module RoomOutlineDrawing

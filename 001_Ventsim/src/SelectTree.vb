@@ -1,7 +1,7 @@
 Imports System.Runtime.CompilerServices
 
 ''' <summary>
-''' The check-box tree of frmSelect (J42): its nodes, the saved check states it copies to and
+''' The check-box tree of frmSelect: its nodes, the saved check states it copies to and
 ''' from, and the tree helpers it calls.
 ''' </summary>
 Public Class TreeNodeEx

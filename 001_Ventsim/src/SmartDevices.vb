@@ -1,5 +1,5 @@
 ''' <summary>
-''' The model's smart devices that SelectDevice lists (J46), held by the program's object
+''' The model's smart devices that SelectDevice lists, held by the program's object
 ''' manager, and the device browser options that SelectDevice sets.
 ''' </summary>
 Public Class Item

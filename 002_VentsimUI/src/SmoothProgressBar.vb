@@ -1,6 +1,6 @@
 ''' <summary>
 ''' A flat progress bar drawn in one colour (BarColor) over the control's BackColor, with the
-''' percentage written over it when PercentageView is set. Written for dlgDynamicSim (J45);
+''' percentage written over it when PercentageView is set. Written for dlgDynamicSim;
 ''' 002's DlgDataManager and Convert3DProgress name the same control.
 ''' </summary>
 Public Class SmoothProgressBar

@@ -4,7 +4,7 @@ Imports QualaTro.SortCustom
 Imports Xunit
 
 Namespace QualaTro
-    ''' <summary>Rules and branches behind J7-J11: favourites, references, live-view files, globals, icons.</summary>
+    ''' <summary>Rules and branches of favourites, references, live-view files, globals, icons.</summary>
     Public Class FilesAndGlobalsRuleTests
 
         <Fact>

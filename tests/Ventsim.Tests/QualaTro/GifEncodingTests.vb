@@ -4,7 +4,7 @@ Imports Xunit
 Imports QualaTro
 
 Namespace QualaTro
-    ''' <summary>J20: the LZW encoder's output, framed as a GIF, decodes back with System.Drawing.</summary>
+    ''' <summary>The LZW encoder's output, framed as a GIF, decodes back with System.Drawing.</summary>
     Public Class GifEncodingTests
 
         Private Shared Function Pixel(x As Integer, y As Integer, colours As Integer) As Byte

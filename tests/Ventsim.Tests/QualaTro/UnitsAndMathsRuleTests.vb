@@ -3,7 +3,7 @@ Imports QualaTro
 Imports Xunit
 
 Namespace QualaTro
-    ''' <summary>Rules and branches behind J3-J6: units, curve fitting, geometry, psychrometrics.</summary>
+    ''' <summary>Rules and branches of units, curve fitting, geometry, psychrometrics.</summary>
     Public Class UnitsAndMathsRuleTests
 
         <Fact>

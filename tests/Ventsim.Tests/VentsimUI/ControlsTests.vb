@@ -4,7 +4,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace UI
-    ''' <summary>J33: the program's own controls.</summary>
+    ''' <summary>The program's own controls.</summary>
     Public Class ControlsTests
 
         Private Class DrawableCombo

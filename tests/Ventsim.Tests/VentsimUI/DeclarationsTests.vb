@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace UI
-    ''' <summary>J34: render queue, display update, combo flags and undo record of ModuleDeclarations.</summary>
+    ''' <summary>Render queue, display update, combo flags and undo record of ModuleDeclarations.</summary>
     Public Class DeclarationsTests
 
         <Fact>

@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace UI
-    ''' <summary>J21: save strings read back equal.</summary>
+    ''' <summary>Save strings read back equal.</summary>
     Public Class SaveStringTests
 
         <Fact>

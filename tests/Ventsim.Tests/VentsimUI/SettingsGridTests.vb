@@ -4,7 +4,7 @@ Imports VentsimUI
 Imports VentsimUI.GlobalizedPropertyGrid
 
 Namespace UI
-    ''' <summary>J13: settings classes over their stores, shown through GlobalizedObject.</summary>
+    ''' <summary>Settings classes over their stores, shown through GlobalizedObject.</summary>
     Public Class SettingsGridTests
 
         <Fact>

@@ -2,7 +2,7 @@ Imports QualaTro
 Imports Xunit
 
 Namespace Core
-    ''' <summary>J36: airway sizes and areas, heat sources, and the psychrometric state of its air.</summary>
+    ''' <summary>Airway sizes and areas, heat sources, and the psychrometric state of its air.</summary>
     Public Class AirwayTests
 
         <Fact>

@@ -1,7 +1,7 @@
 Imports Xunit
 
 Namespace Core
-    ''' <summary>J37: a fan curve cleaned of its no-data points and interpolated between them.</summary>
+    ''' <summary>A fan curve cleaned of its no-data points and interpolated between them.</summary>
     Public Class FanDatabaseTests
 
         Private Shared Function ThreePointFan() As TypeFanDatabase

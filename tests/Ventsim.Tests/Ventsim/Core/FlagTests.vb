@@ -2,7 +2,7 @@ Imports QualaTro
 Imports Xunit
 
 Namespace Core
-    ''' <summary>J38: an airway's flags packed into one number and unpacked.</summary>
+    ''' <summary>An airway's flags packed into one number and unpacked.</summary>
     Public Class FlagTests
 
         <Fact>

@@ -2,7 +2,7 @@ Imports SharpDX
 Imports Xunit
 
 Namespace Core
-    ''' <summary>J35: clsMaths fits, error function, rotation, boxes, strings and serialisation.</summary>
+    ''' <summary>clsMaths fits, error function, rotation, boxes, strings and serialisation.</summary>
     Public Class MathsTests
         Private ReadOnly m As New clsMaths
 

@@ -3,7 +3,7 @@ Imports System.IO
 Imports Xunit
 
 Namespace Core
-    ''' <summary>J38: airway records written as delimited lines through v_file, and read back.</summary>
+    ''' <summary>Airway records written as delimited lines through v_file, and read back.</summary>
     Public Class RecordWriterTests
 
         <Theory>

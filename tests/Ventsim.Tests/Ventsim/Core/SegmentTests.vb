@@ -4,7 +4,7 @@ Imports VentsimUI
 Imports Xunit
 
 Namespace Core
-    ''' <summary>J35: clsMaths segment intersections and distances, preset merges, rotation of double points.</summary>
+    ''' <summary>clsMaths segment intersections and distances, preset merges, rotation of double points.</summary>
     Public Class SegmentTests
         Private ReadOnly m As New clsMaths
 

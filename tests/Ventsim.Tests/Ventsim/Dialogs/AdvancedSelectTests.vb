@@ -3,7 +3,7 @@ Imports Ventsim
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J42: the advanced selection dialog builds its lists and hides when closed.</summary>
+    ''' <summary>The advanced selection dialog builds its lists and hides when closed.</summary>
     <Collection("MainWindow")>
     Public Class AdvancedSelectTests
 

@@ -2,7 +2,7 @@ Imports Xunit
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J44: building a room outline point by point in dlgCreateRoom.</summary>
+    ''' <summary>Building a room outline point by point in dlgCreateRoom.</summary>
     <Collection("MainWindow")>
     Public Class CreateRoomTests
 

@@ -3,7 +3,7 @@ Imports Ventsim
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J41: the duct build dialog restores the saved duct, checks it and saves it.</summary>
+    ''' <summary>The duct build dialog restores the saved duct, checks it and saves it.</summary>
     <Collection("MainWindow")>
     Public Class DuctBuildTests
 

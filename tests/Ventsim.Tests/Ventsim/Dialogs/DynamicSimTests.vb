@@ -2,7 +2,7 @@ Imports Xunit
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J45: the dynamic simulation dialog's options, step and pause.</summary>
+    ''' <summary>The dynamic simulation dialog's options, step and pause.</summary>
     <Collection("MainWindow")>
     Public Class DynamicSimTests
 

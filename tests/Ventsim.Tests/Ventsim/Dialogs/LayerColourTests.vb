@@ -3,7 +3,7 @@ Imports Ventsim
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J43: the layer grid shows each layer's colour and on/off state.</summary>
+    ''' <summary>The layer grid shows each layer's colour and on/off state.</summary>
     <Collection("MainWindow")>
     Public Class LayerColourTests
 

@@ -3,7 +3,7 @@ Imports Ventsim
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J43: the reference manager lists the reference drawings and shows, hides and deletes them.</summary>
+    ''' <summary>The reference manager lists the reference drawings and shows, hides and deletes them.</summary>
     <Collection("MainWindow")>
     Public Class ReferenceManagerTests
 

@@ -3,7 +3,7 @@ Imports Ventsim
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J46: the smart device list of SelectDevice, its used/all option and its filter.</summary>
+    ''' <summary>The smart device list of SelectDevice, its used/all option and its filter.</summary>
     <Collection("MainWindow")>
     Public Class SelectDeviceTests
 

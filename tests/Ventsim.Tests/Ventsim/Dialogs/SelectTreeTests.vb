@@ -3,7 +3,7 @@ Imports Ventsim
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J42: the check-box tree filter of frmSelect.</summary>
+    ''' <summary>The check-box tree filter of frmSelect.</summary>
     <Collection("MainWindow")>
     Public Class SelectTreeTests
 

@@ -3,7 +3,7 @@ Imports Xunit
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J47: the simulation progress window and the high resolution timer; J46: adding a VentLog reading.</summary>
+    ''' <summary>The simulation progress window and the high resolution timer; adding a VentLog reading.</summary>
     <Collection("MainWindow")>
     Public Class SimProgressAndVentlogTests
 

@@ -3,7 +3,7 @@ Imports Xunit
 
 Namespace Ventsim.Dialogs
 
-    ''' <summary>J47: the small forms (licence agreement, time entry, survey values, file note).</summary>
+    ''' <summary>The small forms (licence agreement, time entry, survey values, file note).</summary>
     <Collection("MainWindow")>
     Public Class SmallFormsTests
 

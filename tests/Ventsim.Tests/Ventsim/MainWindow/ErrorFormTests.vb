@@ -3,7 +3,7 @@ Imports Xunit
 
 Namespace Ventsim.MainWindow
 
-    ''' <summary>J47: the error window hides rather than closes, and Delete clears what it marks.</summary>
+    ''' <summary>The error window hides rather than closes, and Delete clears what it marks.</summary>
     <Collection("MainWindow")>
     Public Class ErrorFormTests
 

@@ -3,7 +3,7 @@ Imports VentsimUI
 
 Namespace Ventsim.MainWindow
 
-    ''' <summary>J45: the live view over the main window's running mine.</summary>
+    ''' <summary>The live view over the main window's running mine.</summary>
     <Collection("MainWindow")>
     Public Class LiveViewTests
 

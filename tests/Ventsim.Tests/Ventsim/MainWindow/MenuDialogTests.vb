@@ -2,7 +2,7 @@ Imports Xunit
 
 Namespace Ventsim.MainWindow
 
-    ''' <summary>J1: the main window's menus open the windows they have a place for.</summary>
+    ''' <summary>The main window's menus open the windows they have a place for.</summary>
     <Collection("MainWindow")>
     Public Class MenuDialogTests
 
@@ -26,7 +26,7 @@ Namespace Ventsim.MainWindow
             End Using
         End Sub
 
-        ' J31: File > Print previews the window drawn as one page; the modal preview is read and
+        ' File > Print previews the window drawn as one page; the modal preview is read and
         ' closed from the message loop it runs.
         <Fact>
         Public Sub PrintPreviewsTheWindowAsOnePage()

@@ -3,7 +3,7 @@ Imports Xunit
 
 Namespace Ventsim.MainWindow
 
-    ''' <summary>J31: File > Print's preview page and its Print button.</summary>
+    ''' <summary>File > Print's preview page and its Print button.</summary>
     <Collection("MainWindow")>
     Public Class PrintTests
 

@@ -2,7 +2,7 @@ Imports Xunit
 
 Namespace Ventsim.MainWindow
 
-    ''' <summary>J42: Select floats beside the main window.</summary>
+    ''' <summary>Select floats beside the main window.</summary>
     <Collection("MainWindow")>
     Public Class SelectWindowTests
 

@@ -2,7 +2,7 @@ Imports Xunit
 
 Namespace Ventsim.MainWindow
 
-    ''' <summary>J46: the sensor editor fills itself from the sensor it is given.</summary>
+    ''' <summary>The sensor editor fills itself from the sensor it is given.</summary>
     <Collection("MainWindow")>
     Public Class SensorEditTests
 

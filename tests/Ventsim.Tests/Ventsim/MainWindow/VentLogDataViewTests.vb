@@ -3,7 +3,7 @@ Imports Xunit
 
 Namespace Ventsim.MainWindow
 
-    ''' <summary>J46: the VentLog data view lists a station's samples, with or without the date filter (VentLog database on this machine).</summary>
+    ''' <summary>The VentLog data view lists a station's samples, with or without the date filter (VentLog database on this machine).</summary>
     <Collection("MainWindow")>
     Public Class VentLogDataViewTests
 

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 Namespace Settings
-    ''' <summary>J40, J13: the defaults editor's grid shows defaultClass, with the units' names; Edit > Options' rows.</summary>
+    ''' <summary>The defaults editor's grid shows defaultClass, with the units' names; Edit > Options' rows.</summary>
     Public Class DefaultsEditorTests
 
         <Fact>
@@ -35,7 +35,7 @@ Namespace Settings
             editor.Dispose()
         End Sub
 
-        ' J40, J13: Edit > Options, elevation 1200 set on its grid row as typing does: stored, the
+        ' Edit > Options, elevation 1200 set on its grid row as typing does: stored, the
         ' program stays up and the surface pressure is recalculated.
         <Fact>
         Public Sub ElevationEditRecalculatesThePressure()

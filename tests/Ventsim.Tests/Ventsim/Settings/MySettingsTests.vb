@@ -4,7 +4,7 @@ Imports Xunit
 Imports MySettings = Ventsim.My.MySettings
 
 Namespace Settings
-    ''' <summary>J39: ClsMySettings copies its fields to My.Settings, saves them, and reads them back.</summary>
+    ''' <summary>ClsMySettings copies its fields to My.Settings, saves them, and reads them back.</summary>
     Public Class MySettingsTests
 
         <Fact>

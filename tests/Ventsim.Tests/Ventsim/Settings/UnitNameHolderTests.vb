@@ -1,7 +1,7 @@
 Imports Xunit
 
 Namespace Settings
-    ''' <summary>J40: loadUnitTypes names the units that the defaults show.</summary>
+    ''' <summary>loadUnitTypes names the units that the defaults show.</summary>
     Public Class UnitNameHolderTests
 
         <Fact>

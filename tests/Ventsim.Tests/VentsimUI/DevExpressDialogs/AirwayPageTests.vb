@@ -7,7 +7,7 @@ Imports DevExpress.XtraVerticalGrid
 Imports Id = VentsimUI.SyncAirwayPropertyPage.AirwayPropertyPage
 
 Namespace UI.DevExpressDialogs
-    ''' <summary>J14: an airway's properties shown on the airway page and an edit written back.</summary>
+    ''' <summary>An airway's properties shown on the airway page and an edit written back.</summary>
     Public Class AirwayPageTests
 
         Private ReadOnly _grid As New PropertyGridControl

@@ -5,7 +5,7 @@ Imports VentsimUI
 Imports VentsimData
 
 Namespace UI.DevExpressDialogs
-    ''' <summary>J30: the audit report.</summary>
+    ''' <summary>The audit report.</summary>
     Public Class AuditTests
 
         <Fact>

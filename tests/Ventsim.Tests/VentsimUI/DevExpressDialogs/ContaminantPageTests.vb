@@ -7,7 +7,7 @@ Imports Id = VentsimUI.SyncContaminantPropertyPage.ContaminantPropertyPage
 Imports AirwayId = VentsimUI.SyncAirwayPropertyPage.AirwayPropertyPage
 
 Namespace UI.DevExpressDialogs
-    ''' <summary>J14: an airway's contaminant release shown on the contaminant page, edited and saved back.</summary>
+    ''' <summary>An airway's contaminant release shown on the contaminant page, edited and saved back.</summary>
     Public Class ContaminantPageTests
 
         Private ReadOnly _grid As New PropertyGridControl

@@ -3,7 +3,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace UI.DevExpressDialogs
-    ''' <summary>J19: the defined-fan explorer.</summary>
+    ''' <summary>The defined-fan explorer.</summary>
     Public Class DefinedFanTests
 
         <Fact>

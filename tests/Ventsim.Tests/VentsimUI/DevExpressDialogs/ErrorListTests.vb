@@ -4,7 +4,7 @@ Imports VentsimUI
 Imports VentsimObjects
 
 Namespace UI.DevExpressDialogs
-    ''' <summary>J15: the error and warning list.</summary>
+    ''' <summary>The error and warning list.</summary>
     Public Class ErrorListTests
 
         Private Shared Function Record(id As Integer, isError As Boolean, colour As String, hidden As Boolean, ParamArray deposits As Integer()) As ErrorOrWarningRecord

@@ -4,7 +4,7 @@ Imports VentsimUI
 Imports VentsimObjects
 
 Namespace UI.DevExpressDialogs
-    ''' <summary>J32: the goal-seek matrix and the slow-solve combinations.</summary>
+    ''' <summary>The goal-seek matrix and the slow-solve combinations.</summary>
     Public Class GoalSeekTests
 
         <Fact>

@@ -4,7 +4,7 @@ Imports VentsimUI
 Imports VentsimObjects
 
 Namespace UI.DevExpressDialogs
-    ''' <summary>J28: the macro status and configure-macro dialogs.</summary>
+    ''' <summary>The macro status and configure-macro dialogs.</summary>
     Public Class MacroTests
 
         Private Shared Function Cmd(id As Guid, name As String, current As String, value As Single, setpoint As Single) As ConnectCmd

@@ -3,7 +3,7 @@ Imports VentsimUI
 Imports DevExpress.XtraVerticalGrid.Rows
 
 Namespace UI.DevExpressDialogs
-    ''' <summary>J14: the values behind the airway property pages and the grid's row operations.</summary>
+    ''' <summary>The values behind the airway property pages and the grid's row operations.</summary>
     Public Class PropertyPageTests
 
         Private Shared Function Descriptor() As PropertyGridPropertyDescriptor

@@ -3,7 +3,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace UI.DevExpressDialogs
-    ''' <summary>J16: the spreadsheet's table of airways and its saved views.</summary>
+    ''' <summary>The spreadsheet's table of airways and its saved views.</summary>
     Public Class SpreadsheetTests
         Implements IDisposable
 

@@ -3,7 +3,7 @@ Imports VentsimUI
 Imports QualaTro
 
 Namespace Dialogs
-    ''' <summary>J29: the airway grid builder's pillar settings and total width.</summary>
+    ''' <summary>The airway grid builder's pillar settings and total width.</summary>
     Public Class AirwayGridTests
 
         ' Only bodies with a pillar spacing are listed; choosing one takes its airway size, and the

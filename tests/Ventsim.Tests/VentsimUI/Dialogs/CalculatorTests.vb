@@ -3,7 +3,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J29: the area calculator, the caving blast volumes and the survey dialogs.</summary>
+    ''' <summary>The area calculator, the caving blast volumes and the survey dialogs.</summary>
     Public Class CalculatorTests
 
         Private Shared Function Fill(values As String()) As frm_AreaCalculator

@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J28: the scale and data display panels.</summary>
+    ''' <summary>The scale and data display panels.</summary>
     Public Class DisplayPanelTests
 
         ' The panel sits 100 px below the main window's caption, 20 px right of the data boundary when anchored left, else 20 px left of it,

@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J28: the door editor's information page.</summary>
+    ''' <summary>The door editor's information page.</summary>
     Public Class EditDoorTests
 
         ' The index comes from the door, the wet bulbs from the entry named by g_Doorname; with no

@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J19: the regulator suggestion and fan loss dialogs.</summary>
+    ''' <summary>The regulator suggestion and fan loss dialogs.</summary>
     Public Class FanDialogTests
 
         ' With a regulator of specific orifice area in the project, the list shows each unique

@@ -3,7 +3,7 @@ Imports VentsimUI
 Imports QualaTro
 
 Namespace Dialogs
-    ''' <summary>J19: a service fan into the fan library, and library fans into duct fans.</summary>
+    ''' <summary>A service fan into the fan library, and library fans into duct fans.</summary>
     Public Class FanImportTests
 
         Private Shared Function ServiceFan(model As String) As RecommendFan.ApiFan

@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J17: the flywheel and airflow confidence progress dialogs.</summary>
+    ''' <summary>The flywheel and airflow confidence progress dialogs.</summary>
     Public Class FlywheelTests
 
         ' The last progress dialog is closed by hiding it with its cancel button disabled; a later

@@ -3,7 +3,7 @@ Imports VentsimUI
 Imports QualaTro
 
 Namespace Dialogs
-    ''' <summary>J18: a heat event script to its event tables and back.</summary>
+    ''' <summary>A heat event script to its event tables and back.</summary>
     Public Class HeatEventScriptTests
 
         Private Shared Function Script() As VentsimObjects.typeHeatScript

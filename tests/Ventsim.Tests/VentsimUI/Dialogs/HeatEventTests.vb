@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J18: the heat event editor's fuel mix and fixed flow limits.</summary>
+    ''' <summary>The heat event editor's fuel mix and fixed flow limits.</summary>
     Public Class HeatEventTests
 
         Private Class EventForm

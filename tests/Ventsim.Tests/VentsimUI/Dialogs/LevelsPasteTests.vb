@@ -3,7 +3,7 @@ Imports VentsimUI
 Imports VentsimObjects
 
 Namespace Dialogs
-    ''' <summary>J25: the level editor's Paste with nothing to paste or nowhere chosen.</summary>
+    ''' <summary>The level editor's Paste with nothing to paste or nowhere chosen.</summary>
     Public Class LevelsPasteTests
 
         ' With the clipboard empty, Paste does nothing; with a typed level copied and no row

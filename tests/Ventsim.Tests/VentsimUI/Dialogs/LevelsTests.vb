@@ -3,7 +3,7 @@ Imports VentsimUI
 Imports VentsimObjects
 
 Namespace Dialogs
-    ''' <summary>J25: the level editor's copy, paste, insert, delete and save.</summary>
+    ''' <summary>The level editor's copy, paste, insert, delete and save.</summary>
     Public Class LevelsTests
 
         Friend Shared Function Names(f As frmLevels) As String()

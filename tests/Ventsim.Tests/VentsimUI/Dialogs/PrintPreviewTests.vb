@@ -3,7 +3,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J31: the print preview's paging, zoom and the toolbar choices each print pass takes.</summary>
+    ''' <summary>The print preview's paging, zoom and the toolbar choices each print pass takes.</summary>
     Public Class PrintPreviewTests
 
         Private Shared Function ThreePages() As PrintDocument

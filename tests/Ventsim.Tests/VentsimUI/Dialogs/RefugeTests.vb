@@ -3,7 +3,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J26: the refuge chamber questions and layout.</summary>
+    ''' <summary>The refuge chamber questions and layout.</summary>
     Public Class RefugeTests
 
         ' Fifteen sections in a fixed order; questions are numbered from 1 across sections.

@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J28: the room editor's info tab and the gas liberation wizard.</summary>
+    ''' <summary>The room editor's info tab and the gas liberation wizard.</summary>
     Public Class RoomDialogTests
 
         ' The info tab shows the results the simulation holds for the room's data index: the raw

@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Dialogs
-    ''' <summary>J28: the small dialogs.</summary>
+    ''' <summary>The small dialogs.</summary>
     Public Class SmallDialogTests
 
         ' The captions and message are copied on Load; an empty far-left caption hides that button,

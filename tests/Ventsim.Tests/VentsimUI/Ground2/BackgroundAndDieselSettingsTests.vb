@@ -4,7 +4,7 @@ Imports VentsimUI.GlobalizedPropertyGrid
 
 Namespace UI.Ground2
 
-    ''' <summary>J13: the background and diesel settings pages of GlobalPropertyGridSettingsClasses.</summary>
+    ''' <summary>The background and diesel settings pages of GlobalPropertyGridSettingsClasses.</summary>
     Public Class BackgroundAndDieselSettingsTests
 
         ' Choosing Yes on RESETME restores the preset and the tinting only, and the row reads back No.

@@ -3,7 +3,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Vms
-    ''' <summary>J27: the dynamic script dialog makes the script from the CSV beside the model and runs it on the model's sensors.</summary>
+    ''' <summary>The dynamic script dialog makes the script from the CSV beside the model and runs it on the model's sensors.</summary>
     Public Class DynamicScriptTests
 
         ' Steps at 0 and 10 minutes, read every 5 minutes with interpolation: S1 goes 10, 15, 20;

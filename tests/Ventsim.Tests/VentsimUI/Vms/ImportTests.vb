@@ -2,7 +2,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Vms
-    ''' <summary>J24: the DXF import options and the DataMine import's unit switch.</summary>
+    ''' <summary>The DXF import options and the DataMine import's unit switch.</summary>
     Public Class ImportTests
 
         ' Centrelines only: the solid and surface options are hidden; a 2D drawing offers 2D and

@@ -3,7 +3,7 @@ Imports Xunit
 Imports VentsimUI
 
 Namespace Vms
-    ''' <summary>J23: the VentLog station forms and the readings chart (VentLog database on this machine).</summary>
+    ''' <summary>The VentLog station forms and the readings chart (VentLog database on this machine).</summary>
     Public Class VentLogTests
 
         Private Const ConnectionString As String = "server=localhost;port=3306;user=root;password=;database=VentLog"

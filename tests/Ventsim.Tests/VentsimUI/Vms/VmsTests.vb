@@ -4,7 +4,7 @@ Imports VentsimUI
 
 Namespace Vms
     ''' <summary>
-    ''' J22: frmVMS against the MariaDB server on this machine (schema from 002_VentsimUI/src/VMS/schema.sql).
+    ''' frmVMS against the MariaDB server on this machine (schema from 002_VentsimUI/src/VMS/schema.sql).
     ''' The test makes its own model tables; with no server reachable it fails.
     ''' </summary>
     Public Class VmsTests
