@@ -8,7 +8,7 @@ Namespace QualaTro
 
         <Fact>
         Public Sub AddedConversionBecomesTheSetting()
-            Dim u = JobTests.Celsius()
+            Dim u = UnitsMathsAndFilesTests.Celsius()
             u.AddNewConversion(New UnitConversions("Kelvin", "K", 1, 273.15F, 2))
             Assert.Equal(3, u.ConversionSetting)
             Assert.Equal(293.15F, u.extract(20.0F), 3)
@@ -17,7 +17,7 @@ Namespace QualaTro
 
         <Fact>
         Public Sub OutOfRangeSettingLeavesTheUnitUsable()
-            Dim u = JobTests.Celsius()
+            Dim u = UnitsMathsAndFilesTests.Celsius()
             u.ConversionSetting = 5
             u.ConversionSetting = 1
             Assert.Equal(68.0F, u.extract(20.0F), 3)
@@ -25,7 +25,7 @@ Namespace QualaTro
 
         <Fact>
         Public Sub ExtractBCarriesValueAndText()
-            Dim u = JobTests.Celsius()
+            Dim u = UnitsMathsAndFilesTests.Celsius()
             u.ConversionSetting = 1
             Dim d = u.extractB(20.0F)
             Assert.Equal(68.0, d.vNum, 3)
@@ -36,7 +36,7 @@ Namespace QualaTro
         <InlineData(-1, "1")>
         <InlineData(2, "3")>
         Public Sub DecimalStringAddsOffset(offset As Integer, expected As String)
-            Dim u = JobTests.Celsius()
+            Dim u = UnitsMathsAndFilesTests.Celsius()
             u.ConversionSetting = 0
             Assert.Equal(expected, u.DecimalString(offset))
         End Sub

@@ -4,15 +4,15 @@ Imports QualaTro
 Imports Xunit
 
 Namespace QualaTro
-    ''' <summary>One test a job (J3-J11) through the part's own code.</summary>
-    Public Class JobTests
+    ''' <summary>One test each of units, curve fitting, geometry, psychrometrics, favourites, references, live-view files, file types and icons, through the part's own code.</summary>
+    Public Class UnitsMathsAndFilesTests
 
         Friend Shared Function Celsius() As TypeUnits
             Return New TypeUnits("Temperature", "C", "F", 1.8F, 32, 1, 1)
         End Function
 
         <Fact>
-        Public Sub J3_TemperatureShowsInFahrenheitAndEntersBack()
+        Public Sub TemperatureShowsInFahrenheitAndEntersBack()
             Dim u = Celsius()
             u.ConversionSetting = 1
             Assert.Equal(68.0.ToString("f1") & " F", u.extractS(20.0F))
@@ -21,14 +21,14 @@ Namespace QualaTro
         End Sub
 
         <Fact>
-        Public Sub J4_LeastSquaresFitsQuadratic()
+        Public Sub LeastSquaresFitsQuadratic()
             Dim pts = New List(Of (x As Double, y As Double)) From {(0, 1), (1, 3), (2, 7), (3, 13)}
             Dim c = Maths.FindPolynomialLeastSquaresFit(pts, 2)
             Assert.Equal({1.0, 1.0, 1.0}, c.Select(Function(v) Math.Round(v, 9)).ToArray())
         End Sub
 
         <Fact>
-        Public Sub J5_FreeAirVolumeAndPointToSegment()
+        Public Sub FreeAirVolumeAndPointToSegment()
             Dim m As New Maths
             Assert.Equal(2.0F, m.GetFreeAirVolume(760, 1, 0), 5)
             Dim info = m.DistancePointLine3D(New SharpDX.Vector3(5, 3, 0), New linesegment3d(New vectordbl3(0, 0, 0), New vectordbl3(10, 0, 0)))
@@ -37,7 +37,7 @@ Namespace QualaTro
         End Sub
 
         <Fact>
-        Public Sub J6_WetBulbForMoistureOfKnownAir()
+        Public Sub WetBulbForMoistureOfKnownAir()
             Dim m As New Maths
             Dim air = m.PsycroGetTemps(20, 30, 101325, 0, 0)
             Dim found = m.PsychroGetWBForConstantMoisture(30, 101325, air.Xmoist, 0.00005)
@@ -45,7 +45,7 @@ Namespace QualaTro
         End Sub
 
         <Fact>
-        Public Sub J7_FavouriteLineReadsBackEqual()
+        Public Sub FavouriteLineReadsBackEqual()
             Dim f As New FavouriteType("Shafts", {5, 7, 11}) With {.Sort = 2.5F, .ColorType = True, .TextType = False}
             Dim g As New FavouriteType
             g.FromFileString(f.ToFileString(3))
@@ -56,7 +56,7 @@ Namespace QualaTro
         End Sub
 
         <Fact>
-        Public Sub J8_ReferenceTextAndLayerLoad()
+        Public Sub ReferenceTextAndLayerLoad()
             Dim t As New ReferenceText
             t.FromSaveString(String.Join(Chr(2), {"2", "1", "2", "3", "4", "45", "Portal", "255"}))
             Assert.Equal(ReferenceText.HORIZONTAL_MODE.Center, t.HorizontalMode)
@@ -74,7 +74,7 @@ Namespace QualaTro
         End Sub
 
         <Fact>
-        Public Sub J9_LiveViewSettingsReadBackEqual()
+        Public Sub LiveViewSettingsReadBackEqual()
             Dim c As New LiveViewDataConnector With {.connectType = LiveViewDataConnector.typeConnection.SQL, .connectServerName = "localhost",
                 .connectPassWord = "s3cret", .connectFilterDateFrom = New Date(2024, 3, 1), .connectEncoding = 65001, .connectFirstRow = False}
             Dim lines = c.FileToString()
@@ -85,7 +85,7 @@ Namespace QualaTro
         End Sub
 
         <Fact>
-        Public Sub J10_FileTypesAndGasIndexes()
+        Public Sub FileTypesAndGasIndexes()
             Assert.Equal(".vsmx", ModelExtension)
             Assert.Equal("Model Files|*.vsmx|Text File|*.txt", SaveFileTypes)
             Assert.Equal(5, OpenFileTypes.Split("|"c).Length \ 2)
@@ -93,7 +93,7 @@ Namespace QualaTro
         End Sub
 
         <Fact>
-        Public Sub J11_IconAddedFromFileGivesImageAndIsSaved()
+        Public Sub IconAddedFromFileGivesImageAndIsSaved()
             Dim dir = Path.Combine(Path.GetTempPath(), "qt_icons" & Path.DirectorySeparatorChar)
             Directory.CreateDirectory(dir)
             Dim file = dir & "fan.png"
