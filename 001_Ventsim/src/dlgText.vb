@@ -35,14 +35,14 @@ Public Class dlgText
         ' look for cc value: hope it's in tag, else in text
         ccR = cc.notSet
         If thisControl Is Nothing Then Exit Function
-        Dim foo As String = ""
-        If thisControl.Tag IsNot Nothing Then foo = CStr(thisControl.Tag)
-        If foo = "" Then
-            If thisControl.Text IsNot Nothing Then foo = thisControl.Text
+        Dim flagText As String = ""
+        If thisControl.Tag IsNot Nothing Then flagText = CStr(thisControl.Tag)
+        If flagText = "" Then
+            If thisControl.Text IsNot Nothing Then flagText = thisControl.Text
         End If
-        If foo Is Nothing Then Exit Function
+        If flagText Is Nothing Then Exit Function
         Dim val As Integer
-        If Integer.TryParse(foo, val) Then
+        If Integer.TryParse(flagText, val) Then
             Select Case val
                 Case cc.isSet : ccR = cc.isSet
                 Case cc.multi : ccR = cc.multi
@@ -54,18 +54,18 @@ Public Class dlgText
     ''' <summary>
     ''' Same rule for a grid cell, with Value as the fallback instead of Text.
     ''' </summary>
-    Public Function ccR(ByVal fred As System.Windows.Forms.DataGridViewCell) As cc
+    Public Function ccR(ByVal cell As System.Windows.Forms.DataGridViewCell) As cc
         ' look for cc value: hope it's in tag, else in text
         ccR = cc.notSet
-        If fred Is Nothing Then Exit Function
-        Dim foo As String = ""
-        If fred.Tag IsNot Nothing Then foo = CStr(fred.Tag)
-        If foo = "" Then
-            If fred.Value IsNot Nothing Then foo = CStr(fred.Value)
+        If cell Is Nothing Then Exit Function
+        Dim flagText As String = ""
+        If cell.Tag IsNot Nothing Then flagText = CStr(cell.Tag)
+        If flagText = "" Then
+            If cell.Value IsNot Nothing Then flagText = CStr(cell.Value)
         End If
-        If foo Is Nothing Then Exit Function
+        If flagText Is Nothing Then Exit Function
         Dim val As Integer
-        If Integer.TryParse(foo, val) Then
+        If Integer.TryParse(flagText, val) Then
             Select Case val
                 Case cc.isSet : ccR = cc.isSet
                 Case cc.multi : ccR = cc.multi
