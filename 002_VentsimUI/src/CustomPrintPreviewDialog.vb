@@ -270,10 +270,10 @@ Public Class CustomPrintPreviewDialog
     End Sub
 
     Private Sub _preview_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles _preview.MouseClick
-        Dim zz As dlgPrintNew = frmMain.GetPrintDialog
+        Dim printDialog As dlgPrintNew = frmMain.GetPrintDialog
 
         ' Moves the selection end to the end of the print dialog's page text.
-        zz.textBox_PrintPage.SelectionEnd = zz.textBox_PrintPage.Text.Length
+        printDialog.textBox_PrintPage.SelectionEnd = printDialog.textBox_PrintPage.Text.Length
     End Sub
 
     Private Sub _preview_Click(ByVal sender As Object, ByVal e As EventArgs) Handles _preview.Click

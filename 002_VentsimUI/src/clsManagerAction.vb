@@ -154,11 +154,11 @@ Public Class clsManagerAction
 
     End Function
 
-    Friend Sub AddValuesToEndPoints(ByVal piii As List(Of Integer), ByVal addToThis As Integer, ByVal addFromThis As Integer, ByVal remaining As Double, ByVal addedeType As Double, ByVal max As Double, ByVal is0bound As Boolean)
+    Friend Sub AddValuesToEndPoints(ByVal selectedAirways As List(Of Integer), ByVal addToThis As Integer, ByVal addFromThis As Integer, ByVal remaining As Double, ByVal addedeType As Double, ByVal max As Double, ByVal is0bound As Boolean)
 
     End Sub
 
-    Friend Sub AddValuesToStartPoints(ByVal piii As List(Of Integer), ByVal addToThis As Integer, ByVal addFromThis As Integer, ByVal remaining As Double, ByVal addedeType As Double, ByVal max As Double, ByVal is0bound As Boolean)
+    Friend Sub AddValuesToStartPoints(ByVal selectedAirways As List(Of Integer), ByVal addToThis As Integer, ByVal addFromThis As Integer, ByVal remaining As Double, ByVal addedeType As Double, ByVal max As Double, ByVal is0bound As Boolean)
 
     End Sub
 
@@ -170,7 +170,7 @@ Public Class clsManagerAction
 
     End Function
 
-    Friend Sub AddValuesToLinkedAirways(ByVal piii As List(Of Integer), ByVal addToThis As Integer, ByVal addFromThis As Integer, ByVal remaining As Double, ByVal addedeType As Double)
+    Friend Sub AddValuesToLinkedAirways(ByVal selectedAirways As List(Of Integer), ByVal addToThis As Integer, ByVal addFromThis As Integer, ByVal remaining As Double, ByVal addedeType As Double)
 
     End Sub
 
@@ -179,26 +179,26 @@ Public Class clsManagerAction
     ''' </summary>
     ''' <param name="aAirways">all airways in the system</param>
     ''' <param name="idx">the airway number to give and take from</param>
-    ''' <param name="piii">an array of airway numbers that have been selected - what is going to be added to and stolen from</param>
+    ''' <param name="selectedAirways">an array of airway numbers that have been selected - what is going to be added to and stolen from</param>
     ''' <param name="addedAttrib">a Ventsim attribute of diameter of also K values</param>
     ''' <param name="direction">the direction of the loosing airway - end (true) or start (false)</param>
     ''' <param name="remainingLength">the length that the loosing airway is being given</param>
     ''' <returns>the ventsim attribute (diameter or K0/t)</returns>
-    Private Function StealFromAirway(ByRef aAirways() As VentsimObjects.Airway, ByVal idx As Integer, ByRef piii As List(Of Integer), ByVal addedAttrib As Double, ByVal direction As Integer, ByVal remainingLength As Double) As Double
+    Private Function StealFromAirway(ByRef aAirways() As VentsimObjects.Airway, ByVal idx As Integer, ByRef selectedAirways As List(Of Integer), ByVal addedAttrib As Double, ByVal direction As Integer, ByVal remainingLength As Double) As Double
 
     End Function
 
     ''' <summary>
     ''' This sub modifies the airways fromHere and toHere properties so that none of them point at the given airway
     ''' </summary>
-    ''' <param name="piii">An integer array of airways that are selected so they will be ignored</param>
+    ''' <param name="selectedAirways">An integer array of airways that are selected so they will be ignored</param>
     ''' <param name="fromHereIndex">Variable to use - can be fromHere or toHere</param>
     ''' <param name="toHereIndex">Variable to use - can be fromHere or toHere</param>
     ''' <param name="xx">New x position of the airway currently being absorbed</param>
     ''' <param name="yy">New y position of the airway currently being absorbed</param>
     ''' <param name="dontCorrectLevels">if true then the given levels are not corrected</param>
     ''' <param name="correctLevelStage">if true then the stage is corrected for levels</param>
-    Friend Sub UnlinkFromSelectedAirways(ByVal piii As List(Of Integer), ByRef fromHereIndex As Integer, ByRef toHereIndex As Integer, ByRef xx As Double, ByRef yy As Double,
+    Friend Sub UnlinkFromSelectedAirways(ByVal selectedAirways As List(Of Integer), ByRef fromHereIndex As Integer, ByRef toHereIndex As Integer, ByRef xx As Double, ByRef yy As Double,
                               ByVal dontCorrectLevels As Boolean, ByVal correctLevelStage As Boolean)
 
 
