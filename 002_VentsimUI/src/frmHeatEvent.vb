@@ -108,12 +108,12 @@ Partial Public Class frmHeatEvent
         ' Fuel 1's CH4 share plus list 2's value, scaled by 100. For example, 0.3 + 0.2 gives 50
         ' in nmBurnPart2. The result must stay between 0 and 10000 (the designer Maximum), or the
         ' assignment throws ArgumentOutOfRangeException.
-        ret = CDbl(list1 + CDbl(res2)) * 100
+        ret = (list1 + res2) * 100
         Me.nmBurnPart2.Value = CInt(ret)
 
         ' The percentage plus Part 3, scaled by 100 again. For example, (50 + 10) * 100 = 6000.
         ' nmBurnEnd accepts at most 1000000.
-        ret = CDbl(CDbl(ret) + CDbl(Me.nmBurnPart3.Value)) * 100
+        ret = (CDbl(ret) + CDbl(Me.nmBurnPart3.Value)) * 100
         Me.nmBurnEnd.Value = CInt(ret)
 
     End Sub
@@ -152,10 +152,10 @@ Partial Public Class frmHeatEvent
         'Get CH4 out
         list1 = fobj.getFuelShare(res1, eGasComponents.CH4)
 
-        ret = CDbl(list1 + CDbl(res2)) * 100
+        ret = (list1 + res2) * 100
         Me.nmBurnPart2.Value = CInt(ret)
 
-        ret = CDbl(CDbl(ret) + CDbl(Me.nmBurnPart3.Value)) * 100
+        ret = (CDbl(ret) + CDbl(Me.nmBurnPart3.Value)) * 100
         Me.nmBurnEnd.Value = CInt(ret)
     End Sub
 
@@ -193,10 +193,10 @@ Partial Public Class frmHeatEvent
         'Get CH4 out
         list1 = fobj.getFuelShare(res1, eGasComponents.CH4)
 
-        ret = CDbl(list1 + CDbl(res2)) * 100
+        ret = (list1 + res2) * 100
         Me.nmBurnPart2.Value = CInt(ret)
 
-        ret = CDbl(CDbl(ret) + CDbl(0)) * 100
+        ret = (CDbl(ret) + 0) * 100
         Me.nmBurnEnd.Value = CInt(ret)
     End Sub
 

@@ -86,10 +86,10 @@ Public Class clsSimEnvironment
             ' example, entering 3000 stores 1850, the same as entering 1700.
             If Value < 1850 Then
                 cmnDB.message("Invalid Entry : Entry Expects Year between 1850 to " & yr & ", Set At Standard 1850", eMsgLevel.l1_Information, eMsgType.ModelTemp, True)
-                gSimEnvironment.currentYear = CInt(1850)
+                gSimEnvironment.currentYear = 1850
             ElseIf Value > Date.Now.Year Then
                 cmnDB.message("Invalid Entry : Entry Expects Year between 1850 to " & yr & ", Set At Standard 1850", eMsgLevel.l1_Information, eMsgType.ModelTemp, True)
-                gSimEnvironment.currentYear = CInt(1850)
+                gSimEnvironment.currentYear = 1850
             Else
                 gSimEnvironment.currentYear = Value
             End If
