@@ -43,9 +43,9 @@ Partial Public Class clsMaths
                 Dim temp = ((TempHigh / 1000) + (TempLow / 1000)) / 2
                 Dim reduction2 = 1.0475 * (10 ^ -4)
                 Dim elevationdiff2 = (elevationHigh - elevationLow)
-                Dim baroHughelDiff2 = BaroHigh - (elevationdiff2 * reduction2)
-                Dim barolowelDiff2 = BaroLow - (elevationdiff2 * reduction2)
-                Dim average2 = ((baroHughelDiff2 + barolowelDiff2) / 2)
+                Dim baroHighElevDiff2 = BaroHigh - (elevationdiff2 * reduction2)
+                Dim baroLowElevDiff2 = BaroLow - (elevationdiff2 * reduction2)
+                Dim average2 = ((baroHighElevDiff2 + baroLowElevDiff2) / 2)
 
                 Return average2
             End With

@@ -27,7 +27,7 @@ Partial Public Structure TypeAirPyschro
     End Function
 
     ''' <summary>Specific humidity, kg water per kg moist air.</summary>
-    Private Function Specificmageity_get() As Double
+    Private Function SpecificHumidity_get() As Double
         Return _X / (1 + _X)
     End Function
 

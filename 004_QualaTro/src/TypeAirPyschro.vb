@@ -256,7 +256,7 @@ Partial Public Structure TypeAirPyschro
     End Property
     Public ReadOnly Property Rm() As Double
         Get
-            Return R_gasGeneral / (Molmass_Moist_Air_(Specificmageity_get) * 1000.0)
+            Return R_gasGeneral / (Molmass_Moist_Air_(SpecificHumidity_get) * 1000.0)
         End Get
     End Property
     Public ReadOnly Property ka() As Double
