@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports Xunit
 Imports VentsimUI.GlobalizedPropertyGrid
 
-Namespace UI.Ground2
+Namespace UI
 
     ''' <summary>The background and diesel settings pages of GlobalPropertyGridSettingsClasses.</summary>
     Public Class BackgroundAndDieselSettingsTests
