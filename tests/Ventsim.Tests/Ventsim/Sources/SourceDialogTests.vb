@@ -9,7 +9,7 @@ Namespace Ventsim
 
         <Fact>
         Public Sub TextSourceReadsTheCsvItNames()
-            Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "src001_fans.csv")
+            Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "text_source_fans.csv")
             File.WriteAllLines(path, {"Date,Fan,Pressure", "2026-01-02,F1,""1,250""", "2026-01-03,F2,980"})
             Using dlg As New frmSourceText()
                 dlg.Show()
@@ -36,14 +36,14 @@ Namespace Ventsim
         Public Sub AccessSourceShowsTheFailedConnection()
             Using dlg As New frmSourceAccess()
                 dlg.Show()
-                dlg.txt_ExcelFileName.Text = "/tmp/src001/mine.accdb"
+                dlg.txt_ExcelFileName.Text = "/tmp/access-source/mine.accdb"
                 dlg.SaveData()
                 ' The connection status label runs the dialog's connection test.
                 GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg.lblConnectionStatus, {EventArgs.Empty})
                 Assert.False(dlg.PictureBox1.Visible)
                 Assert.False(dlg.chkOn.Checked)
                 Assert.False(dlg.btnTableSource.Enabled)
-                Assert.Equal("/tmp/src001/mine.accdb", dlg.txt_ExcelFileName.Text)
+                Assert.Equal("/tmp/access-source/mine.accdb", dlg.txt_ExcelFileName.Text)
             End Using
         End Sub
 

@@ -16,7 +16,7 @@ Namespace Ventsim
 
         <Fact>
         Public Sub AccessSourceListsTheWorkbookSheetsAndTestsTheChosenOne()
-            Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "src023_mine.xlsx")
+            Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "workbook_source_mine.xlsx")
             Dim wb As New XSSFWorkbook()
             wb.CreateSheet("Readings")
             wb.CreateSheet("Stations")

@@ -10,7 +10,7 @@ Namespace Vms
         ' S2 has one step and keeps its value. The Simulate line ticks the simulations it names.
         <Fact>
         Public Sub DialogMakesTheScriptFromTheCsvAndRunsIt()
-            Dim folder = Path.Combine(Path.GetTempPath(), "vms002-script")
+            Dim folder = Path.Combine(Path.GetTempPath(), "dynamic-script")
             Directory.CreateDirectory(folder)
             File.WriteAllLines(Path.Combine(folder, "mine.csv"), {"Time,Sensor,Value", "Simulate,Airflow,Heat", "0,S1,10", "10,S1,20", "0,S2,5"})
             TheApp.CurrentModel.Path = Path.Combine(folder, "mine.vsm")
