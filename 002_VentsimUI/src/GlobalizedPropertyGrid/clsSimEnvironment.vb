@@ -122,7 +122,7 @@ Public Class clsSimEnvironment
 
 #Region " dev 7-1-2013 "
 
-    <System.ComponentModel.DefaultValue(True),
+    <System.ComponentModel.DefaultValue("0"),
      System.ComponentModel.Browsable(True),
      System.ComponentModel.Category("Environment"),
      System.ComponentModel.Description("AirwayAge")>
@@ -151,7 +151,7 @@ Public Class clsSimEnvironment
     End Property
     <System.ComponentModel.Category("Environment"),
      System.ComponentModel.Description("RockSpecificHeat"),
-      System.ComponentModel.DefaultValue(True),
+      System.ComponentModel.DefaultValue("740.7407"),
      System.ComponentModel.Browsable(True)>
     Public Property RockSpecificHeat() As String
         Get
@@ -172,7 +172,7 @@ Public Class clsSimEnvironment
     End Sub
 
     <System.ComponentModel.Description("RockThermalConductivity"),
-     System.ComponentModel.DefaultValue(True),
+     System.ComponentModel.DefaultValue("3"),
      System.ComponentModel.Browsable(True),
      System.ComponentModel.Category("Environment")>
     Public Property RockThermalConductivity() As String
@@ -188,7 +188,7 @@ Public Class clsSimEnvironment
 
     <System.ComponentModel.Category("Environment"),
     System.ComponentModel.Browsable(True),
-     System.ComponentModel.DefaultValue(True),
+     System.ComponentModel.DefaultValue("2700"),
      System.ComponentModel.Description("RockDensity")>
     Public Property RockDensity() As String
         Get
@@ -203,7 +203,7 @@ Public Class clsSimEnvironment
     <System.ComponentModel.Description("ThermalDiffusivityDefault"),
     System.ComponentModel.Browsable(True),
      System.ComponentModel.Category("Environment"),
-     System.ComponentModel.DefaultValue(True)>
+     System.ComponentModel.DefaultValue("1.5E-06")>
     Public Property ThermalDiffusivityDefault() As String
         Get
             Return gSimEnvironment.ThermalDiffusivity
@@ -215,7 +215,7 @@ Public Class clsSimEnvironment
     End Property
 
     <System.ComponentModel.Category("Environment"),
-     System.ComponentModel.DefaultValue(True),
+     System.ComponentModel.DefaultValue("15"),
      System.ComponentModel.Description("SurfaceTempWetBulb")>
     Public Property SurfaceTempWetBulb() As String
         Get
@@ -234,7 +234,7 @@ Public Class clsSimEnvironment
     <System.ComponentModel.Browsable(True),
      System.ComponentModel.Category("Environment"),
      System.ComponentModel.Description("SurfaceElevation_MineGrid"),
-     System.ComponentModel.DefaultValue(True)>
+     System.ComponentModel.DefaultValue("0")>
     Public Property SurfaceElevation_MineGrid() As String
         Get
             Return gSimEnvironment.surfaceElevation_grid
@@ -250,7 +250,7 @@ Public Class clsSimEnvironment
     <System.ComponentModel.Description("SurfaceElevation_HVACSystem"),
      System.ComponentModel.Category("Environment"),
      System.ComponentModel.Browsable(True),
-     System.ComponentModel.DefaultValue(True)>
+     System.ComponentModel.DefaultValue("0")>
     Public Property SurfaceElevation_HVACSystem() As String
         Get
             Return gSimEnvironment.surfaceElevation_SystemRes
@@ -260,7 +260,7 @@ Public Class clsSimEnvironment
         End Set
     End Property
 
-    <System.ComponentModel.DefaultValue(True),
+    <System.ComponentModel.DefaultValue("20"),
      System.ComponentModel.Browsable(True),
      System.ComponentModel.Category("Environment"),
      System.ComponentModel.Description("SurfaceRockTemp")>
@@ -275,7 +275,7 @@ Public Class clsSimEnvironment
 
     <System.ComponentModel.Category("Environment"),
      System.ComponentModel.Description("CompressibleAirDensity"),
-     System.ComponentModel.DefaultValue(False)>
+     System.ComponentModel.DefaultValue("1.2")>
     Public Property CompressibleAirDensity() As String
         Get
             Return gSimEnvironment.CompressibleAirDensity
@@ -286,7 +286,7 @@ Public Class clsSimEnvironment
     End Property
 
     <System.ComponentModel.Category("Environment"),
-     System.ComponentModel.DefaultValue(False),
+     System.ComponentModel.DefaultValue("1.2"),
      System.ComponentModel.Description("StandardAirDensity")>
     Public Property StandardAirDensity() As String
         Get
@@ -298,7 +298,7 @@ Public Class clsSimEnvironment
     End Property
 
     <System.ComponentModel.Category("Environment"),
-     System.ComponentModel.DefaultValue(True),
+     System.ComponentModel.DefaultValue("20"),
      System.ComponentModel.Description("SurfaceTempDryBulb")>
     Public Property SurfaceTempDryBulb() As String
         Get
@@ -346,7 +346,7 @@ Public Class clsSimEnvironment
     End Property
 
     <System.ComponentModel.Category("Environment"),
-     System.ComponentModel.DefaultValue(True),
+     System.ComponentModel.DefaultValue("0"),
      System.ComponentModel.Description("SurfaceElevationSeaLevel")>
     Public Property SurfaceElevationSeaLevel() As String
         Get
@@ -358,7 +358,7 @@ Public Class clsSimEnvironment
     End Property
 
     <System.ComponentModel.Category("Environment"),
-     System.ComponentModel.DefaultValue(True),
+     System.ComponentModel.DefaultValue("0.0065"),
      System.ComponentModel.Description("SurfaceAtmosphericLapseRate")>
     Public Property SurfaceAtmosphericLapseRate() As String
         Get
@@ -372,7 +372,7 @@ Public Class clsSimEnvironment
 
     <System.ComponentModel.Description("SurfacePressureBarometric"),
      System.ComponentModel.Category("Environment"),
-     System.ComponentModel.DefaultValue(True)>
+     System.ComponentModel.DefaultValue("101.325")>
     Public Property SurfacePressureBarometric() As String
         Get
             Return gSimEnvironment.srfcAtmosphericPressure
