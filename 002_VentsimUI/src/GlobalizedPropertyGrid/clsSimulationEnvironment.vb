@@ -28,7 +28,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(True)>
+	<DefaultValue(0)>
 	<Description("HeatDivisionsMin")>
 	Public Property HeatDivisionsMin As Integer
 		Get
@@ -55,7 +55,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(True)>
+	<DefaultValue("0")>
 	<Description("HeatSegmentLength")>
 	Public Property HeatSegmentLength As String
 		Get
@@ -107,7 +107,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(True)>
+	<DefaultValue(0.0F)>
 	<Description("WaterToDieselRatio")>
 	<Browsable(True)>
 	Public Property WaterToDieselRatio As Single
@@ -176,7 +176,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(True)>
+	<DefaultValue("0")>
 	<Description("TemperatureLimit")>
 	Public Property TemperatureLimit As String
 		Get
@@ -188,7 +188,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(True)>
+	<DefaultValue("0")>
 	<Description("TemperatureMinimumLimit")>
 	Public Property TemperatureMinimumLimit As String
 		Get
@@ -212,7 +212,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(True)>
+	<DefaultValue("0")>
 	<Description("MassFlowLimit")>
 	Public Property MassFlowLimit As String
 		Get
@@ -225,7 +225,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(True)>
+	<DefaultValue(0.0F)>
 	<Description("HeatIterations")>
 	Public Property HeatIterations As Single
 		Get
@@ -237,7 +237,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(True)>
+	<DefaultValue("0")>
 	<Description("TemperatureAccuracy")>
 	Public Property TemperatureAccuracy As String
 		Get
@@ -249,7 +249,7 @@ Public Class clsSimHeat
 	End Property
 
 	<Category("SimulationHeat")>
-	<DefaultValue(True)>
+	<DefaultValue("0")>
 	<Description("MaximumHeatInput")>
 	Public Property MaximumHeatInput As String
 		Get
