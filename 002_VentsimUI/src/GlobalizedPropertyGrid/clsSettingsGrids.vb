@@ -349,7 +349,6 @@ Namespace GlobalizedPropertyGrid
     Public Class clsSimDust : Inherits GlobalizedObject
 
         <System.ComponentModel.Category("Dust")>
-        <System.ComponentModel.DefaultValue(False)>
         <System.ComponentModel.Description("DustDensity")>
         Public Property DustDensity() As String
 
@@ -360,7 +359,6 @@ Namespace GlobalizedPropertyGrid
 
         <System.ComponentModel.Description("DustSize")>
         <System.ComponentModel.Category("Dust")>
-        <System.ComponentModel.DefaultValue(False)>
         Public Property DustSize() As String
 
     End Class
