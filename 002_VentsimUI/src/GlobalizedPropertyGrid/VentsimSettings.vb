@@ -15,24 +15,20 @@ Namespace GlobalizedPropertyGrid
     Public Class clsColorSettings
         Inherits GlobalizedObject
 
-        <DefaultValue(0)>
         <System.ComponentModel.Description("GridColour")>
         <System.ComponentModel.Category("Colours")>
         Public Property GridColour() As Color
 
         <System.ComponentModel.Description("DataboxColourFront")>
-        <System.ComponentModel.DefaultValue(0)>
         <System.ComponentModel.Category("Colours")>
         Public Property DataboxColourFront() As Color
 
         <System.ComponentModel.Description("DataboxColourBack")>
-        <System.ComponentModel.DefaultValue(0)>
         <System.ComponentModel.Category("Colours")>
         Public Property DataboxColourBack() As Color
 
         <System.ComponentModel.Description("DataboxColourBorder")>
         <System.ComponentModel.Category("Colours")>
-        <System.ComponentModel.DefaultValue(0)>
         Public Property DataboxColourBorder() As Color
 
         <System.ComponentModel.Description("DataboxColourSetting")>
@@ -42,12 +38,10 @@ Namespace GlobalizedPropertyGrid
 
         <System.ComponentModel.Description("GridSheet")>
         <System.ComponentModel.Category("Colours")>
-        <System.ComponentModel.DefaultValue(0)>
         Public Property GridSheet() As Color
 
         <System.ComponentModel.Description("ColourTextData")>
         <System.ComponentModel.Category("Colours")>
-        <System.ComponentModel.DefaultValue(0)>
         Public Property ColourTextData() As Color
 
         ''' <summary>
@@ -56,27 +50,22 @@ Namespace GlobalizedPropertyGrid
         ''' </summary>
         <System.ComponentModel.Description("ColourTextBackground")>
         <System.ComponentModel.Category("Text Options")>
-        <System.ComponentModel.DefaultValue(0)>
         Public Property ColourTextBackground() As Color
 
         <System.ComponentModel.Description("ColourTextAirway")>
-        <System.ComponentModel.DefaultValue(0)>
         <System.ComponentModel.Category("Colours")>
         Public Property ColourTextAirway() As Color
 
         <System.ComponentModel.Description("ColourTextNode")>
-        <System.ComponentModel.DefaultValue(0)>
         <System.ComponentModel.Category("Colours")>
         Public Property ColourTextNode() As Color
 
         <System.ComponentModel.Description("SelectionColour")>
         <System.ComponentModel.Category("Colours")>
-        <System.ComponentModel.DefaultValue(0)>
         Public Property SelectionColour() As Color
 
         <System.ComponentModel.Description("AirwayDrawingGuideColour")>
         <System.ComponentModel.Category("Colours")>
-        <System.ComponentModel.DefaultValue(0)>
         Public Property AirwayDrawingGuideColour() As Color
 
         <System.ComponentModel.Description("Brightness")>
@@ -92,17 +81,14 @@ Namespace GlobalizedPropertyGrid
 
         <System.ComponentModel.Description("NorthArrowColour")>
         <System.ComponentModel.Category("Colours")>
-        <System.ComponentModel.DefaultValue(0)>
         Public Property NorthArrowColour() As Color
 
         <System.ComponentModel.Description("EastArrowColour")>
         <System.ComponentModel.Category("Colours")>
-        <System.ComponentModel.DefaultValue(0)>
         Public Property EastArrowColour() As Color
 
         <System.ComponentModel.Description("UpArrowColour")>
         <System.ComponentModel.Category("Colours")>
-        <System.ComponentModel.DefaultValue(0)>
         Public Property UpArrowColour() As Color
 
         <System.ComponentModel.Description("RESETME")>
