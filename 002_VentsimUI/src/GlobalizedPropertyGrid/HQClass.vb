@@ -119,17 +119,17 @@ Namespace GlobalizedPropertyGrid
         ''' <summary>
         ''' Colour properties have no initializer, so they start as Color.Empty until set.
         ''' </summary>
-        <Category("DynamicScriptsVentLog"), Description("VentlogTextColour"), DefaultValue(0)>
+        <Category("DynamicScriptsVentLog"), Description("VentlogTextColour")>
         Public Property VentlogTextColour As System.Drawing.Color
 
-        <Category("DynamicScriptsVentLog"), Description("DynamicSensorTextColour"), DefaultValue(0)>
+        <Category("DynamicScriptsVentLog"), Description("DynamicSensorTextColour")>
         Public Property DynamicSensorTextColour As System.Drawing.Color
 
 
-        <Category("DynamicScriptsVentLog"), Description("DynamicSensorBackColour"), DefaultValue(0)>
+        <Category("DynamicScriptsVentLog"), Description("DynamicSensorBackColour")>
         Public Property DynamicSensorBackColour As System.Drawing.Color
 
-        <Category("DynamicScriptsVentLog"), Description("VentlogBackColour"), DefaultValue(0)>
+        <Category("DynamicScriptsVentLog"), Description("VentlogBackColour")>
         Public Property VentlogBackColour As System.Drawing.Color
 
         <Category("DynamicScriptsVentLog"), Description("LabelColorGradient"), DefaultValue(False)>
