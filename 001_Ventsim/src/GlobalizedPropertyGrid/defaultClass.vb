@@ -501,19 +501,19 @@ Namespace GlobalizedPropertyGrid
 		Public Property ShowMinSize As Integer
 
 		''' <summary>
-		''' The four colour properties start as an empty Color until assigned, since the
-		''' auto-properties take no value from DefaultValue.
+		''' The four colour properties start as an empty Color until assigned. They have no
+		''' DefaultValue, so the grid offers no Reset for them.
 		''' </summary>
-		<Category("LiveViewVentLog"), Description("VentlogTextColour"), DefaultValue(0)>
+		<Category("LiveViewVentLog"), Description("VentlogTextColour")>
 		Public Property VentlogTextColour As System.Drawing.Color
 
-		<Category("LiveViewVentLog"), Description("LiveViewTextColour"), DefaultValue(0)>
+		<Category("LiveViewVentLog"), Description("LiveViewTextColour")>
 		Public Property LiveViewTextColour As System.Drawing.Color
 
-		<Category("LiveViewVentLog"), Description("LiveViewBackColour"), DefaultValue(0)>
+		<Category("LiveViewVentLog"), Description("LiveViewBackColour")>
 		Public Property LiveViewBackColour As System.Drawing.Color
 
-		<Category("LiveViewVentLog"), Description("VentlogBackColour"), DefaultValue(0)>
+		<Category("LiveViewVentLog"), Description("VentlogBackColour")>
 		Public Property VentlogBackColour As System.Drawing.Color
 
 		<Category("LiveViewVentLog"), Description("LabelColorGradient"), DefaultValue(False)>
