@@ -101,6 +101,8 @@ Namespace UI
         <InlineData(GetType(clsSimVentilationAirMethane), "FlaringEfficiency", "95")>
         <InlineData(GetType(clsCoordinates), "CoordinateRangeEasting", "0")>
         <InlineData(GetType(clsEscapeRouteSettings), "SmokeFactor", 1.4F)>
+        <InlineData(GetType(clsSimEnvironment), "RockDensity", "2700")>
+        <InlineData(GetType(clsSimHeat), "HeatDivisionsMin", 0)>
         Public Sub ResetGivesTheDefaultTheGridShowsAsUnchanged(pageType As Type, name As String, expected As Object)
             Dim page = Activator.CreateInstance(pageType)
             Dim pd = TypeDescriptor.GetProperties(page)(name)
