@@ -26,7 +26,7 @@ Public Class clsCoordinates
     ''' </summary>
     <System.ComponentModel.Category("Graphics"),
      System.ComponentModel.Description("LevelRange"),
-     System.ComponentModel.DefaultValue(10)>
+     System.ComponentModel.DefaultValue("10")>
     Public Property LevelRange As String
 
     ''' <summary>
@@ -38,38 +38,38 @@ Public Class clsCoordinates
     ''' Coordinates are kept as text, so callers must parse them before any arithmetic.
     ''' </summary>
     <System.ComponentModel.Category("ModelCoordinates"),
-    System.ComponentModel.DefaultValue(0),
+    System.ComponentModel.DefaultValue("0"),
     System.ComponentModel.Description("CoordinateCentreEasting")>
     Public Property CoordinateCentreEasting As String
 
 
     <System.ComponentModel.Category("ModelCoordinates"),
-     System.ComponentModel.DefaultValue(0),
+     System.ComponentModel.DefaultValue("0"),
      System.ComponentModel.Description("CoordinateCentreNorthing")>
     Public Property CoordinateCentreNorthing As String
 
     <System.ComponentModel.Category("ModelCoordinates"),
-     System.ComponentModel.DefaultValue(0),
+     System.ComponentModel.DefaultValue("0"),
      System.ComponentModel.Description("CoordinateCentreElevation")>
     Public Property CoordinateCentreElevation As String
 
     <System.ComponentModel.Category("ModelCoordinates"),
-     System.ComponentModel.DefaultValue(0),
+     System.ComponentModel.DefaultValue("0"),
      System.ComponentModel.Description("CoordinateRangeElevation")>
     Public Property CoordinateRangeElevation As String
 
     <System.ComponentModel.Category("ModelCoordinates"),
-     System.ComponentModel.DefaultValue(0),
+     System.ComponentModel.DefaultValue("0"),
      System.ComponentModel.Description("CoordinateRangeNorthing")>
     Public Property CoordinateRangeNorthing As String
 
     <System.ComponentModel.Category("ModelCoordinates"),
-     System.ComponentModel.DefaultValue(False),
+     System.ComponentModel.DefaultValue("0"),
      System.ComponentModel.Description("CoordinateRangeEasting")>
     Public Property CoordinateRangeEasting As String
 
     <System.ComponentModel.Category("ModelCoordinates"),
-     System.ComponentModel.DefaultValue(10),
+     System.ComponentModel.DefaultValue("10"),
      System.ComponentModel.Description("SpacingGrid")>
     Public Property SpacingGrid As String
 
