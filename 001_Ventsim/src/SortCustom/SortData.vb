@@ -55,31 +55,8 @@ Namespace SortCustom
             ' Compares just the end time. 
             '------------------------------------------------------------
             '----for a particular selection set
-            If x.dateEnd > y.dateEnd Then Return 1
-            If x.dateEnd < y.dateEnd Then Return -1
-            If x.dateStartDynamics > y.dateEnd Then Return 0
-            ' Only entries with equal end dates reach the checks below, so each of them
-            ' compares equal and the order stays by dateEnd.
-            If x.dateEnd < y.dateStartDynamics Then Return 0
-            ' If either entry has PlankDim, PlankFS or PlankRamp set, the pair (with equal end
-            ' dates) compares equal.
-            If x.PlankDim Then Return 0
-            If x.PlankFS Then Return 0
-            If y.PlankDim Then Return 0
-            If y.PlankFS Then Return 0
-            If x.PlankRamp Then Return 0
-            If y.PlankRamp Then Return 0
-
-
-            ' Overlapping, unflagged entries sort ascending by dateEnd, so the one ending first
-            ' comes first.
-            If x.dateEnd > y.dateEnd Then
-                Return 1
-            ElseIf x.dateEnd < y.dateEnd Then
-                Return -1
-            Else
-                Return 0
-            End If
+            ' Ascending by dateEnd, so the one ending first comes first.
+            Return x.dateEnd.CompareTo(y.dateEnd)
         End Function
     End Class
 
