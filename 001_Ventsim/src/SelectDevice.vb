@@ -27,30 +27,10 @@ Public Class SelectDevice
             ' throws.
             Dim sd As SmartDevice = x
             Dim li As New ListViewItem()
-            ' This is the filter key, not the shown text: the name plus the comment, or the index
-            ' when the comment is blank. For example, "Fan" with index 3 gives "Fan_3".
-            Dim _nme As String = sd.Name.Trim
-
-            If Not String.IsNullOrWhiteSpace(sd.comment) Then
-                _nme &= "_" & sd.comment.Trim()
-            Else
-                _nme &= "_" & sd.Index
-            End If
 
             li.Text = sd.GetFormattedName()
             li.Tag = sd
-
-            If sd.used = False Then
-                li.ForeColor = Color.DarkGreen
-            Else
-                li.ForeColor = Color.DarkRed
-            End If
-
-            ' Devices that fail the filter stay listed but are greyed out.
-            If Not CheckFilter(_nme) Then
-                li.ForeColor = Color.LightGray
-
-            End If
+            li.ForeColor = ItemColour(sd, CheckFilter(FilterKey(sd)))
 
             ' The shared option decides whether used devices are listed too.
             If mIsMain.mOptionsManager.mDeviceBrowser.ShowAllDevices Then
@@ -67,6 +47,31 @@ Public Class SelectDevice
 
     End Sub
 
+    ''' <summary>
+    ''' The filter key, not the shown text: the name plus the comment, or the index when the
+    ''' comment is blank. For example, "Fan" with index 3 gives "Fan_3".
+    ''' </summary>
+    Private Function FilterKey(ByVal sd As SmartDevice) As String
+        Dim _nme As String = sd.Name.Trim
+
+        If Not String.IsNullOrWhiteSpace(sd.comment) Then
+            _nme &= "_" & sd.comment.Trim()
+        Else
+            _nme &= "_" & sd.Index
+        End If
+        Return _nme
+    End Function
+
+    ''' <summary>
+    ''' Free devices show green and used ones red; devices that fail the filter stay listed but
+    ''' are greyed out.
+    ''' </summary>
+    Private Function ItemColour(ByVal sd As SmartDevice, ByVal matchesFilter As Boolean) As Color
+        If Not matchesFilter Then Return Color.LightGray
+        If sd.used = False Then Return Color.DarkGreen
+        Return Color.DarkRed
+    End Function
+
     Private Sub SelectDevice_Deactivate()
     End Sub
 
@@ -81,22 +86,11 @@ Public Class SelectDevice
         FilterInProgress = True
         For Each li As ListViewItem In ListView1.Items
             Dim sd As SmartDevice = DirectCast(li.Tag, SmartDevice)
-            Dim _nme As String = sd.Name.Trim
-            If Not String.IsNullOrWhiteSpace(sd.comment) Then
-                _nme &= "_" & sd.comment.Trim()
-            Else
-                _nme &= "_" & sd.Index
-            End If
-            If CheckFilter(_nme) Then
-                If sd.used = False Then
-                    li.ForeColor = Color.DarkGreen
-                Else
-                    li.ForeColor = Color.DarkRed
-                End If
+            Dim matches As Boolean = CheckFilter(FilterKey(sd))
+            li.ForeColor = ItemColour(sd, matches)
+            If matches Then
                 ' PopDevice holds an entry in orgState for every listed item's text.
                 li.Checked = orgState(li.Text)
-            Else
-                li.ForeColor = Color.LightGray
             End If
         Next
 
