@@ -247,6 +247,11 @@ Public Class Spreadsheet
     ''' Does nothing when TheApp.SpreadSheet is Nothing, and lastSelectionSpot then keeps its old
     ''' value.
     ''' </summary>
+    ''' <summary>The RaKey (airway key) of each data row among these row handles.</summary>
+    Private Function AirwayKeys(rowHandles As Integer()) As Int32()
+        Return rowHandles.Where(Function(h) h >= 0).Select(Function(h) CInt(gridView.GetRowCellValue(h, "RaKey"))).ToArray()
+    End Function
+
     Public Sub SaveStateSpreadsheet(Optional addFanNameAsFilter As Boolean = False, Optional addResistanceNameAsFilter As Boolean = False)
 
         ' Save the state of the spreadsheet
@@ -263,7 +268,7 @@ Public Class Spreadsheet
 
             ' Set the last selection spot to any selected airways
             If selectedRows IsNot Nothing AndAlso selectedRows.Length > 0 Then
-                Me.lastSelectionSpot = selectedRows.Where(Function(h) h >= 0).Select(Function(h) CInt(gridView.GetRowCellValue(h, "RaKey"))).ToArray()
+                Me.lastSelectionSpot = AirwayKeys(selectedRows)
             End If
 
             SS.EndUpdate()
@@ -364,7 +369,7 @@ Public Class Spreadsheet
 
         ' Set the last selection spot to any selected airways
         If selectedRows IsNot Nothing AndAlso selectedRows.Length > 0 Then
-            Me.lastSelectionSpot = selectedRows.Where(Function(h) h >= 0).Select(Function(h) CInt(gridView.GetRowCellValue(h, "RaKey"))).ToArray()
+            Me.lastSelectionSpot = AirwayKeys(selectedRows)
         End If
 
         If TheApp.SpreadSheet.ActiveView.ExpandedRows IsNot Nothing Then
