@@ -287,34 +287,28 @@ Public Class TypeTextItem
     End Property
 
     ''' <summary>
-    ''' Used as a set: every value is True and only the keys matter. It stays Nothing until AddGuid
-    ''' or AddGuids runs.
+    ''' Used as a set: every value is True and only the keys matter.
     ''' </summary>
-    Private _linkedAirway As Dictionary(Of Guid, Boolean)
+    Private _linkedAirway As New Dictionary(Of Guid, Boolean)
 
     Public Sub AddGuid(ByVal guid As Guid)
-        If _linkedAirway Is Nothing Then _linkedAirway = New Dictionary(Of Guid, Boolean)
         ' Duplicate guids are ignored, so adding the same airway twice does not throw.
         If Not _linkedAirway.ContainsKey(guid) Then _linkedAirway.Add(guid, True)
     End Sub
     Public Sub AddGuids(ByVal guids As List(Of Guid))
-        If _linkedAirway Is Nothing Then _linkedAirway = New Dictionary(Of Guid, Boolean)
         ' guids must not be Nothing, or the loop throws.
         For Each linkGuid As Guid In guids
             If Not _linkedAirway.ContainsKey(linkGuid) Then _linkedAirway.Add(linkGuid, True)
         Next
     End Sub
     Public Sub RemoveGuid(ByVal guid As Guid)
-        ' The dictionary is only created by AddGuid or AddGuids; before that there is nothing to
-        ' remove. ClearGuids alone does not create it.
-        If _linkedAirway IsNot Nothing AndAlso _linkedAirway.ContainsKey(guid) Then _linkedAirway.Remove(guid)
+        If _linkedAirway.ContainsKey(guid) Then _linkedAirway.Remove(guid)
     End Sub
     Public Sub ClearGuids()
-        If _linkedAirway IsNot Nothing Then _linkedAirway.Clear()
+        _linkedAirway.Clear()
     End Sub
     Public Function IsIncluded(ByVal guid As Guid) As Boolean
-        ' Returns False while the dictionary does not exist yet.
-        Return _linkedAirway IsNot Nothing AndAlso _linkedAirway.ContainsKey(guid)
+        Return _linkedAirway.ContainsKey(guid)
     End Function
 
     Private _dynamicMessage As String
@@ -339,11 +333,11 @@ Public Class TypeTextItem
     Public Function AirwayGuids() As Guid()
         ' ToArray returns a new array, so later adds or removes do not change an array already
         ' returned.
-        Return If(_linkedAirway Is Nothing, New Guid() {}, _linkedAirway.Keys.ToArray)
+        Return _linkedAirway.Keys.ToArray
     End Function
 
     Public Function AirwayGuidList() As List(Of Guid)
-        Return If(_linkedAirway Is Nothing, New List(Of Guid), _linkedAirway.Keys.ToList)
+        Return _linkedAirway.Keys.ToList
     End Function
 #End Region
 
