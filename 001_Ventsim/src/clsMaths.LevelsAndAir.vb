@@ -59,13 +59,14 @@ Partial Public Class clsMaths
 
             Dim x, id, newid As Integer
             Dim mx As Integer = -1
+            Dim last As Integer = original.Length - 1 ' last filled entry; new names go after it
             Dim found As Boolean
 
             ReDim Preserve original(original.Length - 1 + merged.Length)
             For x = 0 To merged.Length - 1
                 found = False
                 If x < merged.Length Then
-                    For newid = 0 To original.Length - 1 ' search loops for the new level  (only one work) and old level (merging this with othter file into that file)
+                    For newid = 0 To last ' search loops for the new level  (only one work) and old level (merging this with othter file into that file)
 
 
                         If original(newid).name = merged(x).name Then ' found the old level location to change to
@@ -76,12 +77,13 @@ Partial Public Class clsMaths
                     Next
                 End If
                 If found = False Then
-                    mx += 1
+                    last += 1
+                    mx = last
                 End If
                 mx = (mx + original.Length) Mod original.Length
                 original(mx) = merged(x)
             Next
-            ReDim Preserve original(mx)
+            ReDim Preserve original(last)
             For Y = 0 To original.Length - 1
                 original(Y).index = Y
             Next

@@ -618,12 +618,13 @@ Partial Public Class clsMaths
         Try
             Dim x, newid As Integer
             Dim mx As Integer = -1
+            Dim last As Integer = original.Length - 1 ' last filled entry; new names go after it
             Dim found As Boolean
 
             ReDim Preserve original(original.Length - 1 + merged.Length)
             For x = 0 To merged.Length - 1
                 found = False
-                For newid = 0 To original.Length - 1 ' searchloop for the new combust and old combust (merging this with othter file into that file)
+                For newid = 0 To last ' searchloop for the new combust and old combust (merging this with othter file into that file)
                     If original(newid).name = merged(x).name Then ' found the old combust location to change to
                         mx = newid ' mix is location of old to remap to.
                         found = True
@@ -631,12 +632,13 @@ Partial Public Class clsMaths
                     End If
                 Next
                 If found = False Then
-                    mx += 1
+                    last += 1
+                    mx = last
                 End If
                 mx = (mx + original.Length) Mod original.Length
                 original(mx) = merged(x)
             Next
-            ReDim Preserve original(mx)
+            ReDim Preserve original(last)
             For Y = 0 To original.Length - 1
                 original(Y).index = Y
             Next

@@ -78,6 +78,18 @@ Namespace Core
             Assert.Equal({0, 1, 2}, merged.Select(Function(c) c.index))
         End Sub
 
+        ' A new name met before any known one goes after the original entries, which all stay.
+        <Fact>
+        Public Sub CombustiblesAndLevelsMergedWithANewNameFirstKeepEveryOriginal()
+            Dim a = {New TypeCombustibles With {.name = "diesel"}, New TypeCombustibles With {.name = "wood"}, New TypeCombustibles With {.name = "coal"}}
+            Dim b = {New TypeCombustibles With {.name = "rubber"}, New TypeCombustibles With {.name = "wood"}}
+            Assert.Equal({"diesel", "wood", "coal", "rubber"}, m.MergeCombustArray(a, b).Select(Function(c) c.name))
+            Dim levels = m.mergeArray({New VentsimObjects.Level With {.name = "L1"}, New VentsimObjects.Level With {.name = "L2"}, New VentsimObjects.Level With {.name = "L3"}},
+                                      {New VentsimObjects.Level With {.name = "L4"}, New VentsimObjects.Level With {.name = "L2"}})
+            Assert.Equal({"L1", "L2", "L3", "L4"}, levels.Select(Function(l) l.name))
+            Assert.Equal({0, 1, 2, 3}, levels.Select(Function(l) l.index))
+        End Sub
+
         <Fact>
         Public Sub BarometricPressureFallsWithElevation()
             Assert.Equal(101035.0F, m.BaroPressure(0.0F))

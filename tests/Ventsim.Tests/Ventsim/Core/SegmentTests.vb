@@ -46,6 +46,13 @@ Namespace Core
         End Sub
 
         <Fact>
+        Public Sub MergedPresetsWithANewNameFirstKeepEveryOriginal()
+            Dim merged = m.mergeArray({New typePresetHeat With {.name = "A"}, New typePresetHeat With {.name = "B"}, New typePresetHeat With {.name = "C"}},
+                                      {New typePresetHeat With {.name = "D"}, New typePresetHeat With {.name = "B"}})
+            Assert.Equal({"A", "B", "C", "D"}, merged.Select(Function(p) p.name))
+        End Sub
+
+        <Fact>
         Public Sub SegmentPairsKeyByTheirCrossTermsAndCompareInOrder()
             Dim d As New VectorDuo(1, New Vector3(1, 0, 0), New Vector3(0, 1, 0))
             Dim r As New VectorDuo(1, d.p2, d.p1)
