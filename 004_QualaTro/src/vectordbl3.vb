@@ -128,11 +128,12 @@ Public Structure vectordbl3
     End Function
 
     ''' <summary>
-    ''' Compares each component's magnitude within toleranceFactor and ignores signs. (2,-3,0) and
-    ''' (-2,3,1) pass with tolerance 1, while (1,0,0) and (3,0,0) do not.
+    ''' True when the two directions, either way round, are at most toleranceFactor degrees apart;
+    ''' lengths do not count. (1,0,0) and (-3,0,0) pass, while (1,1,0) and (1,-1,0) do not.
     ''' </summary>
     Public Shared Function areVectorsParallel(ByVal a As vectordbl3, ByVal b As vectordbl3, Optional ByVal toleranceFactor As Integer = 1) As Boolean
-        Return Math.Abs(Math.Abs(a.x) - Math.Abs(b.x)) <= toleranceFactor AndAlso Math.Abs(Math.Abs(a.y) - Math.Abs(b.y)) <= toleranceFactor AndAlso Math.Abs(Math.Abs(a.z) - Math.Abs(b.z)) <= toleranceFactor
+        Dim cross As New vectordbl3(a.y * b.z - a.z * b.y, a.z * b.x - a.x * b.z, a.x * b.y - a.y * b.x)
+        Return cross.Length <= a.Length * b.Length * Math.Sin(toleranceFactor * Math.PI / 180)
     End Function
 
 End Structure

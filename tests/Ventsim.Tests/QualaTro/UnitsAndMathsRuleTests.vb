@@ -82,6 +82,13 @@ Namespace QualaTro
         End Sub
 
         <Fact>
+        Public Sub ParallelMeansSameDirectionWhateverTheLength()
+            Assert.True(vectordbl3.areVectorsParallel(New vectordbl3(1, 0, 0), New vectordbl3(3, 0, 0)))
+            Assert.True(vectordbl3.areVectorsParallel(New vectordbl3(2, 4, 0), New vectordbl3(-5, -10, 0)))
+            Assert.False(vectordbl3.areVectorsParallel(New vectordbl3(1, 1, 0), New vectordbl3(1, -1, 0)))
+        End Sub
+
+        <Fact>
         Public Sub ErfIsOddAndMatchesTables()
             Dim m As New Maths
             Assert.Equal(0.0, m.Erf(0), 9)
