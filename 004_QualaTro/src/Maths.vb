@@ -265,11 +265,13 @@ Public Class Maths
 
 		wetBulbGuess = dryBulb
 
-		While (Math.Abs(atmHumidityRatio - xmoist) > accuracy)
+		' The guess only falls, so the moisture only falls. Stop once it is no longer above the
+		' target by more than accuracy: one 0.05 °C step can jump over the whole band.
+		While (atmHumidityRatio - xmoist > accuracy)
 			wetBulbGuess = wetBulbGuess - 0.05
 			atmHumidityRatio = PsycroGetTemps(wetBulbGuess, dryBulb, bPressure, 0, 0).Xmoist
 			cnt += 1
-			' The iteration cap means the loop always ends after about 1000 passes.
+			' The iteration cap means the loop ends after at most about 1000 passes.
 			If cnt > 1000 Then
 				Exit While
 			End If
