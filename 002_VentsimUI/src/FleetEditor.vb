@@ -25,7 +25,7 @@ Public Class FleetEditor
     ''' </summary>
     Public ReadOnly Property Fleet As Fleet
 
-    Private ReadOnly DieselFleets As List(Of Fleet)
+    Private ReadOnly DieselFleets As New List(Of Fleet)
 
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs)
