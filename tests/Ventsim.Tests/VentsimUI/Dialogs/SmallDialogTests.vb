@@ -102,5 +102,16 @@ Namespace Dialogs
                 Assert.Empty(given)
             End Using
         End Sub
+
+        ' OK closes the note and reports OK, as Cancel closes it and reports Cancel.
+        <Fact>
+        Public Sub FileNoteOkClosesTheNoteWithOk()
+            Using d As New dlgFileNote With {.messageToShow = "Fan 3 replaced", .titleToShow = "Note"}
+                d.Show()
+                d.OK_Button.PerformClick()
+                Assert.False(d.Visible)
+                Assert.Equal(DialogResult.OK, d.DialogResult)
+            End Using
+        End Sub
     End Class
 End Namespace
