@@ -74,14 +74,14 @@ Partial Public Class ShowGoalSeekMatrix
             Dim row = matrix(i)
 
             ' Only the grade and the entries from index 2 onward are copied; row(1) is left
-            ' out here.
+            ' out, so the values fill Grade and the target columns exactly.
             rowValues.Add(row(0)) ' grade
             For j As Integer = 2 To row.Count - 1
                 rowValues.Add(row(j))
             Next
 
-            ' The full row, including index 1, is what gets written to the grid.
-            resultsMatrix.Add(row)
+            ' These copied values, without index 1, are what gets written to the grid.
+            resultsMatrix.Add(rowValues)
 
             ' Check if this is the best grade so far
             If row(0) > bestGrade Then

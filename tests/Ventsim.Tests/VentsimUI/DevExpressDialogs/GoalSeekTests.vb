@@ -19,9 +19,10 @@ Namespace UI.DevExpressDialogs
                 Assert.Equal("Adjuster2", view.Columns("Adjusters").Caption)
                 Assert.Equal(2, view.RowCount)
                 Assert.Equal(2, CInt(view.GetRowCellValue(1, "Adjusters")))
-                ' a row's values fill the columns from Grade on: grade first
+                ' a row's values fill the columns from Grade on: grade first, then the target
+                ' values, its second entry left out
                 Assert.Equal(0.8, CDbl(view.GetRowCellValue(1, "Grade")))
-                Assert.Equal(2.2, CDbl(view.GetRowCellValue(1, "Column4")))
+                Assert.Equal({2.1, 2.2, 2.3}, {"Column2", "Column3", "Column4"}.Select(Function(f) CDbl(view.GetRowCellValue(1, f))))
             End Using
         End Sub
 
