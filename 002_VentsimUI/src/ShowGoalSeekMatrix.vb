@@ -30,7 +30,7 @@ Partial Public Class ShowGoalSeekMatrix
     ''' With 2 targets these are Column2 to Column7.
     ''' </summary>
     Private Sub PopulateMatrix(matrix As List(Of List(Of Double)), adjusterIndices As List(Of Integer), targetIndices As List(Of Integer), targetNames As List(Of String))
-        Dim rowEditor = New RepositoryItemLookUpEdit() With {.ShowDropDown = ShowDropDown.Never}
+        Dim rowEditor = New RepositoryItemTextEdit()
         GridViewMatrix.Columns.Add(Application.CreateColumn("Adjuster", "Adjusters", 200))
         GridViewMatrix.Columns.Add(Application.CreateColumn("Grade", "Grade", 50))
         GridViewMatrix.Columns("Grade").AppearanceCell.BackColor = Color.Black

@@ -15,7 +15,7 @@ Public Class SlowSolveForm
     End Sub
 
     Public Sub PopulateGrid(ByVal multiData As MultiGoalSeekData)
-        Dim editors = New RepositoryItemLookUpEdit() With {.ShowDropDown = ShowDropDown.Never}
+        Dim editors = New RepositoryItemTextEdit()
         colName.ColumnEdit = editors
         GridViewTargetCombinations.Columns("Adjusters").Caption = "Adjuster Combination"
         ' The field names Adjusters and Status must match members of the combination items, or
