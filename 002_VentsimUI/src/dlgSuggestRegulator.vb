@@ -11,8 +11,8 @@ Public Class dlgSuggestRegulator
     Public currentRegulator As Integer
 
     ''' <summary>
-    ''' The four lists are kept as the same instances the caller passed, not copies. uniques may be
-    ''' Nothing, but filling the combo indexes it in step with r. When the orifice_area check fails,
+    ''' The four lists are kept as the same instances the caller passed, not copies. Without uniques
+    ''' the rows are numbered by their place in r, from 0. When the orifice_area check fails,
     ''' the dialog shows a message, is hidden and leaves its lists unset.
     ''' </summary>
     Public Sub New(ByRef r As List(Of Double), ByRef den As List(Of Double), ByRef area As List(Of Double), ByRef opening As List(Of Double), Optional ByRef uniques As List(Of Integer) = Nothing, Optional forAutoRegulator As Boolean = False)
@@ -29,7 +29,7 @@ Public Class dlgSuggestRegulator
             lblIntro.Text = "Please select a regulator of specific orifice area to change." & vbNewLine & vbNewLine & "At the current openings, this resistance material would give a 50% reduction in velocity:"
 
 
-            Me.uniques = uniques
+            Me.uniques = If(uniques, Enumerable.Range(0, r.Count).ToList())
             Me.resistance = r
             Me.opening = opening
             Me.area = area

@@ -26,6 +26,25 @@ Namespace Dialogs
             End Using
         End Sub
 
+        ' Without a uniques list the rows are numbered by their place in the list, and OK returns
+        ' the chosen place.
+        <Fact>
+        Public Sub SuggestRegulatorWithoutUniquesNumbersRowsByPlace()
+            SimData.Regulators(vSimConst.ITEM_NONE).orifice_area = "2.5"
+            Dim r As New List(Of Double) From {3.0, 0.25}
+            Dim den As New List(Of Double) From {1.2, 1.2}
+            Dim area As New List(Of Double) From {10, 12}
+            Dim opening As New List(Of Double) From {50, 100}
+            Using d As New dlgSuggestRegulator(r, den, area, opening)
+                d.Show()
+                Assert.Equal(2, d.cmbRegulator.Items.Count)
+                Assert.Equal("0.0", d.cmbRegulator.Text)
+                d.cmbRegulator.SelectedIndex = 1
+                d.OK_Button.PerformClick()
+                Assert.Equal(1, d.currentRegulator)
+            End Using
+        End Sub
+
         ' Typing keeps only what a number may hold, and the unit labels sit right of their boxes.
         <Fact>
         Public Sub FanLossKeepsDigitsAndPlacesUnitLabels()
