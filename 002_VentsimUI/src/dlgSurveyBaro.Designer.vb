@@ -390,7 +390,7 @@ Partial Class dlgSurveyBaro
         ' 
         ' txtRHLow
         ' 
-        txtRHLow.Location = New Point(127, 57)
+        txtRHLow.Location = New Point(127, 36)
         txtRHLow.Name = "txtRHLow"
         txtRHLow.Size = New Size(73, 23)
         txtRHLow.TabIndex = 43
@@ -398,6 +398,7 @@ Partial Class dlgSurveyBaro
         ' grpLower
         ' 
         grpLower.BackColor = Color.Transparent
+        grpLower.Controls.Add(txtRHLow)
         grpLower.Controls.Add(txtElevation2)
         grpLower.Controls.Add(txtPressureLower)
         grpLower.Controls.Add(lblFriction)

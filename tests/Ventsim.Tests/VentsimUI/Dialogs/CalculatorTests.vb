@@ -93,5 +93,18 @@ Namespace Dialogs
                 Assert.True(d.txtLength.Visible)
             End Using
         End Sub
+
+        ' The exit point's humidity box is shown in the exit group, clear of the group's other boxes.
+        <Fact>
+        Public Sub SurveyBaroShowsTheExitHumidityBox()
+            Using d As New dlgSurveyBaro()
+                d.Show()
+                Assert.Same(d.grpLower, d.txtRHLow.Parent)
+                Assert.True(d.txtRHLow.Visible)
+                For Each c As Control In d.grpLower.Controls
+                    If c IsNot d.txtRHLow Then Assert.False(c.Bounds.IntersectsWith(d.txtRHLow.Bounds), c.Name)
+                Next
+            End Using
+        End Sub
     End Class
 End Namespace
