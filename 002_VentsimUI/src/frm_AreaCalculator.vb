@@ -40,56 +40,56 @@ Public Class frm_AreaCalculator
         If (UnitsSetting.SelectedItem = "Metric" And IsMetric = False) Then
             ' 0.3048 m per ft, e.g. 10 ft becomes 3.048 m. Subtractions are areas, so they take
             ' the factor twice: 100 sq ft becomes 9.290304 sq m.
-            Width1.Text = Width1.Text * 0.3048
-            Height1.Text = Height1.Text * 0.3048
-            Subtractions1.Text = Subtractions1.Text * 0.3048 * 0.3048
+            If ValidateNumber(Width1.Text) Then Width1.Text = Width1.Text * 0.3048
+            If ValidateNumber(Height1.Text) Then Height1.Text = Height1.Text * 0.3048
+            If ValidateNumber(Subtractions1.Text) Then Subtractions1.Text = Subtractions1.Text * 0.3048 * 0.3048
 
-            Width2.Text = Width2.Text * 0.3048
-            Height2.Text = Height2.Text * 0.3048
-            Subtractions2.Text = Subtractions2.Text * 0.3048 * 0.3048
+            If ValidateNumber(Width2.Text) Then Width2.Text = Width2.Text * 0.3048
+            If ValidateNumber(Height2.Text) Then Height2.Text = Height2.Text * 0.3048
+            If ValidateNumber(Subtractions2.Text) Then Subtractions2.Text = Subtractions2.Text * 0.3048 * 0.3048
 
-            Width3.Text = Width3.Text * 0.3048
-            Height3.Text = Height3.Text * 0.3048
-            Subtractions3.Text = Subtractions3.Text * 0.3048 * 0.3048
+            If ValidateNumber(Width3.Text) Then Width3.Text = Width3.Text * 0.3048
+            If ValidateNumber(Height3.Text) Then Height3.Text = Height3.Text * 0.3048
+            If ValidateNumber(Subtractions3.Text) Then Subtractions3.Text = Subtractions3.Text * 0.3048 * 0.3048
 
             'Need to update the width and height values for cancel
-            SavedWidth1 = CSng(Width1.Text)
+            If ValidateNumber(Width1.Text) Then SavedWidth1 = CSng(Width1.Text)
             ' The saved values feed the area calculation, so they must be refreshed here or they
             ' would keep the old units.
-            SavedHeight1 = CSng(Height1.Text)
+            If ValidateNumber(Height1.Text) Then SavedHeight1 = CSng(Height1.Text)
 
-            SavedWidth2 = CSng(Width2.Text)
-            SavedHeight2 = CSng(Height2.Text)
+            If ValidateNumber(Width2.Text) Then SavedWidth2 = CSng(Width2.Text)
+            If ValidateNumber(Height2.Text) Then SavedHeight2 = CSng(Height2.Text)
 
-            SavedWidth3 = CSng(Width3.Text)
-            SavedHeight3 = CSng(Height3.Text)
+            If ValidateNumber(Width3.Text) Then SavedWidth3 = CSng(Width3.Text)
+            If ValidateNumber(Height3.Text) Then SavedHeight3 = CSng(Height3.Text)
 
             ' Set only after every box is converted, so the stored flag matches the values shown.
             IsMetric = True
 
 
         ElseIf (UnitsSetting.SelectedItem = "English" And IsMetric = True) Then
-            Width1.Text = Width1.Text / 0.3048
-            Height1.Text = Height1.Text / 0.3048
-            Subtractions1.Text = Subtractions1.Text / 0.3048 / 0.3048
+            If ValidateNumber(Width1.Text) Then Width1.Text = Width1.Text / 0.3048
+            If ValidateNumber(Height1.Text) Then Height1.Text = Height1.Text / 0.3048
+            If ValidateNumber(Subtractions1.Text) Then Subtractions1.Text = Subtractions1.Text / 0.3048 / 0.3048
 
-            Width2.Text = Width2.Text / 0.3048
-            Height2.Text = Height2.Text / 0.3048
-            Subtractions2.Text = Subtractions2.Text / 0.3048 / 0.3048
+            If ValidateNumber(Width2.Text) Then Width2.Text = Width2.Text / 0.3048
+            If ValidateNumber(Height2.Text) Then Height2.Text = Height2.Text / 0.3048
+            If ValidateNumber(Subtractions2.Text) Then Subtractions2.Text = Subtractions2.Text / 0.3048 / 0.3048
 
-            Width3.Text = Width3.Text / 0.3048
-            Height3.Text = Height3.Text / 0.3048
-            Subtractions3.Text = Subtractions3.Text / 0.3048 / 0.3048
+            If ValidateNumber(Width3.Text) Then Width3.Text = Width3.Text / 0.3048
+            If ValidateNumber(Height3.Text) Then Height3.Text = Height3.Text / 0.3048
+            If ValidateNumber(Subtractions3.Text) Then Subtractions3.Text = Subtractions3.Text / 0.3048 / 0.3048
 
             'Need to update the width and height values for cancel
-            SavedWidth1 = CSng(Width1.Text)
-            SavedHeight1 = CSng(Height1.Text)
+            If ValidateNumber(Width1.Text) Then SavedWidth1 = CSng(Width1.Text)
+            If ValidateNumber(Height1.Text) Then SavedHeight1 = CSng(Height1.Text)
 
-            SavedWidth2 = CSng(Width2.Text)
-            SavedHeight2 = CSng(Height2.Text)
+            If ValidateNumber(Width2.Text) Then SavedWidth2 = CSng(Width2.Text)
+            If ValidateNumber(Height2.Text) Then SavedHeight2 = CSng(Height2.Text)
 
-            SavedWidth3 = CSng(Width3.Text)
-            SavedHeight3 = CSng(Height3.Text)
+            If ValidateNumber(Width3.Text) Then SavedWidth3 = CSng(Width3.Text)
+            If ValidateNumber(Height3.Text) Then SavedHeight3 = CSng(Height3.Text)
 
             IsMetric = False
 

@@ -45,6 +45,18 @@ Namespace Dialogs
             End Using
         End Sub
 
+        ' Only the first row filled: switching units converts it and leaves the unused boxes empty.
+        <Fact>
+        Public Sub AreaCalculatorSwitchesUnitsWithUnusedRows()
+            Using f = Fill({"3", "2", "", "", "", "", "", "", ""})
+                f.UnitsSetting.SelectedItem = "English"
+                Assert.Equal(6 / 0.3048 / 0.3048, f.TotalAreaVal, 1)
+                Assert.Equal("", f.Width2.Text)
+                f.UnitsSetting.SelectedItem = "Metric"
+                Assert.Equal(6.0F, f.TotalAreaVal, 3)
+            End Using
+        End Sub
+
         ' The cylinder from a 0.5 m diameter and the ellipse from a 0.5 x 0.5 m base, both 2 m high.
         <Fact>
         Public Sub CavingBlastVolumesOfCylinderAndEllipse()
