@@ -120,16 +120,16 @@ Public Class frm_AreaCalculator
     Public Sub UpdateCalculatedValues()
         Dim TotalSubtractions As Single
 
-        ' Empty subtraction boxes count as zero.
-        If Subtractions1.Text <> "" Then
+        ' Subtraction boxes that are empty or not numbers count as zero.
+        If ValidateNumber(Subtractions1.Text) Then
             TotalSubtractions += Subtractions1.Text
         End If
 
-        If Subtractions2.Text <> "" Then
+        If ValidateNumber(Subtractions2.Text) Then
             TotalSubtractions += Subtractions2.Text
         End If
 
-        If Subtractions3.Text <> "" Then
+        If ValidateNumber(Subtractions3.Text) Then
             TotalSubtractions += Subtractions3.Text
         End If
 

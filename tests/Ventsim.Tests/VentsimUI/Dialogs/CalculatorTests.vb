@@ -57,6 +57,17 @@ Namespace Dialogs
             End Using
         End Sub
 
+        ' A subtraction box holding a part-typed number such as "." counts as zero until it is one.
+        <Fact>
+        Public Sub AreaCalculatorCountsPartTypedSubtractionAsZero()
+            Using f = Fill({"3", "2", "", "", "", "", "", "", ""})
+                f.Subtractions1.Text = "."
+                Assert.Equal(6.0F, f.TotalAreaVal, 3)
+                f.Subtractions1.Text = ".5"
+                Assert.Equal(5.5F, f.TotalAreaVal, 3)
+            End Using
+        End Sub
+
         ' The cylinder from a 0.5 m diameter and the ellipse from a 0.5 x 0.5 m base, both 2 m high.
         <Fact>
         Public Sub CavingBlastVolumesOfCylinderAndEllipse()
