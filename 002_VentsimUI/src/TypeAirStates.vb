@@ -147,11 +147,11 @@ Public Structure TypeAirStates
 	''' <summary>
 	''' The ideal gas law with 287.058 J/(kg·K), the gas constant for dry air. drybulbAvg must be
 	''' set first, and a value of 0 gives Infinity. For example, 101325 Pa at 293.15 K gives about
-	''' 1.204 kg/m3.
+	''' 1.204 kg/m3. The wet density adds the moisture that wetbulb gives, so set wetbulb first too.
 	''' </summary>
 	Public WriteOnly Property pressure As Double
 		Set(value As Double)
-			wetDensity = value
+			wetDensity = Psychrometrics.WetDensityWB(wetbulb - 273.15, drybulbAvg - 273.15, value)
 
 			dryDensity = value / (287.058 * drybulbAvg)
 		End Set

@@ -34,5 +34,14 @@ Namespace UI
             Assert.Equal("1.500,2.250,", s.ToStringFile(False, False))
         End Sub
 
+        ' Saturated air at 20 C and 101325 Pa weighs about 1.19 kg/m3, a little less than dry air.
+        <Fact>
+        Public Sub AirStatesPressureGivesWetDensityInKgPerM3()
+            Dim s As New Global.VentsimUI.TypeAirStates With {.allDrybulb = 293.15, .allWetbulb = 293.15}
+            s.pressure = 101325
+            Assert.Equal(1.204, s.dryDensity, 3)
+            Assert.InRange(s.wetDensity, 1.18, 1.2)
+        End Sub
+
     End Class
 End Namespace
