@@ -103,7 +103,7 @@ Public Class dlgAnnualFlywheelResults
             UpdateChartAirflowDistribution(lWorkingAlphaList)
             ' This is a second copy for the heat chart, so the airflow and heat charts never share
             ' one list instance.
-            Dim lAlphaListUpdated As List(Of Single) = lWorkingAlphaList.ToList()
+            Dim lAlphaListUpdated As List(Of Single) = lWorkingAlphaList?.ToList()
             UpdateChartHeatDistribution(lAlphaListUpdated, ClsSimulation.annualFlywheelData.AnnualWetBulbTemperature?.ToList())
 
             ' Reads averaged flywheel distribution from annual results database if the AnnualPreserveFlywheelData option is enabled

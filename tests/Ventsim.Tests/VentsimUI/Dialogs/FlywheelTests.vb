@@ -62,6 +62,20 @@ Namespace Dialogs
             End Using
         End Sub
 
+        ' With no alpha list yet, the refresh still fills the charts after the alpha charts.
+        <Fact>
+        Public Sub ResultsWithoutAlphaListStillFillTheEnergyChart()
+            Dim heat = Enumerable.Range(1, 2).Select(Function(i) Tuple.Create(CSng(i * 10), CSng(i), CSng(i * 2), CSng(i * 3))).ToList()
+            ClsSimulation.annualFlywheelData = New AnnualFlywheelDataType With {
+                .AlphaList = Nothing, .AnnualPreserveFlywheelData = True, .FlywheelResultType = FlywheelResultMode.AnnualAveragedResult,
+                .HeatDistribution = heat, .CoolerDistribution = heat, .FuelUse = heat}
+            Using d As New dlgAnnualFlywheelResults()
+                d.UpdateData()
+                Dim energy As Object = GetType(dlgAnnualFlywheelResults).GetProperty("ChartEnergyContent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+                Assert.Equal(2, CInt(energy.Series(3).Points.Count))
+            End Using
+        End Sub
+
         ' A variance is a difference: in imperial units 3.5 C shows as 6.3 F. Image Form shows the
         ' chart on the selected tab, here Fuel.
         <Fact>
