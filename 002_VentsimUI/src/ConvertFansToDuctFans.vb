@@ -31,12 +31,13 @@ Public Class ConvertFansToDuctFans
 
             ' Get curve points.
             Dim fanPoints As List(Of QualaTro.FanPointType) = fan.GetCurvePoints()
-            ' If 0 to but not including a point, do both 0 and the point 1 index.
+            ' Drop the points between point 0 and the first point no higher than it; a curve that
+            ' falls from point 0 keeps all its points.
             For i As Integer = 1 To fanPoints.Count - 1
                 Dim p As QualaTro.FanPointType = fanPoints(i)
                 Dim p0 As QualaTro.FanPointType = fanPoints(0)
                 If p0.pressure_kPa >= p.pressure_kPa Then
-                    fanPoints = New List(Of QualaTro.FanPointType) From {p}
+                    fanPoints.RemoveRange(1, i - 1)
                     Exit For
                 End If
             Next

@@ -61,13 +61,17 @@ Namespace Dialogs
             Assert.Equal(5, fan.fanData.curvePoints.Count)
         End Sub
 
-        ' A curve that starts at its highest pressure keeps only the first point below it, from (0, 0).
+        ' A curve that falls from its first point keeps all its points, from (0, 0); a curve that
+        ' rises from its first point loses the points up to the first one no higher than it.
         <Fact>
-        Public Sub GetDuctFansKeepsOnePointOfAFallingCurve()
+        Public Sub GetDuctFansKeepsAFallingCurveAndCutsARise()
             Dim ducts = ConvertFansToDuctFans.GetDuctFans(New List(Of VentsimObjects.Fan) From {
-                LibraryFan(TubeShapeType.Circular, {1, 3}, {2, 2}, {3, 1})})
-            Assert.Equal({0.0, 2.0}, ducts(0).Points.Select(Function(p) p.x))
-            Assert.Equal({0.0, 2.0}, ducts(0).Points.Select(Function(p) p.y))
+                LibraryFan(TubeShapeType.Circular, {1, 3}, {2, 2}, {3, 1}),
+                LibraryFan(TubeShapeType.Circular, {1, 2}, {2, 3}, {3, 1})})
+            Assert.Equal({0.0, 1.0, 2.0, 3.0}, ducts(0).Points.Select(Function(p) p.x))
+            Assert.Equal({0.0, 3.0, 2.0, 1.0}, ducts(0).Points.Select(Function(p) p.y))
+            Assert.Equal({0.0, 1.0, 3.0}, ducts(1).Points.Select(Function(p) p.x))
+            Assert.Equal({0.0, 2.0, 1.0}, ducts(1).Points.Select(Function(p) p.y))
         End Sub
     End Class
 End Namespace
