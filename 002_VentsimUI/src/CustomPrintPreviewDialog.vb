@@ -344,7 +344,7 @@ Public Class CustomPrintPreviewDialog
 
     Private Sub OnCancelPrint(ByVal sender As Object, ByVal e As EventArgs)
 
-        _preview.Dispose()
+        Close()
 
     End Sub
 

@@ -61,5 +61,17 @@ Namespace Dialogs
                 Assert.False(WireView.PrintView)
             End Using
         End Sub
+
+        ' The toolbar's Close button closes the window, preview and all.
+        <Fact>
+        Public Sub CloseButtonClosesThePreview()
+            Using d As New CustomPrintPreviewDialog()
+                d.Document = ThreePages()
+                d.Show()
+                Button(d, "Close").PerformClick()
+                Assert.False(d.Visible)
+                Assert.True(d.IsDisposed)
+            End Using
+        End Sub
     End Class
 End Namespace
