@@ -43,11 +43,11 @@ Partial Public Class SpreadSheetUtility
             Displaycolumn = 2
             ret = xtraColumn
 
-            ' Only columns flagged NewlyCreated become table columns, and the flag is then
-            ' cleared, so passing the same list again adds none of them.
+            ' The table is new, so every column becomes a table column, and the NewlyCreated
+            ' flag is cleared.
             For Each column As SpreadSheetColumn In Columns
+                myTable.Columns.Add(column.Name, GetType(String))
                 If column.NewlyCreated = True Then
-                    myTable.Columns.Add(column.Name, GetType(String))
 
                     column.NewlyCreated = False
                 End If

@@ -74,6 +74,17 @@ Namespace UI.DevExpressDialogs
             End Using
         End Sub
 
+        ' A second table from the same column list has the columns and values of the first.
+        <Fact>
+        Public Sub SecondTableFromTheSameColumnsHasTheirValues()
+            Dim utility As New SpreadSheetUtility(TheApp.SpreadSheet)
+            Dim list = Columns("Name")
+            Dim first = utility.GetDataTable({3, 5}, list, -1)
+            Dim second = utility.GetDataTable({3, 5}, list, -1)
+            Assert.Equal(first.Columns.Count, second.Columns.Count)
+            Assert.Equal("Ramp", second.Rows(1)("Name"))
+        End Sub
+
         <Theory>
         <InlineData(4, 0, True, 0)>
         <InlineData(4, 0, False, 2)>
