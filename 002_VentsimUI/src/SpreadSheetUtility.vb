@@ -47,13 +47,8 @@ Partial Public Class SpreadSheetUtility
             ' flag is cleared.
             For Each column As SpreadSheetColumn In Columns
                 myTable.Columns.Add(column.Name, GetType(String))
-                If column.NewlyCreated = True Then
+                column.NewlyCreated = False
 
-                    column.NewlyCreated = False
-                End If
-
-
-                ' Runs for every column, whether or not it was added above.
                 SetColumnPosition(column.Name, column.Ordinal)
 
             Next

@@ -197,8 +197,6 @@ Partial Public Class SpreadSheetUtility
             selected = TheApp.CurrentModel.Scenarios.SelectMany(Function(s) s.collectAirwayObjects.Keys).Distinct().ToArray()
         End If
         Dim indexColumn = spreadSheetColumns.FindIndex(Function(c) c.Name.ToUpper.Contains("INDEX"))
-        ' The table is new, so every column of the list is new to it, even one an earlier table took.
-        spreadSheetColumns.ForEach(Sub(c) c.NewlyCreated = True)
         Dim table = GetDataTable(selected, spreadSheetColumns, indexColumn)
         grid.DataSource = table
         Dim view = TryCast(grid.MainView, Views.Grid.GridView)
