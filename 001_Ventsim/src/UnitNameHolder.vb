@@ -28,7 +28,7 @@ Public Module UnitNameHolder
         'massPerabsMoist
         floatTypes(IndexTypes.massPerabsMoist).name = UnitNames.massPerabsMoist
         'BThermalCon
-        floatTypes(IndexTypes.BThermalCon).name = UnitNames.BThermalDens
+        floatTypes(IndexTypes.BThermalCon).name = UnitNames.thermalCon
         'BThermalDens
         floatTypes(IndexTypes.thermalDens).name = UnitNames.thermalDens
         'BThermalCon
@@ -44,7 +44,7 @@ Public Module UnitNameHolder
         'pressureFree
         floatTypes(IndexTypes.pressureFree).name = UnitNames.pressureFree
         ' pressureBarometric and pressureIncline take the pressureFree name, so they follow
-        ' pressureFree's measure setting. BThermalCon likewise carries UnitNames.BThermalDens.
+        ' pressureFree's measure setting. BThermalCon likewise takes the thermalCon name.
         floatTypes(IndexTypes.pressureBarometric).name = UnitNames.pressureFree
         'pressureIncline
         floatTypes(IndexTypes.pressureIncline).name = UnitNames.pressureFree

@@ -10,7 +10,12 @@ Namespace Settings
             Assert.Equal(UnitNames.distance, floatTypes(IndexTypes.distance).name)
             Assert.Equal(UnitNames.pressureFree, floatTypes(IndexTypes.pressureBarometric).name)
             Assert.Equal(UnitNames.pressureFree, floatTypes(IndexTypes.pressureIncline).name)
-            Assert.Equal(UnitNames.BThermalDens, floatTypes(IndexTypes.BThermalCon).name)
+        End Sub
+
+        <Fact>
+        Public Sub BThermalConTakesTheThermalConductivityName()
+            loadUnitTypes()
+            Assert.Equal(UnitNames.thermalCon, floatTypes(IndexTypes.BThermalCon).name)
         End Sub
 
     End Class
