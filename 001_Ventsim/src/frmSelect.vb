@@ -321,7 +321,7 @@ Public Class frmSelect
 
                     ' root has changed select all / none
                     Select Case previousNode.Index
-                        Case t.Values
+                        Case t.ROOT
                             SuspendDrawing(Me.TreeView)
                             ' Sets every grandchild of the root, and every group except Values, to
                             ' the root's state. SelectedImageIndex is kept equal to ImageIndex so

@@ -58,6 +58,18 @@ Namespace Ventsim.Dialogs
             End Using
         End Sub
 
+        ' Ticking the root ticks the groups under it and their children; clearing it clears them.
+        <Fact>
+        Public Sub RootTicksAndClearsTheGroups()
+            Using f = Filter()
+                Dim root = f.TreeView.Nodes(0)
+                root.Checked = True
+                Assert.True(root.Nodes(2).Checked AndAlso root.Nodes(3).Nodes(1).Checked AndAlso root.Nodes(1).Nodes(0).Checked)
+                root.Checked = False
+                Assert.Equal(0, root.Nodes(2).GetAllCheckStatus())
+            End Using
+        End Sub
+
         ' Saved states come back into the tree, a group's own state from its first slot; Show
         ' all checks everything, and a second Show all unchecks it.
         <Fact>
