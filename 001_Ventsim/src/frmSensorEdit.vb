@@ -59,6 +59,9 @@ Public Class frmSensorEdit
         a.SensorName = txtDescription.Text
         a.Active = chkActivate.Checked
         a.SimulateInFuture = chkSimulate.Checked
+        ' An unticked alarm, or one whose limit box holds no number, is saved as Nothing (off).
+        a.Alarm_High = If(chkAlarmHigh.Checked AndAlso IsNumeric(txtAlarmHigh.Text), CSng(txtAlarmHigh.Text), New Single?)
+        a.Alarm_Low = If(chkAlarmLow.Checked AndAlso IsNumeric(txtAlarmLow.Text), CSng(txtAlarmLow.Text), New Single?)
         ' An index of -1, with nothing selected, is saved as imperial.
         a.Default_Reading.UnitsOfMeasurement = If(cmbMetricImperial.SelectedIndex = 0, UnitsOfMeasurement.Metric, UnitsOfMeasurement.Imperial)
         a.Default_Reading.ValueAsString = txtDefault.Text

@@ -52,6 +52,24 @@ Namespace Ventsim.MainWindow
             End Using
         End Sub
 
+        ' Unticking the low alarm and answering Yes on closing turns the sensor's low alarm off.
+        <Fact>
+        Public Sub YesOnClosingSavesTheAlarms()
+            Dim s = Sensor(2.5F)
+            Using f As New frmSensorEdit()
+                f.SelectedItem = s
+                f.Show()
+                f.chkAlarmLow.Checked = False
+                f.ChangeMade = True
+                Using yes As New Timer With {.Interval = 50}
+                    AddHandler yes.Tick, Sub() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "MessageBoxForm")?.Controls.OfType(Of Button)().First(Function(b) b.Text.Contains("Yes")).PerformClick()
+                    yes.Start()
+                    f.Close()
+                End Using
+                Assert.Null(s.Alarm_Low)
+            End Using
+        End Sub
+
         ' Cancelling the save question keeps the editor open and in view.
         <Fact>
         Public Sub CancelledCloseKeepsTheEditorShown()
