@@ -159,7 +159,7 @@ Partial Class frmReferenceManager
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.SelectionMode = System.Windows.Forms.SelectionMode.MultiExtended
         Me.ListBox1.Size = New System.Drawing.Size(281, 290)
-        Me.ListBox1.Sorted = True
+        Me.ListBox1.Sorted = False
         Me.ListBox1.TabIndex = 0
         '
         'btnRemoveAll

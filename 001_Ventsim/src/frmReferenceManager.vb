@@ -36,16 +36,15 @@ Public Class frmReferenceManager
         cmdDelete.Enabled = IIf(i >= 1, True, False)
     End Sub
     ''' <summary>
-    ''' Returns one list position per selected item, looked up by text with FindString, which
-    ''' matches by prefix and returns the first match. With nothing selected the array is empty
+    ''' Returns the list position of each selected item. With nothing selected the array is empty
     ''' (upper bound -1).
     ''' </summary>
     Private Function GetSelectedIndices() As Integer()
         Dim i As Integer = ListBox1.SelectedItems.Count - 1
         Dim out(i) As Integer
         Dim j As Integer
-        For Each selItem In ListBox1.SelectedItems
-            out(j) = ListBox1.FindString(selItem)
+        For Each selIndex In ListBox1.SelectedIndices
+            out(j) = selIndex
             j = j + 1
         Next
         Return out

@@ -41,6 +41,25 @@ Namespace Ventsim.Dialogs
             End Using
         End Sub
 
+        ' A drawing added after one whose name starts with its own is hidden and deleted itself,
+        ' not the earlier one nor the one at its place in name order.
+        <Fact>
+        Public Sub HideAndDeleteTakeTheSelectedDrawing()
+            Dim graphics = Scene()
+            graphics.Add(New ReferenceGraphic("Pit"))
+            Using f As New frmReferenceManager()
+                f.Show()
+                f.ListBox1.SetSelected(f.ListBox1.Items.IndexOf("Roads"), True)
+                f.ListBox1.SetSelected(f.ListBox1.Items.IndexOf("Pit"), True)
+                f.btnHide.PerformClick()
+                Assert.Equal({True, True, False, True, False}, graphics.Select(Function(g) g.GraphicChecked).ToArray())
+                f.ListBox1.ClearSelected()
+                f.ListBox1.SetSelected(f.ListBox1.Items.IndexOf("Pit"), True)
+                f.cmdDelete.PerformClick()
+                Assert.Equal({"model", "Pit outline", "Roads", "Survey"}, graphics.strGraphicName())
+            End Using
+        End Sub
+
         ' Remove all deletes every listed drawing and keeps the model's own; hide all turns off
         ' every graphic, the model's too.
         <Fact>
