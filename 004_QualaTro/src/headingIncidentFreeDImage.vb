@@ -422,15 +422,15 @@ Public Class TypeTextItem
     Public Property Stage As Long
     Public ReadOnly Property StageBackwardsCompatible As Integer
         Get
-            ' Maps Stage codes to the older integer numbering. For example, 7 gives 4, while 0, 2
-            ' and 13 all give 1.
+            ' Maps Stage codes to the older integer numbering. For example, 7 gives 4, 5 and 6 (in
+            ' stage 0 with or without checkForAllFirst) both give 3, while 0, 2 and 13 all give 1.
             Select Case Stage
                 Case 0 : Return 1
                 Case 2 : Return 1
                 Case 3 : Return 2
-                Case 5 : Return 3
+                Case 5, 6 : Return 3
                 Case 7 : Return 4
-                Case 9 : Return 5
+                Case 9, 10 : Return 5
                 Case 11 : Return 6
                 Case 13 : Return 1
                 Case Else

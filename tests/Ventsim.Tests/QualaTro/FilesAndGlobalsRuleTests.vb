@@ -88,6 +88,15 @@ Namespace QualaTro
         End Sub
 
         <Fact>
+        Public Sub TextItemInOneStageWithoutCheckReadsThatStagesOldNumber()
+            Dim t As New TypeTextItem(0, 0, 1)
+            t.SetStage(0, True)
+            Assert.Equal(3, t.StageBackwardsCompatible)
+            t.Stage = 10
+            Assert.Equal(5, t.StageBackwardsCompatible)
+        End Sub
+
+        <Fact>
         Public Sub ComparersOrderAsDocumented()
             Dim pts As New List(Of Point) From {New Point(2, 1), New Point(1, 5), New Point(0, 5)}
             pts.Sort(New SortPoints)
