@@ -364,8 +364,7 @@ Public Class TypeTextItem
 
 
     ''' <summary>
-    ''' The exclusion branch uses Xor, which toggles bits. Excluding a stage whose bit is clear sets
-    ''' it, and bit 0 flips on every exclusion call.
+    ''' The exclusion branch clears the stage's bit, and bit 0 flips on every exclusion call.
     ''' </summary>
     Public Sub SetStage(ByVal stageNumber As Integer, ByVal include As Boolean, Optional ByVal checkForAllFirst As Boolean = False)
 
@@ -387,7 +386,7 @@ Public Class TypeTextItem
             End If
         Else
             'remove from this stage only
-            Stage = Stage Xor 2 ^ (stageNumber + 2)
+            Stage = Stage And Not 2 ^ (stageNumber + 2)
             'remove from all stages - its the last stage so cant apply all
             Stage = Stage Xor 2 ^ 0
             'add to all stages - if applicable
@@ -396,8 +395,8 @@ Public Class TypeTextItem
 
     End Sub
     ''' <summary>
-    ''' Lists, for stages 0 to 3, the Stage values after the Xor steps that count as included. When
-    ''' there is no match, SetStage adds bit 1.
+    ''' Lists, for stages 0 to 3, the Stage values after the exclusion steps that count as
+    ''' included. When there is no match, SetStage adds bit 1.
     ''' </summary>
     Private Function included(ByVal stageNumber As Integer, ByVal currVal As Long) As Boolean
         Select Case stageNumber

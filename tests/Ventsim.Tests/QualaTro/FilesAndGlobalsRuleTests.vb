@@ -88,6 +88,14 @@ Namespace QualaTro
         End Sub
 
         <Fact>
+        Public Sub TextItemExcludedFromAStageItIsNotInStaysOutOfIt()
+            Dim t As New TypeTextItem(0, 0, 1)
+            t.SetStage(0, True, True)
+            t.SetStage(1, False)
+            Assert.False(t.IsInStage(1))
+        End Sub
+
+        <Fact>
         Public Sub TextItemInOneStageWithoutCheckReadsThatStagesOldNumber()
             Dim t As New TypeTextItem(0, 0, 1)
             t.SetStage(0, True)
