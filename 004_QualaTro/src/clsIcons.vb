@@ -158,9 +158,13 @@ Public Class clsIcons
             fileArray = GraphicsRoutines.ProcessPictureFile(Image.FromFile(fileName), size)
         End If
 
-        ' FindIndex returns -1 when no icon has this name, so the icon must already be in the
-        ' list.
-        CreateTexture(iconName, fileArray, icons.FindIndex(Function(i) i IsNot Nothing AndAlso i.name = iconName))
+        ' FindIndex returns -1 when no icon has this name; the icon is then added to the list.
+        Dim index As Integer = icons.FindIndex(Function(i) i IsNot Nothing AndAlso i.name = iconName)
+        If index = -1 Then
+            icons.Add(New IconPicture With {.Name = iconName})
+            index = icons.Count - 1
+        End If
+        CreateTexture(iconName, fileArray, index)
 
     End Sub
     ''' <summary>

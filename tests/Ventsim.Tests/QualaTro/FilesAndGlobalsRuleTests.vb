@@ -122,7 +122,7 @@ Namespace QualaTro
         End Sub
 
         <Fact>
-        Public Sub IconLookupsMissGracefullyAndUnknownIconThrows()
+        Public Sub IconLookupsMissGracefullyAndANewNameAddsTheIcon()
             Dim icons As New clsIcons With {.icons = New List(Of IconPicture) From {New IconPicture With {.Name = "a"}}}
             Assert.Null(icons.GetImage(-1))
             Assert.Null(icons.GetImage("b", 0))
@@ -130,7 +130,8 @@ Namespace QualaTro
             Using b As New Bitmap(8, 8)
                 b.Save(file, Imaging.ImageFormat.Png)
             End Using
-            Assert.Throws(Of ArgumentOutOfRangeException)(Sub() icons.AddPicture(file, "b"))
+            icons.AddPicture(file, "b")
+            Assert.Equal(8, icons.GetImage("b", 0).Width)
         End Sub
 
 
