@@ -299,6 +299,7 @@ Public Class CustomPrintPreviewDialog
     Private Sub OnBeginPrint(ByVal sender As Object, ByVal e As EventArgs)
 
         state = 1
+        WireView.PrintView = btnWireMode.Checked
         WireView.printGridDots = btnRef.Checked
         WireView.printGridLines = btnGrid.Checked
 
@@ -329,7 +330,7 @@ Public Class CustomPrintPreviewDialog
     End Sub
 
     ''' <summary>
-    ''' Wire mode is cleared after every pass; only btnWireMode_Click sets it again.
+    ''' Wire mode is cleared after every pass; OnBeginPrint sets it again from the Wire Mode button.
     ''' </summary>
     Private Sub OnEndPrint(ByVal sender As Object, ByVal e As EventArgs)
         state = 0

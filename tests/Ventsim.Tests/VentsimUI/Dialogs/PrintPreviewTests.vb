@@ -62,6 +62,21 @@ Namespace Dialogs
             End Using
         End Sub
 
+        ' Wire mode stays on for the redraw that another toggle starts.
+        <Fact>
+        Public Sub WireModeHoldsThroughTheNextToggle()
+            Dim doc = ThreePages()
+            Dim wire As Boolean
+            AddHandler doc.PrintPage, Sub() wire = WireView.PrintView
+            Using d As New CustomPrintPreviewDialog()
+                d.Document = doc
+                d.Show()
+                Button(d, "Wire Mode").PerformClick()
+                Button(d, "Grid").PerformClick()
+                Assert.True(wire)
+            End Using
+        End Sub
+
         ' The toolbar's Close button closes the window, preview and all.
         <Fact>
         Public Sub CloseButtonClosesThePreview()
