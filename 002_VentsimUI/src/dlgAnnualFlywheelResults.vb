@@ -40,6 +40,9 @@ Public Class dlgAnnualFlywheelResults
 
         With ClsSimulation.annualFlywheelData
 
+            ' Fetched first, so the boxes and the charts show the same results.
+            ClsSimulation.GetAnnualFlywheelResults(ClsSimulation.annualFlywheelData)
+
             'Update text information for simulation and airway 
             lblTemperatureUnits1.Text = "(" & ClsTemperature.Units & ")"
             ' The unit labels are reset on every refresh, so they follow the current temperature
@@ -134,10 +137,6 @@ Public Class dlgAnnualFlywheelResults
     End Sub
 
     Private Sub UpdateChartTemperatureDistribution(ByVal lAnnualFlywheelDataType As AnnualFlywheelDataType)
-
-        ' The text boxes in UpdateData are filled before this call, while the alpha and wet bulb
-        ' lists are read after it, so moving this call changes which values each part sees.
-        ClsSimulation.GetAnnualFlywheelResults(lAnnualFlywheelDataType)
 
         Dim lAnnualDryBulbTemp = lAnnualFlywheelDataType.AnnualDryBulbTemperature?.ToList ' Wrap in a list to enable serialization
         Dim lAnnualWetBulbTemp = lAnnualFlywheelDataType.AnnualWetBulbTemperature?.ToList ' Wrap in a list to enable serialization
