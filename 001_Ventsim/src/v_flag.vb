@@ -130,6 +130,7 @@ Imports QualaTro
     ''' are absent become False.
     ''' </summary>
     Private Sub ExpandFlags(ByVal a As Long)
+        FlagSet = a < 0 'must be a negative number for this do occur
         If a < 0 Then
             FlagSet = True
             ' Masking with Int64.MaxValue clears only the sign bit, so a is non-negative from here
@@ -173,7 +174,6 @@ Imports QualaTro
         AreaBranch = (1 << 23) And a
         selectionUser = (1 << 24) And a
         tempFlag = (1 << 25) And a
-        FlagSet = a < 0 'must be a negative number for this do occur
         Deleted = (1 << 27) And a
         Simplified = (1 << 28) And a
         allowOpen = (1 << 29) And a
@@ -204,9 +204,10 @@ Imports QualaTro
     ''' expand the flags into a string
     ''' </summary>
     Public Sub FlagExpand(ByVal Bit As Long)
+        FlagSet = (1L << 63) And Bit
         'Get rid of sign bit
-        Bit = Math.Abs(Bit)
-        ' Reads the same shift counts as ExpandFlags, except that FlagSet comes from shift 63.
+        Bit = Bit And Int64.MaxValue
+        ' Reads the same shift counts as ExpandFlags; FlagSet is the sign bit, shift 63, read above.
         SquareBranch = (1 << 0) And Bit
         RoundBranch = (1 << 1) And Bit
         FixQAdd = (1 << 2) And Bit
@@ -238,7 +239,6 @@ Imports QualaTro
         AreaBranch = (1 << 23) And Bit
         selectionUser = (1 << 24) And Bit
         tempFlag = (1 << 25) And Bit
-        FlagSet = (1L << 63) And Bit
         Deleted = (1 << 27) And Bit
         Simplified = (1 << 28) And Bit
         allowOpen = (1 << 29) And Bit

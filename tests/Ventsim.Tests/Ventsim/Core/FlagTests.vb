@@ -20,6 +20,23 @@ Namespace Core
             Assert.Equal(typeFanCondition.SelfClosing, back.BadFan)
         End Sub
 
+        ' The sign bit is FlagSet: a negative value expands with FlagSet set and its other flags kept.
+        <Fact>
+        Public Sub NegativeValueExpandsWithFlagSet()
+            Dim back As New v_flag
+            back.FromString2(Long.MinValue Or (1L << 33))
+            Assert.True(back.FlagSet And back.duct)
+        End Sub
+
+        ' FlagExpand reads a negative value bit by bit, FlagSet from the sign bit.
+        <Fact>
+        Public Sub FlagExpandOfANegativeValueKeepsEachFlag()
+            Dim back As New v_flag
+            back.FlagExpand(Long.MinValue Or 1L Or (1L << 32))
+            Assert.True(back.FlagSet And back.SquareBranch And back.noExit)
+            Assert.False(back.RoundBranch Or back.exclude Or back.fixPower)
+        End Sub
+
         <Fact>
         Public Sub CompareOnlyLeavesOutDirectionAndSelection()
             Dim f As New v_flag With {.FixDirection = True, .selectionUser = True, .Deleted = True}
