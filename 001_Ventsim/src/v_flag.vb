@@ -347,9 +347,9 @@ Imports QualaTro
         If tempFlag AndAlso Not compareOnly Then
             r = r Or (1 << 25)
         End If
-        ' FlagSet uses shift count 62, not the 26 noted beside its field.
+        ' FlagSet uses the sign bit, shift count 63, not the 26 noted beside its field.
         If FlagSet Then
-            r = r Or (1L << 62)
+            r = r Or (1L << 63)
         End If
         If Deleted Then
             r = r Or (1 << 27)
@@ -517,7 +517,7 @@ Imports QualaTro
             r = r Or (1 << 25)
         End If
         If FlagSet Then
-            r = r Or (1L << 62)
+            r = r Or (1L << 63)
         End If
         If Deleted Then
             r = r Or (1 << 27)
@@ -693,7 +693,7 @@ Imports QualaTro
             r = r Or (1 << 26)
         End If
         If FlagSet Then
-            r = r Or (1L << 62)
+            r = r Or (1L << 63)
         End If
         If Deleted Then
             r = r Or (1 << 27)

@@ -20,6 +20,24 @@ Namespace Core
             Assert.Equal(typeFanCondition.SelfClosing, back.BadFan)
         End Sub
 
+        ' FlagSet is the sign bit: every reducer writes it there and both readers give it back.
+        <Fact>
+        Public Sub FlagSetRoundTripsAsTheSignBit()
+            Dim f As New v_flag With {.FlagSet = True, .noExit = True}
+            Dim back As New v_flag
+            back.FromString2(f.FlagReduceV4_2())
+            Assert.True(back.FlagSet And back.noExit)
+            Assert.False(back.exclude)
+            back = New v_flag
+            back.FlagExpand(f.FlagReduceV4())
+            Assert.True(back.FlagSet And back.noExit)
+            Assert.False(back.exclude)
+            back = New v_flag
+            back.FlagExpand(f.FlagReduceV3())
+            Assert.True(back.FlagSet)
+            Assert.False(back.exclude)
+        End Sub
+
         ' The sign bit is FlagSet: a negative value expands with FlagSet set and its other flags kept.
         <Fact>
         Public Sub NegativeValueExpandsWithFlagSet()
