@@ -379,10 +379,10 @@ Partial Public Class clsMaths
         Sr = (ErfArg - Pmax) / ErfStep(i)
 
         Sa = 0
-        Do Until Sr < Sa
+        Do Until x >= ErfArg Or Pmax = 0
 
             x = x + (0.001)
-            term = ErfStep(i) * Exp(-x * x)
+            term = 0.001 * Pmax
             If term > Sa Then Sa = term
             If term > Sr Then Sr = term
             Erfsum = Erfsum + term

@@ -32,6 +32,15 @@ Namespace Core
             Assert.Equal(expected, m.Erf(z), 4)
         End Sub
 
+        ' Erf(y, z) sums erf(z / (y * Sqrt(2))) in steps of 0.001, to the argument or until the terms vanish.
+        <Theory>
+        <InlineData(2.0, 2.0, 0.6827)>
+        <InlineData(1.0, -2.0, -0.9545)>
+        <InlineData(1.0, 1.0E+300, 1.0)>
+        Public Sub TwoArgumentErrorFunction(y As Double, z As Double, expected As Double)
+            Assert.InRange(m.Erf(y, z), expected - 0.001, expected + 0.001)
+        End Sub
+
         <Fact>
         Public Sub RotatesClockwiseAboutACentre()
             Dim p = m.Rotate(New Vector3(2, 1, 1), 90, New Vector3(1, 1, 0))
