@@ -171,8 +171,6 @@ Public Structure TypeHeatSource
     'Strings 
     ''' <summary>  Clears everything!</summary>
     Public Sub clear()
-        ' Every field except FireFuelBurn is zeroed, and active ends as True rather than
-        ' False.
         heatLinearSensibleW = 0
         latentHeatkW = 0
         sensibleHeatkW = 0
@@ -182,8 +180,9 @@ Public Structure TypeHeatSource
         refrigerationkWR = 0
         oxidationW = 0
         dieselKw = 0
-        active = True
+        active = False
         _dieselEmmision = 0
+        FireFuelBurn = 0
         firekW = 0
         fireH2O = 0
         advance = 0

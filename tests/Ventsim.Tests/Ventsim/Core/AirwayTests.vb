@@ -44,12 +44,12 @@ Namespace Core
         End Sub
 
         <Fact>
-        Public Sub HeatSourceClearKeepsFuelAndActivates()
-            Dim heat As New TypeHeatSource With {.sensibleHeatkW = 50, .FireFuelBurn = 3, .dieselKw = 2}
+        Public Sub HeatSourceClearEmptiesFuelAndDeactivates()
+            Dim heat As New TypeHeatSource With {.sensibleHeatkW = 50, .FireFuelBurn = 3, .dieselKw = 2, .active = True}
             Assert.Equal(55.0, heat.sum(), 3)
             heat.clear()
-            Assert.True(heat.active)
-            Assert.Equal(3.0, heat.sum(), 3)
+            Assert.False(heat.active)
+            Assert.Equal(0.0, heat.sum(), 3)
         End Sub
     End Class
 End Namespace
