@@ -376,7 +376,7 @@ Public Structure WindowViewType
     ''' operand order matters because matrix multiplication is not commutative.
     ''' </summary>
     Public Function worldView() As SlimDX.Matrix
-        SlimDX.Matrix.Multiply(view, world, _worldView)
+        SlimDX.Matrix.Multiply(world, view, _worldView)
         Return _worldView
     End Function
 End Structure

@@ -51,5 +51,12 @@ Namespace Core
             Assert.False(heat.active)
             Assert.Equal(0.0, heat.sum(), 3)
         End Sub
+
+        ' Row vectors: world applies first, then view.
+        <Fact>
+        Public Sub WorldViewAppliesWorldThenView()
+            Dim w As New WindowViewType With {.world = SharpDX.Matrix.Translation(1, 0, 0), .view = SharpDX.Matrix.Scaling(2)}
+            Assert.Equal(SharpDX.Matrix.Translation(1, 0, 0) * SharpDX.Matrix.Scaling(2), w.worldView())
+        End Sub
     End Class
 End Namespace
