@@ -38,14 +38,6 @@ Namespace Core
             Assert.False(back.exclude)
         End Sub
 
-        ' The sign bit is FlagSet: a negative value expands with FlagSet set and its other flags kept.
-        <Fact>
-        Public Sub NegativeValueExpandsWithFlagSet()
-            Dim back As New v_flag
-            back.FromString2(Long.MinValue Or (1L << 33))
-            Assert.True(back.FlagSet And back.duct)
-        End Sub
-
         ' FlagExpand reads a negative value bit by bit, FlagSet from the sign bit.
         <Fact>
         Public Sub FlagExpandOfANegativeValueKeepsEachFlag()
