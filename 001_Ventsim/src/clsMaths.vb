@@ -367,7 +367,7 @@ Partial Public Class clsMaths
     End Function
     Public Function Erf(ByVal y As Double, ByVal z As Double) As Double
         Dim i As Integer
-        Dim x As Double, Pmax As Double, Sr As Double, Sa As Double
+        Dim x As Double, Pmax As Double
         Dim Erfsum As Double, ErfArg As Double, term As Double
 
         Erfsum = 0
@@ -376,19 +376,13 @@ Partial Public Class clsMaths
         i = 1
         Pmax = 0.001 * ErfStep(i)
         ' Use series representation
-        Sr = (ErfArg - Pmax) / ErfStep(i)
-
-        Sa = 0
         Do Until x >= ErfArg Or Pmax = 0
 
             x = x + (0.001)
             term = 0.001 * Pmax
-            If term > Sa Then Sa = term
-            If term > Sr Then Sr = term
             Erfsum = Erfsum + term
             i = i + 1
             Pmax = 0.001 * ErfStep(i)
-            Sr = (ErfArg - Pmax) / ErfStep(i)
 
         Loop
 
