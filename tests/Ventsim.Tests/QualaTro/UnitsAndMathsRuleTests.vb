@@ -132,14 +132,6 @@ Namespace QualaTro
         End Sub
 
         <Fact>
-        Public Sub WetBulbForMoistureOfHotAirStopsAtTheTarget()
-            Dim m As New Maths
-            Dim hot = m.PsycroGetTemps(30.025, 35, 101325, 0, 0)
-            Dim found = m.PsychroGetWBForConstantMoisture(35, 101325, hot.Xmoist, 0.00005)
-            Assert.InRange(found.wetBulb, 29.95, 30.1)
-        End Sub
-
-        <Fact>
         Public Sub SettingWetBulbRecomputesTheState()
             Dim air As New TypeAirPyschro(20, 30, 101325)
             Dim before = air.H

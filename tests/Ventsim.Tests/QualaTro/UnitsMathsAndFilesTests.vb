@@ -36,12 +36,16 @@ Namespace QualaTro
             Assert.Equal(5.0F, info.location.X, 4)
         End Sub
 
-        <Fact>
-        Public Sub WetBulbForMoistureOfKnownAir()
+        ' Hot air (35 C dry bulb): one 0.05 C step can jump over the whole accuracy band, and the
+        ' search must still stop at the target.
+        <Theory>
+        <InlineData(20.0, 30.0, 19.9, 20.1)>
+        <InlineData(30.025, 35.0, 29.95, 30.1)>
+        Public Sub WetBulbForMoistureOfKnownAir(wetBulb As Double, dryBulb As Double, low As Double, high As Double)
             Dim m As New Maths
-            Dim air = m.PsycroGetTemps(20, 30, 101325, 0, 0)
-            Dim found = m.PsychroGetWBForConstantMoisture(30, 101325, air.Xmoist, 0.00005)
-            Assert.InRange(found.wetBulb, 19.9, 20.1)
+            Dim air = m.PsycroGetTemps(wetBulb, dryBulb, 101325, 0, 0)
+            Dim found = m.PsychroGetWBForConstantMoisture(dryBulb, 101325, air.Xmoist, 0.00005)
+            Assert.InRange(found.wetBulb, low, high)
         End Sub
 
         <Fact>
