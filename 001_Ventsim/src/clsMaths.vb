@@ -662,7 +662,16 @@ Partial Public Class clsMaths
     Public Function integerToArray(ByRef passingArray(,) As Integer, ByVal index As Integer, ByVal count As Integer) As Integer()
         Try
             Dim x As Integer
-            ReDim Preserve passingArray(index, count - 1)
+            ' ReDim Preserve can only change the last dimension, so keep the old table and copy back what fits
+            Dim oldArray(,) As Integer = passingArray
+            ReDim passingArray(index, count - 1)
+            If oldArray IsNot Nothing Then
+                For i As Integer = 0 To Min(oldArray.GetUpperBound(0), index)
+                    For j As Integer = 0 To Min(oldArray.GetUpperBound(1), count - 1)
+                        passingArray(i, j) = oldArray(i, j)
+                    Next
+                Next
+            End If
             For x = 0 To count - 1
                 passingArray(index, x) = x
             Next

@@ -59,6 +59,17 @@ Namespace Core
             Assert.Equal((4 + 1) * (6 + 1), m.CreateSphereStrip(2, 2).Count)
         End Sub
 
+        ' The row asked for is filled with 0..count-1 and the old values that fit stay.
+        <Fact>
+        Public Sub IntegerToArrayGrowsAnExistingTable()
+            Dim table(0, 1) As Integer
+            table(0, 0) = 10
+            table(0, 1) = 11
+            Assert.Equal({0, 1, 2}, m.integerToArray(table, 2, 3))
+            Assert.Equal({2, 2}, {table.GetUpperBound(0), table.GetUpperBound(1)})
+            Assert.Equal({10, 11, 0}, {table(0, 0), table(0, 1), table(0, 2)})
+        End Sub
+
         <Fact>
         Public Sub StringsRoundTrip()
             Dim g = Guid.NewGuid()
