@@ -250,9 +250,9 @@ Partial Public Class clsMaths
                     Dim nCurrentSine As Single = Sin(nCurrentAngleRadians)
                     Dim nCurrentCosine As Single = Cos(nCurrentAngleRadians)
 
-                    ' move around the Y-axis first, then move up the Z-axis.
+                    ' move around the Y-axis first, then move up the Y-axis.
                     Dim nX As Single = Cos(nCurrentHorizAngleRadians) * Cos(nCurrentAngleRadians)
-                    Dim nY As Single = nCurrentHorizSine
+                    Dim nY As Single = nCurrentSine
                     Dim nZ As Single = Sin(nCurrentHorizAngleRadians) * Cos(nCurrentAngleRadians)
 
                     List.Add(New Vector3(nX, nY, nZ) * Radius)

@@ -57,6 +57,7 @@ Namespace Core
             Assert.Equal(New Vector3(1, 2, 3), box(7))
             Assert.Equal(5.0F, m.distance3dPoints(New Vector3(0, 0, 0), New Vector3(0, 3, 4)))
             Assert.Equal((4 + 1) * (6 + 1), m.CreateSphereStrip(2, 2).Count)
+            Assert.All(m.CreateSphereStrip(2, 2), Sub(p) Assert.InRange(p.Length(), 2.0F - 0.0001F, 2.0F + 0.0001F))
         End Sub
 
         ' The row asked for is filled with 0..count-1 and the old values that fit stay.
