@@ -799,7 +799,7 @@ Partial Public Class clsMaths
 
         Dim Spin As Double = Atan2(Vect.X, Vect.Z)
         Dim tmp As Double = Sqrt(CDbl(Vect.Z ^ 2 + Vect.X ^ 2))
-        Dim Pitch As Double = Atan2(tmp, Vect.Y) + (Pi / 2)
+        Dim Pitch As Double = (Pi / 2) - Atan2(tmp, Vect.Y)
         Return CToV3_con(Spin * (180.0 / Pi), Pitch * (180.0 / Pi))
 
 

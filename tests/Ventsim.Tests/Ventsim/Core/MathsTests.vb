@@ -71,6 +71,14 @@ Namespace Core
             Assert.Equal({10, 11, 0}, {table(0, 0), table(0, 1), table(0, 2)})
         End Sub
 
+        ' Pitch 0 is horizontal, as in cartesianToVectorinDegrees; spin is measured from Z toward X.
+        <Fact>
+        Public Sub VectorToSpinAndPitchInDegrees()
+            Assert.Equal(0.0F, m.vectorToCartesianDegrees(New Vector3(0, 0, 1)).Y, 4)
+            Assert.Equal(90.0F, m.vectorToCartesianDegrees(New Vector3(0, 1, 0)).Y, 4)
+            Assert.Equal(90.0F, m.vectorToCartesianDegrees(New Vector3(1, 0, 0)).X, 4)
+        End Sub
+
         <Fact>
         Public Sub StringsRoundTrip()
             Dim g = Guid.NewGuid()
