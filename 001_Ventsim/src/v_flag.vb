@@ -111,12 +111,12 @@ Imports QualaTro
     End Function
 
     ''' <summary>
-    ''' value &lt;&lt; 32 moves the low 32 bits into the upper half and discards the old upper half;
-    ''' 3 becomes 3 * 2^32.
+    ''' value And &amp;HFFFFFFFF keeps the low 32 bits where they are and clears the upper half, so a
+    ''' sign-extended old value sets neither FlagSet nor any flag above shift 31; 3 stays 3.
     ''' </summary>
     Public Sub FromString1(ByVal value As Long)
 
-        ExpandFlags(value << 32) 'these are the flags up to 32 bits since it was an integer
+        ExpandFlags(value And &HFFFFFFFFL) 'these are the flags up to 32 bits since it was an integer
 
     End Sub
     Public Sub FromString2(ByVal value As Long)

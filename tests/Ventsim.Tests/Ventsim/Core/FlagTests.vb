@@ -47,6 +47,19 @@ Namespace Core
             Assert.False(back.RoundBranch Or back.exclude Or back.fixPower)
         End Sub
 
+        ' FromString1 reads an old 32-bit value: its bits are the flags at shift counts 0 to 31, and a
+        ' set bit 31 comes sign-extended, as ToStringFile's compareOnly form writes it.
+        <Fact>
+        Public Sub FromString1ReadsAnOld32BitValueInPlace()
+            Dim f As New v_flag With {.SquareBranch = True, .FixQAdd = True, .noEntry = True}
+            Dim old As Long = CLng(f.ToStringFile(False, True))
+            Assert.True(old < 0)
+            Dim back As New v_flag
+            back.FromString1(old)
+            Assert.True(back.SquareBranch And back.FixQAdd And back.noEntry)
+            Assert.False(back.noExit Or back.FlagSet Or back.RoundBranch Or back.ductLeakage Or back.fixPower)
+        End Sub
+
         <Fact>
         Public Sub CompareOnlyLeavesOutDirectionAndSelection()
             Dim f As New v_flag With {.FixDirection = True, .selectionUser = True, .Deleted = True}
