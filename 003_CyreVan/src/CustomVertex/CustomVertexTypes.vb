@@ -178,70 +178,82 @@ Public Structure PositionNormalColored
             Return 0
         End Get
     End Property
+    Private _X As Single
     ''' <summary>
     ''' Gets or sets the X position of this vertex
     ''' </summary>
     Public Property X As Single
         Get
-            Return 0
+            Return _X
         End Get
         Set(value As Single)
+            _X = value
         End Set
     End Property
 
+    Private _Y As Single
     ''' <summary>
     ''' Gets or sets the Y position of this vertex
     ''' </summary>
     Public Property Y As Single
         Get
-            Return 0
+            Return _Y
         End Get
         Set(value As Single)
+            _Y = value
         End Set
     End Property
 
+    Private _Z As Single
     ''' <summary>
     ''' Gets or sets the Z position of this vertex
     ''' </summary>
     Public Property Z As Single
 
         Get
-            Return 0
+            Return _Z
         End Get
         Set(value As Single)
+            _Z = value
         End Set
     End Property
 
+    Private _Nx As Single
     ''' <summary>
     ''' Gets or sets the X position of a normal pointing away for the surface
     ''' </summary>
     Public Property Nx As Single
         Get
-            Return 0
+            Return _Nx
         End Get
         Set(value As Single)
+            _Nx = value
         End Set
     End Property
 
+    Private _Ny As Single
     ''' <summary>
     ''' Gets or sets the Y position of a normal pointing away for the surface
     ''' </summary>
     Public Property Ny As Single
         Get
-            Return 0
+            Return _Ny
         End Get
         Set(value As Single)
+            _Ny = value
         End Set
     End Property
 
+    Private _Nz As Single
     ''' <summary>
     ''' Gets or sets the Z position of a normal pointing away for the surface
     ''' </summary>
     Public Property Nz As Single
         Get
-            Return 0
+            Return _Nz
         End Get
         Set(value As Single)
+            _Nz = value
         End Set
     End Property
 
@@ -252,6 +264,12 @@ Public Structure PositionNormalColored
     ''' <param name="_normal">The vertex normal</param>
     ''' <param name="_color">The vertex color.</param>
     Public Sub New(ByVal _position As Vector3, ByVal _normal As Vector3, ByVal _color As Int32)
+        X = _position.X
+        Y = _position.Y
+        Z = _position.Z
+        Nx = _normal.X
+        Ny = _normal.Y
+        Nz = _normal.Z
 
     End Sub
 End Structure
