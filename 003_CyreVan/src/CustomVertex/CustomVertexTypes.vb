@@ -301,58 +301,68 @@ Public Structure PositionColoredTextured
         End Get
     End Property
 
+    Private _X As Single
     ''' <summary>
     ''' Gets or sets the X position of this vertex
     ''' </summary>
     Public Property X As Single
         Get
-            Return 0
+            Return _X
         End Get
         Set(value As Single)
+            _X = value
         End Set
     End Property
 
+    Private _Y As Single
     ''' <summary>
     ''' Gets or sets the Y position of this vertex
     ''' </summary>
     Public Property Y As Single
         Get
-            Return 0
+            Return _Y
         End Get
         Set(value As Single)
+            _Y = value
         End Set
     End Property
 
+    Private _Z As Single
     ''' <summary>
     ''' Gets or sets the Z position of this vertex
     ''' </summary>
     Public Property Z As Single
         Get
-            Return 0
+            Return _Z
         End Get
         Set(value As Single)
+            _Z = value
         End Set
     End Property
 
+    Private _Tu As Single
     ''' <summary>
     ''' Gets or sets the U (horizontal) position of the texture point
     ''' </summary>
     Public Property Tu As Single
         Get
-            Return 0
+            Return _Tu
         End Get
         Set(value As Single)
+            _Tu = value
         End Set
     End Property
 
+    Private _Tv As Single
     ''' <summary>
     ''' Gets or sets the V (vertical) position of the texture point
     ''' </summary>
     Public Property Tv As Single
         Get
-            Return 0
+            Return _Tv
         End Get
         Set(value As Single)
+            _Tv = value
         End Set
     End Property
 
@@ -364,6 +374,11 @@ Public Structure PositionColoredTextured
     ''' <param name="_texturePoint">The vertex's U,V texture points</param>
  
     Public Sub New(ByVal _position As Vector3, ByVal _color As Int32, ByVal _texturePoint As Vector2)
+        X = _position.X
+        Y = _position.Y
+        Z = _position.Z
+        Tu = _texturePoint.X
+        Tv = _texturePoint.Y
 
     End Sub
 End Structure
