@@ -411,36 +411,42 @@ Public Structure PositionColored
         End Get
     End Property
 
+    Private _X As Single
     ''' <summary>
     ''' Gets or sets the X position of this vertex
     ''' </summary>
     Public Property X As Single
         Get
-            Return 0
+            Return _X
         End Get
         Set(value As Single)
+            _X = value
         End Set
     End Property
 
+    Private _Y As Single
     ''' <summary>
     ''' Gets or sets the Y position of this vertex
     ''' </summary>
     Public Property Y As Single
         Get
-            Return 0
+            Return _Y
         End Get
         Set(value As Single)
+            _Y = value
         End Set
     End Property
 
+    Private _Z As Single
     ''' <summary>
     ''' Gets or sets the Z position of this vertex
     ''' </summary>
     Public Property Z As Single
         Get
-            Return 0
+            Return _Z
         End Get
         Set(value As Single)
+            _Z = value
         End Set
     End Property
 
@@ -451,6 +457,9 @@ Public Structure PositionColored
     ''' <param name="_color">The vertex color.</param>
   
     Public Sub New(ByVal _position As Vector3, ByVal _color As Int32)
+        X = _position.X
+        Y = _position.Y
+        Z = _position.Z
 
     End Sub
 End Structure
